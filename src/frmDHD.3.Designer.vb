@@ -1,0 +1,4 @@
+Partial Class frmDHD
+    Inherits System.Windows.Forms.Form
+
+End Class

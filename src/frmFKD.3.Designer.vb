@@ -1,0 +1,4 @@
+Partial Class frmFKD
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,53 @@
+Public Class frmHireGHNR
+
+    Private Sub frmHireGHNR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.HireghNRTableAdapter.Fill(Me.DrabeDexDataSet6.HireghNR)
+        Me.HireghNRTableAdapter.Connection.Close()
+        DescriTextBox.Text = frmHire.BHTextBox.Text
+
+        ' Needs a selected row in frmHire's grid, and cells 0 to 7 must keep this column order.
+        TextBox2.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(0).Value
+        BMTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(1).Value
+        TextBox1.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(2).Value
+        MCTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(3).Value
+        GuiGTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(4).Value
+        JLDWTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(5).Value
+        SLTextBox.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(6).Value
+        TextBox6.Text = frmHire.RKDNRDataGridView.CurrentRow.Cells(7).Value
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            Dim strs As Single
+            ' Text is converted implicitly, so empty or non-numeric input throws and lands in the
+            ' catch below. E.g. 10 outstanding, 3 returned gives 7.
+            strs = Me.SLTextBox.Text - Me.TextBox5.Text
+
+            ' Passes the remaining quantity and its amount, keyed by the grid's first cell: 7 ×
+            ' price 5 = 35.
+            Me.HireNRTableAdapter.UpdateQuerySL(strs, strs * TextBox6.Text, TextBox2.Text)
+            Me.HireghNRTableAdapter.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.TextBox5.Text, Me.DescriTextBox.Text, Me.DateOnDateTimePicker.Value)
+            frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
+            frmHire.HireNRTableAdapter.Connection.Close()
+            ' Only the returned part is passed: 3 × 5 = 15.
+            frmHire.HireTableAdapter.UpdateQueryZuJin(TextBox5.Text * TextBox6.Text, frmHire.BHTextBox.Text)
+            MsgBox("归还完成！", MsgBoxStyle.Exclamation, "提示 ")
+
+        Catch ev As System.Data.DBConcurrencyException
+            MsgBox(ev.Message, MsgBoxStyle.Exclamation, "提示")
+        Catch eve As Exception
+
+            MsgBox(eve.Message, MsgBoxStyle.Exclamation, "提示")
+        End Try
+        ' Runs whether or not the save succeeded, so the dialog allows one attempt.
+        Me.Button1.Enabled = False
+    End Sub
+
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+End Class

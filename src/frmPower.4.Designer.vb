@@ -1,0 +1,4 @@
+Partial Class frmPower
+    Inherits System.Windows.Forms.Form
+
+End Class
