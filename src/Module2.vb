@@ -4,8 +4,8 @@ Module Module2
     ''' <summary>
     ''' Same server and catalog in OLE DB and SqlClient form; change both together.
     ''' </summary>
-    Public myConnection As String = "Provider=SQLOLEDB;Data Source=203.0.113.10,1433;Initial Catalog=OfficeEquipmentRental;User ID=sa;Password=YOUR_PASSWORD"
-    Public myConnection1 As String = "server=203.0.113.10,1433;Initial Catalog=OfficeEquipmentRental;User ID=sa;Password=YOUR_PASSWORD"
+    Public myConnection As String = "Provider=SQLOLEDB;Data Source=" & My.Settings.SqlServer & ";Initial Catalog=OfficeEquipmentRental;User ID=sa;Password=YOUR_PASSWORD"
+    Public myConnection1 As String = "server=" & My.Settings.SqlServer & ";Initial Catalog=OfficeEquipmentRental;User ID=sa;Password=YOUR_PASSWORD"
     Public Function SqlServerToIp(ByVal strSqlServer As String) As String
         Dim strIP As String
         Dim hInfo As New System.Net.IPHostEntry
