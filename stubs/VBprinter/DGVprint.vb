@@ -82,7 +82,7 @@ Namespace Global.VBprinter
         Public Property PageHeaderRight As String
         Public Property PaperKind As System.Drawing.Printing.PaperKind = System.Drawing.Printing.PaperKind.A4
         Public Property PaperLandscape As Boolean
-        Public Property PaperMargins As New System.Drawing.Printing.Margins(100, 100, 100, 100)
+        Public Property PaperMargins As New System.Drawing.Printing.Margins(254, 254, 254, 254)
         Public Property PrintBackColor As Boolean
         Public Property PrintTitlePerPage As Boolean = True
         Public Property PrintType As mytype
