@@ -158,7 +158,9 @@ Namespace Global.VBprinter
             Dim rowHeight = printFont.GetHeight(g) * LineSpace / 100 + 6
             DrawRow(g, printCols.Select(Function(c) c.HeaderText).ToList(), widths, area.Left, y, rowHeight, ink, pen)
             y += rowHeight
-            While nextRow < printRows.Count AndAlso y + rowHeight <= area.Bottom
+            Dim first = nextRow
+            ' At least one row a page, so that a page too short for any still moves on.
+            While nextRow < printRows.Count AndAlso (y + rowHeight <= area.Bottom OrElse nextRow = first)
                 Dim row = printRows(nextRow)
                 DrawRow(g, printCols.Select(Function(c) CellText(row.Cells(c.Index))).ToList(), widths, area.Left, y, rowHeight, ink, pen)
                 y += rowHeight
