@@ -155,7 +155,7 @@ Module Database
         Dim size As Integer = If(m.Groups(2).Success, CInt(m.Groups(2).Value), 0)
         Select Case m.Groups(1).Value
             Case "int", "integer" : c.SqlType = "int"
-            Case "bigint", "smallint", "tinyint", "bit", "money", "smallmoney", "smalldatetime", "ntext", "text", "real"
+            Case "bigint", "smallint", "tinyint", "bit", "money", "smallmoney", "smalldatetime", "ntext", "text", "real", "image"
                 c.SqlType = m.Groups(1).Value
             Case "float", "double" : c.SqlType = "float"
             Case "decimal", "numeric"
@@ -166,7 +166,7 @@ Module Database
             Case "nvarchar", "nchar" : c.SqlType = "nvarchar" : c.Length = If(size > 0, size, 4000)
             Case "varchar", "char" : c.SqlType = "varchar" : c.Length = If(size > 0, size, 8000)
             Case "uniqueidentifier" : c.SqlType = "nvarchar" : c.Length = 36
-            Case "varbinary", "binary", "image" : c.SqlType = "varbinary"
+            Case "varbinary", "binary" : c.SqlType = "varbinary"
             Case Else : Return Nothing
         End Select
         Return c
@@ -196,7 +196,7 @@ Module Database
                 Case "datetime", "smalldatetime"
                     Dim d As DateTime? = Functions.ParseDate(raw)
                     Return If(d.HasValue, CObj(d.Value), DBNull.Value)
-                Case "varbinary" : Return If(TypeOf raw Is Byte(), raw, Encoding.UTF8.GetBytes(Convert.ToString(raw)))
+                Case "varbinary", "image" : Return If(TypeOf raw Is Byte(), raw, Encoding.UTF8.GetBytes(Convert.ToString(raw)))
                 Case Else : Return Convert.ToString(raw, CultureInfo.InvariantCulture)
             End Select
         Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
@@ -204,11 +204,19 @@ Module Database
         End Try
     End Function
 
+    Private ReadOnly CanonicalDate As New Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$")
+
     ''' <summary>A computed column's type, from the values it holds.</summary>
     Private Sub InferType(result As StatementResult, i As Integer)
         Dim values = result.Rows.Select(Function(r) r(i)).Where(Function(v) Not TypeOf v Is DBNull).ToList()
         Dim c As ColumnInfo = result.Columns(i)
-        If values.Any(Function(v) TypeOf v Is String) Then
+        If values.Count > 0 AndAlso values.All(Function(v) TypeOf v Is String AndAlso CanonicalDate.IsMatch(CStr(v))) Then
+            ' Dates the stand-in computed (GETDATE(), DATEADD, CONVERT(datetime, ...)) are text in SQLite.
+            c.SqlType = "datetime"
+            For Each r In result.Rows
+                If Not TypeOf r(i) Is DBNull Then r(i) = Functions.ParseDate(r(i)).Value
+            Next
+        ElseIf values.Any(Function(v) TypeOf v Is String) Then
             Dim longest As Integer = values.Select(Function(v) Convert.ToString(v, CultureInfo.InvariantCulture).Length).DefaultIfEmpty(0).Max()
             c.SqlType = If(longest > 4000, "ntext", "nvarchar")
             c.Length = 4000

@@ -83,6 +83,7 @@ Class TdsWriter
                     U8(If(c.SqlType = "ntext", &H63, &H23)) : U32(&H7FFFFFFE) : Bytes(TdsSession.Collation)
                     U8(1) : UsVarChar("t")
                 Case "varbinary" : U8(&HA5) : U16(8000)
+                Case "image" : U8(&H22) : U32(&H7FFFFFFF) : U8(1) : UsVarChar("t")
                 Case Else : U8(&H26) : U8(4) ' int
             End Select
             BVarChar(c.Name)
@@ -107,6 +108,10 @@ Class TdsWriter
             Case "ntext", "text"
                 If isNull Then U8(0) : Return
                 Dim b As Byte() = If(c.SqlType = "ntext", Encoding.Unicode, TdsSession.AnsiEncoding).GetBytes(CStr(v))
+                U8(16) : Bytes(New Byte(15) {}) : Bytes(New Byte(7) {}) : U32(b.Length) : Bytes(b)
+            Case "image"
+                If isNull Then U8(0) : Return
+                Dim b As Byte() = CType(v, Byte())
                 U8(16) : Bytes(New Byte(15) {}) : Bytes(New Byte(7) {}) : U32(b.Length) : Bytes(b)
             Case "varbinary"
                 If isNull Then U16(&HFFFF) : Return
@@ -273,8 +278,36 @@ Class TdsReader
                 t = t.AddDays(CDbl(UInt(3)))
                 If type = &H2B Then t = t.AddMinutes(CShort(UInt(2)))
                 Return t
+            Case &H62
+                I32()
+                Dim len As Integer = I32()
+                If len = 0 Then Return DBNull.Value
+                Return VariantValue(len)
             Case Else
                 Throw New TdsException(8016, "Unsupported parameter type 0x" & type.ToString("X2") & ".")
+        End Select
+    End Function
+
+    ''' <summary>A sql_variant value: base type, its properties, then the data.</summary>
+    Private Function VariantValue(len As Integer) As Object
+        Dim type As Integer = U8()
+        Dim props As Byte() = Bytes(U8())
+        Dim size As Integer = len - 2 - props.Length
+        Select Case type
+            Case &H30, &H34, &H38, &H7F : Return FixedInt(size)
+            Case &H32 : Return U8() <> 0
+            Case &H3E, &H3B : Return Float(size)
+            Case &H3C, &H7A : Return Money(size)
+            Case &H3D, &H3A : Return DateTimeValue(size)
+            Case &H24 : Return New Guid(Bytes(16))
+            Case &H6A, &H6C
+                Dim positive As Boolean = U8() = 1
+                Dim raw As Byte() = Pad(size - 1)
+                pos += size - 1
+                Return New Decimal(BitConverter.ToInt32(raw, 0), BitConverter.ToInt32(raw, 4), BitConverter.ToInt32(raw, 8), Not positive, props(1))
+            Case &HE7, &HEF : Return Unicode(size \ 2)
+            Case &HA7, &HAF : Return CollationEncoding(props).GetString(Bytes(size))
+            Case Else : Return Bytes(size)
         End Select
     End Function
 
