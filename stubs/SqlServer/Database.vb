@@ -235,8 +235,8 @@ Module Database
     End Sub
 
     ''' <summary>
-    ''' SQL Server converts what is written into a datetime or bit column; SQLite keeps the text.
-    ''' Triggers bring such values into the one form that sorts and compares (yyyy-MM-dd HH:mm:ss.fff, 0/1).
+    ''' SQL Server converts what is written into a date, bit or number column; SQLite keeps the text.
+    ''' Triggers bring such values into the one form that sorts and compares (yyyy-MM-dd HH:mm:ss.fff, 0/1, '' as 0).
     ''' </summary>
     Private Sub AddNormalizingTriggers(db As SqliteConnection, table As String, temporary As Boolean)
         Dim sets As New List(Of String)
@@ -244,7 +244,7 @@ Module Database
             Using r As SqliteDataReader = cmd.ExecuteReader()
                 While r.Read()
                     Dim c As ColumnInfo = ParseType(Convert.ToString(r("type")))
-                    If c IsNot Nothing AndAlso (c.SqlType = "datetime" OrElse c.SqlType = "smalldatetime" OrElse c.SqlType = "bit") Then
+                    If c IsNot Nothing AndAlso Not {"nvarchar", "varchar", "ntext", "text", "varbinary", "image"}.Contains(c.SqlType) Then
                         Dim col As String = Quote(CStr(r("name")))
                         sets.Add(col & " = TSQL_NORMALIZE('" & c.SqlType & "', " & col & ")")
                     End If

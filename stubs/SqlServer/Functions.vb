@@ -2,7 +2,7 @@
 ' SQLite functions (TSQL_*), and the date and bit conversions SQL Server applies.
 
 Module Functions
-    Private ReadOnly BaseDate As New DateTime(1900, 1, 1)
+    Friend ReadOnly BaseDate As New DateTime(1900, 1, 1)
     Private ReadOnly Formats As String() = {"yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd",
         "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss", "yyyyMMdd", "yyyyMMdd HH:mm:ss", "yyyy/M/d H:mm:ss", "yyyy/M/d"}
 
@@ -213,16 +213,20 @@ Class CharIndexFunction
     End Function
 End Class
 
-''' <summary>TSQL_NORMALIZE(type, value): what SQL Server would store in a datetime or bit column.</summary>
+''' <summary>TSQL_NORMALIZE(type, value): what SQL Server would store in a date, bit or number column
+''' (dates in one sortable form, '' as 0 or 1900-01-01).</summary>
 <SqliteFunction(Name:="TSQL_NORMALIZE", Arguments:=2, FuncType:=FunctionType.Scalar)>
 Class NormalizeFunction
     Inherits SqliteFunction
     Public Overrides Function Invoke(args As Object()) As Object
         Dim v As Object = args(1)
         If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
+        Dim type As String = Part(args(0))
+        Dim blank As Boolean = TypeOf v Is String AndAlso CStr(v).Trim() = ""
         Try
-            If Part(args(0)) = "bit" Then Return If(ToBit(v), 1L, 0L)
-            Return ConvertTo(Part(args(0)), v, Nothing)
+            If type = "bit" Then Return If(ToBit(v), 1L, 0L)
+            If type.Contains("date") Then Return ConvertTo(type, If(blank, CObj(BaseDate), v), Nothing)
+            Return If(blank, CObj(0L), v)
         Catch
             Return v
         End Try
