@@ -92,6 +92,71 @@ CREATE TABLE [dbo].[BZ] (
     [MC] nvarchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[CGDD] (
+    [CGDDID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [DateOn] datetime NULL,
+    [LX] varchar(50) NULL,
+    [CK] varchar(50) NULL,
+    [Employee] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [Status] char(10) NULL,
+    [GYS] varchar(50) NULL,
+    [Address] varchar(50) NULL,
+    [HTBH] varchar(50) NULL,
+    [Phone] varchar(50) NULL,
+    [JHFS] varchar(50) NULL,
+    [JHSJ] datetime NULL,
+    [JHAddress] varchar(50) NULL,
+    [FKYD] varchar(50) NULL,
+    [ZFFS] varchar(50) NULL,
+    [SFKP] char(10) NULL,
+    [FPLX] varchar(50) NULL,
+    [JSFS] varchar(50) NULL,
+    [Price] money NULL,
+    [Descri] varchar(250) NULL,
+    [DYSQDBH] varchar(50) NULL,
+    [YFDH] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[CGDDNR] (
+    [CGDDNRID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] nvarchar(50) NULL,
+    [BM] nvarchar(50) NULL,
+    [MC] nvarchar(50) NULL,
+    [SL] decimal(18, 0) NULL,
+    [Price] money NULL,
+    [GuiG] nvarchar(50) NULL,
+    [JLDW] nvarchar(50) NULL,
+    [Descri] nvarchar(250) NULL
+)
+GO
+CREATE TABLE [dbo].[CGHT] (
+    [CGHTID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [DateOn] datetime NULL,
+    [MC] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [GYS] varchar(50) NULL,
+    [YFDB] varchar(50) NULL,
+    [Phone] varchar(50) NULL,
+    [Fax] varchar(50) NULL,
+    [Address] varchar(50) NULL,
+    [QYDD] varchar(50) NULL,
+    [JFDB] varchar(50) NULL,
+    [SXSJ] datetime NULL,
+    [ZZSJ] datetime NULL,
+    [Price] money NULL,
+    [FKQX] datetime NULL,
+    [FKLX] varchar(50) NULL,
+    [FKFS] varchar(50) NULL,
+    [HTTK] varchar(210) NULL,
+    [Descri] varchar(210) NULL,
+    [CGDB] varchar(50) NULL,
+    [CGBM] varchar(50) NULL,
+    [Status] varchar(50) NULL
+)
+GO
 CREATE TABLE [dbo].[CGLX] (
     [CGLXID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [MC] nvarchar(50) NULL
@@ -118,6 +183,17 @@ CREATE TABLE [dbo].[CGSQNR] (
     [SL] decimal(18, 2) NULL,
     [BM] nvarchar(50) NULL,
     [Descri] nvarchar(250) NULL
+)
+GO
+CREATE TABLE [dbo].[CGTH] (
+    [CGTHID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] nvarchar(50) NULL,
+    [CK] nvarchar(50) NULL,
+    [MC] nvarchar(50) NULL,
+    [DateOn] smalldatetime NULL,
+    [Employee] nvarchar(50) NULL,
+    [Descri] nvarchar(50) NULL,
+    [Status] nvarchar(50) NULL
 )
 GO
 CREATE TABLE [dbo].[CGXJD] (
@@ -177,6 +253,23 @@ CREATE TABLE [dbo].[CKDNR] (
     [GuiG] nvarchar(50) NULL,
     [JLDW] nvarchar(50) NULL,
     [Descri] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[CLBTNR] (
+    [CLBTNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [BTSL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [DateOn] smalldatetime NULL,
+    [DateOff] smalldatetime NULL,
+    [TS] int NULL
 )
 GO
 CREATE TABLE [dbo].[CPLX] (
@@ -257,6 +350,58 @@ CREATE TABLE [dbo].[Cus] (
     [DATEXC] datetime NULL
 )
 GO
+CREATE TABLE [dbo].[CZJL] (
+    [CZJLID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [JE] money NULL,
+    [DateOn] smalldatetime NULL,
+    [Employee] varchar(50) NULL,
+    [Descri] varchar(max) NULL,
+    [CusBH] varchar(50) NULL,
+    [CusName] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[DHD] (
+    [DHDID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [DDBH] varchar(50) NULL,
+    [DaetOn] datetime NULL,
+    [CGLX] varchar(50) NULL,
+    [CK] varchar(50) NULL,
+    [GYS] varchar(50) NULL,
+    [JHFS] varchar(50) NULL,
+    [JHSJ] datetime NULL,
+    [JHR] varchar(50) NULL,
+    [JHAddress] varchar(50) NULL,
+    [Phone] varchar(50) NULL,
+    [FKYD] varchar(150) NULL,
+    [SFKP] varchar(50) NULL,
+    [FPLX] varchar(50) NULL,
+    [JKFS] varchar(50) NULL,
+    [ZFFS] varchar(50) NULL,
+    [YFJS] varchar(50) NULL,
+    [YunFei] money NULL,
+    [WLGS] varchar(50) NULL,
+    [WLLXR] varchar(50) NULL,
+    [WLPhone] varchar(50) NULL,
+    [Price] money NULL,
+    [JBR] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [Descri] varchar(250) NULL,
+    [Status] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[DHDNR] (
+    [DHDNRID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] nvarchar(50) NULL,
+    [BM] nvarchar(50) NULL,
+    [MC] nvarchar(50) NULL,
+    [SL] decimal(18, 0) NULL,
+    [Price] money NULL,
+    [GuiG] nvarchar(50) NULL,
+    [JLDW] nvarchar(50) NULL,
+    [Descri] nvarchar(250) NULL
+)
+GO
 CREATE TABLE [dbo].[DQKC] (
     [DQKCID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [BH] nvarchar(50) NULL,
@@ -266,6 +411,21 @@ CREATE TABLE [dbo].[DQKC] (
     [JE] money NULL,
     [DateOn] smalldatetime NULL,
     [CK] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[DSPCNR] (
+    [DSPCNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DSSL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [DateOn] smalldatetime NULL
 )
 GO
 CREATE TABLE [dbo].[Employee] (
@@ -362,6 +522,22 @@ CREATE TABLE [dbo].[FYD] (
     [Descri] nvarchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[GHNR] (
+    [GHNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DSSL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [DateOn] smalldatetime NULL,
+    [Descri] varchar(max) NULL
+)
+GO
 CREATE TABLE [dbo].[GYS] (
     [GYSID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [MC] nvarchar(50) NULL,
@@ -426,6 +602,86 @@ CREATE TABLE [dbo].[GYSXZ] (
     [JLDW] varchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[Hire] (
+    [HireID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [KHBH] varchar(50) NULL,
+    [KHMC] varchar(50) NULL,
+    [JBR] varchar(50) NULL,
+    [SFZ] varchar(50) NULL,
+    [Phone] varchar(50) NULL,
+    [GDDZ] varchar(50) NULL,
+    [DateOn] smalldatetime NULL,
+    [DateOff] smalldatetime NULL,
+    [SJDate] smalldatetime NULL,
+    [JFFS] varchar(50) NULL,
+    [Descri] varchar(max) NULL,
+    [Status] varchar(50) NULL,
+    [YaJin] money NULL,
+    [FKFS] varchar(50) NULL,
+    [Price] money NULL
+)
+GO
+CREATE TABLE [dbo].[Hire1] (
+    [Hire1ID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [KHMC] varchar(50) NULL,
+    [JBR] varchar(50) NULL,
+    [DateOn] smalldatetime NULL,
+    [DateOff] smalldatetime NULL,
+    [SJDate] smalldatetime NULL,
+    [JFFS] varchar(50) NULL,
+    [Descri] varchar(max) NULL,
+    [Status] varchar(50) NULL,
+    [YaJin] money NULL,
+    [FKFS] varchar(50) NULL,
+    [Price] money NULL,
+    [THYJ] money NULL,
+    [Employee] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[HireghNR] (
+    [HireghNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [BH] varchar(50) NULL,
+    [GHSJ] smalldatetime NULL,
+    [SJSL] int NULL,
+    [Descri] varchar(50) NULL,
+    [RKSJ] smalldatetime NULL,
+    [ChaZhi] int NULL
+)
+GO
+CREATE TABLE [dbo].[HireNR] (
+    [HireNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [BH] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[HireNR1] (
+    [HireNR1ID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [BH] varchar(50) NULL
+)
+GO
 CREATE TABLE [dbo].[HWXX] (
     [HWXXID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [BH] nvarchar(30) NULL,
@@ -469,9 +725,71 @@ CREATE TABLE [dbo].[HYHD] (
     [BH] nvarchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[JF] (
+    [JFID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [SumFee] money NULL,
+    [JF] int NULL,
+    [JF1] int NULL,
+    [CustomerNumber] nvarchar(50) NULL,
+    [JF2] int NULL,
+    [ZHYE] money NULL,
+    [MM] nvarchar(100) NULL
+)
+GO
+CREATE TABLE [dbo].[JFXF] (
+    [JFXFID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [CustomerNumber] nvarchar(20) NULL,
+    [MC] varchar(50) NULL,
+    [DateOn] smalldatetime NULL
+)
+GO
 CREATE TABLE [dbo].[JLDW] (
     [JLDWID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [MC] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[JSD] (
+    [JSDID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [KHMC] varchar(50) NULL,
+    [HTBH] varchar(50) NULL,
+    [ND] int NULL,
+    [YD] int NULL,
+    [D1] smalldatetime NULL,
+    [D2] smalldatetime NULL,
+    [ZJ] money NULL,
+    [ZF] money NULL,
+    [YKBT] money NULL,
+    [DPF] money NULL,
+    [SJSK] money NULL,
+    [QFJE] money NULL,
+    [JFFS] varchar(50) NULL,
+    [JSSJ] smalldatetime NULL,
+    [STATUS] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[KCZ] (
+    [KCZID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] nvarchar(50) NULL,
+    [DateOn] datetime NULL,
+    [LX] nvarchar(50) NULL,
+    [CK] nvarchar(50) NULL,
+    [GYS] nvarchar(50) NULL,
+    [JBR] nvarchar(50) NULL,
+    [BM] nvarchar(50) NULL,
+    [Descri] nvarchar(250) NULL
+)
+GO
+CREATE TABLE [dbo].[KCZNR] (
+    [KCZNRID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] nvarchar(50) NULL,
+    [BM] nvarchar(50) NULL,
+    [MC] nvarchar(50) NULL,
+    [SL] decimal(18, 0) NULL,
+    [Price] money NULL,
+    [GuiG] nvarchar(50) NULL,
+    [JLDW] nvarchar(50) NULL,
+    [Descrit] nvarchar(250) NULL
 )
 GO
 CREATE TABLE [dbo].[LSDD] (
@@ -506,9 +824,25 @@ CREATE TABLE [dbo].[LSNR] (
     [IMEI] nvarchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[LSXJNR] (
+    [LSXJNRID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BM] nvarchar(50) NULL,
+    [MC] nvarchar(50) NULL,
+    [GG] nvarchar(50) NULL,
+    [JLDW] nvarchar(50) NULL,
+    [SL] decimal(18, 0) NULL
+)
+GO
 CREATE TABLE [dbo].[LX] (
     [LXID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [LX] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[LXJL] (
+    [LXJLID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [KH] nvarchar(20) NULL,
+    [LXFS] varchar(50) NULL,
+    [DateOn] smalldatetime NULL
 )
 GO
 CREATE TABLE [dbo].[MC] (
@@ -596,6 +930,32 @@ CREATE TABLE [dbo].[PS] (
     [Descri] varchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[RKD] (
+    [RKDID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] nvarchar(50) NULL,
+    [DHD] nvarchar(50) NULL,
+    [DateOn] datetime NULL,
+    [LX] nvarchar(50) NULL,
+    [CK] nvarchar(50) NULL,
+    [GYS] nvarchar(50) NULL,
+    [JBR] nvarchar(50) NULL,
+    [BM] nvarchar(50) NULL,
+    [Descri] nvarchar(250) NULL,
+    [Status] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[RKDNR] (
+    [RKDNRID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [SL] decimal(18, 0) NULL,
+    [Price] money NULL,
+    [GuiG] varchar(50) NULL,
+    [JLDW] varchar(50) NULL,
+    [Descri] varchar(210) NULL
+)
+GO
 CREATE TABLE [dbo].[SKJL] (
     [SKJLID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [Employee] nvarchar(50) NULL,
@@ -607,7 +967,8 @@ CREATE TABLE [dbo].[SKJL] (
     [CusName] nvarchar(50) NULL,
     [BH] nvarchar(50) NULL,
     [JLJF] int NULL,
-    [JEDX] varchar(50) NULL
+    [JEDX] varchar(50) NULL,
+    [YSBH] nvarchar(50) NULL
 )
 GO
 CREATE TABLE [dbo].[SRD] (
@@ -722,6 +1083,54 @@ CREATE TABLE [dbo].[XCYH] (
     [NR] varchar(50) NULL,
     [Employee] varchar(50) NULL,
     [Descri] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[XJDYDD] (
+    [XJDYDDID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [XJD] nvarchar(50) NULL,
+    [DD] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[YFD] (
+    [YFDID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] nvarchar(50) NULL,
+    [CGDH] nvarchar(50) NULL,
+    [LX] nvarchar(50) NULL,
+    [DateOn] datetime NULL,
+    [Price] money NULL,
+    [GYS] nvarchar(50) NULL,
+    [LXR] nvarchar(50) NULL,
+    [Phone] nvarchar(50) NULL,
+    [FKFS] nvarchar(50) NULL,
+    [FKQX] datetime NULL,
+    [SFKP] nvarchar(50) NULL,
+    [FPLX] nvarchar(50) NULL,
+    [JKFS] nvarchar(50) NULL,
+    [JBR] nvarchar(50) NULL,
+    [BM] nvarchar(50) NULL,
+    [Status] nvarchar(50) NULL,
+    [Descri] nvarchar(250) NULL
+)
+GO
+CREATE TABLE [dbo].[YS] (
+    [YSID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [YSBH] nvarchar(50) NULL,
+    [BH] nvarchar(50) NULL,
+    [WLDW] nvarchar(50) NULL,
+    [YF] money NULL,
+    [SumFee] money NULL,
+    [Employee] nvarchar(50) NULL,
+    [DateOn] datetime NULL,
+    [Descri] varchar(50) NULL,
+    [FK] money NULL,
+    [ZH] varchar(50) NULL,
+    [FKSJ] datetime NULL,
+    [Status] nvarchar(50) NULL,
+    [Descri1] varchar(50) NULL,
+    [ZKL] nvarchar(50) NULL,
+    [SL] nvarchar(50) NULL,
+    [WZYJ] decimal(18, 0) NULL,
+    [SKDH] varchar(50) NULL
 )
 GO
 CREATE TABLE [dbo].[YUFD] (
