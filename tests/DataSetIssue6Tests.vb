@@ -43,11 +43,12 @@ Public Class DataSetIssue6Tests
         Assert.Equal(2, ds.FWNR.Count)
         ta.FillByMC(ds.FWNR, "打蜡" & tag)
         Dim wax = ds.FWNR.Single()
+        Dim id = wax.FWNRID
         Assert.Equal(80D, wax.Price)
-        ta.UpdateQuery(tag, wax.MC, 90D, wax.DateOn, "c", wax.FWNRID)
+        ta.UpdateQuery(tag, wax.MC, 90D, wax.DateOn, "c", id)
         ta.FillByMC(ds.FWNR, "打蜡" & tag)
         Assert.Equal(90D, ds.FWNR.Single().Price)
-        ta.DeleteQuery(wax.FWNRID)
+        ta.DeleteQuery(id)
         ta.FillByLX(ds.FWNR, tag)
         Assert.Equal({"洗车" & tag}, ds.FWNR.Select(Function(r) r.MC).ToArray())
     End Sub
@@ -110,14 +111,15 @@ Public Class DataSetIssue6Tests
         ta.InsertQuery(tag, 1000D, 12, "年卡", 0.8)
         ta.Fill(ds.HY)
         Dim hy = ds.HY.Single(Function(r) r.HName = tag)
+        Dim id = hy.HYID
         Assert.Equal(0.8, hy.ZKL)
         Assert.Equal(12, hy.ZQ)
-        ta.UpdateQuery(tag, 900D, 6, "半年卡", 0.9, hy.HYID)
+        ta.UpdateQuery(tag, 900D, 6, "半年卡", 0.9, id)
         ta.Fill(ds.HY)
-        Assert.Equal(900D, ds.HY.FindByHYID(hy.HYID).Price)
-        ta.DeleteQuery(hy.HYID)
+        Assert.Equal(900D, ds.HY.FindByHYID(id).Price)
+        ta.DeleteQuery(id)
         ta.Fill(ds.HY)
-        Assert.Null(ds.HY.FindByHYID(hy.HYID))
+        Assert.Null(ds.HY.FindByHYID(id))
     End Sub
 
     <Fact>
