@@ -26,6 +26,10 @@ Namespace drabeDexDataSet1TableAdapters
         
         Private _pSTableAdapter As PSTableAdapter
         
+        Private _wXBYTableAdapter As WXBYTableAdapter
+        
+        Private _xCYHTableAdapter As XCYHTableAdapter
+        
         Private _backupDataSetBeforeUpdate As Boolean
         
         Private _connection As Global.System.Data.IDbConnection
@@ -107,6 +111,32 @@ Namespace drabeDexDataSet1TableAdapters
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
+         Global.System.ComponentModel.EditorAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterManagerPropertyEditor, Microso"& _ 
+            "ft.VSDesigner, Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a", "System.Drawing.Design.UITypeEditor")>  _
+        Public Property WXBYTableAdapter() As WXBYTableAdapter
+            Get
+                Return Me._wXBYTableAdapter
+            End Get
+            Set
+                Me._wXBYTableAdapter = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
+         Global.System.ComponentModel.EditorAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterManagerPropertyEditor, Microso"& _ 
+            "ft.VSDesigner, Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a", "System.Drawing.Design.UITypeEditor")>  _
+        Public Property XCYHTableAdapter() As XCYHTableAdapter
+            Get
+                Return Me._xCYHTableAdapter
+            End Get
+            Set
+                Me._xCYHTableAdapter = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property BackupDataSetBeforeUpdate() As Boolean
             Get
@@ -144,6 +174,14 @@ Namespace drabeDexDataSet1TableAdapters
                 If ((Not (Me._pSTableAdapter) Is Nothing)  _
                             AndAlso (Not (Me._pSTableAdapter.Connection) Is Nothing)) Then
                     Return Me._pSTableAdapter.Connection
+                End If
+                If ((Not (Me._wXBYTableAdapter) Is Nothing)  _
+                            AndAlso (Not (Me._wXBYTableAdapter.Connection) Is Nothing)) Then
+                    Return Me._wXBYTableAdapter.Connection
+                End If
+                If ((Not (Me._xCYHTableAdapter) Is Nothing)  _
+                            AndAlso (Not (Me._xCYHTableAdapter.Connection) Is Nothing)) Then
+                    Return Me._xCYHTableAdapter.Connection
                 End If
                 Return Nothing
             End Get
@@ -201,6 +239,24 @@ Namespace drabeDexDataSet1TableAdapters
                     allChangedRows.AddRange(updatedRows)
                 End If
             End If
+            If (Not (Me._wXBYTableAdapter) Is Nothing) Then
+                Dim updatedRows() As Global.System.Data.DataRow = dataSet.WXBY.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
+                If ((Not (updatedRows) Is Nothing)  _
+                            AndAlso (0 < updatedRows.Length)) Then
+                    result = (result + Me._wXBYTableAdapter.Update(updatedRows))
+                    allChangedRows.AddRange(updatedRows)
+                End If
+            End If
+            If (Not (Me._xCYHTableAdapter) Is Nothing) Then
+                Dim updatedRows() As Global.System.Data.DataRow = dataSet.XCYH.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
+                If ((Not (updatedRows) Is Nothing)  _
+                            AndAlso (0 < updatedRows.Length)) Then
+                    result = (result + Me._xCYHTableAdapter.Update(updatedRows))
+                    allChangedRows.AddRange(updatedRows)
+                End If
+            End If
             Return result
         End Function
         
@@ -248,6 +304,22 @@ Namespace drabeDexDataSet1TableAdapters
                     allAddedRows.AddRange(addedRows)
                 End If
             End If
+            If (Not (Me._wXBYTableAdapter) Is Nothing) Then
+                Dim addedRows() As Global.System.Data.DataRow = dataSet.WXBY.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (addedRows) Is Nothing)  _
+                            AndAlso (0 < addedRows.Length)) Then
+                    result = (result + Me._wXBYTableAdapter.Update(addedRows))
+                    allAddedRows.AddRange(addedRows)
+                End If
+            End If
+            If (Not (Me._xCYHTableAdapter) Is Nothing) Then
+                Dim addedRows() As Global.System.Data.DataRow = dataSet.XCYH.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (addedRows) Is Nothing)  _
+                            AndAlso (0 < addedRows.Length)) Then
+                    result = (result + Me._xCYHTableAdapter.Update(addedRows))
+                    allAddedRows.AddRange(addedRows)
+                End If
+            End If
             Return result
         End Function
         
@@ -255,6 +327,22 @@ Namespace drabeDexDataSet1TableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Function UpdateDeletedRows(ByVal dataSet As drabeDexDataSet1, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
+            If (Not (Me._xCYHTableAdapter) Is Nothing) Then
+                Dim deletedRows() As Global.System.Data.DataRow = dataSet.XCYH.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (deletedRows) Is Nothing)  _
+                            AndAlso (0 < deletedRows.Length)) Then
+                    result = (result + Me._xCYHTableAdapter.Update(deletedRows))
+                    allChangedRows.AddRange(deletedRows)
+                End If
+            End If
+            If (Not (Me._wXBYTableAdapter) Is Nothing) Then
+                Dim deletedRows() As Global.System.Data.DataRow = dataSet.WXBY.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (deletedRows) Is Nothing)  _
+                            AndAlso (0 < deletedRows.Length)) Then
+                    result = (result + Me._wXBYTableAdapter.Update(deletedRows))
+                    allChangedRows.AddRange(deletedRows)
+                End If
+            End If
             If (Not (Me._pSTableAdapter) Is Nothing) Then
                 Dim deletedRows() As Global.System.Data.DataRow = dataSet.PS.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
                 If ((Not (deletedRows) Is Nothing)  _
@@ -350,6 +438,14 @@ Namespace drabeDexDataSet1TableAdapters
                         AndAlso (Me.MatchTableAdapterConnection(Me._pSTableAdapter.Connection) = false)) Then
                 Throw New Global.System.ArgumentException("TableAdapterManager 管理的所有 TableAdapter 必须使用相同的连接字符串。")
             End If
+            If ((Not (Me._wXBYTableAdapter) Is Nothing)  _
+                        AndAlso (Me.MatchTableAdapterConnection(Me._wXBYTableAdapter.Connection) = false)) Then
+                Throw New Global.System.ArgumentException("TableAdapterManager 管理的所有 TableAdapter 必须使用相同的连接字符串。")
+            End If
+            If ((Not (Me._xCYHTableAdapter) Is Nothing)  _
+                        AndAlso (Me.MatchTableAdapterConnection(Me._xCYHTableAdapter.Connection) = false)) Then
+                Throw New Global.System.ArgumentException("TableAdapterManager 管理的所有 TableAdapter 必须使用相同的连接字符串。")
+            End If
             Dim workConnection As Global.System.Data.IDbConnection = Me.Connection
             If (workConnection Is Nothing) Then
                 Throw New Global.System.ApplicationException("TableAdapterManager 不包含连接信息。请将每个 TableAdapterManager TableAdapter 属性设置为有效的 TableAdapter 实例。")
@@ -421,6 +517,24 @@ Namespace drabeDexDataSet1TableAdapters
                     If Me._pSTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._pSTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._pSTableAdapter.Adapter)
+                    End If
+                End If
+                If (Not (Me._wXBYTableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._wXBYTableAdapter, Me._wXBYTableAdapter.Connection)
+                    Me._wXBYTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._wXBYTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._wXBYTableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._wXBYTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._wXBYTableAdapter.Adapter)
+                    End If
+                End If
+                If (Not (Me._xCYHTableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._xCYHTableAdapter, Me._xCYHTableAdapter.Connection)
+                    Me._xCYHTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._xCYHTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._xCYHTableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._xCYHTableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._xCYHTableAdapter.Adapter)
                     End If
                 End If
                 If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
@@ -495,6 +609,14 @@ Namespace drabeDexDataSet1TableAdapters
                 If (Not (Me._pSTableAdapter) Is Nothing) Then
                     Me._pSTableAdapter.Connection = CType(revertConnections(Me._pSTableAdapter),Global.System.Data.SqlClient.SqlConnection)
                     Me._pSTableAdapter.Transaction = Nothing
+                End If
+                If (Not (Me._wXBYTableAdapter) Is Nothing) Then
+                    Me._wXBYTableAdapter.Connection = CType(revertConnections(Me._wXBYTableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._wXBYTableAdapter.Transaction = Nothing
+                End If
+                If (Not (Me._xCYHTableAdapter) Is Nothing) Then
+                    Me._xCYHTableAdapter.Connection = CType(revertConnections(Me._xCYHTableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._xCYHTableAdapter.Transaction = Nothing
                 End If
                 If (0 < adaptersWithAcceptChangesDuringUpdate.Count) Then
                     Dim adapters((adaptersWithAcceptChangesDuringUpdate.Count) - 1) As Global.System.Data.Common.DataAdapter

@@ -40,6 +40,8 @@ Namespace drabeDexDataSetTableAdapters
         
         Private _dHSPTableAdapter As Global.System.ComponentModel.Component
         
+        Private _yHDLJLTableAdapter As Global.System.ComponentModel.Component
+        
         Private _backupDataSetBeforeUpdate As Boolean
         
         Private _connection As Global.System.Data.IDbConnection
@@ -205,6 +207,18 @@ Namespace drabeDexDataSetTableAdapters
             End Get
             Set
                 Me._dHSPTableAdapter = value
+            End Set
+        End Property
+        
+        ''' <summary>The forms only set this to Nothing; no table of this DataSet is saved through it.</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property YHDLJLTableAdapter() As Global.System.ComponentModel.Component
+            Get
+                Return Me._yHDLJLTableAdapter
+            End Get
+            Set
+                Me._yHDLJLTableAdapter = value
             End Set
         End Property
         
