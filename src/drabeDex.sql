@@ -346,8 +346,7 @@ CREATE TABLE [dbo].[Cus] (
     [QQ] nvarchar(50) NULL,
     [XZ] nvarchar(150) NULL,
     [WQ] datetime NULL,
-    [WQJZ] datetime NULL,
-    [DATEXC] datetime NULL
+    [WQJZ] datetime NULL
 )
 GO
 CREATE TABLE [dbo].[CZJL] (

@@ -210,8 +210,8 @@ Public Class DataSetIssue6Tests
 
     <Fact>
     Public Sub Reminders_BirthdaysAndContactsWithinTheDayCount()
-        ' frmXTTX: birthdays (CusTableAdapter.FillBySR) and contact dates (DataTable1) from today
-        ' up to the day count, within this month.
+        ' frmXTTX: birthdays (CusTableAdapter.FillBySR) and contact records (DataTable1, LXJL)
+        ' from today up to the day count, within this month.
         TestServer.Use()
         Dim tag = NewTag()
         Dim ds As New drabeDexDataSet7()
@@ -225,8 +225,10 @@ Public Class DataSetIssue6Tests
         Dim cus As New drabeDexDataSet7TableAdapters.CusTableAdapter()
         Assert.Equal(3, cus.Update(ds.Cus))
         Assert.True(ds.Cus.All(Function(r) r.CusID > 0))
-        Exec("UPDATE Cus SET DATEXC = Birthdate WHERE CustomerNumber LIKE @p0", tag & "%")
-        Exec("UPDATE Cus SET DATEXC = @p0 WHERE CustomerNumber = @p1", Today, tag & "b")
+        For Each contact In {New With {.No = tag & "a", .Day = Today.AddDays(-1)}, New With {.No = tag & "b", .Day = Today},
+                             New With {.No = tag & "c", .Day = Today.AddMonths(1)}}
+            Exec("INSERT INTO LXJL (KH, LXFS, DateOn) VALUES (@p0, @p1, @p2)", contact.No, "电话", contact.Day)
+        Next
 
         Dim birthdays As New drabeDexDataSet7()
         cus.FillBySR(birthdays.Cus, 7)

@@ -152,11 +152,13 @@ Namespace drabeDexDataSet7TableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT   CustomerNumber, CustomerName, DATEXC, Phone, Employee, SSFB"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "FROM      Cus"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "WHERE   (YEAR(DATEXC) = YEAR(GETDATE())) AND (MONTH(DATEXC) = MONTH(GETDATE())) "& _ 
-                "AND (DAY(DATEXC) - DAY(GETDATE()) >= 0) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                AND (DAY(DATEXC) - DAY(GETDATE()) < @Param1)"
+            Me._commandCollection(0).CommandText = "SELECT   Cus.CustomerNumber, Cus.CustomerName, LXJL.DateOn AS DATEXC, Cus.Phone,"& _ 
+                " Cus.Employee, Cus.SSFB"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "FROM      LXJL INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                Cus ON LXJL.KH = Cus.CustomerNumber"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "WHERE   (YEAR(LXJL.DateOn) = YEAR(GETDATE())) AND (MONTH(LXJL.DateOn) = MONTH(GE"& _ 
+                "TDATE())) AND (DAY(LXJL.DateOn) - DAY(GETDATE()) >= 0) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                AND (DAY(LXJL.DateOn) - DAY(GETDATE()) < @Param1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Param1", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
