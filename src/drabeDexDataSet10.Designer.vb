@@ -226,7 +226,6 @@ Partial Public Class drabeDexDataSet10
             Me.columnCKDID = New Global.System.Data.DataColumn("CKDID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCKDID)
             Me.columnCKDID.ReadOnly = true
-            Me.columnLX.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -387,7 +386,6 @@ Partial Public Class drabeDexDataSet10
             Me.columnCKDID = New Global.System.Data.DataColumn("CKDID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCKDID)
             Me.columnCKDID.ReadOnly = true
-            Me.columnCK.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -548,7 +546,6 @@ Partial Public Class drabeDexDataSet10
             Me.columnCKDID = New Global.System.Data.DataColumn("CKDID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCKDID)
             Me.columnCKDID.ReadOnly = true
-            Me.columnJBR.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -709,7 +706,6 @@ Partial Public Class drabeDexDataSet10
             Me.columnCKDID = New Global.System.Data.DataColumn("CKDID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCKDID)
             Me.columnCKDID.ReadOnly = true
-            Me.columnBM.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -870,7 +866,6 @@ Partial Public Class drabeDexDataSet10
             Me.columnCKDID = New Global.System.Data.DataColumn("CKDID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCKDID)
             Me.columnCKDID.ReadOnly = true
-            Me.columnStatus.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1044,7 +1039,6 @@ Partial Public Class drabeDexDataSet10
             MyBase.Columns.Add(Me.columnExpr1)
             Me.columnSKJLID.ReadOnly = true
             Me.columnExpr1.ReadOnly = true
-            Me.columnEmployee.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1245,7 +1239,6 @@ Partial Public Class drabeDexDataSet10
             MyBase.Columns.Add(Me.columnExpr1)
             Me.columnSKJLID.ReadOnly = true
             Me.columnExpr1.ReadOnly = true
-            Me.columnSKFS.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1446,7 +1439,6 @@ Partial Public Class drabeDexDataSet10
             MyBase.Columns.Add(Me.columnExpr1)
             Me.columnSKJLID.ReadOnly = true
             Me.columnExpr1.ReadOnly = true
-            Me.columnCusName.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

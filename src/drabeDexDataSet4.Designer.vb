@@ -418,14 +418,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnCKDID.AllowDBNull = false
             Me.columnCKDID.ReadOnly = true
             Me.columnCKDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnLX.MaxLength = 50
-            Me.columnCK.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -882,12 +874,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnCKDNRID.AllowDBNull = false
             Me.columnCKDNRID.ReadOnly = true
             Me.columnCKDNRID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnGuiG.MaxLength = 50
-            Me.columnJLDW.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1655,18 +1641,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnFKDID.AllowDBNull = false
             Me.columnFKDID.ReadOnly = true
             Me.columnFKDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnGLDD.MaxLength = 50
-            Me.columnGYS.MaxLength = 50
-            Me.columnLXR.MaxLength = 50
-            Me.columnPhone.MaxLength = 50
-            Me.columnFKFS.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2264,9 +2238,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnFKDNRID.AllowDBNull = false
             Me.columnFKDNRID.ReadOnly = true
             Me.columnFKDNRID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnDYBH.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2636,16 +2607,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnLSDDID.AllowDBNull = false
             Me.columnLSDDID.ReadOnly = true
             Me.columnLSDDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnCK.MaxLength = 50
-            Me.columnEmployee.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnSKFS.MaxLength = 50
-            Me.columnFPBH.MaxLength = 50
-            Me.columnPhone.MaxLength = 50
-            Me.columnAddress.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3231,16 +3192,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnLSNRID.AllowDBNull = false
             Me.columnLSNRID.ReadOnly = true
             Me.columnLSNRID.Unique = true
-            Me.columnLX.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnPP.MaxLength = 50
-            Me.columnXL.MaxLength = 50
-            Me.columnJHSL.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
-            Me.columnColor.MaxLength = 50
-            Me.columnBH.MaxLength = 50
-            Me.columnTH.MaxLength = 50
-            Me.columnIMEI.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3766,11 +3717,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnTHNRID.AllowDBNull = false
             Me.columnTHNRID.ReadOnly = true
             Me.columnTHNRID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnGuiG.MaxLength = 50
-            Me.columnJLDW.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4221,16 +4167,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnTKDID.AllowDBNull = false
             Me.columnTKDID.ReadOnly = true
             Me.columnTKDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnGLDD.MaxLength = 50
-            Me.columnGYS.MaxLength = 50
-            Me.columnLXR.MaxLength = 50
-            Me.columnPhone.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4804,15 +4740,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnYUFDID.AllowDBNull = false
             Me.columnYUFDID.ReadOnly = true
             Me.columnYUFDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnGYS.MaxLength = 50
-            Me.columnGLDD.MaxLength = 50
-            Me.columnZFFS.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5371,13 +5298,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnZHMXID.AllowDBNull = false
             Me.columnZHMXID.ReadOnly = true
             Me.columnZHMXID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnZhaiYao.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5879,10 +5799,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnZHXXID.AllowDBNull = false
             Me.columnZHXXID.ReadOnly = true
             Me.columnZHXXID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -6243,12 +6159,6 @@ Partial Public Class drabeDexDataSet4
             Me.columnZJRZID.AllowDBNull = false
             Me.columnZJRZID.ReadOnly = true
             Me.columnZJRZID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -317,19 +317,11 @@ Partial Public Class drabeDexDataSet5
             MyBase.Columns.Add(Me.columnJLDW)
             Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrice)
-            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExpr1)
             Me.columnCK = New Global.System.Data.DataColumn("CK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCK)
             Me.columnExpr1.ReadOnly = true
-            Me.columnBH.MaxLength = 50
-            Me.columnCPLX.MaxLength = 50
-            Me.columnCPMC.MaxLength = 50
-            Me.columnGuiG.MaxLength = 50
-            Me.columnTXM.MaxLength = 50
-            Me.columnPP.MaxLength = 50
-            Me.columnJLDW.MaxLength = 50
-            Me.columnCK.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -488,10 +480,10 @@ Partial Public Class drabeDexDataSet5
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Property Expr1() As Decimal
+        Public Property Expr1() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableDataTable1.Expr1Column),Decimal)
+                    Return CType(Me(Me.tableDataTable1.Expr1Column),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("表““DataTable1””中列““Expr1””的值为 DBNull。", e)
                 End Try
@@ -850,16 +842,6 @@ Partial Public Class drabeDexDataSet5
             Me.columnFYDID.AllowDBNull = false
             Me.columnFYDID.ReadOnly = true
             Me.columnFYDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnKH.MaxLength = 50
-            Me.columnGYS.MaxLength = 50
-            Me.columnLX.MaxLength = 50
-            Me.columnFKFS.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1394,16 +1376,9 @@ Partial Public Class drabeDexDataSet5
             MyBase.Columns.Add(Me.columnDKC)
             Me.columnGKC = New Global.System.Data.DataColumn("GKC", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGKC)
-            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnExpr1)
             Me.columnExpr1.ReadOnly = true
-            Me.columnBH.MaxLength = 50
-            Me.columnCPLX.MaxLength = 50
-            Me.columnCPMC.MaxLength = 50
-            Me.columnGuiG.MaxLength = 50
-            Me.columnTXM.MaxLength = 50
-            Me.columnPP.MaxLength = 50
-            Me.columnJLDW.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1577,10 +1552,10 @@ Partial Public Class drabeDexDataSet5
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Property Expr1() As Decimal
+        Public Property Expr1() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableHWXX.Expr1Column),Decimal)
+                    Return CType(Me(Me.tableHWXX.Expr1Column),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("表““HWXX””中列““Expr1””的值为 DBNull。", e)
                 End Try
@@ -1876,13 +1851,6 @@ Partial Public Class drabeDexDataSet5
             Me.columnPDDID.AllowDBNull = false
             Me.columnPDDID.ReadOnly = true
             Me.columnPDDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnLX.MaxLength = 50
-            Me.columnCK.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2312,12 +2280,6 @@ Partial Public Class drabeDexDataSet5
             Me.columnPDDNRID.AllowDBNull = false
             Me.columnPDDNRID.ReadOnly = true
             Me.columnPDDNRID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnGuiG.MaxLength = 50
-            Me.columnJLDW.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2795,16 +2757,6 @@ Partial Public Class drabeDexDataSet5
             Me.columnSRDID.AllowDBNull = false
             Me.columnSRDID.ReadOnly = true
             Me.columnSRDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnKH.MaxLength = 50
-            Me.columnGYS.MaxLength = 50
-            Me.columnLX.MaxLength = 50
-            Me.columnFKFS.MaxLength = 50
-            Me.columnZH.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3354,14 +3306,6 @@ Partial Public Class drabeDexDataSet5
             Me.columnZKDID.AllowDBNull = false
             Me.columnZKDID.ReadOnly = true
             Me.columnZKDID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnLX.MaxLength = 50
-            Me.columnCCK.MaxLength = 50
-            Me.columnRCK.MaxLength = 50
-            Me.columnJBR.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnStatus.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3818,12 +3762,6 @@ Partial Public Class drabeDexDataSet5
             Me.columnZKDNRID.AllowDBNull = false
             Me.columnZKDNRID.ReadOnly = true
             Me.columnZKDNRID.Unique = true
-            Me.columnBH.MaxLength = 50
-            Me.columnBM.MaxLength = 50
-            Me.columnMC.MaxLength = 50
-            Me.columnGuiG.MaxLength = 50
-            Me.columnJLDW.MaxLength = 50
-            Me.columnDescri.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
