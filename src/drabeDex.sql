@@ -255,6 +255,23 @@ CREATE TABLE [dbo].[CKDNR] (
     [Descri] nvarchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[CLBTNR] (
+    [CLBTNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [BTSL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [DateOn] smalldatetime NULL,
+    [DateOff] smalldatetime NULL,
+    [TS] int NULL
+)
+GO
 CREATE TABLE [dbo].[CPLX] (
     [CPLXID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [MC] nvarchar(50) NULL
@@ -333,6 +350,16 @@ CREATE TABLE [dbo].[Cus] (
     [DATEXC] datetime NULL
 )
 GO
+CREATE TABLE [dbo].[CZJL] (
+    [CZJLID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [JE] money NULL,
+    [DateOn] smalldatetime NULL,
+    [Employee] varchar(50) NULL,
+    [Descri] varchar(max) NULL,
+    [CusBH] varchar(50) NULL,
+    [CusName] varchar(50) NULL
+)
+GO
 CREATE TABLE [dbo].[DHD] (
     [DHDID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [BH] varchar(50) NULL,
@@ -384,6 +411,21 @@ CREATE TABLE [dbo].[DQKC] (
     [JE] money NULL,
     [DateOn] smalldatetime NULL,
     [CK] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[DSPCNR] (
+    [DSPCNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DSSL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [DateOn] smalldatetime NULL
 )
 GO
 CREATE TABLE [dbo].[Employee] (
@@ -480,6 +522,22 @@ CREATE TABLE [dbo].[FYD] (
     [Descri] nvarchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[GHNR] (
+    [GHNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DSSL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [DateOn] smalldatetime NULL,
+    [Descri] varchar(max) NULL
+)
+GO
 CREATE TABLE [dbo].[GYS] (
     [GYSID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [MC] nvarchar(50) NULL,
@@ -544,6 +602,86 @@ CREATE TABLE [dbo].[GYSXZ] (
     [JLDW] varchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[Hire] (
+    [HireID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [KHBH] varchar(50) NULL,
+    [KHMC] varchar(50) NULL,
+    [JBR] varchar(50) NULL,
+    [SFZ] varchar(50) NULL,
+    [Phone] varchar(50) NULL,
+    [GDDZ] varchar(50) NULL,
+    [DateOn] smalldatetime NULL,
+    [DateOff] smalldatetime NULL,
+    [SJDate] smalldatetime NULL,
+    [JFFS] varchar(50) NULL,
+    [Descri] varchar(max) NULL,
+    [Status] varchar(50) NULL,
+    [YaJin] money NULL,
+    [FKFS] varchar(50) NULL,
+    [Price] money NULL
+)
+GO
+CREATE TABLE [dbo].[Hire1] (
+    [Hire1ID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [KHMC] varchar(50) NULL,
+    [JBR] varchar(50) NULL,
+    [DateOn] smalldatetime NULL,
+    [DateOff] smalldatetime NULL,
+    [SJDate] smalldatetime NULL,
+    [JFFS] varchar(50) NULL,
+    [Descri] varchar(max) NULL,
+    [Status] varchar(50) NULL,
+    [YaJin] money NULL,
+    [FKFS] varchar(50) NULL,
+    [Price] money NULL,
+    [THYJ] money NULL,
+    [Employee] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[HireghNR] (
+    [HireghNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [BH] varchar(50) NULL,
+    [GHSJ] smalldatetime NULL,
+    [SJSL] int NULL,
+    [Descri] varchar(50) NULL,
+    [RKSJ] smalldatetime NULL,
+    [ChaZhi] int NULL
+)
+GO
+CREATE TABLE [dbo].[HireNR] (
+    [HireNRID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [BH] varchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[HireNR1] (
+    [HireNR1ID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BM] varchar(50) NULL,
+    [LX] varchar(50) NULL,
+    [MC] varchar(50) NULL,
+    [GG] varchar(50) NULL,
+    [DW] varchar(50) NULL,
+    [SL] int NULL,
+    [DJ] money NULL,
+    [ZJ] money NULL,
+    [BH] varchar(50) NULL
+)
+GO
 CREATE TABLE [dbo].[HWXX] (
     [HWXXID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [BH] nvarchar(30) NULL,
@@ -587,9 +725,47 @@ CREATE TABLE [dbo].[HYHD] (
     [BH] nvarchar(50) NULL
 )
 GO
+CREATE TABLE [dbo].[JF] (
+    [JFID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [SumFee] money NULL,
+    [JF] int NULL,
+    [JF1] int NULL,
+    [CustomerNumber] nvarchar(50) NULL,
+    [JF2] int NULL,
+    [ZHYE] money NULL,
+    [MM] nvarchar(100) NULL
+)
+GO
+CREATE TABLE [dbo].[JFXF] (
+    [JFXFID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [CustomerNumber] nvarchar(20) NULL,
+    [MC] varchar(50) NULL,
+    [DateOn] smalldatetime NULL
+)
+GO
 CREATE TABLE [dbo].[JLDW] (
     [JLDWID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [MC] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[JSD] (
+    [JSDID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [BH] varchar(50) NULL,
+    [KHMC] varchar(50) NULL,
+    [HTBH] varchar(50) NULL,
+    [ND] int NULL,
+    [YD] int NULL,
+    [D1] smalldatetime NULL,
+    [D2] smalldatetime NULL,
+    [ZJ] money NULL,
+    [ZF] money NULL,
+    [YKBT] money NULL,
+    [DPF] money NULL,
+    [SJSK] money NULL,
+    [QFJE] money NULL,
+    [JFFS] varchar(50) NULL,
+    [JSSJ] smalldatetime NULL,
+    [STATUS] varchar(50) NULL
 )
 GO
 CREATE TABLE [dbo].[KCZ] (
@@ -660,6 +836,13 @@ GO
 CREATE TABLE [dbo].[LX] (
     [LXID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [LX] nvarchar(50) NULL
+)
+GO
+CREATE TABLE [dbo].[LXJL] (
+    [LXJLID] decimal(18, 0) IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [KH] nvarchar(20) NULL,
+    [LXFS] varchar(50) NULL,
+    [DateOn] smalldatetime NULL
 )
 GO
 CREATE TABLE [dbo].[MC] (
@@ -784,7 +967,8 @@ CREATE TABLE [dbo].[SKJL] (
     [CusName] nvarchar(50) NULL,
     [BH] nvarchar(50) NULL,
     [JLJF] int NULL,
-    [JEDX] varchar(50) NULL
+    [JEDX] varchar(50) NULL,
+    [YSBH] nvarchar(50) NULL
 )
 GO
 CREATE TABLE [dbo].[SRD] (
@@ -926,6 +1110,27 @@ CREATE TABLE [dbo].[YFD] (
     [BM] nvarchar(50) NULL,
     [Status] nvarchar(50) NULL,
     [Descri] nvarchar(250) NULL
+)
+GO
+CREATE TABLE [dbo].[YS] (
+    [YSID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    [YSBH] nvarchar(50) NULL,
+    [BH] nvarchar(50) NULL,
+    [WLDW] nvarchar(50) NULL,
+    [YF] money NULL,
+    [SumFee] money NULL,
+    [Employee] nvarchar(50) NULL,
+    [DateOn] datetime NULL,
+    [Descri] varchar(50) NULL,
+    [FK] money NULL,
+    [ZH] varchar(50) NULL,
+    [FKSJ] datetime NULL,
+    [Status] nvarchar(50) NULL,
+    [Descri1] varchar(50) NULL,
+    [ZKL] nvarchar(50) NULL,
+    [SL] nvarchar(50) NULL,
+    [WZYJ] decimal(18, 0) NULL,
+    [SKDH] varchar(50) NULL
 )
 GO
 CREATE TABLE [dbo].[YUFD] (
