@@ -192,8 +192,8 @@ Public Class DataSetIssue9Tests
     <Fact>
     Public Sub DataSet5_StockAlertListsOnlyGoodsOutsideTheirLimitsAndStockIsSummedPerWarehouse()
         TestServer.Use()
-        Dim low As String = NewTag(), high As String = NewTag(), fine As String = NewTag()
-        For Each bh As String In {low, high, fine}
+        Dim low As String = NewTag(), high As String = NewTag(), fine As String = NewTag(), none As String = NewTag()
+        For Each bh As String In {low, high, fine, none}
             Exec("INSERT INTO HWXX (BH, CPLX, CPMC, Price, DKC, GKC) VALUES (@p0, N'耗材', N'墨盒', 12, 5, 20)", bh)
         Next
         Exec("INSERT INTO DQKC (BH, BM, SL, CK) VALUES (N'RK', @p0, 2, N'一号库')", low)
@@ -203,10 +203,11 @@ Public Class DataSetIssue9Tests
 
         Dim ds As New drabeDexDataSet5()
         Call New DS5.HWXXTableAdapter().Fill(ds.HWXX)
-        Dim mine = ds.HWXX.Where(Function(r) r.BH = low OrElse r.BH = high OrElse r.BH = fine).ToList()
-        Assert.Equal(2, mine.Count)
+        Dim mine = ds.HWXX.Where(Function(r) {low, high, fine, none}.Contains(r.BH)).ToList()
+        Assert.Equal(3, mine.Count)
         Assert.Equal(2, mine.Single(Function(r) r.BH = low).Expr1)
         Assert.Equal(25, mine.Single(Function(r) r.BH = high).Expr1)
+        Assert.Equal(0, mine.Single(Function(r) r.BH = none).Expr1)
 
         Call New DS5.DataTable1TableAdapter().Fill(ds.DataTable1)
         Dim stock = ds.DataTable1.Where(Function(r) r.BH = high).ToList()

@@ -157,10 +157,10 @@ Namespace drabeDexDataSet5TableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT HWXX.BH, HWXX.CPLX, HWXX.CPMC, HWXX.GuiG, HWXX.TXM, HWXX.PP, HWXX.JLDW, H"& _ 
-                "WXX.DKC, HWXX.GKC, SUM(DQKC.SL) AS Expr1 FROM HWXX INNER JOIN DQKC ON HWXX.BH = "& _ 
-                "DQKC.BM GROUP BY HWXX.BH, HWXX.CPLX, HWXX.CPMC, HWXX.GuiG, HWXX.TXM, HWXX.PP, HW"& _ 
-                "XX.JLDW, HWXX.DKC, HWXX.GKC HAVING (SUM(DQKC.SL) < HWXX.DKC) OR (SUM(DQKC.SL) > "& _ 
-                "HWXX.GKC)"
+                "WXX.DKC, HWXX.GKC, ISNULL(SUM(DQKC.SL), 0) AS Expr1 FROM HWXX LEFT OUTER JOIN DQ"& _ 
+                "KC ON HWXX.BH = DQKC.BM GROUP BY HWXX.BH, HWXX.CPLX, HWXX.CPMC, HWXX.GuiG, HWXX."& _ 
+                "TXM, HWXX.PP, HWXX.JLDW, HWXX.DKC, HWXX.GKC HAVING (ISNULL(SUM(DQKC.SL), 0) < HW"& _ 
+                "XX.DKC) OR (ISNULL(SUM(DQKC.SL), 0) > HWXX.GKC)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         
