@@ -845,8 +845,6 @@ Partial Public Class drabeDexDataSet3
         
         Private columnBH As Global.System.Data.DataColumn
         
-        Private columnBM As Global.System.Data.DataColumn
-        
         Private columnMC As Global.System.Data.DataColumn
         
         Private columnGuiG As Global.System.Data.DataColumn
@@ -854,6 +852,8 @@ Partial Public Class drabeDexDataSet3
         Private columnJLDW As Global.System.Data.DataColumn
         
         Private columnSL As Global.System.Data.DataColumn
+        
+        Private columnBM As Global.System.Data.DataColumn
         
         Private columnDescri As Global.System.Data.DataColumn
         
@@ -892,8 +892,6 @@ Partial Public Class drabeDexDataSet3
             MyBase.Columns.Add(Me.columnCGSQNRID)
             Me.columnBH = New Global.System.Data.DataColumn("BH", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBH)
-            Me.columnBM = New Global.System.Data.DataColumn("BM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBM)
             Me.columnMC = New Global.System.Data.DataColumn("MC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMC)
             Me.columnGuiG = New Global.System.Data.DataColumn("GuiG", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -902,6 +900,8 @@ Partial Public Class drabeDexDataSet3
             MyBase.Columns.Add(Me.columnJLDW)
             Me.columnSL = New Global.System.Data.DataColumn("SL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSL)
+            Me.columnBM = New Global.System.Data.DataColumn("BM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBM)
             Me.columnDescri = New Global.System.Data.DataColumn("Descri", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescri)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCGSQNRID}, true))
@@ -912,10 +912,10 @@ Partial Public Class drabeDexDataSet3
             Me.columnCGSQNRID.ReadOnly = true
             Me.columnCGSQNRID.Unique = true
             Me.columnBH.MaxLength = 50
-            Me.columnBM.MaxLength = 50
             Me.columnMC.MaxLength = 50
             Me.columnGuiG.MaxLength = 50
             Me.columnJLDW.MaxLength = 50
+            Me.columnBM.MaxLength = 50
             Me.columnDescri.MaxLength = 250
         End Sub
     End Class
@@ -1124,13 +1124,13 @@ Partial Public Class drabeDexDataSet3
         
         Private columnShuiL As Global.System.Data.DataColumn
         
+        Private columnZongE As Global.System.Data.DataColumn
+        
         Private columnJLDW As Global.System.Data.DataColumn
         
         Private columnGYS As Global.System.Data.DataColumn
         
         Private columnGLDD As Global.System.Data.DataColumn
-        
-        Private columnZongE As Global.System.Data.DataColumn
         
         Private columnDescri As Global.System.Data.DataColumn
         
@@ -1179,14 +1179,14 @@ Partial Public Class drabeDexDataSet3
             MyBase.Columns.Add(Me.columnPrice)
             Me.columnShuiL = New Global.System.Data.DataColumn("ShuiL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnShuiL)
+            Me.columnZongE = New Global.System.Data.DataColumn("ZongE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZongE)
             Me.columnJLDW = New Global.System.Data.DataColumn("JLDW", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJLDW)
             Me.columnGYS = New Global.System.Data.DataColumn("GYS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGYS)
             Me.columnGLDD = New Global.System.Data.DataColumn("GLDD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGLDD)
-            Me.columnZongE = New Global.System.Data.DataColumn("ZongE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnZongE)
             Me.columnDescri = New Global.System.Data.DataColumn("Descri", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescri)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCGXJNRID}, true))
@@ -1485,7 +1485,7 @@ Partial Public Class drabeDexDataSet3
         
         Private columnBM As Global.System.Data.DataColumn
         
-        Private columnPrice As Global.System.Data.DataColumn
+        Private columnDJ As Global.System.Data.DataColumn
         
         Private columnSL As Global.System.Data.DataColumn
         
@@ -1532,9 +1532,9 @@ Partial Public Class drabeDexDataSet3
             MyBase.Columns.Add(Me.columnBH)
             Me.columnBM = New Global.System.Data.DataColumn("BM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBM)
-            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPrice)
-            Me.columnSL = New Global.System.Data.DataColumn("SL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDJ = New Global.System.Data.DataColumn("DJ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDJ)
+            Me.columnSL = New Global.System.Data.DataColumn("SL", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSL)
             Me.columnJE = New Global.System.Data.DataColumn("JE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJE)
