@@ -128,7 +128,8 @@ Class TdsWriter
                     Case "real" : U8(4) : Bytes(BitConverter.GetBytes(Convert.ToSingle(v)))
                     Case "money"
                         Dim m As Long = CLng(Decimal.Round(Convert.ToDecimal(v) * 10000D))
-                        U8(8) : U32(CInt(m >> 32)) : U32(CInt(m And &HFFFFFFFFL))
+                        Dim b As Byte() = BitConverter.GetBytes(m)
+                        U8(8) : Bytes(b.Skip(4).Take(4).ToArray()) : Bytes(b.Take(4).ToArray()) ' high half first
                     Case "smallmoney" : U8(4) : U32(CInt(Decimal.Round(Convert.ToDecimal(v) * 10000D)))
                     Case "decimal"
                         Dim d As Decimal = Decimal.Round(Convert.ToDecimal(v), c.Scale, MidpointRounding.AwayFromZero)
