@@ -378,6 +378,20 @@ Class Translator
                 k += 2
                 Continue While
             End If
+            If t.Is_("DEFAULT") AndAlso k + 1 < e Then
+                ' SQLite takes an expression default only in parentheses: DEFAULT (getdate()).
+                Dim st As Integer = k + 1
+                If toks(st).Kind = TokKind.Op AndAlso k + 2 < e Then st += 1
+                Dim en As Integer = st + 1
+                If toks(st).Kind = TokKind.LParen Then
+                    en = Match(st) + 1
+                ElseIf toks(st).Kind = TokKind.Word AndAlso st + 1 < e AndAlso toks(st + 1).Kind = TokKind.LParen Then
+                    en = Match(st + 1) + 1
+                End If
+                sb.Append(" DEFAULT (").Append(Emit(k + 1, en)).Append(")")
+                k = en
+                Continue While
+            End If
             Dim stop_ As Integer = k + 1
             If t.Kind = TokKind.LParen Then
                 stop_ = Match(k) + 1
