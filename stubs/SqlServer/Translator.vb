@@ -429,6 +429,11 @@ Class Translator
                     If u = "DBO" AndAlso i + 1 < b AndAlso toks(i + 1).Kind = TokKind.Dot Then
                         i += 2 : Continue While
                     End If
+                    If t.Kind = TokKind.Word AndAlso u = "WITH" AndAlso i + 2 < b AndAlso toks(i + 1).Kind = TokKind.LParen AndAlso
+                            toks(i + 2).Is_("NOLOCK", "READUNCOMMITTED", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "TABLOCK", "TABLOCKX", "PAGLOCK", "XLOCK", "READPAST", "INDEX") Then
+                        i = Match(i + 1) + 1 ' table hints: SQLite has one lock for the whole file
+                        Continue While
+                    End If
                     If t.Kind = TokKind.Word AndAlso u = "TOP" AndAlso i > a AndAlso toks(i - 1).Is_("SELECT", "DISTINCT", "ALL") AndAlso i + 1 < b Then
                         If toks(i + 1).Kind = TokKind.LParen Then
                             Dim close As Integer = Match(i + 1)
@@ -463,6 +468,8 @@ Class Translator
                 Case TokKind.Param
                     If t.Text.ToUpperInvariant() = "@@IDENTITY" Then
                         piece = "last_insert_rowid()"
+                    ElseIf t.Text.ToUpperInvariant() = "@@ROWCOUNT" Then
+                        piece = "changes()"
                     Else
                         piece = t.Text.ToLowerInvariant()
                         If Not current.Params.Contains(piece) Then current.Params.Add(piece)
