@@ -141,10 +141,10 @@ Class TdsWriter
                         U8(17) : U8(If(d < 0, 0, 1)) : U32(bits(0)) : U32(bits(1)) : U32(bits(2)) : U32(0)
                     Case "datetime"
                         Dim t As DateTime = CDate(v)
-                        U8(8) : U32(CInt((t.Date - BaseDate).TotalDays)) : U32(CInt(Math.Round(t.TimeOfDay.TotalMilliseconds * 0.3)))
+                        U8(8) : U32(CInt((t.Date - BaseDate).TotalDays)) : U32(Math.Min(25919999, CInt(Math.Round(t.TimeOfDay.TotalMilliseconds * 0.3))))
                     Case "smalldatetime"
                         Dim t As DateTime = CDate(v)
-                        U8(4) : U16(CInt((t.Date - BaseDate).TotalDays)) : U16(CInt(Math.Round(t.TimeOfDay.TotalMinutes)))
+                        U8(4) : U16(CInt((t.Date - BaseDate).TotalDays)) : U16(Math.Min(1439, CInt(Math.Round(t.TimeOfDay.TotalMinutes))))
                     Case Else : U8(4) : U32(Convert.ToInt32(v))
                 End Select
         End Select

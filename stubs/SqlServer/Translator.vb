@@ -48,8 +48,6 @@ Class Statement
 End Class
 
 Class Translator
-    Private Shared ReadOnly StringFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
-        "LEFT", "RIGHT", "SUBSTRING", "LTRIM", "RTRIM", "UPPER", "LOWER", "REPLACE", "STR", "CHAR", "NCHAR", "SPACE", "REPLICATE"}
     Private Const NowSql As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
 
     Private ReadOnly toks As List(Of Tok)
@@ -480,7 +478,11 @@ Class Translator
                     nextIndex = close + 1
                 Case TokKind.Op
                     piece = t.Text
-                    If t.Text = "+" AndAlso (IsString(LeftOperand(i, a)) OrElse IsString(RightOperand(i, b))) Then piece = "||"
+                    If t.Text = "+" Then
+                        ' + joins strings when one side is text and neither is a number
+                        Dim l As String = Kind(LeftOperand(i, a)), r As String = Kind(RightOperand(i, b))
+                        If (l = "s" OrElse r = "s") AndAlso l <> "n" AndAlso r <> "n" Then piece = "||"
+                    End If
                 Case Else
                     piece = t.Text
             End Select
@@ -540,7 +542,7 @@ Class Translator
         Return Nothing
     End Function
 
-    ' ---- is this operand of + a string? ----
+    ' ---- is + a string concatenation? ----
 
     Private Function LeftOperand(op As Integer, lowest As Integer) As Tuple(Of Integer, Integer)
         Dim k As Integer = op - 1
@@ -579,41 +581,71 @@ Class Translator
         Return Nothing
     End Function
 
-    Private Function IsString(range As Tuple(Of Integer, Integer)) As Boolean
-        If range Is Nothing Then Return False
+    ''' <summary>What an operand of + yields: "s" text, "n" a number, "d" a date, "" unknown.</summary>
+    Private Function Kind(range As Tuple(Of Integer, Integer)) As String
+        If range Is Nothing Then Return ""
         Dim a As Integer = range.Item1, b As Integer = range.Item2
         Dim t As Tok = toks(a)
         Select Case t.Kind
             Case TokKind.Str
-                Return b = a + 1
+                Return If(b = a + 1, "s", "")
+            Case TokKind.Num
+                Return "n"
             Case TokKind.Param
                 Dim v As Object = Nothing
-                Return parameters.TryGetValue(t.Text, v) AndAlso TypeOf v Is String
+                If Not parameters.TryGetValue(t.Text, v) OrElse v Is Nothing OrElse TypeOf v Is DBNull Then Return ""
+                If TypeOf v Is String Then Return "s"
+                If TypeOf v Is DateTime Then Return "d"
+                Return If(TypeOf v Is Byte(), "", "n")
             Case TokKind.LParen
+                ' (x + y ...): a number when a part is one, else text when a part is text
+                Dim kinds As New List(Of String)
                 Dim st As Integer = a + 1
                 Dim k As Integer = a + 1
                 While k < b - 1
                     If toks(k).Kind = TokKind.LParen Then
                         k = Match(k)
                     ElseIf toks(k).Kind = TokKind.Op AndAlso toks(k).Text = "+" Then
-                        If st < k AndAlso IsString(Tuple.Create(st, k)) Then Return True
+                        kinds.Add(If(st < k, Kind(Tuple.Create(st, k)), ""))
                         st = k + 1
                     End If
                     k += 1
                 End While
-                Return st < b - 1 AndAlso IsString(Tuple.Create(st, b - 1))
+                kinds.Add(If(st < b - 1, Kind(Tuple.Create(st, b - 1)), ""))
+                If kinds.Count = 1 Then Return kinds(0)
+                If kinds.Contains("n") Then Return "n"
+                Return If(kinds.Contains("s"), "s", "")
             Case TokKind.Word, TokKind.Quoted
                 If b > a + 1 AndAlso toks(a + 1).Kind = TokKind.LParen Then
-                    Dim u As String = t.Text.ToUpperInvariant()
-                    If StringFunctions.Contains(u) Then Return True
-                    If u = "ISNULL" OrElse u = "COALESCE" Then Return IsString(Tuple.Create(a + 2, SplitArgs(a + 2, b - 1)(0).Item2))
-                    If u = "CONVERT" Then Return toks(a + 2).Text.ToLowerInvariant().Contains("char")
-                    If u = "CAST" Then Return toks(b - 2).Text.ToLowerInvariant().Contains("char") OrElse (b - 5 > a AndAlso toks(b - 5).Text.ToLowerInvariant().Contains("char"))
-                    Return False
+                    Select Case t.Text.ToUpperInvariant()
+                        Case "LEFT", "RIGHT", "SUBSTRING", "LTRIM", "RTRIM", "UPPER", "LOWER", "REPLACE", "STR", "CHAR", "NCHAR", "SPACE", "REPLICATE"
+                            Return "s"
+                        Case "ISNULL", "COALESCE", "MAX", "MIN"
+                            Return Kind(Tuple.Create(a + 2, SplitArgs(a + 2, b - 1)(0).Item2))
+                        Case "CONVERT"
+                            Return TypeKind(toks(a + 2).Text)
+                        Case "CAST"
+                            For k As Integer = b - 2 To a + 2 Step -1
+                                If toks(k).Is_("AS") Then Return TypeKind(toks(k + 1).Text)
+                            Next
+                            Return ""
+                        Case "GETDATE", "DATEADD", "SYSDATETIME"
+                            Return "d"
+                        Case "LEN", "DATALENGTH", "CHARINDEX", "COUNT", "SUM", "AVG", "YEAR", "MONTH", "DAY", "DATEPART", "DATEDIFF", "ROUND", "ABS", "SCOPE_IDENTITY"
+                            Return "n"
+                    End Select
+                    Return ""
                 End If
                 Dim type As String = Database.ColumnType(tables, toks(b - 1).Text)
-                Return type IsNot Nothing AndAlso (type.Contains("char") OrElse type.Contains("text"))
+                Return If(type Is Nothing, "", TypeKind(type))
         End Select
-        Return False
+        Return ""
+    End Function
+
+    Private Shared Function TypeKind(type As String) As String
+        type = type.ToLowerInvariant()
+        If type.Contains("char") OrElse type.Contains("text") Then Return "s"
+        If type.Contains("date") Then Return "d"
+        Return "n"
     End Function
 End Class
