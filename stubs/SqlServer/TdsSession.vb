@@ -29,9 +29,9 @@ Class TdsSession
                 Dim type As Byte, status As Byte
                 Dim msg As Byte() = ReadMessage(type, status)
                 If msg Is Nothing Then Exit Do
+                Dim w As New TdsWriter()
                 ' RESETCONNECTION: a pooled connection is handed out again; like sp_reset_connection
                 ' this ends its transaction and drops its temporary tables (a new SQLite connection).
-                Dim w As New TdsWriter()
                 If (status And &H8) <> 0 AndAlso db IsNot Nothing Then
                     EndTransaction(False)
                     db.Dispose()
