@@ -538,6 +538,7 @@ Class Translator
                 Next
                 Return Nothing
             Case "COUNT_BIG" : Return "COUNT(" & Emit(a, b) & ")"
+            Case "NEWID" : Return "LOWER(HEX(RANDOMBLOB(16)))"
         End Select
         Return Nothing
     End Function
