@@ -817,7 +817,7 @@ Partial Public Class drabeDexDataSet11
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindByFKDID(ByVal FKDID As Decimal) As FKDRow
+        Public Function FindByFKDID(ByVal FKDID As Integer) As FKDRow
             Return CType(Me.Rows.Find(New Object() {FKDID}),FKDRow)
         End Function
         
@@ -847,7 +847,7 @@ Partial Public Class drabeDexDataSet11
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnFKDID = New Global.System.Data.DataColumn("FKDID", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnFKDID = New Global.System.Data.DataColumn("FKDID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFKDID)
             Me.columnBH = New Global.System.Data.DataColumn("BH", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBH)
@@ -901,9 +901,9 @@ Partial Public Class drabeDexDataSet11
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Property FKDID() As Decimal
+        Public Property FKDID() As Integer
             Get
-                Return CType(Me(Me.tableFKD.FKDIDColumn),Decimal)
+                Return CType(Me(Me.tableFKD.FKDIDColumn),Integer)
             End Get
             Set
                 Me(Me.tableFKD.FKDIDColumn) = value

@@ -408,6 +408,7 @@ Partial Public Class drabeDexDataSet2
             Me.columnCK.MaxLength = 50
             Me.columnEmployee.MaxLength = 50
             Me.columnBM.MaxLength = 50
+            Me.columnDescri.MaxLength = 250
             Me.columnStatus.MaxLength = 50
         End Sub
         
@@ -2731,13 +2732,13 @@ Partial Public Class drabeDexDataSet2
             Me.columnHWXXID.AllowDBNull = false
             Me.columnHWXXID.ReadOnly = true
             Me.columnHWXXID.Unique = true
-            Me.columnBH.MaxLength = 50
+            Me.columnBH.MaxLength = 30
             Me.columnCPLX.MaxLength = 50
             Me.columnCPMC.MaxLength = 50
-            Me.columnGuiG.MaxLength = 50
-            Me.columnTXM.MaxLength = 50
+            Me.columnGuiG.MaxLength = 30
+            Me.columnTXM.MaxLength = 30
             Me.columnPP.MaxLength = 50
-            Me.columnJLDW.MaxLength = 50
+            Me.columnJLDW.MaxLength = 30
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
