@@ -29,7 +29,7 @@ Public Class DataSetIssue7Tests
         Assert.Equal(1, ta.FillByBH(ds.Hire, bh))
         Dim row As DataRow = ds.Hire.Rows(0)
         Assert.Equal("客户甲", row("KHMC"))
-        Assert.Equal(500D, row("YaJin"))
+        Assert.Equal(500D, CDec(row("YaJin")))
 
         ' a new row gets the key the server gave it (SCOPE_IDENTITY refresh)
         Dim added As DataRow = ds.Hire.NewRow()
@@ -39,9 +39,10 @@ Public Class DataSetIssue7Tests
         ds.Hire.Rows.Add(added)
         Assert.True(added("HireID") < 0)
         Assert.Equal(1, ta.Update(ds.Hire))
-        Assert.True(added("HireID") > 0)
+        Dim newId As Decimal = added("HireID")
+        Assert.True(newId > 0)
         ta.FillByBH(ds.Hire, added("BH"))
-        Assert.Equal(added("HireID"), ds.Hire.Rows(0)("HireID"))
+        Assert.Equal(newId, CDec(ds.Hire.Rows(0)("HireID")))
 
         ' a change and a delete pass the optimistic-concurrency check on the original values
         ds.Hire.Rows(0)("KHMC") = "客户丙"
@@ -102,10 +103,10 @@ Public Class DataSetIssue7Tests
         ' the day rent follows the goods: a new line adds its amount, a return takes it off
         ta.UpdateQueryZuJin(-12.5D, onHire)
         ta.FillByBH(ds.Hire, onHire)
-        Assert.Equal(42.5D, ds.Hire.Rows(0)("Price"))
+        Assert.Equal(42.5D, CDec(ds.Hire.Rows(0)("Price")))
         ta.UpdateQueryZuJin(20D, onHire)
         ta.FillByBH(ds.Hire, onHire)
-        Assert.Equal(22.5D, ds.Hire.Rows(0)("Price"))
+        Assert.Equal(22.5D, CDec(ds.Hire.Rows(0)("Price")))
 
         Dim id As Decimal = ds.Hire.Rows(0)("HireID")
         ta.UpdateQuery(onHire, kh, "新名", "联系人", "110101", "13900000000", "新地址", Today, Today.AddDays(5), "2069-1-1",
@@ -125,7 +126,7 @@ Public Class DataSetIssue7Tests
         gh.InsertQuery(bh, "B01", "投影仪", "投影仪A", "X1", "台", 3, 1, 12.5D, 12.5D, Today, "")
         gh.InsertQuery(Unique("HT"), "B01", "投影仪", "投影仪A", "X1", "台", 3, 1, 12.5D, 12.5D, Today, "")
         Assert.Equal(1, gh.FillBy(ds.GHNR, bh))
-        Assert.Equal(1, ds.GHNR.Rows(0)("DSSL"))
+        Assert.Equal(1, CInt(ds.GHNR.Rows(0)("DSSL")))
         Assert.Equal(1, gh.DeleteQuery(ds.GHNR.Rows(0)("GHNRID")))
         Assert.Equal(0, gh.FillBy(ds.GHNR, bh))
 
@@ -150,12 +151,12 @@ Public Class DataSetIssue7Tests
         ta.InsertQuery(-50D, Today, "店员", "支付", card, name)
         Assert.Equal(2, ta.FillByBH(ds.CZJL, card))
         Assert.Equal(1, ta.FillByFKBH(ds.CZJL, card))
-        Assert.Equal(-50D, ds.CZJL.Rows(0)("JE"))
+        Assert.Equal(-50D, CDec(ds.CZJL.Rows(0)("JE")))
         Dim mine As String = "CusBH = '" & card & "'"
         ta.FillByCZ(ds.CZJL)
-        Assert.Equal(200D, Assert.Single(ds.CZJL.Select(mine))("JE"))
+        Assert.Equal(200D, CDec(Assert.Single(ds.CZJL.Select(mine))("JE")))
         ta.FillByZF(ds.CZJL)
-        Assert.Equal(-50D, Assert.Single(ds.CZJL.Select(mine))("JE"))
+        Assert.Equal(-50D, CDec(Assert.Single(ds.CZJL.Select(mine))("JE")))
 
         ' frmCZ saves its grid through the manager: a new, a changed and a deleted row
         ta.FillByBH(ds.CZJL, card)
