@@ -128,7 +128,8 @@ Class TdsWriter
                     Case "real" : U8(4) : Bytes(BitConverter.GetBytes(Convert.ToSingle(v)))
                     Case "money"
                         Dim m As Long = CLng(Decimal.Round(Convert.ToDecimal(v) * 10000D))
-                        U8(8) : U32(CInt(m >> 32)) : U32(CInt(m And &HFFFFFFFFL))
+                        Dim b As Byte() = BitConverter.GetBytes(m)
+                        U8(8) : Bytes(b.Skip(4).Take(4).ToArray()) : Bytes(b.Take(4).ToArray()) ' high half first
                     Case "smallmoney" : U8(4) : U32(CInt(Decimal.Round(Convert.ToDecimal(v) * 10000D)))
                     Case "decimal"
                         Dim d As Decimal = Decimal.Round(Convert.ToDecimal(v), c.Scale, MidpointRounding.AwayFromZero)
@@ -140,10 +141,10 @@ Class TdsWriter
                         U8(17) : U8(If(d < 0, 0, 1)) : U32(bits(0)) : U32(bits(1)) : U32(bits(2)) : U32(0)
                     Case "datetime"
                         Dim t As DateTime = CDate(v)
-                        U8(8) : U32(CInt((t.Date - BaseDate).TotalDays)) : U32(CInt(Math.Round(t.TimeOfDay.TotalMilliseconds * 0.3)))
+                        U8(8) : U32(CInt((t.Date - BaseDate).TotalDays)) : U32(Math.Min(25919999, CInt(Math.Round(t.TimeOfDay.TotalMilliseconds * 0.3))))
                     Case "smalldatetime"
                         Dim t As DateTime = CDate(v)
-                        U8(4) : U16(CInt((t.Date - BaseDate).TotalDays)) : U16(CInt(Math.Round(t.TimeOfDay.TotalMinutes)))
+                        U8(4) : U16(CInt((t.Date - BaseDate).TotalDays)) : U16(Math.Min(1439, CInt(Math.Round(t.TimeOfDay.TotalMinutes))))
                     Case Else : U8(4) : U32(Convert.ToInt32(v))
                 End Select
         End Select
