@@ -30,7 +30,6 @@ Module Database
         Using db As SqliteConnection = Open()
             If isNew Then
                 Try
-                    Exec(db, "PRAGMA journal_mode=WAL")
                     RefreshCatalog(db)
                     RunScript(db, File.ReadAllText(script))
                 Catch
@@ -44,7 +43,9 @@ Module Database
     End Sub
 
     Function Open() As SqliteConnection
-        Dim db As New SqliteConnection("Data Source=" & dbPath & ";Version=3;Default Timeout=30")
+        ' Mono.Data.Sqlite sets the journal mode on every open (DELETE unless told), and switching it
+        ' needs the file to itself: name WAL so that connections never wait on each other for it.
+        Dim db As New SqliteConnection("Data Source=" & dbPath & ";Version=3;Default Timeout=30;Journal Mode=WAL;Synchronous=Normal")
         db.Open()
         Exec(db, "PRAGMA busy_timeout=30000")
         Return db

@@ -20,6 +20,7 @@ Module Program
             Console.Error.WriteLine("SQL Server stand-in: cannot prepare " & dbPath & ": " & ex.Message)
             Return 1
         End Try
+        TdsSession.WarmUp()
         Dim listener As New TcpListener(IPAddress.Loopback, port)
         Try
             listener.Start()

@@ -22,6 +22,33 @@ Class TdsSession
         Me.client = client
     End Sub
 
+    ''' <summary>
+    ''' Runs a login, a batch and an sp_executesql call once before the port opens, so that the first
+    ''' clients find the code compiled: Mono's SqlClient fails a login whose answer is slow to come
+    ''' ("non-blocking socket would block") when several connections open at once.
+    ''' </summary>
+    Shared Sub WarmUp()
+        Dim session As New TdsSession(Nothing)
+        Try
+            Dim w As New TdsWriter()
+            session.Prelogin(w)
+            session.Login(New Byte(93) {}, w)
+            Dim batch As New TdsWriter()
+            batch.U32(4) : batch.Bytes(Encoding.Unicode.GetBytes("SELECT 1 AS a, N'x' + 'y' AS b, 1.5 AS c, GETDATE() AS d, YEAR(GETDATE()) AS e; SELECT * FROM sqlite_master WHERE 1 = 0"))
+            session.SqlBatch(batch.ToArray(), w)
+            Dim rpc As New TdsWriter()
+            rpc.U32(4) : rpc.U16(&HFFFF) : rpc.U16(10) : rpc.U16(0)
+            For Each text As String In {"SELECT @p AS p, @q AS q", "@p int, @q nvarchar(10)"}
+                rpc.U8(0) : rpc.U8(0) : rpc.U8(&HE7) : rpc.U16(8000) : rpc.Bytes(Collation) : rpc.U16(text.Length * 2) : rpc.Bytes(Encoding.Unicode.GetBytes(text))
+            Next
+            rpc.BVarChar("@p") : rpc.U8(0) : rpc.U8(&H26) : rpc.U8(4) : rpc.U8(4) : rpc.U32(1)
+            rpc.BVarChar("@q") : rpc.U8(0) : rpc.U8(&HE7) : rpc.U16(20) : rpc.Bytes(Collation) : rpc.U16(2) : rpc.Bytes(Encoding.Unicode.GetBytes("q"))
+            session.Rpc(rpc.ToArray(), w)
+        Finally
+            If session.db IsNot Nothing Then session.db.Dispose()
+        End Try
+    End Sub
+
     Sub Run()
         Try
             stream = client.GetStream()
