@@ -698,6 +698,7 @@ CREATE TABLE [dbo].[HWXX] (
     [Price4] money NULL,
     [Descri] nvarchar(50) NULL,
     [DKC] int NULL,
+    [BM] nvarchar(50) NULL,
     [GKC] int NULL
 )
 GO

@@ -356,7 +356,7 @@ Partial Public Class eCommDBCall
             While CGXJNRDatareader.Read()
                 CGXJNRInstance = New CGXJNR
                 With CGXJNRInstance
-                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgsnrID").ToString, 419)
+                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgxjnrID").ToString, 419)
                     .BH = CorrectStringSyntax(CGXJNRDatareader("bh").ToString, 205)
                     .BM = CorrectStringSyntax(CGXJNRDatareader("BM").ToString, 8)
                     .GuiG = CorrectStringSyntax(CGXJNRDatareader("GuiG").ToString, 27)
@@ -404,7 +404,7 @@ Partial Public Class eCommDBCall
             While CGXJNRDatareader.Read()
                 CGXJNRInstance = New CGXJNR
                 With CGXJNRInstance
-                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgsnrID").ToString, 419)
+                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgxjnrID").ToString, 419)
                     .BH = CorrectStringSyntax(CGXJNRDatareader("bh").ToString, 205)
                     .BM = CorrectStringSyntax(CGXJNRDatareader("BM").ToString, 8)
                     .GuiG = CorrectStringSyntax(CGXJNRDatareader("GuiG").ToString, 27)
@@ -452,7 +452,7 @@ Partial Public Class eCommDBCall
             While CGXJNRDatareader.Read()
                 CGXJNRInstance = New CGXJNR
                 With CGXJNRInstance
-                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgsnrID").ToString, 419)
+                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgxjnrID").ToString, 419)
                     .BH = CorrectStringSyntax(CGXJNRDatareader("bh").ToString, 205)
                     .BM = CorrectStringSyntax(CGXJNRDatareader("BM").ToString, 8)
                     .GuiG = CorrectStringSyntax(CGXJNRDatareader("GuiG").ToString, 27)
@@ -500,7 +500,7 @@ Partial Public Class eCommDBCall
             While CGXJNRDatareader.Read()
                 CGXJNRInstance = New CGXJNR
                 With CGXJNRInstance
-                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgsnrID").ToString, 419)
+                    .ID = CorrectStringSyntax(CGXJNRDatareader("cgxjnrID").ToString, 419)
                     .BH = CorrectStringSyntax(CGXJNRDatareader("bh").ToString, 205)
                     .BM = CorrectStringSyntax(CGXJNRDatareader("BM").ToString, 8)
                     .GuiG = CorrectStringSyntax(CGXJNRDatareader("GuiG").ToString, 27)

@@ -86,4 +86,19 @@ Public Class ECommDBCallTests
         Assert.Equal("审核", CStr(approved.Status))
         Assert.Equal(bh, CStr(approved.BH))
     End Sub
+
+    <Fact>
+    Public Sub EnquiryLinesComeBackWithTheirIds()
+        Dim gldd As String = Unique("XJ")
+        Dim ds As New drabeDexDataSet3()
+        Dim line As DataRow = ds.CGXJNR.NewRow()
+        line("GLDD") = gldd
+        line("MC") = "打印纸"
+        ds.CGXJNR.Rows.Add(line)
+        Call New drabeDexDataSet3TableAdapters.CGXJNRTableAdapter().Update(New DataRow() {line})
+
+        Dim listed As Collection = New eCommDBCall().ShowCGXJNRByBH(gldd)
+        Assert.Equal(1, listed.Count)
+        Assert.Equal(CStr(line("CGXJNRID")), CStr(CType(listed(1), CGXJNR).ID))
+    End Sub
 End Class
