@@ -210,14 +210,15 @@ Public Class frmLSD
             Dim BZs As String
 
             ' Cells are read by position, not by name, so reordering the grid's columns changes
-            ' which values are posted to stock.
+            ' which values are posted to stock. The line grid's order is 0 LSNRID, 1 PP (product
+            ' code), 2 LX, 3 MC, 4 XL (spec), 5 JHSL (quantity), 6 JHDJ (price), 7 JHSumFee, 8 Descri.
             While i < Me.CKDNRDataGridView.RowCount
 
-                PPs = Me.CKDNRDataGridView.Rows(i).Cells(2).Value
+                PPs = Me.CKDNRDataGridView.Rows(i).Cells(1).Value
                 LXs = Me.CKDNRDataGridView.Rows(i).Cells(3).Value
-                MCs = Me.CKDNRDataGridView.Rows(i).Cells(4).Value
-                XLs = Me.CKDNRDataGridView.Rows(i).Cells(5).Value
-                SLs = Me.CKDNRDataGridView.Rows(i).Cells(6).Value
+                MCs = Me.CKDNRDataGridView.Rows(i).Cells(5).Value
+                XLs = Me.CKDNRDataGridView.Rows(i).Cells(6).Value
+                SLs = Me.CKDNRDataGridView.Rows(i).Cells(4).Value
                 DJs = Me.CKDNRDataGridView.Rows(i).Cells(7).Value
                 BZs = Me.CKDNRDataGridView.Rows(i).Cells(8).Value
 
