@@ -290,7 +290,7 @@ Public Class frmCKHZB
     ''' Refills the five summary tables with the current filters and date range. The document list
     ''' and the charts are not touched here.
     ''' </summary>
-    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
 
         If ToolStripComboBox7.Text = "显示全部" Then
             Me.CKDTableAdapter.FillByLX(Me.DrabeDexDataSet10.CKD, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
