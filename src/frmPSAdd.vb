@@ -27,9 +27,10 @@ Public Class frmPSAdd
 
         ' Parts are not zero-padded, and slips opened within the same minute get the same number.
         Me.MCTextBox.Text = "PSBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
-        ' Columns 0 and 3 of the row selected in frmPSYH, so a row must be selected there first.
+        ' Columns 0 and 2 (contract number, customer name) of the row selected in frmPSYH, so a row
+        ' must be selected there first.
         Me.BMTextBox.Text = frmPSYH.DataGridView1.CurrentRow.Cells(0).Value
-        Me.TextBox1.Text = frmPSYH.DataGridView1.CurrentRow.Cells(3).Value
+        Me.TextBox1.Text = frmPSYH.DataGridView1.CurrentRow.Cells(2).Value
     End Sub
 #End Region
 

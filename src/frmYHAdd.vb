@@ -15,10 +15,10 @@ Public Class frmYHAdd
         ' Job number is "YHBH" plus year, month, day, hour and minute with no zero padding, so its
         ' length varies; month 3, day 5, hour 9, minute 7 add "3597".
         MCTextBox.Text = "YHBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
-        ' Needs a current row in frmPSYH's grid; cell 0 is the contract number, cell 3 the
+        ' Needs a current row in frmPSYH's grid; cell 0 is the contract number, cell 2 the
         ' customer name.
         BMTextBox.Text = frmPSYH.DataGridView1.CurrentRow.Cells(0).Value
-        TextBox1.Text = frmPSYH.DataGridView1.CurrentRow.Cells(3).Value
+        TextBox1.Text = frmPSYH.DataGridView1.CurrentRow.Cells(2).Value
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
