@@ -69,7 +69,7 @@ Partial Public Class frmPower
         ShowPower()
     End Sub
 
-    Private Sub frmPower_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPower_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EmShow()
     End Sub
 End Class
