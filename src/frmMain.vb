@@ -415,7 +415,7 @@ Public Class frmMain
 
         Dim args As New eCommDBCall
         Dim empCollection As Collection
-        Dim emp As BasicRStuObj.Employee = Nothing
+        Dim emp As Employee = Nothing
         empCollection = args.GetPowerS(sUserN)
 
         For Each emp In empCollection
