@@ -7,7 +7,7 @@ Imports drabeDex.drabeDexDataSet3TableAdapters
 ''' through their TableAdapters against the SQL Server stand-in. Each test keys its rows by a
 ''' fresh number, so tests sharing one database do not see each other's rows.
 ''' </summary>
-Public Class DataSetIssue8Tests
+Public Class PurchasingStockDataSetTests
     Private Shared Function NewBH(prefix As String) As String
         Return prefix & Guid.NewGuid().ToString("N").Substring(0, 10)
     End Function

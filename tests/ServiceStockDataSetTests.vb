@@ -6,7 +6,7 @@ Imports drabeDex
 ''' drabeDexDataSet12 driven through their TableAdapters against the SQL Server stand-in. Each test
 ''' marks its rows with a fresh tag so that runs on one database do not see each other's rows.
 ''' </summary>
-Public Class DataSetIssue6Tests
+Public Class ServiceStockDataSetTests
 
     Private Shared Function NewTag() As String
         Return "T6" & Guid.NewGuid().ToString("N").Substring(0, 8)

@@ -9,7 +9,7 @@ Imports DS10 = drabeDex.drabeDexDataSet10TableAdapters
 ''' the SQL Server stand-in. Every test writes rows under a fresh tag so that runs do not see
 ''' each other's rows.
 ''' </summary>
-Public Class DataSetIssue9Tests
+Public Class FinanceStocktakeDataSetTests
     Private Shared Function NewTag() As String
         Return "T9" & Guid.NewGuid().ToString("N").Substring(0, 12)
     End Function

@@ -8,7 +8,7 @@ Imports CZJL11 = drabeDex.drabeDexDataSet11TableAdapters.CZJLTableAdapter
 ''' The typed DataSets drabeDexDataSet2 (rental contracts), drabeDexDataSet6 (member top-ups) and
 ''' drabeDexDataSet11 (day, month and year reports) against the SQL Server stand-in.
 ''' </summary>
-Public Class DataSetIssue7Tests
+Public Class RentalTopUpReportDataSetTests
 
     Private Shared Function Unique(prefix As String) As String
         Return prefix & Guid.NewGuid().ToString("N").Substring(0, 12)
