@@ -37,12 +37,12 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub PictureBox152_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub PictureBox152_MouseEnter(sender As Object, e As System.EventArgs) Handles PictureBox152.MouseEnter
         PictureBox152.Cursor = Cursors.Hand
     End Sub
 
 
-    Private Sub Label98_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub Label98_MouseEnter(sender As Object, e As System.EventArgs) Handles Label98.MouseEnter
         Label98.Cursor = Cursors.Hand
     End Sub
 
@@ -641,7 +641,7 @@ Partial Public Class Form2
         Label50.Cursor = Cursors.Hand
         frmPower.Show()
     End Sub
-    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Setting Parent to Nothing removes TabPage9 from its TabControl, which hides that tab. To
         ' show it again, add it back to the TabControl's TabPages.
         TabPage9.Parent = Nothing
@@ -741,12 +741,49 @@ Partial Public Class Form2
         PictureBox172.Cursor = Cursors.Hand
     End Sub
 
-    ''' <summary>
-    ''' There is no hover handler for this picture, so the pointer keeps its default cursor over it.
-    ''' </summary>
     Private Sub PictureBox168_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox168.Click
         frmDSPC.MdiParent = frmMain
         frmDSPC.Show()
+    End Sub
+
+    Private Sub PictureBox168_MouseEnter(sender As Object, e As System.EventArgs) Handles PictureBox168.MouseEnter
+        PictureBox168.Cursor = Cursors.Hand
+    End Sub
+
+    ''' <summary>
+    ''' Right 286 greys this out with Label103; it is the right frmHireEnd1 opens with (286 to 288).
+    ''' </summary>
+    Private Sub PictureBox160_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox160.Click
+        frmHireEnd1.MdiParent = frmMain
+        frmHireEnd1.Show()
+    End Sub
+
+    Private Sub PictureBox160_MouseEnter(sender As Object, e As System.EventArgs) Handles PictureBox160.MouseEnter
+        PictureBox160.Cursor = Cursors.Hand
+    End Sub
+
+    ''' <summary>
+    ''' Right 247 (归还清点) greys this out with Label120; frmGHQD opens with rights 247 to 249.
+    ''' </summary>
+    Private Sub PictureBox193_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox193.Click
+        frmGHQD.MdiParent = frmMain
+        frmGHQD.Show()
+    End Sub
+
+    Private Sub PictureBox193_MouseEnter(sender As Object, e As System.EventArgs) Handles PictureBox193.MouseEnter
+        PictureBox193.Cursor = Cursors.Hand
+    End Sub
+
+    ''' <summary>
+    ''' No right of its own: frmGH checks 236 and 237 of 丢失赔偿 when it loads.
+    ''' </summary>
+    Private Sub PictureBox176_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox176.Click
+        frmGH.MdiParent = frmMain
+        frmGH.Show()
+    End Sub
+
+    Private Sub PictureBox176_MouseEnter(sender As Object, e As System.EventArgs) Handles PictureBox176.MouseEnter
+        PictureBox176.Cursor = Cursors.Hand
     End Sub
 #End Region
 End Class

@@ -41,6 +41,7 @@ Partial Public Class Form2
     Friend WithEvents PictureBox188 As System.Windows.Forms.PictureBox
     Friend WithEvents Label98 As System.Windows.Forms.Label
     Friend WithEvents PictureBox152 As System.Windows.Forms.PictureBox
+    Dim PowerS As String
 
     ''' <summary>
     ''' Returns True only if ",ID," occurs in PowerS, so the list must have a comma before and after
