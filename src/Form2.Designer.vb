@@ -306,7 +306,7 @@ Partial Class Form2
         Me.TabControl1.Location = New System.Drawing.Point(116, 4)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(780, 450)
+        Me.TabControl1.Size = New System.Drawing.Size(660, 430)
         '
         'TabPage1
         '
@@ -338,7 +338,7 @@ Partial Class Form2
         Me.TabPage1.Controls.Add(Me.Label12)
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage1.Size = New System.Drawing.Size(652, 404)
         Me.TabPage1.Text = "采购管理"
         '
         'PictureBox1
@@ -359,7 +359,7 @@ Partial Class Form2
         'PictureBox3
         '
         Me.PictureBox3.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox3.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox3.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -367,14 +367,14 @@ Partial Class Form2
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(147, 66)
+        Me.Label2.Location = New System.Drawing.Point(142, 66)
         Me.Label2.Name = "Label2"
         Me.Label2.Text = "采购询价"
         '
         'PictureBox108
         '
         Me.PictureBox108.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox108.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox108.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox108.Name = "PictureBox108"
         Me.PictureBox108.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox108.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -382,14 +382,14 @@ Partial Class Form2
         'Label53
         '
         Me.Label53.AutoSize = True
-        Me.Label53.Location = New System.Drawing.Point(246, 66)
+        Me.Label53.Location = New System.Drawing.Point(236, 66)
         Me.Label53.Name = "Label53"
         Me.Label53.Text = "供应商选择"
         '
         'PictureBox19
         '
         Me.PictureBox19.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox19.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox19.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox19.Name = "PictureBox19"
         Me.PictureBox19.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox19.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -397,14 +397,14 @@ Partial Class Form2
         'Label10
         '
         Me.Label10.AutoSize = True
-        Me.Label10.Location = New System.Drawing.Point(357, 66)
+        Me.Label10.Location = New System.Drawing.Point(342, 66)
         Me.Label10.Name = "Label10"
         Me.Label10.Text = "采购合同"
         '
         'PictureBox5
         '
         Me.PictureBox5.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox5.Location = New System.Drawing.Point(462, 12)
+        Me.PictureBox5.Location = New System.Drawing.Point(442, 12)
         Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -412,14 +412,14 @@ Partial Class Form2
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(462, 66)
+        Me.Label3.Location = New System.Drawing.Point(442, 66)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "采购订单"
         '
         'PictureBox7
         '
         Me.PictureBox7.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox7.Location = New System.Drawing.Point(567, 12)
+        Me.PictureBox7.Location = New System.Drawing.Point(542, 12)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox7.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -427,14 +427,14 @@ Partial Class Form2
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(567, 66)
+        Me.Label4.Location = New System.Drawing.Point(542, 66)
         Me.Label4.Name = "Label4"
         Me.Label4.Text = "采购到货"
         '
         'PictureBox9
         '
         Me.PictureBox9.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox9.Location = New System.Drawing.Point(672, 12)
+        Me.PictureBox9.Location = New System.Drawing.Point(42, 98)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox9.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -442,14 +442,14 @@ Partial Class Form2
         'Label5
         '
         Me.Label5.AutoSize = True
-        Me.Label5.Location = New System.Drawing.Point(672, 66)
+        Me.Label5.Location = New System.Drawing.Point(42, 152)
         Me.Label5.Name = "Label5"
         Me.Label5.Text = "采购退货"
         '
         'PictureBox11
         '
         Me.PictureBox11.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox11.Location = New System.Drawing.Point(42, 102)
+        Me.PictureBox11.Location = New System.Drawing.Point(142, 98)
         Me.PictureBox11.Name = "PictureBox11"
         Me.PictureBox11.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox11.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -457,14 +457,14 @@ Partial Class Form2
         'Label6
         '
         Me.Label6.AutoSize = True
-        Me.Label6.Location = New System.Drawing.Point(54, 156)
+        Me.Label6.Location = New System.Drawing.Point(154, 152)
         Me.Label6.Name = "Label6"
         Me.Label6.Text = "入库"
         '
         'PictureBox17
         '
         Me.PictureBox17.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox17.Location = New System.Drawing.Point(147, 102)
+        Me.PictureBox17.Location = New System.Drawing.Point(242, 98)
         Me.PictureBox17.Name = "PictureBox17"
         Me.PictureBox17.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox17.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -472,14 +472,14 @@ Partial Class Form2
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(153, 156)
+        Me.Label9.Location = New System.Drawing.Point(248, 152)
         Me.Label9.Name = "Label9"
         Me.Label9.Text = "预付单"
         '
         'PictureBox13
         '
         Me.PictureBox13.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox13.Location = New System.Drawing.Point(252, 102)
+        Me.PictureBox13.Location = New System.Drawing.Point(342, 98)
         Me.PictureBox13.Name = "PictureBox13"
         Me.PictureBox13.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox13.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -487,14 +487,14 @@ Partial Class Form2
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(258, 156)
+        Me.Label7.Location = New System.Drawing.Point(348, 152)
         Me.Label7.Name = "Label7"
         Me.Label7.Text = "应付单"
         '
         'PictureBox15
         '
         Me.PictureBox15.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox15.Location = New System.Drawing.Point(357, 102)
+        Me.PictureBox15.Location = New System.Drawing.Point(442, 98)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -502,14 +502,14 @@ Partial Class Form2
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(363, 156)
+        Me.Label8.Location = New System.Drawing.Point(448, 152)
         Me.Label8.Name = "Label8"
         Me.Label8.Text = "付款单"
         '
         'PictureBox21
         '
         Me.PictureBox21.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox21.Location = New System.Drawing.Point(462, 102)
+        Me.PictureBox21.Location = New System.Drawing.Point(542, 98)
         Me.PictureBox21.Name = "PictureBox21"
         Me.PictureBox21.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox21.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -517,14 +517,14 @@ Partial Class Form2
         'Label11
         '
         Me.Label11.AutoSize = True
-        Me.Label11.Location = New System.Drawing.Point(468, 156)
+        Me.Label11.Location = New System.Drawing.Point(548, 152)
         Me.Label11.Name = "Label11"
         Me.Label11.Text = "退款单"
         '
         'PictureBox23
         '
         Me.PictureBox23.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox23.Location = New System.Drawing.Point(567, 102)
+        Me.PictureBox23.Location = New System.Drawing.Point(42, 184)
         Me.PictureBox23.Name = "PictureBox23"
         Me.PictureBox23.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox23.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -532,7 +532,7 @@ Partial Class Form2
         'Label12
         '
         Me.Label12.AutoSize = True
-        Me.Label12.Location = New System.Drawing.Point(567, 156)
+        Me.Label12.Location = New System.Drawing.Point(42, 238)
         Me.Label12.Name = "Label12"
         Me.Label12.Text = "库存报表"
         '
@@ -556,7 +556,7 @@ Partial Class Form2
         Me.TabPage2.Controls.Add(Me.Label20)
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
-        Me.TabPage2.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage2.Size = New System.Drawing.Size(652, 404)
         Me.TabPage2.Text = "仓库管理"
         '
         'PictureBox25
@@ -577,7 +577,7 @@ Partial Class Form2
         'PictureBox27
         '
         Me.PictureBox27.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox27.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox27.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox27.Name = "PictureBox27"
         Me.PictureBox27.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox27.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -585,14 +585,14 @@ Partial Class Form2
         'Label14
         '
         Me.Label14.AutoSize = True
-        Me.Label14.Location = New System.Drawing.Point(159, 66)
+        Me.Label14.Location = New System.Drawing.Point(154, 66)
         Me.Label14.Name = "Label14"
         Me.Label14.Text = "出库"
         '
         'PictureBox31
         '
         Me.PictureBox31.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox31.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox31.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox31.Name = "PictureBox31"
         Me.PictureBox31.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox31.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -600,14 +600,14 @@ Partial Class Form2
         'Label16
         '
         Me.Label16.AutoSize = True
-        Me.Label16.Location = New System.Drawing.Point(264, 66)
+        Me.Label16.Location = New System.Drawing.Point(254, 66)
         Me.Label16.Name = "Label16"
         Me.Label16.Text = "转库"
         '
         'PictureBox33
         '
         Me.PictureBox33.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox33.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox33.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox33.Name = "PictureBox33"
         Me.PictureBox33.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox33.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -615,14 +615,14 @@ Partial Class Form2
         'Label17
         '
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(369, 66)
+        Me.Label17.Location = New System.Drawing.Point(354, 66)
         Me.Label17.Name = "Label17"
         Me.Label17.Text = "盘点"
         '
         'PictureBox29
         '
         Me.PictureBox29.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox29.Location = New System.Drawing.Point(462, 12)
+        Me.PictureBox29.Location = New System.Drawing.Point(442, 12)
         Me.PictureBox29.Name = "PictureBox29"
         Me.PictureBox29.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox29.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -630,14 +630,14 @@ Partial Class Form2
         'Label15
         '
         Me.Label15.AutoSize = True
-        Me.Label15.Location = New System.Drawing.Point(474, 66)
+        Me.Label15.Location = New System.Drawing.Point(454, 66)
         Me.Label15.Name = "Label15"
         Me.Label15.Text = "库存"
         '
         'PictureBox35
         '
         Me.PictureBox35.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox35.Location = New System.Drawing.Point(567, 12)
+        Me.PictureBox35.Location = New System.Drawing.Point(542, 12)
         Me.PictureBox35.Name = "PictureBox35"
         Me.PictureBox35.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox35.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -645,14 +645,14 @@ Partial Class Form2
         'Label18
         '
         Me.Label18.AutoSize = True
-        Me.Label18.Location = New System.Drawing.Point(567, 66)
+        Me.Label18.Location = New System.Drawing.Point(542, 66)
         Me.Label18.Name = "Label18"
         Me.Label18.Text = "库存警告"
         '
         'PictureBox37
         '
         Me.PictureBox37.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox37.Location = New System.Drawing.Point(672, 12)
+        Me.PictureBox37.Location = New System.Drawing.Point(42, 98)
         Me.PictureBox37.Name = "PictureBox37"
         Me.PictureBox37.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox37.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -660,14 +660,14 @@ Partial Class Form2
         'Label19
         '
         Me.Label19.AutoSize = True
-        Me.Label19.Location = New System.Drawing.Point(672, 66)
+        Me.Label19.Location = New System.Drawing.Point(42, 152)
         Me.Label19.Name = "Label19"
         Me.Label19.Text = "库存报表"
         '
         'PictureBox39
         '
         Me.PictureBox39.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox39.Location = New System.Drawing.Point(42, 102)
+        Me.PictureBox39.Location = New System.Drawing.Point(142, 98)
         Me.PictureBox39.Name = "PictureBox39"
         Me.PictureBox39.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox39.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -675,7 +675,7 @@ Partial Class Form2
         'Label20
         '
         Me.Label20.AutoSize = True
-        Me.Label20.Location = New System.Drawing.Point(42, 156)
+        Me.Label20.Location = New System.Drawing.Point(142, 152)
         Me.Label20.Name = "Label20"
         Me.Label20.Text = "物品信息"
         '
@@ -710,7 +710,7 @@ Partial Class Form2
         Me.TabPage3.Controls.Add(Me.PictureBox75)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
-        Me.TabPage3.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage3.Size = New System.Drawing.Size(652, 404)
         Me.TabPage3.Text = "财务管理"
         '
         'PictureBox49
@@ -731,7 +731,7 @@ Partial Class Form2
         'PictureBox47
         '
         Me.PictureBox47.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox47.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox47.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox47.Name = "PictureBox47"
         Me.PictureBox47.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox47.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -739,14 +739,14 @@ Partial Class Form2
         'Label24
         '
         Me.Label24.AutoSize = True
-        Me.Label24.Location = New System.Drawing.Point(153, 66)
+        Me.Label24.Location = New System.Drawing.Point(148, 66)
         Me.Label24.Name = "Label24"
         Me.Label24.Text = "预付单"
         '
         'PictureBox51
         '
         Me.PictureBox51.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox51.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox51.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox51.Name = "PictureBox51"
         Me.PictureBox51.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox51.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -754,14 +754,14 @@ Partial Class Form2
         'Label26
         '
         Me.Label26.AutoSize = True
-        Me.Label26.Location = New System.Drawing.Point(258, 66)
+        Me.Label26.Location = New System.Drawing.Point(248, 66)
         Me.Label26.Name = "Label26"
         Me.Label26.Text = "付款单"
         '
         'PictureBox155
         '
         Me.PictureBox155.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox155.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox155.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox155.Name = "PictureBox155"
         Me.PictureBox155.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox155.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -769,14 +769,14 @@ Partial Class Form2
         'Label101
         '
         Me.Label101.AutoSize = True
-        Me.Label101.Location = New System.Drawing.Point(363, 66)
+        Me.Label101.Location = New System.Drawing.Point(348, 66)
         Me.Label101.Name = "Label101"
         Me.Label101.Text = "退款单"
         '
         'PictureBox43
         '
         Me.PictureBox43.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox43.Location = New System.Drawing.Point(462, 12)
+        Me.PictureBox43.Location = New System.Drawing.Point(442, 12)
         Me.PictureBox43.Name = "PictureBox43"
         Me.PictureBox43.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox43.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -784,14 +784,14 @@ Partial Class Form2
         'Label22
         '
         Me.Label22.AutoSize = True
-        Me.Label22.Location = New System.Drawing.Point(468, 66)
+        Me.Label22.Location = New System.Drawing.Point(448, 66)
         Me.Label22.Name = "Label22"
         Me.Label22.Text = "费用单"
         '
         'PictureBox45
         '
         Me.PictureBox45.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox45.Location = New System.Drawing.Point(567, 12)
+        Me.PictureBox45.Location = New System.Drawing.Point(542, 12)
         Me.PictureBox45.Name = "PictureBox45"
         Me.PictureBox45.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox45.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -799,14 +799,14 @@ Partial Class Form2
         'Label23
         '
         Me.Label23.AutoSize = True
-        Me.Label23.Location = New System.Drawing.Point(573, 66)
+        Me.Label23.Location = New System.Drawing.Point(548, 66)
         Me.Label23.Name = "Label23"
         Me.Label23.Text = "收入单"
         '
         'PictureBox53
         '
         Me.PictureBox53.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox53.Location = New System.Drawing.Point(672, 12)
+        Me.PictureBox53.Location = New System.Drawing.Point(42, 98)
         Me.PictureBox53.Name = "PictureBox53"
         Me.PictureBox53.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox53.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -814,14 +814,14 @@ Partial Class Form2
         'Label27
         '
         Me.Label27.AutoSize = True
-        Me.Label27.Location = New System.Drawing.Point(672, 66)
+        Me.Label27.Location = New System.Drawing.Point(42, 152)
         Me.Label27.Name = "Label27"
         Me.Label27.Text = "直接入账"
         '
         'PictureBox55
         '
         Me.PictureBox55.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox55.Location = New System.Drawing.Point(42, 102)
+        Me.PictureBox55.Location = New System.Drawing.Point(142, 98)
         Me.PictureBox55.Name = "PictureBox55"
         Me.PictureBox55.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox55.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -829,14 +829,14 @@ Partial Class Form2
         'Label28
         '
         Me.Label28.AutoSize = True
-        Me.Label28.Location = New System.Drawing.Point(42, 156)
+        Me.Label28.Location = New System.Drawing.Point(142, 152)
         Me.Label28.Name = "Label28"
         Me.Label28.Text = "户间转账"
         '
         'PictureBox41
         '
         Me.PictureBox41.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox41.Location = New System.Drawing.Point(147, 102)
+        Me.PictureBox41.Location = New System.Drawing.Point(242, 98)
         Me.PictureBox41.Name = "PictureBox41"
         Me.PictureBox41.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox41.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -844,14 +844,14 @@ Partial Class Form2
         'Label21
         '
         Me.Label21.AutoSize = True
-        Me.Label21.Location = New System.Drawing.Point(147, 156)
+        Me.Label21.Location = New System.Drawing.Point(242, 152)
         Me.Label21.Name = "Label21"
         Me.Label21.Text = "现金银行"
         '
         'PictureBox57
         '
         Me.PictureBox57.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox57.Location = New System.Drawing.Point(252, 102)
+        Me.PictureBox57.Location = New System.Drawing.Point(342, 98)
         Me.PictureBox57.Name = "PictureBox57"
         Me.PictureBox57.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox57.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -859,14 +859,14 @@ Partial Class Form2
         'Label29
         '
         Me.Label29.AutoSize = True
-        Me.Label29.Location = New System.Drawing.Point(252, 156)
+        Me.Label29.Location = New System.Drawing.Point(342, 152)
         Me.Label29.Name = "Label29"
         Me.Label29.Text = "充值记录"
         '
         'PictureBox59
         '
         Me.PictureBox59.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox59.Location = New System.Drawing.Point(357, 102)
+        Me.PictureBox59.Location = New System.Drawing.Point(442, 98)
         Me.PictureBox59.Name = "PictureBox59"
         Me.PictureBox59.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox59.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -874,14 +874,14 @@ Partial Class Form2
         'Label30
         '
         Me.Label30.AutoSize = True
-        Me.Label30.Location = New System.Drawing.Point(357, 156)
+        Me.Label30.Location = New System.Drawing.Point(442, 152)
         Me.Label30.Name = "Label30"
         Me.Label30.Text = "预存付款"
         '
         'PictureBox154
         '
         Me.PictureBox154.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox154.Location = New System.Drawing.Point(462, 102)
+        Me.PictureBox154.Location = New System.Drawing.Point(542, 98)
         Me.PictureBox154.Name = "PictureBox154"
         Me.PictureBox154.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox154.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -889,14 +889,14 @@ Partial Class Form2
         'Label100
         '
         Me.Label100.AutoSize = True
-        Me.Label100.Location = New System.Drawing.Point(462, 156)
+        Me.Label100.Location = New System.Drawing.Point(542, 152)
         Me.Label100.Name = "Label100"
         Me.Label100.Text = "消费记录"
         '
         'PictureBox104
         '
         Me.PictureBox104.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox104.Location = New System.Drawing.Point(567, 102)
+        Me.PictureBox104.Location = New System.Drawing.Point(42, 184)
         Me.PictureBox104.Name = "PictureBox104"
         Me.PictureBox104.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox104.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -904,14 +904,14 @@ Partial Class Form2
         'Label48
         '
         Me.Label48.AutoSize = True
-        Me.Label48.Location = New System.Drawing.Point(579, 156)
+        Me.Label48.Location = New System.Drawing.Point(54, 238)
         Me.Label48.Name = "Label48"
         Me.Label48.Text = "发票"
         '
         'PictureBox75
         '
         Me.PictureBox75.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox75.Location = New System.Drawing.Point(672, 102)
+        Me.PictureBox75.Location = New System.Drawing.Point(142, 184)
         Me.PictureBox75.Name = "PictureBox75"
         Me.PictureBox75.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox75.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -922,7 +922,7 @@ Partial Class Form2
         Me.TabPage4.Controls.Add(Me.PictureBox66)
         Me.TabPage4.Location = New System.Drawing.Point(4, 22)
         Me.TabPage4.Name = "TabPage4"
-        Me.TabPage4.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage4.Size = New System.Drawing.Size(652, 404)
         Me.TabPage4.Text = "销售管理"
         '
         'PictureBox68
@@ -936,7 +936,7 @@ Partial Class Form2
         'PictureBox66
         '
         Me.PictureBox66.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox66.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox66.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox66.Name = "PictureBox66"
         Me.PictureBox66.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox66.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -973,7 +973,7 @@ Partial Class Form2
         Me.TabPage5.Controls.Add(Me.Label40)
         Me.TabPage5.Location = New System.Drawing.Point(4, 22)
         Me.TabPage5.Name = "TabPage5"
-        Me.TabPage5.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage5.Size = New System.Drawing.Size(652, 404)
         Me.TabPage5.Text = "基础信息"
         '
         'PictureBox72
@@ -994,7 +994,7 @@ Partial Class Form2
         'PictureBox74
         '
         Me.PictureBox74.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox74.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox74.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox74.Name = "PictureBox74"
         Me.PictureBox74.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox74.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1002,14 +1002,14 @@ Partial Class Form2
         'Label36
         '
         Me.Label36.AutoSize = True
-        Me.Label36.Location = New System.Drawing.Point(141, 66)
+        Me.Label36.Location = New System.Drawing.Point(136, 66)
         Me.Label36.Name = "Label36"
         Me.Label36.Text = "供应商信息"
         '
         'PictureBox76
         '
         Me.PictureBox76.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox76.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox76.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox76.Name = "PictureBox76"
         Me.PictureBox76.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox76.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1017,14 +1017,14 @@ Partial Class Form2
         'Label37
         '
         Me.Label37.AutoSize = True
-        Me.Label37.Location = New System.Drawing.Point(252, 66)
+        Me.Label37.Location = New System.Drawing.Point(242, 66)
         Me.Label37.Name = "Label37"
         Me.Label37.Text = "部门信息"
         '
         'PictureBox78
         '
         Me.PictureBox78.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox78.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox78.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox78.Name = "PictureBox78"
         Me.PictureBox78.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox78.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1032,14 +1032,14 @@ Partial Class Form2
         'Label38
         '
         Me.Label38.AutoSize = True
-        Me.Label38.Location = New System.Drawing.Point(357, 66)
+        Me.Label38.Location = New System.Drawing.Point(342, 66)
         Me.Label38.Name = "Label38"
         Me.Label38.Text = "物品信息"
         '
         'PictureBox80
         '
         Me.PictureBox80.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox80.Location = New System.Drawing.Point(462, 12)
+        Me.PictureBox80.Location = New System.Drawing.Point(442, 12)
         Me.PictureBox80.Name = "PictureBox80"
         Me.PictureBox80.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox80.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1047,14 +1047,14 @@ Partial Class Form2
         'Label39
         '
         Me.Label39.AutoSize = True
-        Me.Label39.Location = New System.Drawing.Point(462, 66)
+        Me.Label39.Location = New System.Drawing.Point(442, 66)
         Me.Label39.Name = "Label39"
         Me.Label39.Text = "仓库信息"
         '
         'PictureBox90
         '
         Me.PictureBox90.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox90.Location = New System.Drawing.Point(567, 12)
+        Me.PictureBox90.Location = New System.Drawing.Point(542, 12)
         Me.PictureBox90.Name = "PictureBox90"
         Me.PictureBox90.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox90.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1062,14 +1062,14 @@ Partial Class Form2
         'Label43
         '
         Me.Label43.AutoSize = True
-        Me.Label43.Location = New System.Drawing.Point(567, 66)
+        Me.Label43.Location = New System.Drawing.Point(542, 66)
         Me.Label43.Name = "Label43"
         Me.Label43.Text = "账户信息"
         '
         'PictureBox153
         '
         Me.PictureBox153.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox153.Location = New System.Drawing.Point(672, 12)
+        Me.PictureBox153.Location = New System.Drawing.Point(42, 98)
         Me.PictureBox153.Name = "PictureBox153"
         Me.PictureBox153.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox153.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1077,14 +1077,14 @@ Partial Class Form2
         'Label99
         '
         Me.Label99.AutoSize = True
-        Me.Label99.Location = New System.Drawing.Point(672, 66)
+        Me.Label99.Location = New System.Drawing.Point(42, 152)
         Me.Label99.Name = "Label99"
         Me.Label99.Text = "计量单位"
         '
         'PictureBox92
         '
         Me.PictureBox92.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox92.Location = New System.Drawing.Point(42, 102)
+        Me.PictureBox92.Location = New System.Drawing.Point(142, 98)
         Me.PictureBox92.Name = "PictureBox92"
         Me.PictureBox92.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox92.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1092,14 +1092,14 @@ Partial Class Form2
         'Label45
         '
         Me.Label45.AutoSize = True
-        Me.Label45.Location = New System.Drawing.Point(36, 156)
+        Me.Label45.Location = New System.Drawing.Point(136, 152)
         Me.Label45.Name = "Label45"
         Me.Label45.Text = "供应商类型"
         '
         'PictureBox94
         '
         Me.PictureBox94.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox94.Location = New System.Drawing.Point(147, 102)
+        Me.PictureBox94.Location = New System.Drawing.Point(242, 98)
         Me.PictureBox94.Name = "PictureBox94"
         Me.PictureBox94.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox94.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1107,14 +1107,14 @@ Partial Class Form2
         'Label46
         '
         Me.Label46.AutoSize = True
-        Me.Label46.Location = New System.Drawing.Point(141, 156)
+        Me.Label46.Location = New System.Drawing.Point(236, 152)
         Me.Label46.Name = "Label46"
         Me.Label46.Text = "供应商级别"
         '
         'PictureBox96
         '
         Me.PictureBox96.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox96.Location = New System.Drawing.Point(252, 102)
+        Me.PictureBox96.Location = New System.Drawing.Point(342, 98)
         Me.PictureBox96.Name = "PictureBox96"
         Me.PictureBox96.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox96.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1122,14 +1122,14 @@ Partial Class Form2
         'Label47
         '
         Me.Label47.AutoSize = True
-        Me.Label47.Location = New System.Drawing.Point(246, 156)
+        Me.Label47.Location = New System.Drawing.Point(336, 152)
         Me.Label47.Name = "Label47"
         Me.Label47.Text = "供应商来源"
         '
         'PictureBox84
         '
         Me.PictureBox84.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox84.Location = New System.Drawing.Point(357, 102)
+        Me.PictureBox84.Location = New System.Drawing.Point(442, 98)
         Me.PictureBox84.Name = "PictureBox84"
         Me.PictureBox84.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox84.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1137,14 +1137,14 @@ Partial Class Form2
         'Label41
         '
         Me.Label41.AutoSize = True
-        Me.Label41.Location = New System.Drawing.Point(357, 156)
+        Me.Label41.Location = New System.Drawing.Point(442, 152)
         Me.Label41.Name = "Label41"
         Me.Label41.Text = "采购类型"
         '
         'PictureBox86
         '
         Me.PictureBox86.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox86.Location = New System.Drawing.Point(462, 102)
+        Me.PictureBox86.Location = New System.Drawing.Point(542, 98)
         Me.PictureBox86.Name = "PictureBox86"
         Me.PictureBox86.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox86.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1152,14 +1152,14 @@ Partial Class Form2
         'Label42
         '
         Me.Label42.AutoSize = True
-        Me.Label42.Location = New System.Drawing.Point(462, 156)
+        Me.Label42.Location = New System.Drawing.Point(542, 152)
         Me.Label42.Name = "Label42"
         Me.Label42.Text = "退货方式"
         '
         'PictureBox88
         '
         Me.PictureBox88.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox88.Location = New System.Drawing.Point(567, 102)
+        Me.PictureBox88.Location = New System.Drawing.Point(42, 184)
         Me.PictureBox88.Name = "PictureBox88"
         Me.PictureBox88.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox88.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1167,14 +1167,14 @@ Partial Class Form2
         'Label44
         '
         Me.Label44.AutoSize = True
-        Me.Label44.Location = New System.Drawing.Point(567, 156)
+        Me.Label44.Location = New System.Drawing.Point(42, 238)
         Me.Label44.Name = "Label44"
         Me.Label44.Text = "退货原因"
         '
         'PictureBox82
         '
         Me.PictureBox82.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox82.Location = New System.Drawing.Point(672, 102)
+        Me.PictureBox82.Location = New System.Drawing.Point(142, 184)
         Me.PictureBox82.Name = "PictureBox82"
         Me.PictureBox82.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox82.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1182,7 +1182,7 @@ Partial Class Form2
         'Label40
         '
         Me.Label40.AutoSize = True
-        Me.Label40.Location = New System.Drawing.Point(672, 156)
+        Me.Label40.Location = New System.Drawing.Point(142, 238)
         Me.Label40.Name = "Label40"
         Me.Label40.Text = "付款方式"
         '
@@ -1196,7 +1196,7 @@ Partial Class Form2
         Me.TabPage6.Controls.Add(Me.Label93)
         Me.TabPage6.Location = New System.Drawing.Point(4, 22)
         Me.TabPage6.Name = "TabPage6"
-        Me.TabPage6.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage6.Size = New System.Drawing.Size(652, 404)
         Me.TabPage6.Text = "系统设置"
         '
         'PictureBox102
@@ -1217,7 +1217,7 @@ Partial Class Form2
         'PictureBox143
         '
         Me.PictureBox143.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox143.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox143.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox143.Name = "PictureBox143"
         Me.PictureBox143.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox143.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1225,13 +1225,13 @@ Partial Class Form2
         'Label89
         '
         Me.Label89.AutoSize = True
-        Me.Label89.Location = New System.Drawing.Point(171, 66)
+        Me.Label89.Location = New System.Drawing.Point(166, 66)
         Me.Label89.Name = "Label89"
         '
         'PictureBox147
         '
         Me.PictureBox147.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox147.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox147.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox147.Name = "PictureBox147"
         Me.PictureBox147.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox147.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1239,7 +1239,7 @@ Partial Class Form2
         'Label93
         '
         Me.Label93.AutoSize = True
-        Me.Label93.Location = New System.Drawing.Point(276, 66)
+        Me.Label93.Location = New System.Drawing.Point(266, 66)
         Me.Label93.Name = "Label93"
         '
         'TabPage7
@@ -1277,7 +1277,7 @@ Partial Class Form2
         Me.TabPage7.Controls.Add(Me.PictureBox113)
         Me.TabPage7.Location = New System.Drawing.Point(4, 22)
         Me.TabPage7.Name = "TabPage7"
-        Me.TabPage7.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage7.Size = New System.Drawing.Size(652, 404)
         Me.TabPage7.Text = "报表汇总"
         '
         'PictureBox79
@@ -1298,7 +1298,7 @@ Partial Class Form2
         'PictureBox81
         '
         Me.PictureBox81.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox81.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox81.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox81.Name = "PictureBox81"
         Me.PictureBox81.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox81.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1306,14 +1306,14 @@ Partial Class Form2
         'Label55
         '
         Me.Label55.AutoSize = True
-        Me.Label55.Location = New System.Drawing.Point(147, 66)
+        Me.Label55.Location = New System.Drawing.Point(142, 66)
         Me.Label55.Name = "Label55"
         Me.Label55.Text = "到货汇总"
         '
         'PictureBox89
         '
         Me.PictureBox89.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox89.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox89.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox89.Name = "PictureBox89"
         Me.PictureBox89.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox89.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1321,14 +1321,14 @@ Partial Class Form2
         'Label59
         '
         Me.Label59.AutoSize = True
-        Me.Label59.Location = New System.Drawing.Point(246, 66)
+        Me.Label59.Location = New System.Drawing.Point(236, 66)
         Me.Label59.Name = "Label59"
         Me.Label59.Text = "入库汇总表"
         '
         'PictureBox105
         '
         Me.PictureBox105.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox105.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox105.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox105.Name = "PictureBox105"
         Me.PictureBox105.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox105.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1336,14 +1336,14 @@ Partial Class Form2
         'Label67
         '
         Me.Label67.AutoSize = True
-        Me.Label67.Location = New System.Drawing.Point(351, 66)
+        Me.Label67.Location = New System.Drawing.Point(336, 66)
         Me.Label67.Name = "Label67"
         Me.Label67.Text = "出库汇总表"
         '
         'PictureBox101
         '
         Me.PictureBox101.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox101.Location = New System.Drawing.Point(462, 12)
+        Me.PictureBox101.Location = New System.Drawing.Point(442, 12)
         Me.PictureBox101.Name = "PictureBox101"
         Me.PictureBox101.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox101.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1351,14 +1351,14 @@ Partial Class Form2
         'Label65
         '
         Me.Label65.AutoSize = True
-        Me.Label65.Location = New System.Drawing.Point(462, 66)
+        Me.Label65.Location = New System.Drawing.Point(442, 66)
         Me.Label65.Name = "Label65"
         Me.Label65.Text = "退货汇总"
         '
         'PictureBox103
         '
         Me.PictureBox103.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox103.Location = New System.Drawing.Point(567, 12)
+        Me.PictureBox103.Location = New System.Drawing.Point(542, 12)
         Me.PictureBox103.Name = "PictureBox103"
         Me.PictureBox103.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox103.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1366,14 +1366,14 @@ Partial Class Form2
         'Label62
         '
         Me.Label62.AutoSize = True
-        Me.Label62.Location = New System.Drawing.Point(561, 66)
+        Me.Label62.Location = New System.Drawing.Point(536, 66)
         Me.Label62.Name = "Label62"
         Me.Label62.Text = "货品汇总表"
         '
         'PictureBox97
         '
         Me.PictureBox97.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox97.Location = New System.Drawing.Point(672, 12)
+        Me.PictureBox97.Location = New System.Drawing.Point(42, 98)
         Me.PictureBox97.Name = "PictureBox97"
         Me.PictureBox97.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox97.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1381,14 +1381,14 @@ Partial Class Form2
         'Label63
         '
         Me.Label63.AutoSize = True
-        Me.Label63.Location = New System.Drawing.Point(672, 66)
+        Me.Label63.Location = New System.Drawing.Point(42, 152)
         Me.Label63.Name = "Label63"
         Me.Label63.Text = "应付汇总"
         '
         'PictureBox114
         '
         Me.PictureBox114.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox114.Location = New System.Drawing.Point(42, 102)
+        Me.PictureBox114.Location = New System.Drawing.Point(142, 98)
         Me.PictureBox114.Name = "PictureBox114"
         Me.PictureBox114.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox114.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1396,14 +1396,14 @@ Partial Class Form2
         'Label73
         '
         Me.Label73.AutoSize = True
-        Me.Label73.Location = New System.Drawing.Point(30, 156)
+        Me.Label73.Location = New System.Drawing.Point(130, 152)
         Me.Label73.Name = "Label73"
         Me.Label73.Text = "当日经营查看"
         '
         'PictureBox112
         '
         Me.PictureBox112.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox112.Location = New System.Drawing.Point(147, 102)
+        Me.PictureBox112.Location = New System.Drawing.Point(242, 98)
         Me.PictureBox112.Name = "PictureBox112"
         Me.PictureBox112.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox112.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1411,14 +1411,14 @@ Partial Class Form2
         'Label71
         '
         Me.Label71.AutoSize = True
-        Me.Label71.Location = New System.Drawing.Point(141, 156)
+        Me.Label71.Location = New System.Drawing.Point(236, 152)
         Me.Label71.Name = "Label71"
         Me.Label71.Text = "付款汇总表"
         '
         'PictureBox110
         '
         Me.PictureBox110.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox110.Location = New System.Drawing.Point(252, 102)
+        Me.PictureBox110.Location = New System.Drawing.Point(342, 98)
         Me.PictureBox110.Name = "PictureBox110"
         Me.PictureBox110.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox110.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1426,14 +1426,14 @@ Partial Class Form2
         'Label69
         '
         Me.Label69.AutoSize = True
-        Me.Label69.Location = New System.Drawing.Point(252, 156)
+        Me.Label69.Location = New System.Drawing.Point(342, 152)
         Me.Label69.Name = "Label69"
         Me.Label69.Text = "退款汇总"
         '
         'PictureBox99
         '
         Me.PictureBox99.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox99.Location = New System.Drawing.Point(357, 102)
+        Me.PictureBox99.Location = New System.Drawing.Point(442, 98)
         Me.PictureBox99.Name = "PictureBox99"
         Me.PictureBox99.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox99.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1441,14 +1441,14 @@ Partial Class Form2
         'Label64
         '
         Me.Label64.AutoSize = True
-        Me.Label64.Location = New System.Drawing.Point(351, 156)
+        Me.Label64.Location = New System.Drawing.Point(436, 152)
         Me.Label64.Name = "Label64"
         Me.Label64.Text = "费用汇总表"
         '
         'PictureBox111
         '
         Me.PictureBox111.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox111.Location = New System.Drawing.Point(462, 102)
+        Me.PictureBox111.Location = New System.Drawing.Point(542, 98)
         Me.PictureBox111.Name = "PictureBox111"
         Me.PictureBox111.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox111.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1456,14 +1456,14 @@ Partial Class Form2
         'Label68
         '
         Me.Label68.AutoSize = True
-        Me.Label68.Location = New System.Drawing.Point(456, 156)
+        Me.Label68.Location = New System.Drawing.Point(536, 152)
         Me.Label68.Name = "Label68"
         Me.Label68.Text = "收款汇总表"
         '
         'PictureBox91
         '
         Me.PictureBox91.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox91.Location = New System.Drawing.Point(567, 102)
+        Me.PictureBox91.Location = New System.Drawing.Point(42, 184)
         Me.PictureBox91.Name = "PictureBox91"
         Me.PictureBox91.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox91.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1471,14 +1471,14 @@ Partial Class Form2
         'Label60
         '
         Me.Label60.AutoSize = True
-        Me.Label60.Location = New System.Drawing.Point(555, 156)
+        Me.Label60.Location = New System.Drawing.Point(30, 238)
         Me.Label60.Name = "Label60"
         Me.Label60.Text = "当月经营查看"
         '
         'PictureBox93
         '
         Me.PictureBox93.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox93.Location = New System.Drawing.Point(672, 102)
+        Me.PictureBox93.Location = New System.Drawing.Point(142, 184)
         Me.PictureBox93.Name = "PictureBox93"
         Me.PictureBox93.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox93.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1486,14 +1486,14 @@ Partial Class Form2
         'Label61
         '
         Me.Label61.AutoSize = True
-        Me.Label61.Location = New System.Drawing.Point(660, 156)
+        Me.Label61.Location = New System.Drawing.Point(130, 238)
         Me.Label61.Name = "Label61"
         Me.Label61.Text = "年度经营查看"
         '
         'PictureBox87
         '
         Me.PictureBox87.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox87.Location = New System.Drawing.Point(42, 192)
+        Me.PictureBox87.Location = New System.Drawing.Point(242, 184)
         Me.PictureBox87.Name = "PictureBox87"
         Me.PictureBox87.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox87.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1501,7 +1501,7 @@ Partial Class Form2
         'PictureBox95
         '
         Me.PictureBox95.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox95.Location = New System.Drawing.Point(147, 192)
+        Me.PictureBox95.Location = New System.Drawing.Point(342, 184)
         Me.PictureBox95.Name = "PictureBox95"
         Me.PictureBox95.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox95.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1509,7 +1509,7 @@ Partial Class Form2
         'PictureBox113
         '
         Me.PictureBox113.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox113.Location = New System.Drawing.Point(252, 192)
+        Me.PictureBox113.Location = New System.Drawing.Point(442, 184)
         Me.PictureBox113.Name = "PictureBox113"
         Me.PictureBox113.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox113.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1594,7 +1594,7 @@ Partial Class Form2
         Me.TabPage8.Controls.Add(Me.Label121)
         Me.TabPage8.Location = New System.Drawing.Point(4, 22)
         Me.TabPage8.Name = "TabPage8"
-        Me.TabPage8.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage8.Size = New System.Drawing.Size(652, 404)
         Me.TabPage8.Text = "业务功能"
         '
         'PictureBox131
@@ -1615,7 +1615,7 @@ Partial Class Form2
         'PictureBox158
         '
         Me.PictureBox158.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox158.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox158.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox158.Name = "PictureBox158"
         Me.PictureBox158.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox158.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1623,14 +1623,14 @@ Partial Class Form2
         'Label102
         '
         Me.Label102.AutoSize = True
-        Me.Label102.Location = New System.Drawing.Point(147, 66)
+        Me.Label102.Location = New System.Drawing.Point(142, 66)
         Me.Label102.Name = "Label102"
         Me.Label102.Text = "租赁管理"
         '
         'PictureBox117
         '
         Me.PictureBox117.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox117.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox117.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox117.Name = "PictureBox117"
         Me.PictureBox117.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox117.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1638,14 +1638,14 @@ Partial Class Form2
         'Label74
         '
         Me.Label74.AutoSize = True
-        Me.Label74.Location = New System.Drawing.Point(264, 66)
+        Me.Label74.Location = New System.Drawing.Point(254, 66)
         Me.Label74.Name = "Label74"
         Me.Label74.Text = "租入"
         '
         'PictureBox172
         '
         Me.PictureBox172.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox172.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox172.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox172.Name = "PictureBox172"
         Me.PictureBox172.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox172.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1653,14 +1653,14 @@ Partial Class Form2
         'Label108
         '
         Me.Label108.AutoSize = True
-        Me.Label108.Location = New System.Drawing.Point(357, 66)
+        Me.Label108.Location = New System.Drawing.Point(342, 66)
         Me.Label108.Name = "Label108"
         Me.Label108.Text = "材料报停"
         '
         'PictureBox168
         '
         Me.PictureBox168.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox168.Location = New System.Drawing.Point(462, 12)
+        Me.PictureBox168.Location = New System.Drawing.Point(442, 12)
         Me.PictureBox168.Name = "PictureBox168"
         Me.PictureBox168.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox168.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1668,14 +1668,14 @@ Partial Class Form2
         'Label107
         '
         Me.Label107.AutoSize = True
-        Me.Label107.Location = New System.Drawing.Point(462, 66)
+        Me.Label107.Location = New System.Drawing.Point(442, 66)
         Me.Label107.Name = "Label107"
         Me.Label107.Text = "丢失赔偿"
         '
         'PictureBox176
         '
         Me.PictureBox176.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox176.Location = New System.Drawing.Point(567, 12)
+        Me.PictureBox176.Location = New System.Drawing.Point(542, 12)
         Me.PictureBox176.Name = "PictureBox176"
         Me.PictureBox176.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox176.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1683,14 +1683,14 @@ Partial Class Form2
         'Label106
         '
         Me.Label106.AutoSize = True
-        Me.Label106.Location = New System.Drawing.Point(567, 66)
+        Me.Label106.Location = New System.Drawing.Point(542, 66)
         Me.Label106.Name = "Label106"
         Me.Label106.Text = "设备更换"
         '
         'PictureBox193
         '
         Me.PictureBox193.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox193.Location = New System.Drawing.Point(672, 12)
+        Me.PictureBox193.Location = New System.Drawing.Point(42, 98)
         Me.PictureBox193.Name = "PictureBox193"
         Me.PictureBox193.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox193.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1698,14 +1698,14 @@ Partial Class Form2
         'Label120
         '
         Me.Label120.AutoSize = True
-        Me.Label120.Location = New System.Drawing.Point(672, 66)
+        Me.Label120.Location = New System.Drawing.Point(42, 152)
         Me.Label120.Name = "Label120"
         Me.Label120.Text = "归还清点"
         '
         'PictureBox165
         '
         Me.PictureBox165.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox165.Location = New System.Drawing.Point(42, 102)
+        Me.PictureBox165.Location = New System.Drawing.Point(142, 98)
         Me.PictureBox165.Name = "PictureBox165"
         Me.PictureBox165.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox165.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1713,14 +1713,14 @@ Partial Class Form2
         'Label105
         '
         Me.Label105.AutoSize = True
-        Me.Label105.Location = New System.Drawing.Point(42, 156)
+        Me.Label105.Location = New System.Drawing.Point(142, 152)
         Me.Label105.Name = "Label105"
         Me.Label105.Text = "合同完成"
         '
         'PictureBox160
         '
         Me.PictureBox160.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox160.Location = New System.Drawing.Point(147, 102)
+        Me.PictureBox160.Location = New System.Drawing.Point(242, 98)
         Me.PictureBox160.Name = "PictureBox160"
         Me.PictureBox160.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox160.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1728,14 +1728,14 @@ Partial Class Form2
         'Label103
         '
         Me.Label103.AutoSize = True
-        Me.Label103.Location = New System.Drawing.Point(159, 156)
+        Me.Label103.Location = New System.Drawing.Point(254, 152)
         Me.Label103.Name = "Label103"
         Me.Label103.Text = "归还"
         '
         'PictureBox137
         '
         Me.PictureBox137.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox137.Location = New System.Drawing.Point(252, 102)
+        Me.PictureBox137.Location = New System.Drawing.Point(342, 98)
         Me.PictureBox137.Name = "PictureBox137"
         Me.PictureBox137.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox137.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1743,14 +1743,14 @@ Partial Class Form2
         'Label83
         '
         Me.Label83.AutoSize = True
-        Me.Label83.Location = New System.Drawing.Point(258, 156)
+        Me.Label83.Location = New System.Drawing.Point(348, 152)
         Me.Label83.Name = "Label83"
         Me.Label83.Text = "结算单"
         '
         'PictureBox119
         '
         Me.PictureBox119.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox119.Location = New System.Drawing.Point(357, 102)
+        Me.PictureBox119.Location = New System.Drawing.Point(442, 98)
         Me.PictureBox119.Name = "PictureBox119"
         Me.PictureBox119.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox119.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1758,14 +1758,14 @@ Partial Class Form2
         'Label75
         '
         Me.Label75.AutoSize = True
-        Me.Label75.Location = New System.Drawing.Point(333, 156)
+        Me.Label75.Location = New System.Drawing.Point(418, 152)
         Me.Label75.Name = "Label75"
         Me.Label75.Text = "设备使用环境测评"
         '
         'PictureBox129
         '
         Me.PictureBox129.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox129.Location = New System.Drawing.Point(462, 102)
+        Me.PictureBox129.Location = New System.Drawing.Point(542, 98)
         Me.PictureBox129.Name = "PictureBox129"
         Me.PictureBox129.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox129.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1773,14 +1773,14 @@ Partial Class Form2
         'Label82
         '
         Me.Label82.AutoSize = True
-        Me.Label82.Location = New System.Drawing.Point(462, 156)
+        Me.Label82.Location = New System.Drawing.Point(542, 152)
         Me.Label82.Name = "Label82"
         Me.Label82.Text = "维修保养"
         '
         'PictureBox124
         '
         Me.PictureBox124.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox124.Location = New System.Drawing.Point(567, 102)
+        Me.PictureBox124.Location = New System.Drawing.Point(42, 184)
         Me.PictureBox124.Name = "PictureBox124"
         Me.PictureBox124.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox124.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1788,14 +1788,14 @@ Partial Class Form2
         'Label77
         '
         Me.Label77.AutoSize = True
-        Me.Label77.Location = New System.Drawing.Point(567, 156)
+        Me.Label77.Location = New System.Drawing.Point(42, 238)
         Me.Label77.Name = "Label77"
         Me.Label77.Text = "会员投诉"
         '
         'PictureBox121
         '
         Me.PictureBox121.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox121.Location = New System.Drawing.Point(672, 102)
+        Me.PictureBox121.Location = New System.Drawing.Point(142, 184)
         Me.PictureBox121.Name = "PictureBox121"
         Me.PictureBox121.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox121.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1803,14 +1803,14 @@ Partial Class Form2
         'Label76
         '
         Me.Label76.AutoSize = True
-        Me.Label76.Location = New System.Drawing.Point(684, 156)
+        Me.Label76.Location = New System.Drawing.Point(154, 238)
         Me.Label76.Name = "Label76"
         Me.Label76.Text = "索赔"
         '
         'PictureBox140
         '
         Me.PictureBox140.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox140.Location = New System.Drawing.Point(42, 192)
+        Me.PictureBox140.Location = New System.Drawing.Point(242, 184)
         Me.PictureBox140.Name = "PictureBox140"
         Me.PictureBox140.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox140.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1818,14 +1818,14 @@ Partial Class Form2
         'Label85
         '
         Me.Label85.AutoSize = True
-        Me.Label85.Location = New System.Drawing.Point(42, 246)
+        Me.Label85.Location = New System.Drawing.Point(242, 238)
         Me.Label85.Name = "Label85"
         Me.Label85.Text = "会员联系"
         '
         'PictureBox151
         '
         Me.PictureBox151.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox151.Location = New System.Drawing.Point(147, 192)
+        Me.PictureBox151.Location = New System.Drawing.Point(342, 184)
         Me.PictureBox151.Name = "PictureBox151"
         Me.PictureBox151.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox151.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1833,13 +1833,13 @@ Partial Class Form2
         'Label97
         '
         Me.Label97.AutoSize = True
-        Me.Label97.Location = New System.Drawing.Point(171, 246)
+        Me.Label97.Location = New System.Drawing.Point(366, 238)
         Me.Label97.Name = "Label97"
         '
         'PictureBox152
         '
         Me.PictureBox152.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox152.Location = New System.Drawing.Point(252, 192)
+        Me.PictureBox152.Location = New System.Drawing.Point(442, 184)
         Me.PictureBox152.Name = "PictureBox152"
         Me.PictureBox152.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox152.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1847,13 +1847,13 @@ Partial Class Form2
         'Label98
         '
         Me.Label98.AutoSize = True
-        Me.Label98.Location = New System.Drawing.Point(276, 246)
+        Me.Label98.Location = New System.Drawing.Point(466, 238)
         Me.Label98.Name = "Label98"
         '
         'PictureBox162
         '
         Me.PictureBox162.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox162.Location = New System.Drawing.Point(357, 192)
+        Me.PictureBox162.Location = New System.Drawing.Point(542, 184)
         Me.PictureBox162.Name = "PictureBox162"
         Me.PictureBox162.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox162.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1861,13 +1861,13 @@ Partial Class Form2
         'Label104
         '
         Me.Label104.AutoSize = True
-        Me.Label104.Location = New System.Drawing.Point(381, 246)
+        Me.Label104.Location = New System.Drawing.Point(566, 238)
         Me.Label104.Name = "Label104"
         '
         'PictureBox133
         '
         Me.PictureBox133.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox133.Location = New System.Drawing.Point(16, 282)
+        Me.PictureBox133.Location = New System.Drawing.Point(16, 270)
         Me.PictureBox133.Name = "PictureBox133"
         Me.PictureBox133.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox133.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1875,7 +1875,7 @@ Partial Class Form2
         'PictureBox156
         '
         Me.PictureBox156.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox156.Location = New System.Drawing.Point(60, 282)
+        Me.PictureBox156.Location = New System.Drawing.Point(60, 270)
         Me.PictureBox156.Name = "PictureBox156"
         Me.PictureBox156.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox156.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1883,7 +1883,7 @@ Partial Class Form2
         'PictureBox157
         '
         Me.PictureBox157.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox157.Location = New System.Drawing.Point(104, 282)
+        Me.PictureBox157.Location = New System.Drawing.Point(104, 270)
         Me.PictureBox157.Name = "PictureBox157"
         Me.PictureBox157.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox157.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1891,7 +1891,7 @@ Partial Class Form2
         'PictureBox159
         '
         Me.PictureBox159.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox159.Location = New System.Drawing.Point(148, 282)
+        Me.PictureBox159.Location = New System.Drawing.Point(148, 270)
         Me.PictureBox159.Name = "PictureBox159"
         Me.PictureBox159.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox159.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1899,7 +1899,7 @@ Partial Class Form2
         'PictureBox161
         '
         Me.PictureBox161.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox161.Location = New System.Drawing.Point(192, 282)
+        Me.PictureBox161.Location = New System.Drawing.Point(192, 270)
         Me.PictureBox161.Name = "PictureBox161"
         Me.PictureBox161.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox161.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1907,7 +1907,7 @@ Partial Class Form2
         'PictureBox163
         '
         Me.PictureBox163.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox163.Location = New System.Drawing.Point(236, 282)
+        Me.PictureBox163.Location = New System.Drawing.Point(236, 270)
         Me.PictureBox163.Name = "PictureBox163"
         Me.PictureBox163.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox163.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1915,7 +1915,7 @@ Partial Class Form2
         'PictureBox164
         '
         Me.PictureBox164.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox164.Location = New System.Drawing.Point(280, 282)
+        Me.PictureBox164.Location = New System.Drawing.Point(280, 270)
         Me.PictureBox164.Name = "PictureBox164"
         Me.PictureBox164.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox164.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1923,7 +1923,7 @@ Partial Class Form2
         'PictureBox166
         '
         Me.PictureBox166.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox166.Location = New System.Drawing.Point(324, 282)
+        Me.PictureBox166.Location = New System.Drawing.Point(324, 270)
         Me.PictureBox166.Name = "PictureBox166"
         Me.PictureBox166.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox166.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1931,7 +1931,7 @@ Partial Class Form2
         'PictureBox167
         '
         Me.PictureBox167.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox167.Location = New System.Drawing.Point(368, 282)
+        Me.PictureBox167.Location = New System.Drawing.Point(368, 270)
         Me.PictureBox167.Name = "PictureBox167"
         Me.PictureBox167.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox167.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1939,7 +1939,7 @@ Partial Class Form2
         'PictureBox169
         '
         Me.PictureBox169.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox169.Location = New System.Drawing.Point(412, 282)
+        Me.PictureBox169.Location = New System.Drawing.Point(412, 270)
         Me.PictureBox169.Name = "PictureBox169"
         Me.PictureBox169.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox169.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1947,7 +1947,7 @@ Partial Class Form2
         'PictureBox170
         '
         Me.PictureBox170.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox170.Location = New System.Drawing.Point(456, 282)
+        Me.PictureBox170.Location = New System.Drawing.Point(456, 270)
         Me.PictureBox170.Name = "PictureBox170"
         Me.PictureBox170.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox170.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1955,7 +1955,7 @@ Partial Class Form2
         'PictureBox171
         '
         Me.PictureBox171.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox171.Location = New System.Drawing.Point(500, 282)
+        Me.PictureBox171.Location = New System.Drawing.Point(500, 270)
         Me.PictureBox171.Name = "PictureBox171"
         Me.PictureBox171.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox171.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1963,7 +1963,7 @@ Partial Class Form2
         'PictureBox173
         '
         Me.PictureBox173.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox173.Location = New System.Drawing.Point(544, 282)
+        Me.PictureBox173.Location = New System.Drawing.Point(544, 270)
         Me.PictureBox173.Name = "PictureBox173"
         Me.PictureBox173.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox173.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1971,7 +1971,7 @@ Partial Class Form2
         'PictureBox174
         '
         Me.PictureBox174.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox174.Location = New System.Drawing.Point(588, 282)
+        Me.PictureBox174.Location = New System.Drawing.Point(588, 270)
         Me.PictureBox174.Name = "PictureBox174"
         Me.PictureBox174.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox174.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1979,7 +1979,7 @@ Partial Class Form2
         'PictureBox175
         '
         Me.PictureBox175.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox175.Location = New System.Drawing.Point(632, 282)
+        Me.PictureBox175.Location = New System.Drawing.Point(16, 300)
         Me.PictureBox175.Name = "PictureBox175"
         Me.PictureBox175.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox175.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1987,7 +1987,7 @@ Partial Class Form2
         'PictureBox177
         '
         Me.PictureBox177.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox177.Location = New System.Drawing.Point(676, 282)
+        Me.PictureBox177.Location = New System.Drawing.Point(60, 300)
         Me.PictureBox177.Name = "PictureBox177"
         Me.PictureBox177.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox177.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -1995,7 +1995,7 @@ Partial Class Form2
         'PictureBox178
         '
         Me.PictureBox178.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox178.Location = New System.Drawing.Point(720, 282)
+        Me.PictureBox178.Location = New System.Drawing.Point(104, 300)
         Me.PictureBox178.Name = "PictureBox178"
         Me.PictureBox178.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox178.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2003,7 +2003,7 @@ Partial Class Form2
         'PictureBox179
         '
         Me.PictureBox179.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox179.Location = New System.Drawing.Point(16, 314)
+        Me.PictureBox179.Location = New System.Drawing.Point(148, 300)
         Me.PictureBox179.Name = "PictureBox179"
         Me.PictureBox179.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox179.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2011,7 +2011,7 @@ Partial Class Form2
         'PictureBox180
         '
         Me.PictureBox180.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox180.Location = New System.Drawing.Point(60, 314)
+        Me.PictureBox180.Location = New System.Drawing.Point(192, 300)
         Me.PictureBox180.Name = "PictureBox180"
         Me.PictureBox180.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox180.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2019,7 +2019,7 @@ Partial Class Form2
         'PictureBox181
         '
         Me.PictureBox181.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox181.Location = New System.Drawing.Point(104, 314)
+        Me.PictureBox181.Location = New System.Drawing.Point(236, 300)
         Me.PictureBox181.Name = "PictureBox181"
         Me.PictureBox181.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox181.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2027,7 +2027,7 @@ Partial Class Form2
         'PictureBox182
         '
         Me.PictureBox182.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox182.Location = New System.Drawing.Point(148, 314)
+        Me.PictureBox182.Location = New System.Drawing.Point(280, 300)
         Me.PictureBox182.Name = "PictureBox182"
         Me.PictureBox182.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox182.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2035,7 +2035,7 @@ Partial Class Form2
         'PictureBox183
         '
         Me.PictureBox183.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox183.Location = New System.Drawing.Point(192, 314)
+        Me.PictureBox183.Location = New System.Drawing.Point(324, 300)
         Me.PictureBox183.Name = "PictureBox183"
         Me.PictureBox183.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox183.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2043,7 +2043,7 @@ Partial Class Form2
         'PictureBox184
         '
         Me.PictureBox184.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox184.Location = New System.Drawing.Point(236, 314)
+        Me.PictureBox184.Location = New System.Drawing.Point(368, 300)
         Me.PictureBox184.Name = "PictureBox184"
         Me.PictureBox184.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox184.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2051,7 +2051,7 @@ Partial Class Form2
         'PictureBox185
         '
         Me.PictureBox185.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox185.Location = New System.Drawing.Point(280, 314)
+        Me.PictureBox185.Location = New System.Drawing.Point(412, 300)
         Me.PictureBox185.Name = "PictureBox185"
         Me.PictureBox185.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox185.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2059,7 +2059,7 @@ Partial Class Form2
         'PictureBox186
         '
         Me.PictureBox186.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox186.Location = New System.Drawing.Point(324, 314)
+        Me.PictureBox186.Location = New System.Drawing.Point(456, 300)
         Me.PictureBox186.Name = "PictureBox186"
         Me.PictureBox186.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox186.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2067,7 +2067,7 @@ Partial Class Form2
         'PictureBox187
         '
         Me.PictureBox187.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox187.Location = New System.Drawing.Point(368, 314)
+        Me.PictureBox187.Location = New System.Drawing.Point(500, 300)
         Me.PictureBox187.Name = "PictureBox187"
         Me.PictureBox187.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox187.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2075,7 +2075,7 @@ Partial Class Form2
         'PictureBox188
         '
         Me.PictureBox188.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox188.Location = New System.Drawing.Point(412, 314)
+        Me.PictureBox188.Location = New System.Drawing.Point(544, 300)
         Me.PictureBox188.Name = "PictureBox188"
         Me.PictureBox188.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox188.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2083,7 +2083,7 @@ Partial Class Form2
         'PictureBox189
         '
         Me.PictureBox189.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox189.Location = New System.Drawing.Point(456, 314)
+        Me.PictureBox189.Location = New System.Drawing.Point(588, 300)
         Me.PictureBox189.Name = "PictureBox189"
         Me.PictureBox189.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox189.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2091,7 +2091,7 @@ Partial Class Form2
         'PictureBox190
         '
         Me.PictureBox190.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox190.Location = New System.Drawing.Point(500, 314)
+        Me.PictureBox190.Location = New System.Drawing.Point(16, 330)
         Me.PictureBox190.Name = "PictureBox190"
         Me.PictureBox190.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox190.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2099,7 +2099,7 @@ Partial Class Form2
         'PictureBox191
         '
         Me.PictureBox191.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox191.Location = New System.Drawing.Point(544, 314)
+        Me.PictureBox191.Location = New System.Drawing.Point(60, 330)
         Me.PictureBox191.Name = "PictureBox191"
         Me.PictureBox191.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox191.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2107,7 +2107,7 @@ Partial Class Form2
         'PictureBox192
         '
         Me.PictureBox192.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox192.Location = New System.Drawing.Point(588, 314)
+        Me.PictureBox192.Location = New System.Drawing.Point(104, 330)
         Me.PictureBox192.Name = "PictureBox192"
         Me.PictureBox192.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox192.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2115,7 +2115,7 @@ Partial Class Form2
         'PictureBox194
         '
         Me.PictureBox194.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox194.Location = New System.Drawing.Point(632, 314)
+        Me.PictureBox194.Location = New System.Drawing.Point(148, 330)
         Me.PictureBox194.Name = "PictureBox194"
         Me.PictureBox194.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox194.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2123,7 +2123,7 @@ Partial Class Form2
         'PictureBox195
         '
         Me.PictureBox195.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox195.Location = New System.Drawing.Point(676, 314)
+        Me.PictureBox195.Location = New System.Drawing.Point(192, 330)
         Me.PictureBox195.Name = "PictureBox195"
         Me.PictureBox195.Size = New System.Drawing.Size(24, 24)
         Me.PictureBox195.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2131,43 +2131,43 @@ Partial Class Form2
         'Label109
         '
         Me.Label109.AutoSize = True
-        Me.Label109.Location = New System.Drawing.Point(16, 346)
+        Me.Label109.Location = New System.Drawing.Point(16, 360)
         Me.Label109.Name = "Label109"
         '
         'Label110
         '
         Me.Label110.AutoSize = True
-        Me.Label110.Location = New System.Drawing.Point(121, 346)
+        Me.Label110.Location = New System.Drawing.Point(104, 360)
         Me.Label110.Name = "Label110"
         '
         'Label112
         '
         Me.Label112.AutoSize = True
-        Me.Label112.Location = New System.Drawing.Point(226, 346)
+        Me.Label112.Location = New System.Drawing.Point(192, 360)
         Me.Label112.Name = "Label112"
         '
         'Label113
         '
         Me.Label113.AutoSize = True
-        Me.Label113.Location = New System.Drawing.Point(331, 346)
+        Me.Label113.Location = New System.Drawing.Point(280, 360)
         Me.Label113.Name = "Label113"
         '
         'Label116
         '
         Me.Label116.AutoSize = True
-        Me.Label116.Location = New System.Drawing.Point(436, 346)
+        Me.Label116.Location = New System.Drawing.Point(368, 360)
         Me.Label116.Name = "Label116"
         '
         'Label119
         '
         Me.Label119.AutoSize = True
-        Me.Label119.Location = New System.Drawing.Point(541, 346)
+        Me.Label119.Location = New System.Drawing.Point(456, 360)
         Me.Label119.Name = "Label119"
         '
         'Label121
         '
         Me.Label121.AutoSize = True
-        Me.Label121.Location = New System.Drawing.Point(646, 346)
+        Me.Label121.Location = New System.Drawing.Point(544, 360)
         Me.Label121.Name = "Label121"
         '
         'TabPage9
@@ -2182,7 +2182,7 @@ Partial Class Form2
         Me.TabPage9.Controls.Add(Me.Label94)
         Me.TabPage9.Location = New System.Drawing.Point(4, 22)
         Me.TabPage9.Name = "TabPage9"
-        Me.TabPage9.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage9.Size = New System.Drawing.Size(652, 404)
         Me.TabPage9.Text = "测试"
         '
         'PictureBox136
@@ -2203,7 +2203,7 @@ Partial Class Form2
         'PictureBox150
         '
         Me.PictureBox150.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox150.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox150.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox150.Name = "PictureBox150"
         Me.PictureBox150.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox150.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2211,14 +2211,14 @@ Partial Class Form2
         'Label96
         '
         Me.Label96.AutoSize = True
-        Me.Label96.Location = New System.Drawing.Point(147, 66)
+        Me.Label96.Location = New System.Drawing.Point(142, 66)
         Me.Label96.Name = "Label96"
         Me.Label96.Text = "会员结算"
         '
         'PictureBox149
         '
         Me.PictureBox149.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox149.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox149.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox149.Name = "PictureBox149"
         Me.PictureBox149.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox149.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2226,14 +2226,14 @@ Partial Class Form2
         'Label95
         '
         Me.Label95.AutoSize = True
-        Me.Label95.Location = New System.Drawing.Point(252, 66)
+        Me.Label95.Location = New System.Drawing.Point(242, 66)
         Me.Label95.Name = "Label95"
         Me.Label95.Text = "积分管理"
         '
         'PictureBox148
         '
         Me.PictureBox148.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox148.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox148.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox148.Name = "PictureBox148"
         Me.PictureBox148.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox148.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2241,7 +2241,7 @@ Partial Class Form2
         'Label94
         '
         Me.Label94.AutoSize = True
-        Me.Label94.Location = New System.Drawing.Point(357, 66)
+        Me.Label94.Location = New System.Drawing.Point(342, 66)
         Me.Label94.Name = "Label94"
         Me.Label94.Text = "积分兑换"
         '
@@ -2264,7 +2264,7 @@ Partial Class Form2
         Me.TabPage10.Controls.Add(Me.PictureBox142)
         Me.TabPage10.Location = New System.Drawing.Point(4, 22)
         Me.TabPage10.Name = "TabPage10"
-        Me.TabPage10.Size = New System.Drawing.Size(772, 424)
+        Me.TabPage10.Size = New System.Drawing.Size(652, 404)
         Me.TabPage10.Text = "系统管理"
         '
         'PictureBox145
@@ -2285,7 +2285,7 @@ Partial Class Form2
         'PictureBox144
         '
         Me.PictureBox144.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox144.Location = New System.Drawing.Point(147, 12)
+        Me.PictureBox144.Location = New System.Drawing.Point(142, 12)
         Me.PictureBox144.Name = "PictureBox144"
         Me.PictureBox144.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox144.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2293,14 +2293,14 @@ Partial Class Form2
         'Label90
         '
         Me.Label90.AutoSize = True
-        Me.Label90.Location = New System.Drawing.Point(147, 66)
+        Me.Label90.Location = New System.Drawing.Point(142, 66)
         Me.Label90.Name = "Label90"
         Me.Label90.Text = "客户类别"
         '
         'PictureBox146
         '
         Me.PictureBox146.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox146.Location = New System.Drawing.Point(252, 12)
+        Me.PictureBox146.Location = New System.Drawing.Point(242, 12)
         Me.PictureBox146.Name = "PictureBox146"
         Me.PictureBox146.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox146.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2308,14 +2308,14 @@ Partial Class Form2
         'Label92
         '
         Me.Label92.AutoSize = True
-        Me.Label92.Location = New System.Drawing.Point(252, 66)
+        Me.Label92.Location = New System.Drawing.Point(242, 66)
         Me.Label92.Name = "Label92"
         Me.Label92.Text = "服务内容"
         '
         'PictureBox70
         '
         Me.PictureBox70.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox70.Location = New System.Drawing.Point(357, 12)
+        Me.PictureBox70.Location = New System.Drawing.Point(342, 12)
         Me.PictureBox70.Name = "PictureBox70"
         Me.PictureBox70.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox70.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2323,14 +2323,14 @@ Partial Class Form2
         'Label51
         '
         Me.Label51.AutoSize = True
-        Me.Label51.Location = New System.Drawing.Point(351, 66)
+        Me.Label51.Location = New System.Drawing.Point(336, 66)
         Me.Label51.Name = "Label51"
         Me.Label51.Text = "积分转换率"
         '
         'PictureBox67
         '
         Me.PictureBox67.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox67.Location = New System.Drawing.Point(462, 12)
+        Me.PictureBox67.Location = New System.Drawing.Point(442, 12)
         Me.PictureBox67.Name = "PictureBox67"
         Me.PictureBox67.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox67.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2338,13 +2338,13 @@ Partial Class Form2
         'Label34
         '
         Me.Label34.AutoSize = True
-        Me.Label34.Location = New System.Drawing.Point(486, 66)
+        Me.Label34.Location = New System.Drawing.Point(466, 66)
         Me.Label34.Name = "Label34"
         '
         'PictureBox44
         '
         Me.PictureBox44.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox44.Location = New System.Drawing.Point(567, 12)
+        Me.PictureBox44.Location = New System.Drawing.Point(542, 12)
         Me.PictureBox44.Name = "PictureBox44"
         Me.PictureBox44.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox44.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2352,14 +2352,14 @@ Partial Class Form2
         'Label31
         '
         Me.Label31.AutoSize = True
-        Me.Label31.Location = New System.Drawing.Point(567, 66)
+        Me.Label31.Location = New System.Drawing.Point(542, 66)
         Me.Label31.Name = "Label31"
         Me.Label31.Text = "遗失换卡"
         '
         'PictureBox122
         '
         Me.PictureBox122.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox122.Location = New System.Drawing.Point(672, 12)
+        Me.PictureBox122.Location = New System.Drawing.Point(42, 98)
         Me.PictureBox122.Name = "PictureBox122"
         Me.PictureBox122.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox122.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2367,14 +2367,14 @@ Partial Class Form2
         'Label86
         '
         Me.Label86.AutoSize = True
-        Me.Label86.Location = New System.Drawing.Point(672, 66)
+        Me.Label86.Location = New System.Drawing.Point(42, 152)
         Me.Label86.Name = "Label86"
         Me.Label86.Text = "短信设置"
         '
         'PictureBox142
         '
         Me.PictureBox142.Image = Global.drabeDex.My.Resources.Resources.Documents
-        Me.PictureBox142.Location = New System.Drawing.Point(42, 102)
+        Me.PictureBox142.Location = New System.Drawing.Point(142, 98)
         Me.PictureBox142.Name = "PictureBox142"
         Me.PictureBox142.Size = New System.Drawing.Size(48, 48)
         Me.PictureBox142.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
@@ -2463,7 +2463,7 @@ Partial Class Form2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(900, 458)
+        Me.ClientSize = New System.Drawing.Size(780, 438)
         Me.Controls.Add(Me.PictureBox60)
         Me.Controls.Add(Me.PictureBox64)
         Me.Controls.Add(Me.PictureBox4)
