@@ -455,6 +455,8 @@ Class Translator
                             piece = NowSql
                         ElseIf t.Kind = TokKind.Word AndAlso (u = "TRAN") Then
                             piece = "TRANSACTION"
+                        ElseIf t.Kind = TokKind.Word AndAlso u = "DELETE" AndAlso i = a AndAlso i + 1 < b AndAlso Not toks(i + 1).Is_("FROM") Then
+                            piece = "DELETE FROM" ' T-SQL's FROM after DELETE is optional (delete HWXX where …)
                         ElseIf t.Kind = TokKind.Quoted OrElse t.Text.StartsWith("#") Then
                             piece = Quote(t.Text)
                         Else
