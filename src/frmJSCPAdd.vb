@@ -33,7 +33,7 @@ Public Class frmJSCPAdd
         ' The number in TextBox1 ties this line and the receivable to the header inserted above.
         Me.CKDNRTableAdapter.InsertQuery(TextBox1.Text, BHTextBox.Text, CPMCTextBox.Text, NumericUpDown1.Value, PriceTextBox.Text, GuiGTextBox.Text, JLDWTextBox.Text, "")
         '插入应收
-        Me.YSTableAdapter.InsertQuery("", TextBox1.Text, frmHYJS.TextBox2.Text, DataTable1DataGridView.CurrentRow.Cells(7).Value, (PriceTextBox.Text * NumericUpDown1.Value * NumericUpDown2.Value / 10), frmHYJS.ComboBox1.Text, CDate(Today), DataTable1DataGridView.CurrentRow.Cells(2).Value, 0, "", CDate(Today), "未完成", "", NumericUpDown2.Value / 10, NumericUpDown1.Value, 0)
+        Me.YSTableAdapter.InsertQuery("", TextBox1.Text, frmHYJS.TextBox2.Text, DataTable1DataGridView.CurrentRow.Cells(7).Value, (PriceTextBox.Text * NumericUpDown1.Value * NumericUpDown2.Value / 10), frmHYJS.ComboBox1.Text, CDate(Today), DataTable1DataGridView.CurrentRow.Cells(2).Value, 0, "", CDate(Today), "待付", "", NumericUpDown2.Value / 10, NumericUpDown1.Value, 0)
         ' Reloads the member's receivables so the checkout screen shows the new one.
         frmHYJS.YSTableAdapter.FillBy(frmHYJS.DrabeDexDataSet6.YS, frmHYJS.TextBox2.Text)
         frmHYJS.YSTableAdapter.Connection.Close()
