@@ -77,6 +77,7 @@ Public Class frmHYJS
         End Try
         Me.YSTableAdapter.FillBy(Me.DrabeDexDataSet6.YS, TextBox2.Text)
         Me.YSTableAdapter.Connection.Close()
+        Call HJ()
         MsgBox("结算成功！", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
 

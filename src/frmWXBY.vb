@@ -59,6 +59,10 @@ Public Class frmWXBY
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click ' 保存
+        If Me.CusBHTextBox.Text = "" Then
+            MsgBox("会员卡号不能为空", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
+            Exit Sub
+        End If
         If Me.MCTextBox.Text = "" Then
             MsgBox("名称不能为空", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
             Exit Sub
