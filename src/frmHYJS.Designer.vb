@@ -27,6 +27,7 @@ Partial Class frmHYJS
         Me.YSBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.YSTableAdapter = New drabeDex.drabeDexDataSet6TableAdapters.YSTableAdapter()
         Me.SKJLTableAdapter = New drabeDex.drabeDexDataSet6TableAdapters.SKJLTableAdapter()
+        Me.CusTableAdapter = New drabeDex.drabeDexDataSet6TableAdapters.CusTableAdapter()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -77,6 +78,10 @@ Partial Class frmHYJS
         'SKJLTableAdapter
         '
         Me.SKJLTableAdapter.ClearBeforeFill = True
+        '
+        'CusTableAdapter
+        '
+        Me.CusTableAdapter.ClearBeforeFill = True
         '
         'Label1
         '
@@ -349,6 +354,7 @@ Partial Class frmHYJS
     Friend WithEvents YSBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents YSTableAdapter As drabeDex.drabeDexDataSet6TableAdapters.YSTableAdapter
     Friend WithEvents SKJLTableAdapter As drabeDex.drabeDexDataSet6TableAdapters.SKJLTableAdapter
+    Friend WithEvents CusTableAdapter As drabeDex.drabeDexDataSet6TableAdapters.CusTableAdapter
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -69,7 +69,11 @@ Public Class frmHYJS
             For Each row In Me.DrabeDexDataSet6.YS.Rows
                 Me.YSTableAdapter.JS(row("YSBH").ToString, ComboBox1.Text, ComboBox2.Text, Today, "已付", TextBox1.Text, row("YSID"))
             Next
-            Me.SKJLTableAdapter.InsertQuery(ComboBox1.Text, Today, CDec(TextBox3.Text), 0, ComboBox2.Text, TextBox2.Text, "", TextBox1.Text, 0, "")
+            Dim sName As String = ""
+            Me.CusTableAdapter.Fill(Me.DrabeDexDataSet6.Cus, TextBox2.Text)
+            Me.CusTableAdapter.Connection.Close()
+            If Me.DrabeDexDataSet6.Cus.Rows.Count > 0 Then sName = Me.DrabeDexDataSet6.Cus.Rows(0)("CustomerName").ToString
+            Me.SKJLTableAdapter.InsertQuery(ComboBox1.Text, Today, CDec(TextBox3.Text), 0, ComboBox2.Text, TextBox2.Text, sName, TextBox1.Text, 0, "")
             Me.SKJLTableAdapter.Connection.Close()
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
