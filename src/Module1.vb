@@ -19,12 +19,12 @@ Public Class LX
             End If
         End Set
     End Property
-    Property b() As Object
+    Property LX() As Object
         Get
             If IsReference(mvarLX) Then
-                b = mvarLX
+                LX = mvarLX
             Else
-                b = mvarLX
+                LX = mvarLX
             End If
         End Get
         Set(ByVal value As Object)
@@ -72,12 +72,12 @@ Public Class MC
             End If
         End Set
     End Property
-    Property c() As Object       '名称
+    Property MC() As Object       '名称
         Get
             If IsReference(mvarMC) Then
-                c = mvarMC
+                MC = mvarMC
             Else
-                c = mvarMC
+                MC = mvarMC
             End If
         End Get
         Set(ByVal value As Object)

@@ -410,7 +410,7 @@ Partial Public Class eCommDBCall
             Do While objReaderNW.Read()
                 LX = New LX
                 LX.ID = CorrectStringSyntax(objReaderNW.Item("lxID").ToString, 419)
-                LX.b = CorrectStringSyntax(objReaderNW.Item("lx").ToString, 222)
+                LX.LX = CorrectStringSyntax(objReaderNW.Item("lx").ToString, 222)
                 colLX.Add(LX)
             Loop
             LX = Nothing
@@ -440,7 +440,7 @@ Partial Public Class eCommDBCall
             Do While objReaderNW.Read()
                 sLX = New LX
                 sLX.ID = CorrectStringSyntax(objReaderNW.Item("LXID").ToString(), 419)
-                sLX.b = CorrectStringSyntax(objReaderNW.Item("lx").ToString(), 222)
+                sLX.LX = CorrectStringSyntax(objReaderNW.Item("lx").ToString(), 222)
                 colLX.Add(sLX)
             Loop
 
@@ -471,7 +471,7 @@ Partial Public Class eCommDBCall
                 sMC = New MC
                 sMC.ID = CorrectStringSyntax(objReaderNW.Item("MCID").ToString(), 419)
                 sMC.LXID = CorrectStringSyntax(objReaderNW.Item("LXID").ToString(), 220)
-                sMC.c = CorrectStringSyntax(objReaderNW.Item("mc").ToString(), 251)
+                sMC.MC = CorrectStringSyntax(objReaderNW.Item("mc").ToString(), 251)
                 colMC.Add(sMC)
             Loop
 
