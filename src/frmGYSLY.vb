@@ -1,0 +1,49 @@
+Public Class frmGYSLY
+
+    Public Sub GYSLYShow()
+        Dim SP01 As eCommDBCall
+        Dim MyCts As Collection
+        Dim tempGYSLY As GYSLaiY
+        Me.ListBox1.Items.Clear()
+
+        SP01 = New eCommDBCall
+        MyCts = SP01.ShowGYSLY
+
+        For Each tempGYSLY In MyCts
+            Me.ListBox1.Items.Add(tempGYSLY.MC)
+        Next
+
+    End Sub
+
+    Private Sub frmGYSLY_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        GYSLYShow()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Me.TextBox1.Text = "" Then
+            MsgBox("供应商来源不能为空", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
+        Dim SP01 As New eCommDBCall
+        SP01.AddGYSLY(Me.TextBox1.Text)
+        GYSLYShow()
+        Me.TextBox1.Text = ""
+        MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Me.ListBox1.Text = "" Then
+            MsgBox("内容为空！删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
+        If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
+            Dim SP01 As New eCommDBCall
+            SP01.DeleteGYSLY(Me.ListBox1.Text)
+            GYSLYShow()
+        End If
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+End Class
