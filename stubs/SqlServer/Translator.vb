@@ -296,9 +296,6 @@ Class Translator
             Case "DROP", "ALTER"
                 current.Sql = Emit(a, b)
                 current.Kind = StatementKind.Ddl
-            Case "DELETE"
-                ' T-SQL lets FROM be left out (DELETE mc WHERE …); SQLite needs it.
-                current.Sql = If(b > a + 1 AndAlso Not toks(a + 1).Is_("FROM"), "DELETE FROM " & Emit(a + 1, b), Emit(a, b))
             Case Else
                 current.Sql = Emit(a, b)
         End Select
