@@ -171,10 +171,10 @@ Public Class frmCGDD
         Button5.Visible = True
         ' Date and time parts are joined without zero padding, so the length varies: month 1 and
         ' day 5 add "15", month 11 and day 25 add "1125". Now() is read once per part.
-        BHTextBox.Text = "CGDD" & Year(Now()) & Month(Now()) & Day(Now()) & Hour(Now()) & Minute(Now()) & Second(Now())
+        BHTextBox.Text = "CGDD" & Year(Now()) & Month(Now()) & Now.Day & Hour(Now()) & Minute(Now()) & Second(Now())
         ' YFDH is stored on the order at insert. Approval uses it to create the payable and revoke
         ' uses it to delete it, so it must not change between the two.
-        YFDHTextBox.Text = "YFD" & Year(Now()) & Month(Now()) & Day(Now()) & Hour(Now()) & Minute(Now()) & Second(Now())
+        YFDHTextBox.Text = "YFD" & Year(Now()) & Month(Now()) & Now.Day & Hour(Now()) & Minute(Now()) & Second(Now())
         DateOnDateTimePicker.Value = Today
 
     End Sub
@@ -235,11 +235,11 @@ Public Class frmCGDD
 
     End Sub
 
-    Private Sub PriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriceTextBox.TextChanged
 
     End Sub
 
-    Private Sub PriceTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PriceTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles PriceTextBox.Validated
         If IsNumeric(PriceTextBox.Text) = False Then
             Me.ErrorProvider1.SetError(PriceTextBox, "请输入数字")
             Exit Sub

@@ -199,10 +199,10 @@ Public Class frmCGHT
 
         StatusTextBox.Enabled = True
     End Sub
-    Private Sub MCTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MCTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MCTextBox.TextChanged
 
     End Sub
-    Private Sub MCTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MCTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MCTextBox.Validated
         ' An empty title places an error marker beside the box, and any text clears it.
         If MCTextBox.Text = "" Then
             ErrorProvider1.SetError(MCTextBox, "请输入合同主题")
@@ -250,13 +250,13 @@ Public Class frmCGHT
             FKFSComboBox.Items.Add(objZFFS.MC)
         Next
     End Sub
-    Private Sub CGBMComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CGBMComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CGBMComboBox.SelectedIndexChanged
 
     End Sub
-    Private Sub GYSComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GYSComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GYSComboBox.SelectedIndexChanged
 
     End Sub
-    Private Sub DateOnDateTimePicker_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DateOnDateTimePicker_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateOnDateTimePicker.ValueChanged
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -297,10 +297,10 @@ Public Class frmCGHT
         ' Closing the form discards any unsaved input without asking.
         Me.Close()
     End Sub
-    Private Sub PriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriceTextBox.TextChanged
 
     End Sub
-    Private Sub PriceTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PriceTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles PriceTextBox.Validated
         ' Only emptiness is flagged here. The numeric check happens when saving.
         If PriceTextBox.Text = "" Then
             ErrorProvider1.SetError(PriceTextBox, "请输入类型正确的金额")

@@ -108,18 +108,18 @@ Public Class frmCGXJ
 
 
     End Sub
-    Private Sub lstCGXJ_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub lstCGXJ_Click(sender As System.Object, e As System.EventArgs) Handles lstCGXJ.Click
 
 
     End Sub
 
-    Private Sub lstCGXJ_ColumnClick(sender As Object, e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub lstCGXJ_ColumnClick(sender As Object, e As System.Windows.Forms.ColumnClickEventArgs) Handles lstCGXJ.ColumnClick
         Dim sort As New ListViewItemComparer(e.Column)
         Me.lstCGXJ.ListViewItemSorter = sort
 
     End Sub
 
-    Private Sub lstCGXJ_DoubleClick(sender As Object, e As System.EventArgs)
+    Private Sub lstCGXJ_DoubleClick(sender As Object, e As System.EventArgs) Handles lstCGXJ.DoubleClick
 
         If Me.lstCGXJ.FocusedItem IsNot Nothing Then
             frmCGXJM.Show()
@@ -129,7 +129,7 @@ Public Class frmCGXJ
         End If
     End Sub
 
-    Private Sub lstCGXJ_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub lstCGXJ_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles lstCGXJ.SelectedIndexChanged
 
 
     End Sub

@@ -76,11 +76,11 @@ Partial Public Class frmDHD
         Call Me.Close()
     End Sub
 
-    Private Sub ZFFSComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZFFSComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZFFSComboBox.SelectedIndexChanged
 
     End Sub
 
-    Private Sub JKFSComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JKFSComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JKFSComboBox.SelectedIndexChanged
 
     End Sub
 

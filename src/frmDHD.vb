@@ -34,7 +34,7 @@ Partial Public Class frmDHD
     End Sub
 
 
-    Private Sub frmDHD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmDHD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CGDDTableAdapter.Fill(Me.DrabeDexDataSet3.CGDD)
         ' Each adapter's connection is closed right after its Fill so it is not left open while
         ' the pick lists load.

@@ -82,6 +82,7 @@ Public Class frmXJGLDDM
                 xjbStr9 = Me.lstCGSQNR.Items(i).SubItems(5).Text
                 xjbStr10 = Me.lstCGSQNR.Items(i).SubItems(3).Text
                 xjbStr11 = frmCGXJM.Combo2.Text
+                lsComm.AddCGXJNR(xjbStr1, xjbStr2, xjbStr3, xjbStr5, xjbStr6, xjbStr7, xjbStr10, xjbStr11, xjbStr4)
             Next
             lsComm = Nothing
 
