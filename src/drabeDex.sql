@@ -171,7 +171,7 @@ CREATE TABLE [dbo].[CGSQ] (
     [Employee] nvarchar(50) NULL,
     [BM] nvarchar(50) NULL,
     [Descri] nvarchar(250) NULL,
-    [Status] nvarchar(50) NULL
+    [Status] nvarchar(50) NULL DEFAULT N'未审核'
 )
 GO
 CREATE TABLE [dbo].[CGSQNR] (
@@ -207,7 +207,7 @@ CREATE TABLE [dbo].[CGXJD] (
     [Employee] nvarchar(50) NULL,
     [SHR] nvarchar(50) NULL,
     [Descri] nvarchar(250) NULL,
-    [Status] nvarchar(50) NULL
+    [Status] nvarchar(50) NULL DEFAULT N'未审核'
 )
 GO
 CREATE TABLE [dbo].[CGXJNR] (

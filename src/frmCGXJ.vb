@@ -192,17 +192,17 @@ Public Class frmCGXJ
             For i = 0 To lstCGXJ.Items.Count - 1
 
                 '表格总量 
-                mod1.Range("a" & i + 1).Value = i '2017-06-21 修改 
-                mod1.Range("b" & i + 1).Value = Me.lstCGXJ.Items(i).Text
-                mod1.Range("c" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(1).Text
-                mod1.Range("d" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(2).Text
-                mod1.Range("e" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(3).Text
-                mod1.Range("f" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(4).Text
-                mod1.Range("g" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(5).Text
-                mod1.Range("h" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(6).Text
-                mod1.Range("i" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(7).Text
-                mod1.Range("j" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(8).Text
-                mod1.Range("k" & i + 1).Value = Me.lstCGXJ.Items(i).SubItems(9).Text
+                mod1.Range("a" & i + 2).Value = i '2017-06-21 修改 
+                mod1.Range("b" & i + 2).Value = Me.lstCGXJ.Items(i).Text
+                mod1.Range("c" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(1).Text
+                mod1.Range("d" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(2).Text
+                mod1.Range("e" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(3).Text
+                mod1.Range("f" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(4).Text
+                mod1.Range("g" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(5).Text
+                mod1.Range("h" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(6).Text
+                mod1.Range("i" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(7).Text
+                mod1.Range("j" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(8).Text
+                mod1.Range("k" & i + 2).Value = Me.lstCGXJ.Items(i).SubItems(9).Text
 
             Next
             mod1.Range("a1").Value = "编号"
