@@ -487,7 +487,7 @@ Partial Public Class eCommDBCall
 
         With CGXJNRcmd    'command对象
             .CommandType = CommandType.Text
-            .CommandText = "Select * From CGXJnr WHERE [bh] = '" & sGLDD & "'"
+            .CommandText = "Select * From CGXJnr WHERE [gldd] = '" & sGLDD & "'"
         End With
 
         If DB_Cn_Suss = True Then

@@ -113,11 +113,11 @@ Public Class frmCGXJA
             Combo3.Focus()
             Exit Sub
         End If
-        Dim dbCall As New eCommDBCall
-        If dbCall.ShowCGXJNRByBH(Text3.Text).Count = 0 Then
+        If CGXJNRDataGridView.RowCount = 0 Then
             MsgBox("请先添加询价内容", MsgBoxStyle.Information, "提示")
             Exit Sub
         End If
+        Dim dbCall As New eCommDBCall
         dbCall.AddCGXJ(Text3.Text, DateTimePicker1.Value, ComboBox2.Text, ComboBox1.Text, DateTimePicker2.Value, Combo2.Text, Combo3.Text, "", Text1.Text)
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         Me.Close()
