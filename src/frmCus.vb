@@ -142,12 +142,12 @@ Public Class frmCus
 
     End Sub
 
-    Private Sub StatusComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StatusComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusComboBox.SelectedIndexChanged
 
 
     End Sub
 
-    Private Sub SSFBComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SSFBComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSFBComboBox.SelectedIndexChanged
 
     End Sub
 
@@ -156,7 +156,7 @@ Public Class frmCus
 
     End Sub
 
-    Private Sub EmployeeComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EmployeeComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeComboBox.SelectedIndexChanged
 
     End Sub
 
@@ -402,7 +402,7 @@ Public Class frmCus
 
     End Sub
 
-    Private Sub CTypeComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CTypeComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CTypeComboBox.SelectedIndexChanged
 
     End Sub
 
@@ -454,7 +454,7 @@ Public Class frmCus
 #End Region
 
 #Region "附加"
-    Private Sub CustomerNumberTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CustomerNumberTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustomerNumberTextBox.LostFocus
 
         NShowByMC(CustomerNumberTextBox.Text)
         ' A non-empty TextBox1 means a customer with this number already exists. The number is
@@ -469,7 +469,7 @@ Public Class frmCus
 
     End Sub
 
-    Private Sub CustomerNumberTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CustomerNumberTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerNumberTextBox.TextChanged
 
     End Sub
 

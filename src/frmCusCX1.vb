@@ -22,7 +22,8 @@ Public Class frmCusCX1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-
+        If CusDataGridView.CurrentRow Is Nothing Then Return
+        frmHire.TextBox1.Text = CusDataGridView.CurrentRow.Cells(0).Value
     End Sub
 
     Private Sub CusDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CusDataGridView.CellContentClick
@@ -41,6 +42,7 @@ Public Class frmCusCX1
     End Sub
 
     Private Sub CusDataGridView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CusDataGridView.Click
-
+        If CusDataGridView.CurrentRow Is Nothing Then Return
+        frmHire.TextBox1.Text = CusDataGridView.CurrentRow.Cells(0).Value
     End Sub
 End Class

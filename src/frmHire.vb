@@ -93,7 +93,7 @@ Partial Public Class frmHire
         End Select
     End Sub
 
-    Private Sub frmHire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmHire_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
         HireTableAdapter.Connection.Close()
         EMShow()
@@ -176,7 +176,7 @@ Partial Public Class frmHire
 
         ' The dialog is modal, so the lookup runs only after it closes, using whatever TextBox1
         ' then holds.
-        frmCusCX.ShowDialog()
+        frmCusCX1.ShowDialog()
 
         Try
 
@@ -221,6 +221,20 @@ Partial Public Class frmHire
         End Try
 
 
+    End Sub
+
+    ''' <summary>
+    ''' 合同打印: frmLXZHT lists this contract alone, and frmHTPRINT prints its current row.
+    ''' </summary>
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        If BHTextBox.Text = "" Then
+            MsgBox("合同编号不能为空！", MsgBoxStyle.Exclamation, "提示 ")
+        Else
+            frmLXZHT.Show()
+            frmLXZHT.HireTableAdapter.FillByBH(frmLXZHT.DrabeDexDataSet2.Hire, BHTextBox.Text)
+            frmLXZHT.HireTableAdapter.Connection.Close()
+            frmHTPRINT.ShowDialog()
+        End If
     End Sub
 
     Function Data_GetMonth_Last_Day(ByVal TmpD As Date) As Date
