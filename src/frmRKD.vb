@@ -461,12 +461,12 @@ Public Class frmRKD
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        frmRKNRA.Show()
+        frmRKDNRA.Show()
 
     End Sub
 
     Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        frmRKNRM.Show()
+        frmRKDNRM.Show()
     End Sub
 
     Private Sub ToolStripButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
