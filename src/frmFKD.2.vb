@@ -59,7 +59,7 @@ Partial Public Class frmFKD
 
     End Sub
 
-    Private Sub ZHComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZHComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZHComboBox.TextChanged
         Me.ZHXXTableAdapter.FillBy(Me.DrabeDexDataSet4.ZHXX, ZHComboBox.Text)
         ZHXXTableAdapter.Connection.Close()
     End Sub

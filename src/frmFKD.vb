@@ -24,7 +24,7 @@ Partial Public Class frmFKD
         End Select
 
     End Sub
-    Private Sub frmFKD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmFKD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Each adapter's connection is closed right after its fill. The same pattern follows every
         ' adapter call in this form.
