@@ -27,22 +27,33 @@ Public Class frmRKHZB
     End Sub
 
     ''' <summary>
-    ''' Refills every tab for the dates and filters, then binds each chart to its rows.
+    ''' Refills every tab for the dates and filters, then binds each chart to its rows. Each grid is
+    ''' bound again after the fill: left bound, it showed its new rows with empty cells.
     ''' </summary>
     Public Sub CX()
         Me.BindingSource1.DataSource = HZ("LX", Me.ToolStripComboBox1.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+        Me.DataGridView1.DataSource = Nothing
+        Me.DataGridView1.DataSource = Me.BindingSource1
         Me.Chart1.Series("单据数量").ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Column
         Me.Chart1.Series("单据数量").Points.DataBindXY(Me.BindingSource1, "LX", Me.BindingSource1, "RKDID")
         Me.BindingSource2.DataSource = HZ("CK", Me.ToolStripComboBox2.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+        Me.DataGridView2.DataSource = Nothing
+        Me.DataGridView2.DataSource = Me.BindingSource2
         Me.Chart2.Series("单据数量").ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Column
         Me.Chart2.Series("单据数量").Points.DataBindXY(Me.BindingSource2, "CK", Me.BindingSource2, "RKDID")
         Me.BindingSource3.DataSource = HZ("Status", Me.ToolStripComboBox3.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+        Me.DataGridView3.DataSource = Nothing
+        Me.DataGridView3.DataSource = Me.BindingSource3
         Me.Chart3.Series("单据数量").ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Column
         Me.Chart3.Series("单据数量").Points.DataBindXY(Me.BindingSource3, "Status", Me.BindingSource3, "RKDID")
         Me.BindingSource4.DataSource = HZ("JBR", Me.ToolStripComboBox4.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+        Me.DataGridView4.DataSource = Nothing
+        Me.DataGridView4.DataSource = Me.BindingSource4
         Me.Chart4.Series("单据数量").ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Column
         Me.Chart4.Series("单据数量").Points.DataBindXY(Me.BindingSource4, "JBR", Me.BindingSource4, "RKDID")
         Me.BindingSource5.DataSource = HZ("BM", Me.ToolStripComboBox5.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+        Me.DataGridView5.DataSource = Nothing
+        Me.DataGridView5.DataSource = Me.BindingSource5
         Me.Chart5.Series("单据数量").ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Column
         Me.Chart5.Series("单据数量").Points.DataBindXY(Me.BindingSource5, "BM", Me.BindingSource5, "RKDID")
     End Sub
