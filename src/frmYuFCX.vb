@@ -1,11 +1,11 @@
 Public Class frmYuFCX
     Private Sub frmYuFCX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.YFDTableAdapter.FillBySH(Me.DrabeDexDataSet3.YFD)
+        YFDTableAdapter.Connection.Close()
         If YFDDataGridView.Rows.Count = 0 Then
             MessageBox.Show("应付单不能为空！ ")
             Exit Sub
         End If
-        Me.YFDTableAdapter.FillBySH(Me.DrabeDexDataSet3.YFD)
-        YFDTableAdapter.Connection.Close()
         ' Prepayments are looked up by the purchase order number in column 1 of the current bill.
         Me.YUFDTableAdapter.FillByDUIZHANG(Me.DrabeDexDataSet4.YUFD, YFDDataGridView.CurrentRow.Cells(1).Value.ToString)
         YUFDTableAdapter.Connection.Close()
