@@ -55,7 +55,6 @@ Partial Class frmZJZZ
         Me.ZHXXBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DrabeDexDataSet4 = New drabeDex.drabeDexDataSet4()
         Me.ZHXXTableAdapter = New drabeDex.drabeDexDataSet4TableAdapters.ZHXXTableAdapter()
-        Me.ZHMXTableAdapter = New drabeDex.drabeDexDataSet4TableAdapters.ZHMXTableAdapter()
         BHLabel = New System.Windows.Forms.Label()
         DateOnLabel = New System.Windows.Forms.Label()
         ZCZHLabel = New System.Windows.Forms.Label()
@@ -326,10 +325,7 @@ Partial Class frmZJZZ
         'ZHXXTableAdapter
         '
         Me.ZHXXTableAdapter.ClearBeforeFill = True
-        '
-        'ZHMXTableAdapter
-        '
-        Me.ZHMXTableAdapter.ClearBeforeFill = True
+
         '
         'frmZJZZ
         '
@@ -393,5 +389,4 @@ Partial Class frmZJZZ
     Friend WithEvents ZHXXBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DrabeDexDataSet4 As drabeDex.drabeDexDataSet4
     Friend WithEvents ZHXXTableAdapter As drabeDex.drabeDexDataSet4TableAdapters.ZHXXTableAdapter
-    Friend WithEvents ZHMXTableAdapter As drabeDex.drabeDexDataSet4TableAdapters.ZHMXTableAdapter
 End Class

@@ -15,7 +15,7 @@ Public Class frmZJZZ
     ''' <summary>
     ''' The balance of the account named sMC, 0 when no account has that name.
     ''' </summary>
-    Public Function YEByMC(sMC As String) As Decimal
+    Public Shared Function YEByMC(sMC As String) As Decimal
         Dim YH As New eCommDBCall
         Dim col2 As Collection
         col2 = YH.ShowZHXXByMC(sMC)
@@ -127,12 +127,14 @@ Public Class frmZJZZ
     ''' The transfer itself: both balances through ZHXXTableAdapter.ZJRZ, both ledger rows through
     ''' ZHMXTableAdapter.InsertQuery under the same number (摘要 户间转账).
     ''' </summary>
-    Friend Sub ZZ(sBH As String, dDateOn As Date, sZC As String, sZR As String, dJE As Decimal, sJBR As String, sBM As String, sDescri As String)
-        Me.ZHXXTableAdapter.ZJRZ(-dJE, sZC)
-        Me.ZHMXTableAdapter.InsertQuery(sBH, dDateOn, sZC, dJE, 0, YEByMC(sZC), "户间转账", sJBR, sBM, sDescri, 0)
-        Me.ZHXXTableAdapter.ZJRZ(dJE, sZR)
-        Me.ZHMXTableAdapter.InsertQuery(sBH, dDateOn, sZR, 0, dJE, YEByMC(sZR), "户间转账", sJBR, sBM, sDescri, 0)
-        Me.ZHMXTableAdapter.Connection.Close()
+    Friend Shared Sub ZZ(sBH As String, dDateOn As Date, sZC As String, sZR As String, dJE As Decimal, sJBR As String, sBM As String, sDescri As String)
+        Dim ZHXXTableAdapter As New drabeDexDataSet4TableAdapters.ZHXXTableAdapter()
+        Dim ZHMXTableAdapter As New drabeDexDataSet4TableAdapters.ZHMXTableAdapter()
+        ZHXXTableAdapter.ZJRZ(-dJE, sZC)
+        ZHMXTableAdapter.InsertQuery(sBH, dDateOn, sZC, dJE, 0, YEByMC(sZC), "户间转账", sJBR, sBM, sDescri, 0)
+        ZHXXTableAdapter.ZJRZ(dJE, sZR)
+        ZHMXTableAdapter.InsertQuery(sBH, dDateOn, sZR, 0, dJE, YEByMC(sZR), "户间转账", sJBR, sBM, sDescri, 0)
+        ZHMXTableAdapter.Connection.Close()
     End Sub
 
     Private Sub ZCZHComboBox_TextChanged(sender As Object, e As EventArgs) Handles ZCZHComboBox.TextChanged
