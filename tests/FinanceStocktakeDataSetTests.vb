@@ -39,8 +39,8 @@ Public Class FinanceStocktakeDataSetTests
         Dim mgr As New DS4.TableAdapterManager() With {.ZHXXTableAdapter = ta}
         Dim ds As New drabeDexDataSet4()
         Dim row = ds.ZHXX.NewZHXXRow()
-        row.ZH = zh
-        row.MC = "现金"
+        row.ZH = "001"
+        row.MC = zh
         row.YE = 100D
         ds.ZHXX.AddZHXXRow(row)
         Assert.Equal(1, mgr.UpdateAll(ds))

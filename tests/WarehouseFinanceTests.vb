@@ -37,8 +37,6 @@ Public Class WarehouseFinanceTests
         ta.FillBy(ds.ZHXX, name)
         Assert.Equal(1, ds.ZHXX.Count)
         Assert.Equal(210D, ds.ZHXX(0).YE)
-        ta.FillBy(ds.ZHXX, number)
-        Assert.Equal(name, ds.ZHXX(0).MC)
     End Sub
 
     <Fact>

@@ -212,12 +212,12 @@ Namespace drabeDexDataSet4TableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT ZHXXID, BH, MC, ZH, YE, Descri FROM ZHXX WHERE (ZH = @ZH) OR (MC = @ZH)"
+            Me._commandCollection(1).CommandText = "SELECT ZHXXID, BH, MC, ZH, YE, Descri FROM ZHXX WHERE (MC = @ZH)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ZH", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZH", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "UPDATE [ZHXX] SET [YE] = ISNULL([YE], 0) + @YE WHERE ([ZH] = @Original_ZH) OR ([MC] = @Original_ZH)"
+            Me._commandCollection(2).CommandText = "UPDATE [ZHXX] SET [YE] = ISNULL([YE], 0) + @YE WHERE ([MC] = @Original_ZH)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@YE", Global.System.Data.SqlDbType.Money, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "YE", Global.System.Data.DataRowVersion.Current, False, Nothing, "", "", ""))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_ZH", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZH", Global.System.Data.DataRowVersion.Original, False, Nothing, "", "", ""))
