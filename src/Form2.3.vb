@@ -435,7 +435,8 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Label64_Click(sender As System.Object, e As System.EventArgs) Handles Label64.Click
-
+        frmFYHZB.MdiParent = frmMain
+        frmFYHZB.Show()
     End Sub
 
     Private Sub PictureBox99_MouseEnter(sender As Object, e As System.EventArgs) Handles PictureBox99.MouseEnter

@@ -775,6 +775,16 @@ Public Class frmMain
     End Sub
 
 
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        frmHireEnd.MdiParent = Me
+        frmHireEnd.Show()
+    End Sub
+
+    Private Sub 零售单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 零售单ToolStripMenuItem.Click
+        frmLSD.MdiParent = Me
+        frmLSD.Show()
+    End Sub
+
     ''' <summary>
     ''' The menu text reads 合同完成 and the item opens frmHireEnd. Rights 247 and 276 each disable it.
     ''' </summary>
