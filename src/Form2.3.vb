@@ -642,7 +642,7 @@ Partial Public Class Form2
         Label50.Cursor = Cursors.Hand
         frmPower.Show()
     End Sub
-    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(sender As System.Object, e As System.EventArgs)
         ' Setting Parent to Nothing removes TabPage9 from its TabControl, which hides that tab. To
         ' show it again, add it back to the TabControl's TabPages.
         TabPage9.Parent = Nothing
