@@ -78,13 +78,15 @@ Public Class MemberRentalTests
 
     <Fact>
     Public Sub TopUpsAddToTheCardBalance()
-        ' frmCZhi adds each top-up to the card (JFTableAdapter.CZ) and shows the balance read by
-        ' FillByKH.
+        ' The program never inserts a card row: the database makes it when frmCus adds the member
+        ' (trigger Cus_JF). frmCZhi adds each top-up to it (JFTableAdapter.CZ) and shows the balance
+        ' read by FillByKH.
         TestServer.Use()
         Dim card As String = Unique("M")
         Dim jf As New drabeDexDataSet6TableAdapters.JFTableAdapter()
         Dim ds As New drabeDexDataSet6()
-        jf.Insert(0D, 0, 0, card, 0, 0D, "")
+        Call New drabeDexDataSetTableAdapters.CusTableAdapter().InsertQuery(card, "李四", "", "", "二路2号", "13900000000", "",
+            Today, "普通会员", "正常", "租赁部", "管理员", "", "", "", "", "电话", "")
         jf.CZ(1234.5D, card)
         jf.CZ(200.05D, card)
         Assert.Equal(1, jf.FillByKH(ds.JF, card))

@@ -54,6 +54,8 @@ Class Translator
     Private ReadOnly parameters As Dictionary(Of String, Object)
     Private current As Statement
     Private tables As New List(Of String)
+    Private triggerTable As String   ' while the body of a CREATE TRIGGER is translated
+    Private triggerEvent As String
 
     Private Sub New(sql As String, parameters As Dictionary(Of String, Object))
         toks = Tokenize(sql)
@@ -63,7 +65,7 @@ Class Translator
     Shared Function Translate(sql As String, parameters As Dictionary(Of String, Object)) As List(Of Statement)
         Dim t As New Translator(sql, parameters)
         Dim result As New List(Of Statement)
-        For Each range As Tuple(Of Integer, Integer) In t.Split()
+        For Each range As Tuple(Of Integer, Integer) In t.Split(0, t.toks.Count)
             result.Add(t.Build(range.Item1, range.Item2))
         Next
         Return result
@@ -220,13 +222,18 @@ Class Translator
     ' ---- statements ----
 
     ''' <summary>Statement ranges: split at ';' and where a new statement starts without one.</summary>
-    Private Function Split() As List(Of Tuple(Of Integer, Integer))
+    Private Function Split(lo As Integer, hi As Integer) As List(Of Tuple(Of Integer, Integer))
         Dim ranges As New List(Of Tuple(Of Integer, Integer))
-        Dim st As Integer = 0
+        Dim st As Integer = lo
         Dim depth As Integer = 0
         Dim valuesSeen As Boolean = False
-        For k As Integer = 0 To toks.Count - 1
+        For k As Integer = lo To hi - 1
             Dim t As Tok = toks(k)
+            If t.Is_("CREATE") AndAlso k + 1 < hi AndAlso toks(k + 1).Is_("TRIGGER") Then
+                If k > st Then ranges.Add(Tuple.Create(st, k))
+                st = k
+                Exit For ' the rest of the batch is the trigger's body
+            End If
             If t.Kind = TokKind.LParen Then depth += 1
             If t.Kind = TokKind.RParen Then depth -= 1
             If depth <> 0 Then Continue For
@@ -262,7 +269,7 @@ Class Translator
                 st = k : valuesSeen = False
             End If
         Next
-        If toks.Count > st Then ranges.Add(Tuple.Create(st, toks.Count))
+        If hi > st Then ranges.Add(Tuple.Create(st, hi))
         Return ranges
     End Function
 
@@ -289,6 +296,9 @@ Class Translator
                 If b > a + 1 AndAlso toks(a + 1).Is_("TABLE") Then
                     current.Sql = CreateTable(a + 2, b)
                     current.Kind = StatementKind.CreateTable
+                ElseIf b > a + 1 AndAlso toks(a + 1).Is_("TRIGGER") Then
+                    current.Sql = CreateTrigger(a + 2, b)
+                    current.Kind = StatementKind.Ddl
                 Else
                     current.Sql = Emit(a, b)
                     current.Kind = StatementKind.Ddl
@@ -300,6 +310,40 @@ Class Translator
                 current.Sql = Emit(a, b)
         End Select
         Return current
+    End Function
+
+    ''' <summary>
+    ''' CREATE TRIGGER name ON table AFTER|FOR INSERT|UPDATE|DELETE AS statements: a row trigger whose
+    ''' statements read the pseudo-tables inserted and deleted as the row's NEW and OLD values.
+    ''' </summary>
+    Private Function CreateTrigger(a As Integer, b As Integer) As String
+        Dim onAt As Integer = a
+        While onAt < b AndAlso Not toks(onAt).Is_("ON")
+            onAt += 1
+        End While
+        Dim asAt As Integer = onAt
+        While asAt < b AndAlso Not toks(asAt).Is_("AS")
+            asAt += 1
+        End While
+        If asAt + 1 >= b OrElse asAt - onAt < 4 OrElse Not toks(asAt - 2).Is_("AFTER", "FOR") OrElse Not toks(asAt - 1).Is_("INSERT", "UPDATE", "DELETE") Then Throw New TdsException(102, "Incorrect syntax near 'TRIGGER'.")
+        triggerTable = toks(asAt - 3).Text
+        triggerEvent = toks(asAt - 1).Text.ToUpperInvariant()
+        Dim body As New List(Of String)
+        For Each range In Split(asAt + 1, b)
+            body.Add(Emit(range.Item1, range.Item2))
+        Next
+        Dim sql As String = "CREATE TRIGGER " & Emit(a, onAt) & " AFTER " & triggerEvent & " ON " & Quote(triggerTable) &
+            " FOR EACH ROW" & If(triggerEvent = "UPDATE", " WHEN " & Database.ChangedBeyondNormalizing(triggerTable), "") & " BEGIN " & String.Join("; ", body) & "; END"
+        triggerTable = Nothing
+        Return sql
+    End Function
+
+    ''' <summary>The row of pseudo-table inserted (NEW) or deleted (OLD) as a one-row subquery; empty where the event has none.</summary>
+    Private Function PseudoTable(name As String) As String
+        Dim isNew As Boolean = name.Equals("inserted", StringComparison.OrdinalIgnoreCase)
+        Dim none As Boolean = triggerEvent = If(isNew, "DELETE", "INSERT")
+        Dim cols = Database.Columns(triggerTable).Select(Function(c) If(none, "NULL", If(isNew, "NEW.", "OLD.") & Quote(c)) & " AS " & Quote(c))
+        Return "(SELECT " & String.Join(", ", cols) & If(none, " WHERE 0", "") & ")"
     End Function
 
     Private Function CreateTable(a As Integer, b As Integer) As String
@@ -457,6 +501,10 @@ Class Translator
                             piece = "TRANSACTION"
                         ElseIf t.Kind = TokKind.Word AndAlso u = "DELETE" AndAlso i = a AndAlso i + 1 < b AndAlso Not toks(i + 1).Is_("FROM") Then
                             piece = "DELETE FROM" ' T-SQL's FROM after DELETE is optional (delete HWXX where …)
+                        ElseIf triggerTable IsNot Nothing AndAlso (u = "INSERTED" OrElse u = "DELETED") AndAlso i > a AndAlso toks(i - 1).Is_("FROM", "JOIN") Then
+                            piece = PseudoTable(t.Text) & " AS " & Quote(t.Text)
+                            If i + 1 < b AndAlso (toks(i + 1).Kind = TokKind.Quoted OrElse toks(i + 1).Is_("AS") OrElse (toks(i + 1).Kind = TokKind.Word AndAlso
+                                Not toks(i + 1).Is_("WHERE", "JOIN", "INNER", "LEFT", "RIGHT", "FULL", "CROSS", "ON", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT"))) Then piece = PseudoTable(t.Text)
                         ElseIf t.Kind = TokKind.Quoted OrElse t.Text.StartsWith("#") Then
                             piece = Quote(t.Text)
                         Else
