@@ -244,10 +244,10 @@ Module Database
         Using cmd As New SqliteCommand("PRAGMA table_info(" & Quote(table) & ")", db)
             Using r As SqliteDataReader = cmd.ExecuteReader()
                 While r.Read()
-                    Dim type As String = NormalizedType(Convert.ToString(r("type")))
-                    If type IsNot Nothing Then
+                    Dim c As ColumnInfo = ParseType(Convert.ToString(r("type")))
+                    If c IsNot Nothing AndAlso Not {"nvarchar", "varchar", "ntext", "text", "varbinary", "image"}.Contains(c.SqlType) Then
                         Dim col As String = Quote(CStr(r("name")))
-                        sets.Add(col & " = TSQL_NORMALIZE('" & type & "', " & col & ")")
+                        sets.Add(col & " = TSQL_NORMALIZE('" & c.SqlType & "', " & col & ")")
                     End If
                 End While
             End Using
@@ -258,18 +258,6 @@ Module Database
         Exec(db, kind & Quote(table & "_normalize_insert") & " AFTER INSERT" & body)
         Exec(db, kind & Quote(table & "_normalize_update") & " AFTER UPDATE" & body)
     End Sub
-
-    Private Function NormalizedType(declared As String) As String
-        Dim c As ColumnInfo = ParseType(declared)
-        If c Is Nothing OrElse {"nvarchar", "varchar", "ntext", "text", "varbinary", "image"}.Contains(c.SqlType) Then Return Nothing
-        Return c.SqlType
-    End Function
-
-    ''' <summary>For an UPDATE trigger: true unless the update only normalized the row (the triggers above).</summary>
-    Function ChangedBeyondNormalizing(table As String) As String
-        Return "NOT (" & String.Join(" AND ", catalog(table).Select(Function(c) "NEW." & Quote(c.Key) & " IS " &
-            If(NormalizedType(c.Value) Is Nothing, "OLD." & Quote(c.Key), "TSQL_NORMALIZE('" & NormalizedType(c.Value) & "', OLD." & Quote(c.Key) & ")"))) & ")"
-    End Function
 
     Private Function Quote(name As String) As String
         Return """" & name.Replace("""", """""") & """"

@@ -333,7 +333,7 @@ Class Translator
             body.Add(Emit(range.Item1, range.Item2))
         Next
         Dim sql As String = "CREATE TRIGGER " & Emit(a, onAt) & " AFTER " & triggerEvent & " ON " & Quote(triggerTable) &
-            " FOR EACH ROW" & If(triggerEvent = "UPDATE", " WHEN " & Database.ChangedBeyondNormalizing(triggerTable), "") & " BEGIN " & String.Join("; ", body) & "; END"
+            " FOR EACH ROW BEGIN " & String.Join("; ", body) & "; END"
         triggerTable = Nothing
         Return sql
     End Function
