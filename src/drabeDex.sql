@@ -1174,7 +1174,7 @@ CREATE TABLE [dbo].[ZHXX] (
     [BH] nvarchar(50) NULL,
     [MC] nvarchar(50) NULL,
     [ZH] nvarchar(50) NULL,
-    [YE] money NULL,
+    [YE] money NULL DEFAULT 0,
     [Descri] nvarchar(50) NULL
 )
 GO
