@@ -480,7 +480,7 @@ Public Class frmCGHT
                     Try
                         ' The insert takes no status or ID. Both come from the database, and they
                         ' show up only after the Fill below.
-                        Me.CGHTTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, MCTextBox.Text, LXComboBox.Text, GYSComboBox.Text, YFDBTextBox.Text, PhoneTextBox.Text, FaxTextBox.Text, AddressTextBox.Text, QYDDTextBox.Text, JFDBTextBox.Text, SXSJDateTimePicker.Value, ZZSJDateTimePicker.Value, PriceTextBox.Text, FKQXDateTimePicker.Value, FKLXComboBox.Text, FKFSComboBox.Text, HTTKTextBox.Text, DescriTextBox.Text, CGBMComboBox.Text, CGBMComboBox.Text)
+                        Me.CGHTTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, MCTextBox.Text, LXComboBox.Text, GYSComboBox.Text, YFDBTextBox.Text, PhoneTextBox.Text, FaxTextBox.Text, AddressTextBox.Text, QYDDTextBox.Text, JFDBTextBox.Text, SXSJDateTimePicker.Value, ZZSJDateTimePicker.Value, PriceTextBox.Text, FKQXDateTimePicker.Value, FKLXComboBox.Text, FKFSComboBox.Text, HTTKTextBox.Text, DescriTextBox.Text, CGDBComboBox.Text, CGBMComboBox.Text)
 
                         CGHTTableAdapter.Fill(DrabeDexDataSet3.CGHT)
                         CGHTTableAdapter.Connection.Close()
@@ -523,7 +523,7 @@ Public Class frmCGHT
                         ' The last argument, the ID box text, selects the row to change. Every
                         ' other column, status included, is overwritten with what the fields hold
                         ' now.
-                        Me.CGHTTableAdapter.UpdateQuery(BHTextBox.Text, DateOnDateTimePicker.Value, MCTextBox.Text, LXComboBox.Text, GYSComboBox.Text, YFDBTextBox.Text, PhoneTextBox.Text, FaxTextBox.Text, AddressTextBox.Text, QYDDTextBox.Text, JFDBTextBox.Text, SXSJDateTimePicker.Value, ZZSJDateTimePicker.Value, PriceTextBox.Text, FKQXDateTimePicker.Value, FKLXComboBox.Text, FKFSComboBox.Text, HTTKTextBox.Text, DescriTextBox.Text, CGBMComboBox.Text, CGBMComboBox.Text, StatusTextBox.Text, CGHTIDTextBox.Text)
+                        Me.CGHTTableAdapter.UpdateQuery(BHTextBox.Text, DateOnDateTimePicker.Value, MCTextBox.Text, LXComboBox.Text, GYSComboBox.Text, YFDBTextBox.Text, PhoneTextBox.Text, FaxTextBox.Text, AddressTextBox.Text, QYDDTextBox.Text, JFDBTextBox.Text, SXSJDateTimePicker.Value, ZZSJDateTimePicker.Value, PriceTextBox.Text, FKQXDateTimePicker.Value, FKLXComboBox.Text, FKFSComboBox.Text, HTTKTextBox.Text, DescriTextBox.Text, CGDBComboBox.Text, CGBMComboBox.Text, StatusTextBox.Text, CGHTIDTextBox.Text)
 
                         CGHTTableAdapter.Fill(DrabeDexDataSet3.CGHT)
                         CGHTTableAdapter.Connection.Close()
