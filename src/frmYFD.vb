@@ -293,9 +293,7 @@ Public Class frmYFD
             Exit Sub
         End If
         TmpStatus = StatusTextBox.Text
-        ' A bill being paid (待付) or paid (完成) is past approval too: approving it again would put
-        ' it back among the bills frmFKD offers for payment.
-        If Trim(TmpStatus) = "审核" Or Trim(TmpStatus) = "待付" Or Trim(TmpStatus) = "完成" Then
+        If Trim(TmpStatus) = "审核" Then
             MsgBox("该单已经审核。", 48, "提示 ")
             Exit Sub
         End If
