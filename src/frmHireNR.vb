@@ -52,7 +52,7 @@ Public Class frmHireNR
             AA = CSng(frmHire.TextBox8.Text)
             ' The line amount is quantity times price, e.g. 3 × 12.5 = 37.5.
             LX = CSng(Me.SLTextBox.Text) * CSng(Me.PriceTextBox.Text)
-            frmHire.TextBox8.Text = CStr(Convert.ToSingle(LX) + CSng(frmHire.TextBox8.Text))
+            frmHire.TextBox8.Text = CStr(Convert.ToSingle(AA) + CSng(frmHire.TextBox8.Text))
             Try
                 ' CInt rounds a fractional quantity half to even, e.g. 2.5 becomes 2.
                 Me.HireNRTableAdapter1.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, CInt(Me.SLTextBox.Text), CDec(Me.PriceTextBox.Text), LX, frmHire.BHTextBox.Text)
