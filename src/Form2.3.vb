@@ -767,8 +767,8 @@ Partial Public Class Form2
     ''' Right 247 (归还清点) greys this out with Label120; frmGHQD opens with rights 247 to 249.
     ''' </summary>
     Private Sub PictureBox193_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox193.Click
-        frmHireEnd.MdiParent = frmMain
-        frmHireEnd.Show()
+        frmGHQD.MdiParent = frmMain
+        frmGHQD.Show()
     End Sub
 
     Private Sub PictureBox193_MouseEnter(sender As Object, e As System.EventArgs) Handles PictureBox193.MouseEnter

@@ -1700,7 +1700,7 @@ Partial Class Form2
         Me.Label120.AutoSize = True
         Me.Label120.Location = New System.Drawing.Point(42, 152)
         Me.Label120.Name = "Label120"
-        Me.Label120.Text = "合同完成"
+        Me.Label120.Text = "归还清点"
         '
         'PictureBox165
         '

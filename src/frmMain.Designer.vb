@@ -31,6 +31,8 @@ Partial Class frmMain
         Me.会员投诉ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator16 = New System.Windows.Forms.ToolStripSeparator
         Me.会员积分ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.配送安装调试ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.保险理赔ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.业务设置ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.员工信息ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.供应商信息ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -139,7 +141,7 @@ Partial Class frmMain
         '
         '业务功能ToolStripMenuItem
         '
-        Me.业务功能ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.新增会员ToolStripMenuItem, Me.会员服务ToolStripMenuItem, Me.会员活动ToolStripMenuItem, Me.会员投诉ToolStripMenuItem, Me.ToolStripSeparator16, Me.会员积分ToolStripMenuItem})
+        Me.业务功能ToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.新增会员ToolStripMenuItem, Me.会员服务ToolStripMenuItem, Me.会员活动ToolStripMenuItem, Me.会员投诉ToolStripMenuItem, Me.ToolStripSeparator16, Me.会员积分ToolStripMenuItem, Me.配送安装调试ToolStripMenuItem, Me.保险理赔ToolStripMenuItem})
         Me.业务功能ToolStripMenuItem.Name = "业务功能ToolStripMenuItem"
         Me.业务功能ToolStripMenuItem.Size = New System.Drawing.Size(68, 21)
         Me.业务功能ToolStripMenuItem.Text = "业务功能"
@@ -183,6 +185,18 @@ Partial Class frmMain
         Me.会员积分ToolStripMenuItem.Name = "会员积分ToolStripMenuItem"
         Me.会员积分ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
         Me.会员积分ToolStripMenuItem.Text = "合同完成"
+        '
+        '配送安装调试ToolStripMenuItem
+        '
+        Me.配送安装调试ToolStripMenuItem.Name = "配送安装调试ToolStripMenuItem"
+        Me.配送安装调试ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
+        Me.配送安装调试ToolStripMenuItem.Text = "配送安装调试"
+        '
+        '保险理赔ToolStripMenuItem
+        '
+        Me.保险理赔ToolStripMenuItem.Name = "保险理赔ToolStripMenuItem"
+        Me.保险理赔ToolStripMenuItem.Size = New System.Drawing.Size(124, 22)
+        Me.保险理赔ToolStripMenuItem.Text = "保险理赔"
         '
         '业务设置ToolStripMenuItem
         '
@@ -870,6 +884,8 @@ Partial Class frmMain
     Friend WithEvents 会员活动ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 会员投诉ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 会员积分ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 配送安装调试ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 保险理赔ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
     Friend WithEvents 员工信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 供应商信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -108,9 +108,14 @@ Public Class frmMain
         frmJSD.Show()
     End Sub
 
-    Private Sub 保险理赔ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 保险理赔ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保险理赔ToolStripMenuItem.Click
         frmBXLP.MdiParent = Me
         frmBXLP.Show()
+    End Sub
+
+    Private Sub 配送安装调试ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 配送安装调试ToolStripMenuItem.Click
+        frmPSYH.MdiParent = Me
+        frmPSYH.Show()
     End Sub
 
     ''' <summary>
