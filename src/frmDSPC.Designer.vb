@@ -553,7 +553,7 @@ Partial Class frmDSPC
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Name = "frmDSPC"
-        Me.Text = "会员投诉"
+        Me.Text = "丢失赔偿"
         CType(Me.DrabeDexDataSet2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HireBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HireNRBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -470,7 +470,7 @@ Partial Class frmHire
         '
         Me.ToolStripComboBox1.BackColor = System.Drawing.SystemColors.ScrollBar
         Me.ToolStripComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ToolStripComboBox1.Items.AddRange(New Object() {"显示全部", "合同单编号", "客户编号", "客户名称", "联系人姓名", "联系人电话", "状态"})
+        Me.ToolStripComboBox1.Items.AddRange(New Object() {"显示全部", "合同单编号", "客户编号", "客户名称", "联系人", "联系电话", "状态"})
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(101, 48)
         '
@@ -809,7 +809,7 @@ Partial Class frmHire
         Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HireBindingSource, "FKFS", True))
         Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"月付"})
+        Me.ComboBox1.Items.AddRange(New Object() {"月付", "季付", "半年付", "年付"})
         Me.ComboBox1.Location = New System.Drawing.Point(415, 198)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(200, 20)

@@ -77,6 +77,21 @@ Public Class MemberRentalTests
     End Sub
 
     <Fact>
+    Public Sub ContractIsFoundByItsContactNameAndPhone()
+        ' frmHire's search 联系人 fills the grid through FillByLXR, 联系电话 through FillByPHONE.
+        TestServer.Use()
+        Dim bh As String = Unique("HT"), contact As String = Unique("C"), phone As String = Unique("1")
+        Dim hire As New drabeDexDataSet2TableAdapters.HireTableAdapter()
+        Dim ds As New drabeDexDataSet2()
+        hire.InsertQuery(bh, "M1", "张三", contact, "", phone, "一号工地", Today, Today.AddMonths(12), CDate("2069-1-1"),
+                         "月租", "", "在租", 0D, "季付", 80D)
+        hire.FillByLXR(ds.Hire, contact)
+        Assert.Equal(bh, Assert.Single(ds.Hire.Select()).Item("BH"))
+        hire.FillByPHONE(ds.Hire, phone)
+        Assert.Equal(bh, Assert.Single(ds.Hire.Select()).Item("BH"))
+    End Sub
+
+    <Fact>
     Public Sub TopUpsAddToTheCardBalance()
         ' The program never inserts a card row: the database makes it when frmCus adds the member
         ' (trigger Cus_JF). frmCZhi adds each top-up to it (JFTableAdapter.CZ) and shows the balance
