@@ -216,7 +216,7 @@ Public Class frmLSD
 
                 PPs = Me.CKDNRDataGridView.Rows(i).Cells(1).Value
                 LXs = Me.CKDNRDataGridView.Rows(i).Cells(3).Value
-                MCs = Me.CKDNRDataGridView.Rows(i).Cells(5).Value
+                MCs = -CSng(Me.CKDNRDataGridView.Rows(i).Cells(5).Value)
                 XLs = Me.CKDNRDataGridView.Rows(i).Cells(6).Value
                 SLs = Me.CKDNRDataGridView.Rows(i).Cells(4).Value
                 DJs = Me.CKDNRDataGridView.Rows(i).Cells(7).Value
