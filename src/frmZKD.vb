@@ -323,10 +323,10 @@ Public Class frmZKD
                 Debug.Print(Price)
                 ' Each item line posts two stock rows under this slip number: the quantity is
                 ' taken out of the source warehouse and the same quantity is added to the target
-                ' warehouse, both at the same amount. For example, SL 5 and Price 2.5 give -5 and
-                ' 12.5 for the source warehouse, and 5 and 12.5 for the target warehouse. The rows
-                ' are dated Today, not with the slip's DateOn.
-                DQKCTableAdapter.InsertQuery(BHTextBox.Text, MC, Price, -SL, Price * SL, Today, CCKComboBox.Text)
+                ' warehouse, the amount taking the quantity's sign. For example, SL 5 and Price 2.5
+                ' give -5 and -12.5 for the source warehouse, and 5 and 12.5 for the target
+                ' warehouse. The rows are dated Today, not with the slip's DateOn.
+                DQKCTableAdapter.InsertQuery(BHTextBox.Text, MC, Price, -SL, Price * -SL, Today, CCKComboBox.Text)
                 DQKCTableAdapter.InsertQuery(BHTextBox.Text, MC, Price, SL, Price * SL, Today, RCKComboBox.Text)
 
             Next
