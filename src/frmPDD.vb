@@ -253,11 +253,11 @@ Public Class frmPDD
                 ckValue = Me.PDDNRDataGridView.Rows(i).Cells(6).Value
                 gg = Me.PDDNRDataGridView.Rows(i).Cells(7).Value
                 Desc = Me.PDDNRDataGridView.Rows(i).Cells(8).Value
-                ' The quantity is posted negated while the amount stays positive. A line with
-                ' count 5 and price 2.5 posts quantity -5 and amount 12.5. The cells are strings,
+                ' The quantity is posted negated and the amount takes its sign. A line with
+                ' count 5 and price 2.5 posts quantity -5 and amount -12.5. The cells are strings,
                 ' so this relies on implicit numeric conversion, and a non-numeric or empty cell
                 ' throws here.
-                Me.DQKCTableAdapter.InsertQuery(Me.BHTextBox.Text, DDBH, dang, -DHSPSL, dang * DHSPSL, Today, Me.CKComboBox.Text)
+                Me.DQKCTableAdapter.InsertQuery(Me.BHTextBox.Text, DDBH, dang, -DHSPSL, dang * -DHSPSL, Today, Me.CKComboBox.Text)
                 Me.KCZNRTableAdapter.InsertQuery(Me.BHTextBox.Text, DDBH, DHSPBM, DHSPSL, dang, ckValue, gg, Desc)
 
             Next
