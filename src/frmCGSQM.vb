@@ -1,5 +1,5 @@
 Public Class frmCGSQM
-
+    Dim seq As Integer
 
     ''' <summary>
     ''' Removes the one-character prefix that toKey adds, so "e37" gives "37". The caller turns the
@@ -34,6 +34,7 @@ Public Class frmCGSQM
         ' fields stay empty.
         For Each ACGSQ In ColCGSQ
             DateTimePicker1.Value = ACGSQ.DateOn
+            seq = ACGSQ.ID
             Text3.Text = ACGSQ.BH
             Text5.Text = ACGSQ.Descri
             Combo3.Text = ACGSQ.Employee
@@ -152,7 +153,6 @@ Public Class frmCGSQM
         Dim sDH, sDate, sDept, sCK, sEmployee, sLX, sDescri As String
         Dim Msg As Boolean
 
-        Dim seq As Integer
         If Text3.Text = "" Then
             Msg = MsgBox("编号不能为空", MsgBoxStyle.Information, "提示")
             Text3.Focus()

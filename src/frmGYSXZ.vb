@@ -57,7 +57,6 @@ Public Class frmGYSXZ
                 frmGYSZB.GuiGTextBox.Text = DataGridView1.CurrentRow.Cells(4).Value
                 frmGYSZB.ShuLTextBox.Text = DataGridView1.CurrentRow.Cells(5).Value
                 frmGYSZB.JLDWTextBox.Text = DataGridView1.CurrentRow.Cells(6).Value
-                frmCGXJA.Combo2.Enabled = False
             Else
                 Exit Sub
             End If

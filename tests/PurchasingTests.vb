@@ -67,6 +67,18 @@ Public Class PurchasingTests
         Assert.Equal("审核", CStr(ds.GYSXZ.Select("BH = '" & choice & "'")(0)("Status")).Trim())
     End Sub
 
+    ''' <summary>frmCGSQM: 修改 saves the request it loaded by its number, under that request's ID.</summary>
+    <Fact>
+    Public Sub ModifiedRequestIsSavedUnderItsOwnId()
+        Dim bh = NewBH("SQ")
+        Call New eCommDBCall().AddCGSQ(bh, CStr(New Date(2026, 12, 1)), "办公用品", "一号库", "张三", "采购部", "")
+        Dim head As CGSQ = New eCommDBCall().ShowCGSQByBH(bh)(1)
+        Call New eCommDBCall().ModifyCGSQ(head.ID, CStr(head.DateOn), "办公用品", "一号库", "张三", "财务部", "加急")
+        Dim saved As CGSQ = New eCommDBCall().ShowCGSQByBH(bh)(1)
+        Assert.Equal("财务部", CStr(saved.BM))
+        Assert.Equal("加急", CStr(saved.Descri))
+    End Sub
+
     ''' <summary>frmCGDD approves the order (frmCGDDXZ then offers it); frmDHD's approval marks it 到货.</summary>
     <Fact>
     Public Sub ApprovedOrderIsOfferedForArrivalAndArrivalMarksIt()
