@@ -90,6 +90,9 @@ Public Class frmLSD
                 LSDDTableAdapter.InsertQuery(Me.BHTextBox.Text, Me.LXComboBox.Text, Me.CKComboBox.Text, _
               Me.DateOnDateTimePicker.Value, Me.JBRComboBox.Text, Me.DescriTextBox.Text, _
               "未审核", Me.MCTextBox.Text, TextBox1.Text)
+                Dim bh As String = Me.BHTextBox.Text
+                LSDDTableAdapter.Fill(DrabeDexDataSet4.LSDD)
+                LSDDBindingSource.Position = LSDDBindingSource.Find("BH", bh)
                 MsgBox("记录已经成功添加", 0 + vbExclamation, "提示 ")
             Catch dbc As System.Data.DBConcurrencyException
                 MsgBox(dbc.Message, 0 + vbExclamation, "提示")
@@ -233,6 +236,9 @@ Public Class frmLSD
             ' The status is set only after every line is posted, so a slip is marked approved only
             ' once the loop has finished.
             LSDDTableAdapter.SHENHE("审核", Me.KCZIDTextBox.Text)
+            Dim bh As String = Me.BHTextBox.Text
+            LSDDTableAdapter.Fill(DrabeDexDataSet4.LSDD)
+            LSDDBindingSource.Position = LSDDBindingSource.Find("BH", bh)
 
             LSNRTableAdapter.FillByBH(DrabeDexDataSet4.LSNR, BHTextBox.Text)
 
