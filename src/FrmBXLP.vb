@@ -110,9 +110,9 @@ Public Class frmBXLP
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Call QK()
-        ' The parts are not zero-padded, so 2011-03-05 09:07:04 gives "LPD201135974". The number's
-        ' length varies with the date and time.
-        Me.BHTextBox.Text = "LPD" & DateTime.Now.Year & DateTime.Now.Month & DateTime.Now.Day & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second
+        ' The parts are zero-padded, so 2011-03-05 09:07:04 gives "LPD20110305090704". The number's
+        ' length is always the same.
+        Me.BHTextBox.Text = "LPD" & DateTime.Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
         Me.Button1.Visible = True
         Me.Button2.Visible = True
         Me.Button3.Visible = False
