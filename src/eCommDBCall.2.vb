@@ -32,6 +32,7 @@ Partial Public Class eCommDBCall
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DB_Comm.Parameters.Add("EmployeeName", OleDbType.Char, 15, sEmployeeName)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return New Collection
             Dim sRetcolection As New Collection
             Dim se As Employee
             ' Rows are added in the order the reader yields them, and the returned Collection is
@@ -46,6 +47,7 @@ Partial Public Class eCommDBCall
                 se.Password = CorrectStringSyntax(DBReader.Item("Password").ToString(), 428)
                 sRetcolection.Add(se)
             End While
+            DBReader.Close()
             se = Nothing
             ShowEmployeeByNM = sRetcolection
             ' Clearing the local does not affect the result, which already holds the same
@@ -242,6 +244,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim zg As ZHXX
             While DBReader.Read
                 zg = New ZHXX
@@ -253,6 +256,7 @@ Partial Public Class eCommDBCall
                 zg.YE = CorrectStringSyntax(DBReader.Item("YE").ToString(), 253)
                 sRetcolection.Add(zg)
             End While
+            DBReader.Close()
             zg = Nothing
             ShowZHXX = sRetcolection
             sRetcolection = Nothing
@@ -291,6 +295,7 @@ Partial Public Class eCommDBCall
 
                 sRetcolection.Add(zg)
             End While
+            DBReader.Close()
             zg = Nothing
             ShowZHXXByID = sRetcolection
 
@@ -324,6 +329,7 @@ Partial Public Class eCommDBCall
                 zb.YE = CorrectStringSyntax(DBReader.Item("YE").ToString(), 253)
                 sRetcolection.Add(zb)
             End While
+            DBReader.Close()
             zb = Nothing
             ShowZHXXByMC = sRetcolection
 
@@ -436,6 +442,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowGYSLY = sRetcolection
             sRetcolection = Nothing
@@ -461,6 +468,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowGYSDJ = sRetcolection
             sRetcolection = Nothing
@@ -486,6 +494,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowGYSLX = sRetcolection
             sRetcolection = Nothing
@@ -690,6 +699,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowJLDW = sRetcolection
             sRetcolection = Nothing
@@ -715,6 +725,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowCPLX = sRetcolection
             sRetcolection = Nothing
