@@ -36,6 +36,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DBComm = New OleDbCommand(DBComm.CommandText, DBConn.DBConnect)
             DBReader = DBComm.ExecuteReader()
+            If DBReader Is Nothing Then Return cpmcs
             Dim aCPMC As CPMC
             Do While DBReader.Read()
                 aCPMC = New CPMC
@@ -46,6 +47,7 @@ Partial Public Class eCommDBCall
                 End With
                 cpmcs.Add(aCPMC)
             Loop
+            DBReader.Close()
             aCPMC = Nothing
             ShowCPMC = cpmcs
             cpmcs = Nothing
@@ -189,7 +191,7 @@ Partial Public Class eCommDBCall
         sSQL = sSQL & ",'" & Replace(sTXM, "'", "''") & "'"
         sSQL = sSQL & ",'" & Replace(sPP, "'", "''") & "'"
         sSQL = sSQL & ",'" & Replace(sJLDW, "'", "''") & "'"
-        sSQL = sSQL & "," & sJHJ & ""
+        sSQL = sSQL & "," & Str(sJHJ) & ""
         sSQL = sSQL & "," & Str(Val(sPrice)) & ""
         sSQL = sSQL & "," & Str(Val(sPrice1)) & ""
         sSQL = sSQL & "," & Str(Val(sPrice2)) & ""
@@ -233,7 +235,6 @@ Partial Public Class eCommDBCall
 
         Dim DBComm As OleDbCommand = New OleDbCommand
         Dim DBReader As OleDbDataReader = Nothing
-        On Error Resume Next
         Dim hwxxs As New Collection
         With DBComm
             .CommandText = "Select * from HWXX"
@@ -242,6 +243,7 @@ Partial Public Class eCommDBCall
             DBComm = New OleDbCommand(DBComm.CommandText, DBConn.DBConnect)
             DBReader = DBComm.ExecuteReader()
             Dim aHWXX As HWXX
+            Try
             Do While DBReader.Read()
                 aHWXX = New HWXX
                 With aHWXX
@@ -265,6 +267,9 @@ Partial Public Class eCommDBCall
                 End With
                 hwxxs.Add(aHWXX)
             Loop
+            Finally
+                DBReader.Close()
+            End Try
             aHWXX = Nothing
             ShowHWXX = hwxxs
             hwxxs = Nothing
@@ -373,6 +378,7 @@ Partial Public Class eCommDBCall
             DBComm = New OleDbCommand(DBComm.CommandText, DBConn.DBConnect)
             DBComm.Parameters.Add("str", OleDbType.WChar, 215, sStr)
             DBReader = DBComm.ExecuteReader()
+            Try
             Dim hwxxs As New Collection
             Dim aHWXX As HWXX
             Do While DBReader.Read()
@@ -401,6 +407,9 @@ Partial Public Class eCommDBCall
             aHWXX = Nothing
             ShowHWXXByWN = hwxxs
             hwxxs = Nothing
+            Finally
+                DBReader.Close()
+            End Try
         End If
     End Function
 

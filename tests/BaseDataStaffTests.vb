@@ -105,4 +105,20 @@ Public Class BaseDataStaffTests
         Call New eCommDBCall().DeleteHWXX(CStr(added.ID))
         Assert.Equal(0, New eCommDBCall().ShowHWXXByID(CShort(added.ID)).Count)
     End Sub
+
+    ''' <summary>AddHWXX writes the purchase price with a point whatever the culture's decimal separator.</summary>
+    <Fact>
+    Public Sub GoodsPurchasePriceIsStoredUnderACommaDecimalCulture()
+        Dim bh As String = Unique("HW")
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Call New eCommDBCall().AddHWXX(bh, "打印机", "激光", "A4", "690", "HP", "台", 12.5, "15", "0", "0", "0", "0", "", "2", "20")
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Dim added As HWXX = New eCommDBCall().ShowHWXX().Cast(Of HWXX)().Single(Function(h) CStr(h.BH) = bh)
+        Assert.Equal(12.5D, CDec(added.JHJ))
+        Call New eCommDBCall().DeleteHWXX(CStr(added.ID))
+    End Sub
 End Class
