@@ -219,7 +219,7 @@ Partial Public Class eCommDBCall
     Public Function ShowGYS() As Microsoft.VisualBasic.Collection
         Dim CMD_gys As New OleDbCommand
         Dim Reader_gys As OleDbDataReader
-        On Error Resume Next
+        On Error GoTo 0
         Dim colGYS As Collection = New Collection
         With CMD_gys
             .CommandText = "Select * from GYS"
@@ -262,6 +262,7 @@ Partial Public Class eCommDBCall
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 CMD_gys = Nothing
                 Reader_gys = Nothing
                 Return colGYS
@@ -287,6 +288,7 @@ Partial Public Class eCommDBCall
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 CMD_gys = Nothing
                 Reader_gys = Nothing
                 Return colGYS
@@ -299,7 +301,7 @@ Partial Public Class eCommDBCall
         Dim Conn_gys As New OleDbConnection
         Dim CMD_gys As New OleDbCommand
         Dim Reader_gys As OleDbDataReader
-        On Error Resume Next
+        On Error GoTo 0
         With CMD_gys
             .CommandType = CommandType.Text
             .CommandText = "Select * From gys WHERE [gysID] = " & sGYSID
@@ -347,6 +349,7 @@ Partial Public Class eCommDBCall
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 Return colGYS
             Else
 
