@@ -60,12 +60,12 @@ Partial Public Class eCommDBCall
         Dim myCmd As OleDbCommand
         Dim myDataReader As OleDbDataReader
         myCmd = New OleDbCommand
-        On Error Resume Next
         CGSQ_Col = New Collection
         myCmd.CommandText = "Select * from cgsq"
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myDataReader = myCmd.ExecuteReader
+            Try
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
                 With CGSQ_Item
@@ -81,6 +81,9 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            Finally
+                myDataReader.Close()
+            End Try
             CGSQ_Item = Nothing
             ShowCGSQ = CGSQ_Col
             CGSQ_Col = Nothing
@@ -117,6 +120,7 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQ_Item = Nothing
             ShowCGSQSH = CGSQ_Col
             CGSQ_Col = Nothing
@@ -154,6 +158,7 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQ_Item = Nothing
             ShowCGSQByID = CGSQ_Col
             CGSQ_Col = Nothing
@@ -302,13 +307,13 @@ Partial Public Class eCommDBCall
         Dim myCmd As OleDbCommand
         Dim myDataReader As OleDbDataReader
         myCmd = New OleDbCommand
-        On Error Resume Next
         CGSQNR_Col = New Collection
         Debug.Print("数据库连接不成功")
         myCmd.CommandText = "Select * from cgsqnr"
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myDataReader = myCmd.ExecuteReader
+            Try
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
                 With CGSQNR_Item
@@ -323,6 +328,9 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            Finally
+                myDataReader.Close()
+            End Try
             CGSQNR_Item = Nothing
             ShowCGSQNR = CGSQNR_Col
             CGSQNR_Col = Nothing
@@ -359,6 +367,7 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQNR_Item = Nothing
             ShowCGSQNRByID = CGSQNR_Col
             CGSQNR_Col = Nothing
@@ -394,6 +403,7 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQNR_Item = Nothing
             ShowCGSQNRByBH = CGSQNR_Col
             CGSQNR_Col = Nothing
