@@ -61,7 +61,7 @@ Partial Public Class eCommDBCall
         Dim conn As New OleDbConnection
         Dim objReaderNW As OleDbDataReader
         Dim comGeneric As New OleDbCommand
-        On Error Resume Next
+        On Error GoTo GetPowerSError
         comGeneric.CommandType = CommandType.Text
         comGeneric.CommandText = "Select Powers From Employee WHERE [UserN] = ?"
         If Me.DB_Cn_Suss Then
@@ -79,12 +79,17 @@ Partial Public Class eCommDBCall
                 sPowerss.Powers = CorrectStringSyntax(objReaderNW.Item("Powers").ToString(), 0)
                 colPowerss.Add(sPowerss)
             Loop
+            objReaderNW.Close()
 
             sPowerss = Nothing
             GetPowerS = colPowerss
             colPowerss = Nothing
         Else
         End If
+        Exit Function
+GetPowerSError:
+        If objReaderNW IsNot Nothing Then objReaderNW.Close()
+        Throw Err.GetException()
     End Function
     Public Function TestPwd(ByVal sUserN As String, ByVal sPwd As String) As Collection
         Dim conn As New OleDbConnection
