@@ -515,7 +515,7 @@ Partial Public Class eCommDBCall
             dbread = myCom.ExecuteReader()
             Dim oColl As New Collection
             Dim oCus As Cus
-            Do While dbread.Read
+            Do While dbread IsNot Nothing AndAlso dbread.Read
                 oCus = New Cus
                 ' ToString on DBNull gives "", so NULL columns come back as empty strings, never
                 ' Nothing.
@@ -527,6 +527,7 @@ Partial Public Class eCommDBCall
                 ' reader order, indexed from 1.
                 oColl.Add(oCus, )
             Loop
+            If dbread IsNot Nothing Then dbread.Close()
             oCus = Nothing
             ShowHYLXByKH = oColl
             ' Clearing the local does not affect the reference already returned.
@@ -555,7 +556,7 @@ Partial Public Class eCommDBCall
             dbread = myCom.ExecuteReader()
             Dim oColl As New Collection
             Dim oC As CGSQ
-            Do While dbread.Read
+            Do While dbread IsNot Nothing AndAlso dbread.Read
                 oC = New CGSQ
                 ' Select * still needs the columns cgsqID, bh, BM, CK, DateOn, Descri, Employee,
                 ' lx and Status. Under Resume Next a missing column leaves that property unset
@@ -571,6 +572,7 @@ Partial Public Class eCommDBCall
                 oC.Status = CorrectStringSyntax(dbread.Item("Status").ToString, String_Types.eCar_Status)
                 oColl.Add(oC, )
             Loop
+            If dbread IsNot Nothing Then dbread.Close()
             oC = Nothing
             ShowCGSQByBH = oColl
             oColl = Nothing
