@@ -240,7 +240,6 @@ Partial Public Class eCommDBCall
 
             'Close out the table
             DBConn.DBConnClose()
-            DBConn = Nothing
             oClient = Nothing
 
             'return the collection
@@ -273,7 +272,6 @@ Partial Public Class eCommDBCall
 
             'Close out the table
             DBConn.DBConnClose()
-            DBConn = Nothing
             oClient = Nothing
 
             'return the collection
@@ -303,6 +301,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -322,6 +321,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -333,6 +337,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -363,6 +368,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -393,6 +399,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -468,6 +475,7 @@ Partial Public Class eCommDBCall
                 oClients.Add(oClient)
             Loop
 
+            rsBM.Close()
             oClient = Nothing
             ShowBMByID = oClients
             oClients = Nothing
@@ -565,6 +573,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -614,6 +623,7 @@ Partial Public Class eCommDBCall
                 oClients.Add(oClient)
             Loop
 
+            rsEmployee.Close()
             oClient = Nothing
             ShowEmployeeByID = oClients
             oClients = Nothing
