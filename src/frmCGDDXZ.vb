@@ -129,8 +129,10 @@ Public Class frmCGDDXZ
             Me.DHDNRTableAdapter.InsertQuery(bhstr, bmstr, mcstr, CDec(slstr), CDec(pricestr), guigstr, jldwstr, descristr)
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("该物品已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
