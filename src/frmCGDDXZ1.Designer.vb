@@ -731,7 +731,7 @@ Partial Class frmCGDDXZ1
         '
         'JSFSComboBox
         '
-        Me.JSFSComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CGDDBindingSource, "JHFS", True))
+        Me.JSFSComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CGDDBindingSource, "JSFS", True))
         Me.JSFSComboBox.Enabled = False
         Me.JSFSComboBox.FormattingEnabled = True
         Me.JSFSComboBox.Location = New System.Drawing.Point(424, 199)
