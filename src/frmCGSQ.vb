@@ -112,9 +112,8 @@ Public Class frmCGSQ
     ''' </summary>
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         If CGSQDataGridView.RowCount = 0 Then Exit Sub
-        ' Compared without Trim, unlike the other status checks, so a padded "审核" does not match
-        ' here.
-        If CGSQDataGridView.CurrentRow.Cells(6).Value = "审核" Then
+        ' Compared with Trim, like the other status checks, so a padded "审核" also matches here.
+        If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "审核" Then
             Dim ist As Object = MsgBox("该单已经审核，不能重复审核。", MsgBoxStyle.Information, "提示")
             Exit Sub
         Else
