@@ -205,6 +205,7 @@ Public Class frmCGSQNAG
         myDA.Fill(myDS, "hwxx")
         myDT = myDS.Tables("hwxx")
         myConnection.Close()
+        ShowInGrid(HWXX1DataGridView, myDT)
         Return HWXX
     End Function
     Public Function ShowHWXXByBM(ByVal sBM As String) As Collection
@@ -223,6 +224,7 @@ Public Class frmCGSQNAG
         myDA.Fill(myDS, "hwxx")
         myDT = myDS.Tables("hwxx")
         myConnection.Close()
+        ShowInGrid(HWXX1DataGridView, myDT)
         Return HWXX
     End Function
     Public Function ShowHWXXByLX(ByVal sLX As String) As Collection
@@ -241,6 +243,7 @@ Public Class frmCGSQNAG
         myDA.Fill(myDS, "hwxx")
         myDT = myDS.Tables("hwxx")
         myConnection.Close()
+        ShowInGrid(HWXX1DataGridView, myDT)
         Return HWXX
     End Function
     Public Function ShowHWXXByMC(ByVal sMC As String) As Collection
@@ -259,6 +262,7 @@ Public Class frmCGSQNAG
         myDA.Fill(myDS, "hwxx")
         myDT = myDS.Tables("hwxx")
         myConnection.Close()
+        ShowInGrid(HWXX1DataGridView, myDT)
         Return HWXX
     End Function
     Public Function ShowHWXXByPP(ByVal sPP As String) As Collection
@@ -277,7 +281,15 @@ Public Class frmCGSQNAG
         myDA.Fill(myDS, "hwxx")
         myDT = myDS.Tables("hwxx")
         myConnection.Close()
+        ShowInGrid(HWXX1DataGridView, myDT)
         Return HWXX
     End Function
+
+    Friend Shared Sub ShowInGrid(ByVal grid As DataGridView, ByVal newDT As DataTable)
+        ' Rows are copied into the bound table so the grid keeps its columns and header texts.
+        Dim shownDT As DataTable = CType(grid.DataSource, DataTable)
+        shownDT.Clear()
+        shownDT.Merge(newDT)
+    End Sub
 
 End Class
