@@ -220,6 +220,7 @@ Public Class frmCGSQNMG
         da.Fill(ds, "hwxx")
         dt = ds.Tables("hwxx")
         conn.Close()
+        BindHWXX(dt)
     End Function
 
     Public Function ShowHWXXByBM(ByVal sBM As String) As Collection
@@ -235,6 +236,7 @@ Public Class frmCGSQNMG
         da.Fill(ds, "hwxx")
         dt = ds.Tables("hwxx")
         conn.Close()
+        BindHWXX(dt)
     End Function
 
     Public Function ShowHWXXByLX(ByVal sLX As String) As Collection
@@ -250,6 +252,7 @@ Public Class frmCGSQNMG
         da.Fill(ds, "hwxx")
         dt = ds.Tables("hwxx")
         conn.Close()
+        BindHWXX(dt)
     End Function
 
 
@@ -266,6 +269,7 @@ Public Class frmCGSQNMG
         da.Fill(ds, "hwxx")
         dt = ds.Tables("hwxx")
         conn.Close()
+        BindHWXX(dt)
     End Function
 
     Public Function ShowHWXXByPP(ByVal sPP As String) As Collection
@@ -281,6 +285,19 @@ Public Class frmCGSQNMG
         da.Fill(ds, "hwxx")
         dt = ds.Tables("hwxx")
         conn.Close()
+        BindHWXX(dt)
     End Function
+
+    Private Sub BindHWXX(ByVal dt As DataTable)
+        Me.HWXX1DataGridView.DataSource = dt
+        Me.HWXX1DataGridView.Columns(0).HeaderText = "产品编号"
+        Me.HWXX1DataGridView.Columns(1).HeaderText = "类型"
+        Me.HWXX1DataGridView.Columns(2).HeaderText = "名称"
+        Me.HWXX1DataGridView.Columns(3).HeaderText = "规格"
+        Me.HWXX1DataGridView.Columns(4).HeaderText = "条形码"
+        Me.HWXX1DataGridView.Columns(5).HeaderText = "品牌"
+        Me.HWXX1DataGridView.Columns(6).HeaderText = "单位"
+        Me.HWXX1DataGridView.Columns(7).HeaderText = "备注"
+    End Sub
 
 End Class
