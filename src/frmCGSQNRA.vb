@@ -108,12 +108,15 @@ Public Class frmCGSQNRA
         Dim dataSet1 As New DataSet()
         Dim dataTable1 As New DataTable()
         sqlConnection1.Open()
-        Dim sSqlStr As String = "SELECT  BH, CPLX, CPMC, GuiG, TXM, PP, JLDW, Descri FROM  HWXX order by bh desc"
-        Dim sqlCommand1 As New SqlClient.SqlCommand(sSqlStr, sqlConnection1)
-        sqlDataAdapter1.SelectCommand = sqlCommand1
-        sqlDataAdapter1.Fill(dataSet1, "hwxx")
-        dataTable1 = dataSet1.Tables("hwxx")
-        sqlConnection1.Close()
+        Try
+            Dim sSqlStr As String = "SELECT  BH, CPLX, CPMC, GuiG, TXM, PP, JLDW, Descri FROM  HWXX order by bh desc"
+            Dim sqlCommand1 As New SqlClient.SqlCommand(sSqlStr, sqlConnection1)
+            sqlDataAdapter1.SelectCommand = sqlCommand1
+            sqlDataAdapter1.Fill(dataSet1, "hwxx")
+            dataTable1 = dataSet1.Tables("hwxx")
+        Finally
+            sqlConnection1.Close()
+        End Try
         ' Columns have to exist before their captions are set, so auto-generation is turned on
         ' before the new DataSource is assigned.
         HWXX1DataGridView.AutoGenerateColumns = True
@@ -204,6 +207,7 @@ Public Class frmCGSQNRA
         sqlDataAdapter1.Fill(dataSet1, "hwxx")
         dataTable1 = dataSet1.Tables("hwxx")
         sqlConnection1.Close()
+        frmCGSQNAG.ShowInGrid(HWXX1DataGridView, dataTable1)
 
     End Function
 
@@ -238,6 +242,7 @@ Public Class frmCGSQNRA
         sqlDataAdapter1.Fill(dataSet1, "hwxx")
         dataTable1 = dataSet1.Tables("hwxx")
         sqlConnection1.Close()
+        frmCGSQNAG.ShowInGrid(HWXX1DataGridView, dataTable1)
 
     End Function
     Public Function ShowHWXXByMC(ByVal sMC As String) As Collection
@@ -253,6 +258,7 @@ Public Class frmCGSQNRA
         sqlDataAdapter1.Fill(dataSet1, "hwxx")
         dataTable1 = dataSet1.Tables("hwxx")
         sqlConnection1.Close()
+        frmCGSQNAG.ShowInGrid(HWXX1DataGridView, dataTable1)
 
     End Function
     Public Function ShowHWXXByPP(ByVal sPP As String) As Collection
@@ -268,6 +274,7 @@ Public Class frmCGSQNRA
         sqlDataAdapter1.Fill(dataSet1, "hwxx")
         dataTable1 = dataSet1.Tables("hwxx")
         sqlConnection1.Close()
+        frmCGSQNAG.ShowInGrid(HWXX1DataGridView, dataTable1)
 
     End Function
 
