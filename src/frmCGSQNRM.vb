@@ -238,6 +238,7 @@ Public Class frmCGSQNRM
         loadDataTable = loadDataSet.Tables("hwxx")
 
         loadConnection.Close()
+        frmCGSQNAG.ShowInGrid(Me.HWXX1DataGridView, loadDataTable)
 
 
     End Function
@@ -260,6 +261,7 @@ Public Class frmCGSQNRM
         loadDataTable = loadDataSet.Tables("hwxx")
 
         loadConnection.Close()
+        frmCGSQNAG.ShowInGrid(Me.HWXX1DataGridView, loadDataTable)
     End Function
     ''' <summary>
     ''' This is an exact match on CPLX; partial type names return no rows.
@@ -280,6 +282,7 @@ Public Class frmCGSQNRM
         loadDataTable = loadDataSet.Tables("hwxx")
 
         loadConnection.Close()
+        frmCGSQNAG.ShowInGrid(Me.HWXX1DataGridView, loadDataTable)
     End Function
     ''' <summary>
     ''' This is an exact match on CPMC.
@@ -300,6 +303,7 @@ Public Class frmCGSQNRM
         loadDataTable = loadDataSet.Tables("hwxx")
 
         loadConnection.Close()
+        frmCGSQNAG.ShowInGrid(Me.HWXX1DataGridView, loadDataTable)
     End Function
     ''' <summary>
     ''' This is an exact match on PP.
@@ -320,6 +324,7 @@ Public Class frmCGSQNRM
         loadDataTable = loadDataSet.Tables("hwxx")
 
         loadConnection.Close()
+        frmCGSQNAG.ShowInGrid(Me.HWXX1DataGridView, loadDataTable)
 
     End Function
 End Class
