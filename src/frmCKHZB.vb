@@ -283,12 +283,15 @@ Public Class frmCKHZB
         Else
             Me.CKDTableAdapter.FillByLXFL(Me.DrabeDexDataSet10.CKD, Me.ToolStripComboBox7.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
         End If
+        ' The designer sets this text before the chart has its series, so the chart is rebound
+        ' only once the form has been created.
+        If Me.Created Then Call LXTB()
 
     End Sub
 
     ''' <summary>
-    ''' Refills the five summary tables with the current filters and date range. The document list
-    ''' and the charts are not touched here.
+    ''' Refills the five summary tables with the current filters and date range, then rebinds the
+    ''' charts to them. The document list is not touched here.
     ''' </summary>
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
 
@@ -333,6 +336,11 @@ Public Class frmCKHZB
             Me.CKD3TableAdapter.Connection.Close()
         End If
 
+        Call LXTB()
+        Call CKTB()
+        Call ZTTB()
+        Call JBRTB()
+        Call BMTB()
     End Sub
 
     Private Sub ToolStripComboBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox9.Click
@@ -352,6 +360,9 @@ Public Class frmCKHZB
             Me.CKD1TableAdapter.FillByCKFL(Me.DrabeDexDataSet10.CKD1, Me.ToolStripComboBox9.Text, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
             Me.CKD1TableAdapter.Connection.Close()
         End If
+        ' The designer sets this text before the chart has its series, so the chart is rebound
+        ' only once the form has been created.
+        If Me.Created Then Call CKTB()
 
     End Sub
 
