@@ -37,10 +37,12 @@ Public Class frmCKNRA
             Exit Sub
         End If
 
+        Dim inserted As Boolean = False
         Try
             ' The line is keyed to the open frmCKD document's number, not to this form's BH box.
             ' CDec runs only after both IsNumeric checks have passed.
             CKDNRTableAdapter.InsertQuery(frmCKD.BHTextBox.Text, BMTextBox.Text, MCTextBox.Text, CDec(SLTextBox.Text), CDec(PriceTextBox.Text), GuiGTextBox.Text, JLDWTextBox.Text, DescriTextBox.Text)
+            inserted = True
             ' Reloads the parent's lines so its grid shows the new row.
             frmCKD.CKDNRTableAdapter.FillBy(frmCKD.DrabeDexDataSet4.CKDNR, frmCKD.BHTextBox.Text)
             frmCKD.CKDNRTableAdapter.Connection.Close()
@@ -50,9 +52,9 @@ Public Class frmCKNRA
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
-        ' Runs after success or after a caught error, so a failed insert also closes the dialog
-        ' and the entered values are lost.
-        Me.Close()
+        ' Closes only once the line has been inserted, so a failed insert keeps the dialog open
+        ' with the entered values.
+        If inserted Then Me.Close()
 
     End Sub
 
