@@ -114,7 +114,7 @@ Public Class frmCLBT
         End If
 
         ' Amount is quantity × days × unit price. For example, 2 × 10 × 3.5 = 70.
-        TextBox3.Text = CSng(TextBox2.Text) * CSng(TextBox4.Text) * CSng(PriceTextBox.Text)
+        TextBox3.Text = CDec(TextBox2.Text) * CDec(TextBox4.Text) * CDec(PriceTextBox.Text)
 
     End Sub
 
@@ -124,9 +124,9 @@ Public Class frmCLBT
         Dim msg As String
         Dim A As Object
         Dim YSBH As String
-        ' The number is "YFBH" followed by year, month, day, hour and minute with no zero padding,
-        ' so two saves in the same minute get the same number.
-        YSBH = "YFBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        ' The number is "YFBH" followed by the zero-padded date and time down to the millisecond,
+        ' so saves made at different moments get different numbers.
+        YSBH = "YFBH" & Now.ToString("yyyyMMddHHmmssfff")
 
         If MCTextBox.Text = "" Then
             msg = "报停内容不能为空！"
@@ -150,8 +150,10 @@ Public Class frmCLBT
                 Me.YSTableAdapter.InsertQuery(YSBH, Label7.Text, TextBox7.Text, PriceTextBox.Text, -TextBox3.Text, frmMain.ToolStripStatusLabel5.Text, DateTimePicker1.Value, "租期报停", 0, "", Today, "待付", "", 1, TextBox2.Text, 0)
             Catch ex As Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                Exit Sub
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                Exit Sub
             End Try
 
             msg = "信息添加成功！"
@@ -233,11 +235,13 @@ Public Class frmCLBT
                 Me.CLBTNRTableAdapter.DeleteQuery(DataGridView3.CurrentRow.Cells(0).Value)
                 ' Cells(10) is ZJ and Cells(6) is DateOn in DataGridView3's column order. Passing
                 ' the negated amount undoes what the save added for that month.
-                Me.JSDTableAdapter.UpdateBaoTing(-CSng(DataGridView3.CurrentRow.Cells(10).Value), Label7.Text, Year(DataGridView3.CurrentRow.Cells(6).Value), Month(DataGridView3.CurrentRow.Cells(6).Value))
+                Me.JSDTableAdapter.UpdateBaoTing(-CDec(DataGridView3.CurrentRow.Cells(10).Value), Label7.Text, Year(DataGridView3.CurrentRow.Cells(6).Value), Month(DataGridView3.CurrentRow.Cells(6).Value))
             Catch ex As Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                Exit Sub
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                Exit Sub
             End Try
 
             msg = "信息删除成功！"
