@@ -14,9 +14,9 @@ Partial Public Class frmDHD
         Button3.Visible = False
         Button4.Visible = False
         Button5.Visible = True
-        ' Each date part is written without zero padding, so month 3, day 5 at 9:07:02 adds
-        ' "35972" after the year.
-        BHTextBox.Text = "DHD" + CType(Date.Now.Year, String) + CType(Date.Now.Month, String) + CType(Date.Now.Day, String) + CType(Date.Now.Hour, String) + CType(Date.Now.Minute, String) + CType(Date.Now.Second, String)
+        ' Each date part after the year is written with zero padding, so month 3, day 5 at 9:07:02
+        ' adds "0305090702" after the year.
+        BHTextBox.Text = "DHD" + Date.Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     ''' <summary>
