@@ -170,8 +170,10 @@ Partial Public Class frmDHD
             DHDTableAdapter.Connection.Close()
         Catch exDBCon As DBConcurrencyException
             MsgBox(exDBCon.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         ' After an add, the add, cancel and order-picker buttons are hidden. Button1 and Button2
@@ -183,12 +185,17 @@ Partial Public Class frmDHD
     End Sub
 
     Private Sub Button2_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim newBH As String = BHTextBox.Text
+        DHDTableAdapter.FillByBH(DrabeDexDataSet3.DHD, newBH)
+        Dim noteExists As Boolean = DrabeDexDataSet3.DHD.Rows.Count > 0
         DHDTableAdapter.Fill(DrabeDexDataSet3.DHD)
         DHDTableAdapter.Connection.Close()
         ' Cancelling an add deletes every line item stored under the note number typed in
         ' BHTextBox. If that number belongs to an existing note, that note's line items are
-        ' deleted too.
-        DHDNRTableAdapter.DeleteQueryByDHD(BHTextBox.Text)
+        ' kept.
+        If Not noteExists Then
+            DHDNRTableAdapter.DeleteQueryByDHD(newBH)
+        End If
         DHDNRTableAdapter.Connection.Close()
 
         Button1.Visible = False
@@ -230,8 +237,10 @@ Partial Public Class frmDHD
             DHDTableAdapter.Connection.Close()
         Catch exDBCon As DBConcurrencyException
             MsgBox(exDBCon.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         ' After an edit, the edit pair (Button3 cancels, Button4 saves) and the order-picker
@@ -280,8 +289,9 @@ Partial Public Class frmDHD
     End Sub
 
     Private Sub 删除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除ToolStripMenuItem.Click
-        ' This needs a current row. On an empty grid CurrentRow is Nothing and this line throws.
+        ' This needs a current row. On an empty grid CurrentRow is Nothing and nothing is deleted.
         ' Cell 0 of the selected row is taken as the line item's integer key.
+        If DHDNRDataGridView.CurrentRow Is Nothing Then Exit Sub
         DHDNRTableAdapter.DeleteQuery(CInt(DHDNRDataGridView.CurrentRow.Cells(0).Value))
         ' The grid is reloaded by note number so it matches the table after the delete.
         DHDNRTableAdapter.FillByBH(DrabeDexDataSet3.DHDNR, BHTextBox.Text)
