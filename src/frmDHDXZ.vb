@@ -68,9 +68,9 @@ Public Class frmDHDXZ
                 frmRKD.RKDNRTableAdapter.FillBy(frmRKD.DrabeDexDataSet3.RKDNR, frmRKD.BHTextBox.Text)
                 frmRKD.RKDNRTableAdapter.Connection.Close()
             Catch ex As DBConcurrencyException
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示 ")
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示 ")
             End Try
         End If
 
