@@ -739,9 +739,9 @@ Partial Class frmDRSHB
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1145, 580)
-        Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.GroupBox5)
+        Me.Controls.Add(Me.TabControl1)
         Me.Name = "frmDRSHB"
         Me.ShowIcon = False
         Me.Text = "当日经营查看"
