@@ -593,7 +593,7 @@ Partial Public Class frmFKD
         End While
         Label4.Text = yue
 
-        SFJETextBox.Text = CSng(JSJETextBox.Text) - CSng(Label4.Text)
+        If IsNumeric(JSJETextBox.Text) Then SFJETextBox.Text = CSng(JSJETextBox.Text) - CSng(Label4.Text)
 
     End Sub
 End Class
