@@ -188,8 +188,10 @@ Public Class frmFWNR
                         Me.FWNRTableAdapter.Connection.Close()
                     Catch ex As System.Data.DBConcurrencyException
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                        Exit Sub
                     Catch ex As System.Exception
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                        Exit Sub
                     End Try
 
                     MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -233,8 +235,10 @@ Public Class frmFWNR
                         Me.FWNRTableAdapter.Connection.Close()
                     Catch ex As System.Data.DBConcurrencyException
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                        Exit Sub
                     Catch ex As System.Exception
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                        Exit Sub
                     End Try
 
                     MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -276,9 +280,13 @@ Public Class frmFWNR
 
             If res = vbYes Then
 
-                FWNRTableAdapter.DeleteQuery(Me.FWNRIDTextBox.Text)
-                FWNRTableAdapter.Fill(DrabeDexDataSet.FWNR)
-                Me.FWNRTableAdapter.Connection.Close()
+                Try
+                    FWNRTableAdapter.DeleteQuery(Me.FWNRIDTextBox.Text)
+                    FWNRTableAdapter.Fill(DrabeDexDataSet.FWNR)
+                    Me.FWNRTableAdapter.Connection.Close()
+                Catch ex As System.Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                End Try
             Else
 
             End If
