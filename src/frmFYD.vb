@@ -158,9 +158,9 @@ Public Class frmFYD
         Button2.Visible = True
         Button3.Visible = False
         Button4.Visible = False
-        ' Date parts are not zero-padded. For example, 2011-1-5 03:04:09 gives FYD201115349, and 1
-        ' Nov and 11 Jan yield the same digits.
-        Me.BHTextBox.Text = "FYD" & DateTime.Now.Year & DateTime.Now.Month & DateTime.Now.Day & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second
+        ' Date parts are zero-padded. For example, 2011-1-5 03:04:09 gives FYD20110105030409, so
+        ' 1 Nov and 11 Jan yield different digits.
+        Me.BHTextBox.Text = "FYD" & DateTime.Now.ToString("yyyyMMddHHmmss")
         Me.DateOnDateTimePicker.Value = Today
 
 
@@ -188,15 +188,15 @@ Public Class frmFYD
                             Me.FYDTableAdapter.InsertQuery(Me.BHTextBox.Text, Me.DateOnDateTimePicker.Value, Me.KHComboBox.Text, Me.GYSComboBox.Text, Me.LXComboBox.Text, Me.FKFSComboBox.Text, CType(Me.PriceTextBox.Text, Decimal), Me.ZHComboBox.Text, Me.JBRComboBox.Text, Me.BMComboBox.Text, Me.DescriTextBox.Text)
                             Me.FYDTableAdapter.Fill(Me.DrabeDexDataSet5.FYD)
                             Me.FYDTableAdapter.Connection.Close()
+                            MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
+                            Button1.Visible = False
+                            Button2.Visible = False
 
                         Catch ex As System.Data.DBConcurrencyException
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                         Catch ex As System.Exception
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                         End Try
-                        MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
-                        Button1.Visible = False
-                        Button2.Visible = False
                     End If
 
                 End If
@@ -226,16 +226,15 @@ Public Class frmFYD
                             Me.FYDTableAdapter.UpdateQuery(Me.BHTextBox.Text, Me.DateOnDateTimePicker.Value, Me.KHComboBox.Text, Me.GYSComboBox.Text, Me.LXComboBox.Text, Me.FKFSComboBox.Text, CType(Me.PriceTextBox.Text, Decimal), Me.ZHComboBox.Text, Me.JBRComboBox.Text, Me.BMComboBox.Text, Me.DescriTextBox.Text, CType(Me.FYDIDTextBox.Text, Decimal), CType(Me.FYDIDTextBox.Text, Decimal))
                             Me.FYDTableAdapter.Fill(Me.DrabeDexDataSet5.FYD)
                             Me.FYDTableAdapter.Connection.Close()
+                            MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
+                            Button3.Visible = False
+                            Button4.Visible = False
 
                         Catch ex As System.Data.DBConcurrencyException
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                         Catch ex As System.Exception
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                         End Try
-
-                        MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
-                        Button3.Visible = False
-                        Button4.Visible = False
                     End If
                 End If
             End If
@@ -306,6 +305,10 @@ Public Class frmFYD
             response = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, "提示")
             If response = MsgBoxResult.Yes Then
 
+                If Me.ZHXXBindingSource.Count = 0 Then
+                    MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+                    Exit Sub
+                End If
                 Me.FYDTableAdapter.SH("审核", CType(Me.FYDIDTextBox.Text, Decimal), CType(Me.FYDIDTextBox.Text, Decimal))
                 ' Reloads only this voucher, so the list then holds one row. The bound fields read
                 ' below come from that reloaded row.
