@@ -114,6 +114,8 @@ Public Class frmGH
             Dim message As String ' 声明变量。
             message = "更换内容不能为空！" ' 设置消息。
             MsgBox(message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
+        ElseIf Not IsNumeric(Me.TextBox2.Text) OrElse Not IsNumeric(Me.SLTextBox.Text) Then
+            MsgBox("更换数量必须为数字！", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
         Else
             ' The check compares numbers, not text. Comparing strings would put "10" below "9".
             If CType(Me.TextBox2.Text, Single) > CType(Me.SLTextBox.Text, Single) Then
@@ -154,9 +156,13 @@ Public Class frmGH
                     Try
 
 
-                        ' This saves whatever TextBox3 holds at this moment. The charge is not
-                        ' recomputed here, so it is only current if Button3 was pressed after the
-                        ' quantity or price last changed.
+                        ' The quantity limit is checked and the charge is recomputed here from the
+                        ' current quantity and price before saving.
+                        If CType(Me.TextBox2.Text, Single) > CType(Me.SLTextBox.Text, Single) Then
+                            MsgBox("更换数量不能大于租赁数量！", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
+                            Exit Sub
+                        End If
+                        Me.TextBox3.Text = CType(Me.TextBox2.Text, Single) * CType(Me.PriceTextBox.Text, Single)
                         Me.GHNRTableAdapter.InsertQuery(Me.Label7.Text, Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.SLTextBox.Text, Me.TextBox2.Text, Me.PriceTextBox.Text, Me.TextBox3.Text, Me.DateTimePicker1.Value, Me.TextBox7.Text)
                         ' The settlement update and receivable are written only when the charge is
                         ' zero or more. A negative charge still leaves the replacement row that
@@ -175,9 +181,11 @@ Public Class frmGH
                         End If
                     Catch ex As DBConcurrencyException
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     End Try
 
@@ -213,9 +221,11 @@ Public Class frmGH
                         Me.GHNRTableAdapter.DeleteQuery(DataGridView3.CurrentRow.Cells(0).Value)
                     Catch ex As DBConcurrencyException
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     End Try
 
