@@ -165,9 +165,9 @@ Public Class frmGHQD
         ' The unit price is fixed at 0, so the amount passed below is always 0 (for example 5 * 0
         ' = 0).
         Dim tkcdj As Single = 0
-        ' The stock rows take their quantity from the returned quantity shown in SLTextBox, not
-        ' from the counted quantity in TextBox2.
-        Dim tkczl As Integer = Me.SLTextBox.Text
+        ' The stock rows take their quantity from the counted quantity in TextBox2, the same
+        ' value written to the return record.
+        Dim tkczl As Integer = Me.TextBox2.Text
         Dim tkcgg As String = Me.GuiGTextBox.Text
         Dim tkcdw As String = Me.JLDWTextBox.Text
         '归还数量
