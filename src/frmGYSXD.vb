@@ -81,6 +81,7 @@ Public Class frmGYSXD
                 frmCGDD.GYSComboBox.Text = Trim(GYSTextBox.Text)
                 frmCGDD.DYSQDBHTextBox.Text = XJDBHTextBox.Text
                 frmCGDD.PriceTextBox.Text = zje
+                MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
             Catch eDB As Data.DBConcurrencyException
 
                 MsgBox(eDB.Message, MsgBoxStyle.Exclamation, "提示")
@@ -88,7 +89,6 @@ Public Class frmGYSXD
 
                 MsgBox(eAll.Message, MsgBoxStyle.Exclamation, "提示")
             End Try
-            MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         End If
     End Sub
 
