@@ -150,9 +150,13 @@ Public Class frmHYLX
         If bck = MsgBoxResult.Yes Then
             ' The row is removed by the key shown in HYIDTextBox, then the table is reloaded so
             ' the navigator and grid drop it.
-            Me.HYTableAdapter.DeleteQuery(Me.HYIDTextBox.Text)
-            HYTableAdapter.Fill(Me.DrabeDexDataSet.HY)
-            Me.HYTableAdapter.Connection.Close()
+            Try
+                Me.HYTableAdapter.DeleteQuery(Me.HYIDTextBox.Text)
+                HYTableAdapter.Fill(Me.DrabeDexDataSet.HY)
+                Me.HYTableAdapter.Connection.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            End Try
         End If
 
 
