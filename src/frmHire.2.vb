@@ -11,9 +11,9 @@ Partial Public Class frmHire
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim sBH As String
         Dim sDescri As String
-        ' Date parts are appended without zero padding, so the length varies. Two submits in the
-        ' same minute produce the same base number, and every row of one submission shares it.
-        sBH = "YSBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        ' Date parts are zero padded to a fixed length, down to milliseconds, and every row of
+        ' one submission shares the base number.
+        sBH = "YSBH" & Format(Now, "yyyyMMddHHmmssfff")
         sDescri = DescriTextBox.Text
 
 
@@ -94,6 +94,7 @@ Partial Public Class frmHire
 
                                                             '月付
                                                             If ComboBox1.Text = "月付" Then
+                                                                Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(Today), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
                                                                 Dim strsql As String = ""
                                                                 Dim dt1 As Date = DateOnDateTimePicker.Value
                                                                 ' TextBox11 is converted implicitly here. An empty
@@ -108,7 +109,10 @@ Partial Public Class frmHire
 
                                                                     ' CStr on a Date uses the current culture format.
                                                                     ' Entries are joined with no separator.
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i)) & "需要付款：" & CSng(TextBox8.Text) & "元"
+                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
+
+                                                                    Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddMonths(i)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                    Me.JSDTableAdapter.InsertQuery(CStr(bh2), CStr(TextBox2.Text), CStr(BHTextBox.Text), Year(dt1.AddMonths(i)), Month(dt1.AddMonths(i)), CDate(dtfrist), CDate(dtend), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CStr(CKComboBox.Text), CDate(Today), "")
 
                                                                 Next
                                                                 DescriTextBox.Text = strsql
@@ -125,16 +129,17 @@ Partial Public Class frmHire
                                                                 Dim dt1 As Date = DateOnDateTimePicker.Value
                                                                 ' The "/" operator gives a Double, and the For limit
                                                                 ' is rounded to Integer with banker's rounding. So
-                                                                ' 12 months gives 3 quarters, 10 months (2.5) gives
-                                                                ' 2, and 14 months (3.5) gives 4.
-                                                                For i As Integer = 1 To TextBox11.Text / 4
+                                                                ' the limit is months / 3 - 1: 12 months gives 3
+                                                                ' quarters, 10 months (about 2.33) gives 2, and 14
+                                                                ' months (about 3.67) gives 4.
+                                                                For i As Integer = 1 To TextBox11.Text / 3 - 1
                                                                     Dim bh2 As String = sBH & "-" & CStr(i) '付款编号
 
                                                                     Dim dtfrist As New Date(dt1.AddMonths(i * 3).Year, dt1.AddMonths(i * 3).Month, 1)
                                                                     Dim dtend As Date = Data_GetMonth_Last_Day(dt1.AddMonths(i * 3))
 
 
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 3)) & "需要付款：" & CSng(TextBox8.Text) * 3 & "元"
+                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 3)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
 
                                                                     Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddMonths(i * 3)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
 
@@ -160,7 +165,7 @@ Partial Public Class frmHire
                                                                     Dim dtfrist As New Date(dt1.AddMonths(i * 6).Year, dt1.AddMonths(i * 6).Month, 1)
                                                                     Dim dtend As Date = Data_GetMonth_Last_Day(dt1.AddMonths(i * 6))
 
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 6)) & "需要付款：" & CSng(TextBox8.Text) * 6 & "元"
+                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 6)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
 
                                                                     Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddMonths(i * 6)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
 
@@ -184,12 +189,12 @@ Partial Public Class frmHire
                                                                 For i As Integer = 1 To TextBox11.Text / 12 - 1
                                                                     Dim bh2 As String = sBH & "-" & CStr(i) '付款编号
 
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddYears(i)) & "需要付款：" & CSng(TextBox8.Text) * 12 & "元"
+                                                                    strsql = strsql.ToString() & CStr(dt1.AddYears(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
 
                                                                     Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddYears(i)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
-                                                                    ' Year and month here come from AddMonths(i), while
-                                                                    ' the period bounds stay those of the start month.
-                                                                    Me.JSDTableAdapter.InsertQuery(CStr(bh2), CStr(TextBox2.Text), CStr(BHTextBox.Text), Year(dt1.AddMonths(i)), Month(dt1.AddMonths(i)), CDate(dtfrist1), CDate(dtend1), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CStr(CKComboBox.Text), CDate(Today), "")
+                                                                    ' Year, month and period bounds come from the
+                                                                    ' month of the yearly payment.
+                                                                    Me.JSDTableAdapter.InsertQuery(CStr(bh2), CStr(TextBox2.Text), CStr(BHTextBox.Text), Year(dt1.AddYears(i)), Month(dt1.AddYears(i)), CDate(New Date(dt1.AddYears(i).Year, dt1.AddYears(i).Month, 1)), CDate(Data_GetMonth_Last_Day(dt1.AddYears(i))), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CStr(CKComboBox.Text), CDate(Today), "")
 
 
                                                                 Next
@@ -198,13 +203,15 @@ Partial Public Class frmHire
 
                                                         Catch ex As DBConcurrencyException
                                                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                                            Exit Sub
                                                         Catch ex As Exception
                                                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                                            Exit Sub
                                                         End Try
 
 
-                                                        ' This sits outside the Try, so it runs whether or
-                                                        ' not an insert failed.
+                                                        ' This is reached only when every insert
+                                                        ' succeeded.
                                                         Dim dMsg = "信息添加成功！"
                                                         MsgBox(dMsg, MsgBoxStyle.Exclamation, "提示 ")
                                                         ' The grid is refilled so the new contract shows,
@@ -241,6 +248,14 @@ Partial Public Class frmHire
         Dim DateSpan As Single = 0
         ' DateDiff "d" counts midnight boundaries crossed, so the same day gives 0.
         DateSpan = DateDiff("d", DateOnDateTimePicker.Value, DateTimePicker1.Value)
+        If Not IsNumeric(TextBox8.Text) Then
+            MsgBox("租金应为数字！", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
+        If Not IsNumeric(TextBox7.Text) Then
+            MsgBox("押金应为数字！", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
         TextBox12.Text = CSng(TextBox8.Text) * DateSpan
 
         '月付
@@ -265,8 +280,8 @@ Partial Public Class frmHire
             TextBox9.Text = CSng(TextBox8.Text) * 30 * 3 + CSng(TextBox7.Text)
             Dim strsql As String = ""
             Dim dt1 As Date = DateOnDateTimePicker.Value
-            ' With no "- 1" here, 12 months lists quarters at months 3, 6 and 9.
-            For i As Integer = 1 To TextBox11.Text / 4
+            ' 12 months lists quarters at months 3, 6 and 9.
+            For i As Integer = 1 To TextBox11.Text / 3 - 1
 
                 strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 3)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
 
