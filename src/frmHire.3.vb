@@ -39,9 +39,11 @@ Partial Public Class frmHire
             Do While rowIndex < RKDNRDataGridView.RowCount
                 ' Column 8 of every line is summed into TextBox8, which Button3 then saves as the
                 ' contract's rent. This runs on every cell formatting event, so the total follows
-                ' any change to the lines. A value that cannot convert to Single shows a message
-                ' box instead.
-                total = total + CSng(RKDNRDataGridView.Rows(rowIndex).Cells(8).Value)
+                ' any change to the lines. A value that cannot convert to Single is left out of
+                ' the total.
+                If IsNumeric(RKDNRDataGridView.Rows(rowIndex).Cells(8).Value) Then
+                    total = total + CSng(RKDNRDataGridView.Rows(rowIndex).Cells(8).Value)
+                End If
                 rowIndex = rowIndex + 1
             Loop
             TextBox8.Text = total
@@ -209,8 +211,10 @@ Partial Public Class frmHire
                                                                     HireTableAdapter.UpdateQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox3.Text, DateOnDateTimePicker.Value, DateTimePicker1.Value, "2069-1-1", Me.CKComboBox.Text, jianjie, "在租", CType(TextBox7.Text, Decimal), Me.ComboBox1.Text, CType(TextBox8.Text, Decimal), CType(TextBox10.Text, Decimal))
                                                                 Catch oEx As DBConcurrencyException
                                                                     MsgBox(oEx.Message, MsgBoxStyle.Exclamation, "提示")
+                                                                    Exit Sub
                                                                 Catch ex As Exception
                                                                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                                                    Exit Sub
                                                                 End Try
                                                                 Dim strMessage As String = "信息修改成功！"
                                                                 ' Show the MsgBox.
@@ -272,8 +276,10 @@ Partial Public Class frmHire
                         JSDTableAdapter.DeleteQueryHTBH(BHTextBox.Text)
                     Catch oEx As DBConcurrencyException
                         MsgBox(oEx.Message, MsgBoxStyle.Exclamation, "提示")
+                        Exit Sub
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                        Exit Sub
                     End Try
                     Dim strMessage As String = "信息删除成功！"
                     ' Show the MsgBox.
