@@ -203,25 +203,25 @@ Public Class frmHire1
                 End If
                 '按季度
                 If ComboBox1.Text = "季付" Then
-                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox9.Text), "")
+                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 3, BHTextBox.Text)
                     '以季度为单位
                     Dim myStr As String = ""
                     Dim m1 As Date, m2 As Integer
                     m1 = DateOnDateTimePicker.Value
-                    ' The Double result is rounded to Integer with banker's rounding. 10 / 4 = 2.5
-                    ' becomes 2, and 14 / 4 = 3.5 becomes 4. A 12-month term gives 3 bills at
+                    ' The Double result is rounded to Integer with banker's rounding. 10 / 3 - 1
+                    ' = 2.33 becomes 2, and 14 / 3 - 1 = 3.67 becomes 4. A 12-month term gives 3 bills at
                     ' months 3, 6 and 9 after the one dated today.
-                    m2 = TextBox11.Text / 4
+                    m2 = TextBox11.Text / 3 - 1
                     Dim i1 As Integer
                     For i1 = 1 To m2
                         myStr = myStr.ToString & m1.AddMonths(i1 * 3) & "需要付款：" & CStr(CSng(TextBox8.Text) * 3) & "元"
-                        Me.YFDTableAdapter.InsertQuery(myID, "租入付款", m1.AddMonths(i1 * 3), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 3), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox9.Text), "")
+                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddMonths(i1 * 3), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 3), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 3, BHTextBox.Text)
                     Next
                     DescriTextBox.Text = myStr
                 End If
                 '按半年
                 If ComboBox1.Text = "半年付" Then
-                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox9.Text), "")
+                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 6, BHTextBox.Text)
                     Dim myStr As String = ""
                     Dim m1 As Date, m2 As Integer
                     m1 = DateOnDateTimePicker.Value
@@ -231,13 +231,13 @@ Public Class frmHire1
                     Dim i1 As Integer
                     For i1 = 1 To m2
                         myStr = myStr.ToString & m1.AddMonths(i1 * 6) & "需要付款：" & CStr(CSng(TextBox8.Text) * 6) & "元"
-                        Me.YFDTableAdapter.InsertQuery(myID, "租入付款", m1.AddMonths(i1 * 6), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 6), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox9.Text), "")
+                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddMonths(i1 * 6), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 6), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 6, BHTextBox.Text)
                     Next
                     DescriTextBox.Text = myStr
                 End If
                 '按年
                 If ComboBox1.Text = "年付" Then
-                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox9.Text), "")
+                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 12, BHTextBox.Text)
                     '以年为单位
                     Dim myStr As String = ""
                     Dim m1 As Date, m2 As Integer
@@ -248,15 +248,17 @@ Public Class frmHire1
                     Dim i1 As Integer
                     For i1 = 1 To m2
                         myStr = myStr.ToString & m1.AddYears(i1) & "需要付款：" & CStr(CSng(TextBox8.Text) * 12) & "元"
-                        Me.YFDTableAdapter.InsertQuery(myID, "租入付款", m1.AddYears(i1), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddYears(i1), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox9.Text), "")
+                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddYears(i1), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddYears(i1), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 12, BHTextBox.Text)
                     Next
                     DescriTextBox.Text = myStr
                 End If
 
             Catch ex As System.Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             End Try
 
             Dim j As String = "信息添加成功！"
@@ -302,7 +304,7 @@ Public Class frmHire1
             Dim myStr As String = ""
             Dim m1 As Date, m2 As Integer
             m1 = DateOnDateTimePicker.Value
-            m2 = TextBox11.Text / 4
+            m2 = TextBox11.Text / 3 - 1
             Dim i1 As Integer
             For i1 = 1 To m2
                 myStr = myStr.ToString & m1.AddMonths(i1 * 3) & "需要付款：" & CStr(CSng(TextBox8.Text) * 3) & "元"
@@ -392,7 +394,9 @@ Public Class frmHire1
                 ' Cells(8) is ZJ in the designer's column order, so the monthly rent becomes the
                 ' sum of item totals. Reordering the columns changes what is summed. This runs on
                 ' every cell format, so the sum is redone each time the grid paints.
-                sum = sum + CType(RKDNRDataGridView.Rows(i).Cells(8).Value, Single)
+                If IsNumeric(RKDNRDataGridView.Rows(i).Cells(8).Value) Then
+                    sum = sum + CType(RKDNRDataGridView.Rows(i).Cells(8).Value, Single)
+                End If
                 i = i + 1
             End While
 
@@ -488,8 +492,10 @@ Public Class frmHire1
                 Catch exp As DBConcurrencyException
 
                     MsgBox(exp.Message, MsgBoxStyle.Exclamation, "提示")
+                    Exit Sub
                 Catch exp As Exception
                     MsgBox(exp.Message, MsgBoxStyle.Exclamation, "提示")
+                    Exit Sub
                 End Try
 
 
@@ -652,8 +658,10 @@ Public Class frmHire1
                 Catch exp As DBConcurrencyException
 
                     MsgBox(exp.Message, MsgBoxStyle.Exclamation, "提示")
+                    Exit Sub
                 Catch exp As Exception
                     MsgBox(exp.Message, MsgBoxStyle.Exclamation, "提示")
+                    Exit Sub
                 End Try
 
 
