@@ -39,7 +39,7 @@ Public Class frmHireEnd
         Next
         Label1.Text = Me.DataGridView1.CurrentRow.Cells(1).Value
         TextBox1.Text = Me.DataGridView1.CurrentRow.Cells(10).Value
-        Me.Button1.Enabled = True
+        Me.Button1.Enabled = False
 
     End Sub
 
@@ -113,6 +113,11 @@ Public Class frmHireEnd
             MsgBox(msgcaption, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
+        If CSng(TextBox5.Text) < 0 Then
+            Dim msgcaption As String = "归还数量不能为负数！"
+            MsgBox(msgcaption, MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
         ' SLTextBox holds the quantity still on hire and TextBox5 the quantity being returned, so
         ' this rejects a return larger than what is still out.
         If CSng(SLTextBox.Text) < CSng(TextBox5.Text) Then
@@ -132,12 +137,14 @@ Public Class frmHireEnd
         Me.HireghNRTableAdapter.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, CInt(Me.TextBox5.Text), Me.Label1.Text, Me.DateOnDateTimePicker.Value)
         frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
         frmHire.HireNRTableAdapter.Connection.Close()
-        ' This rent update and the refresh above use the contract in frmHire's BHTextBox, not
+        ' The refresh above uses the contract in frmHire's BHTextBox; this rent update uses
         ' Label1.
-        frmHire.HireTableAdapter.UpdateQueryZuJin(CDbl(Me.TextBox5.Text) * CDbl(TextBox6.Text), frmHire.BHTextBox.Text)
+        frmHire.HireTableAdapter.UpdateQueryZuJin(CDbl(Me.TextBox5.Text) * CDbl(TextBox6.Text), Me.Label1.Text)
 
         Dim msgcaption1 As String = "归还完成！"
         MsgBox(msgcaption1, MsgBoxStyle.Exclamation, "提示 ")
+        Me.HireNRTableAdapter.FillBYBH(Me.DrabeDexDataSet2.HireNR, Me.Label1.Text)
+        Me.HireNRTableAdapter.Connection.Close()
         Me.HireghNRTableAdapter.FillByBHGroup(Me.DrabeDexDataSet6.HireghNR, Me.DataGridView1.CurrentRow.Cells(1).Value)
         Me.HireghNRTableAdapter.Connection.Close()
         Me.Button1.Enabled = False
@@ -165,6 +172,7 @@ Public Class frmHireEnd
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
+        If Me.DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' Cell 0 is HireID. The refill shows the new status.
         Me.HireTableAdapter.SHENHE("完成", Me.DataGridView1.CurrentRow.Cells(0).Value)
         Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
@@ -172,6 +180,7 @@ Public Class frmHireEnd
     End Sub
 
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
+        If Me.DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Me.HireTableAdapter.SHENHE("审核", Me.DataGridView1.CurrentRow.Cells(0).Value)
         Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
         Me.HireTableAdapter.Connection.Close()
