@@ -101,6 +101,7 @@ Public Class frmHireEnd1
                 Exit Sub
             End If
             Me.Hire1TableAdapter.GuiHuan(Me.DateTimePicker2.Value, Me.DescriTextBox.Text, "合同完成", CDec(Me.TextBox2.Text), Me.JBRComboBox.Text, CDec(Me.TextBox1.Text))
+            Me.Hire1TableAdapter.Fill(Me.DrabeDexDataSet2.Hire1)
         End If
     End Sub
 
@@ -178,7 +179,7 @@ Public Class frmHireEnd1
             MsgBox("该合同已经撤销出库。", vbExclamation, "提示 ")
             Exit Sub
         End If
-        If Me.StatusTextBox.Text = "审核" Then
+        If Me.StatusTextBox.Text <> "完成出库" Then
             MsgBox("该合同还未出库，无法撤销。", vbExclamation, "提示 ")
             Exit Sub
         End If
