@@ -23,6 +23,14 @@ Public Class frmHireGHNR
             ' Text is converted implicitly, so empty or non-numeric input throws and lands in the
             ' catch below. E.g. 10 outstanding, 3 returned gives 7.
             strs = Me.SLTextBox.Text - Me.TextBox5.Text
+            If strs < 0 Then
+                MsgBox("归还数量不能大于未还数量！", MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            End If
+            If CSng(Me.TextBox5.Text) < 0 Then
+                MsgBox("归还数量不能为负数！", MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            End If
 
             ' Passes the remaining quantity and its amount, keyed by the grid's first cell: 7 ×
             ' price 5 = 35.
