@@ -18,6 +18,7 @@ Public Class frmHireNR
     ''' JLDW), so reordering the grid columns changes which box each value lands in.
     ''' </summary>
     Private Sub HWXX1DataGridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HWXX1DataGridView.Click
+        If Me.HWXX1DataGridView.CurrentRow Is Nothing Then Exit Sub
         Me.BMTextBox.Text = Me.HWXX1DataGridView.CurrentRow.Cells(0).Value.ToString
         Me.MCTextBox.Text = Me.HWXX1DataGridView.CurrentRow.Cells(2).Value.ToString
         Me.GuiGTextBox.Text = Me.HWXX1DataGridView.CurrentRow.Cells(3).Value.ToString
@@ -51,8 +52,8 @@ Public Class frmHireNR
             Dim AA As Decimal
             AA = CSng(frmHire.TextBox8.Text)
             ' The line amount is quantity times price, e.g. 3 × 12.5 = 37.5.
-            LX = CSng(Me.SLTextBox.Text) * CSng(Me.PriceTextBox.Text)
-            frmHire.TextBox8.Text = CStr(Convert.ToSingle(AA) + CSng(frmHire.TextBox8.Text))
+            LX = CInt(Me.SLTextBox.Text) * CSng(Me.PriceTextBox.Text)
+            frmHire.TextBox8.Text = CStr(Convert.ToSingle(AA) + Convert.ToSingle(LX))
             Try
                 ' CInt rounds a fractional quantity half to even, e.g. 2.5 becomes 2.
                 Me.HireNRTableAdapter1.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, CInt(Me.SLTextBox.Text), CDec(Me.PriceTextBox.Text), LX, frmHire.BHTextBox.Text)
@@ -60,14 +61,14 @@ Public Class frmHireNR
                 frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
                 frmHire.HireNRTableAdapter.Connection.Close()
                 ' Passes the negated line amount, e.g. -37.5 for 3 × 12.5.
-                frmHire.HireTableAdapter.UpdateQueryZuJin(CDec(-(CDbl(Me.SLTextBox.Text) * CDbl(Me.PriceTextBox.Text))), frmHire.BHTextBox.Text)
+                frmHire.HireTableAdapter.UpdateQueryZuJin(CDec(-(CInt(Me.SLTextBox.Text) * CDbl(Me.PriceTextBox.Text))), frmHire.BHTextBox.Text)
+                MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
+                Me.Close()
             Catch ex As System.Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             End Try
-            MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
-            Me.Close()
         End If
 
     End Sub
