@@ -46,22 +46,24 @@ Public Class frmHireNR1
                                 MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
                             Else
                                 Dim Amount1 As New Decimal(CSng(frmHire.TextBox8.Text))
-                                ' Line amount is quantity × price in Single, then widened to
-                                ' Decimal, e.g. 3 × 12.5 = 37.5.
-                                Dim amount As New Decimal(CSng(SLTextBox.Text) * CSng(PriceTextBox.Text))
-                                frmHire.TextBox8.Text = Convert.ToSingle(amount) + CSng(frmHire.TextBox8.Text)
+                                ' Line amount is the stored (whole) quantity × price in Decimal,
+                                ' e.g. 3 × 12.5 = 37.5.
+                                Dim amount As Decimal = CInt(SLTextBox.Text) * CDec(PriceTextBox.Text)
                                 ' The new line is keyed to the order by frmHire1.BHTextBox, and
                                 ' the same value filters the reload, so the new line shows in that
                                 ' order's list.
                                 Try
                                     ' 添加记录
                                     Me.HireNR1TableAdapter.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.SLTextBox.Text, Me.PriceTextBox.Text, amount, frmHire1.BHTextBox.Text)
+                                    frmHire.TextBox8.Text = (amount + CDec(frmHire.TextBox8.Text)).ToString()
                                     frmHire1.HireNR1TableAdapter.FillByBH(frmHire1.DrabeDexDataSet2.HireNR1, frmHire1.BHTextBox.Text)
 
                                 Catch ex As DBConcurrencyException '并发错误
                                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                    Exit Sub
                                 Catch ex As Exception '可能的其他错误
                                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                                    Exit Sub
                                 End Try
                                 MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
                                 Me.Close()
