@@ -7,8 +7,8 @@ Public Class frmJSCPAdd
         Dim KHBH As String = frmHYJS.TextBox1.Text
         Dim CKD As String = "CKD"
         Dim SKD As String = "SKD"
-        ' Date parts are not zero-padded, so 2013-3-4 9:05:07 gives CKD201334957.
-        TextBox1.Text = "CKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        ' Date parts are zero-padded, so 2013-3-4 9:05:07 gives CKD20130304090507.
+        TextBox1.Text = "CKD" & Date.Now.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
