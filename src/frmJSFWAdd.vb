@@ -58,9 +58,9 @@ Public Class frmJSFWAdd
         End If
 
         Dim strYSID As String
-        ' The parts are not zero-padded and seconds are left out, so every save within the same
-        ' minute builds the same ID string.
-        strYSID = "YSBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        ' The parts are zero-padded and run down to milliseconds, so saves made at different
+        ' moments build different ID strings.
+        strYSID = "YSBH" & Now.ToString("yyyyMMddHHmmssfff")
 
         ' Customer, payer and settlement month come from the frmHYJS default instance, so that
         ' form must stay open while this one is used.
@@ -93,8 +93,8 @@ Public Class frmJSFWAdd
             Exit Sub
         End If
         ' Selecting a row overwrites any unit price typed earlier.
-        TextBox5.Text = FWNRDataGridView.CurrentRow.Cells(1).Value.ToString
-        TextBox1.Text = FWNRDataGridView.CurrentRow.Cells(2).Value.ToString
+        TextBox5.Text = Convert.ToString(FWNRDataGridView.CurrentRow.Cells(1).Value)
+        TextBox1.Text = Convert.ToString(FWNRDataGridView.CurrentRow.Cells(2).Value)
     End Sub
 
 
@@ -105,9 +105,9 @@ Public Class frmJSFWAdd
             MsgBox(msgStr, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        ' The total is recalculated only when the quantity changes, in single precision: 12.5 × 3
+        ' The total is recalculated in decimal when the quantity or unit price changes: 12.5 × 3
         ' gives 37.5.
-        TextBox3.Text = CSng(TextBox1.Text) * CSng(TextBox2.Text)
+        TextBox3.Text = CDec(TextBox1.Text) * CDec(TextBox2.Text)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
@@ -118,7 +118,9 @@ Public Class frmJSFWAdd
             ' Resetting to 0 raises this event again, but "0" is numeric, so it stops there.
             TextBox1.Text = 0
         Else
-
+            If IsNumeric(TextBox2.Text) Then
+                TextBox3.Text = CDec(TextBox1.Text) * CDec(TextBox2.Text)
+            End If
         End If
     End Sub
 End Class
