@@ -185,8 +185,11 @@ Public Class frmKCZ
             End If
         End If
         ' After any refill, the lines follow the new current row. An empty result skips this and
-        ' keeps the old lines.
-        If KCZDataGridView.RowCount = 0 Then Exit Sub
+        ' clears the old lines.
+        If KCZDataGridView.RowCount = 0 Then
+            DrabeDexDataSet3.KCZNR.Clear()
+            Exit Sub
+        End If
         KCZNRTableAdapter.FillByBH(DrabeDexDataSet3.KCZNR, KCZDataGridView.CurrentRow.Cells(0).Value.ToString)
         KCZNRTableAdapter.Connection.Close()
 
