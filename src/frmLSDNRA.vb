@@ -40,8 +40,8 @@ Public Class frmLSDNRA
         Try
 
             ' The line is attached to the document number shown on frmLSD, so that form must hold
-            ' the target document. The total is computed in Single, e.g. 3 * 2.5 = 7.5.
-            LsnrTableAdapter1.InsertQuery(Me.TextBox1.Text, Me.MCTextBox.Text, Me.BMTextBox.Text, Me.GuiGTextBox.Text, Me.SLTextBox.Text, Me.PriceTextBox.Text, CSng(Me.SLTextBox.Text) * CSng(Me.PriceTextBox.Text), Me.DescriTextBox.Text, frmLSD.BHTextBox.Text)
+            ' the target document. The total is computed in Decimal, e.g. 3 * 2.5 = 7.5.
+            LsnrTableAdapter1.InsertQuery(Me.TextBox1.Text, Me.MCTextBox.Text, Me.BMTextBox.Text, Me.GuiGTextBox.Text, Me.SLTextBox.Text, Me.PriceTextBox.Text, CDec(Me.SLTextBox.Text) * CDec(Me.PriceTextBox.Text), Me.DescriTextBox.Text, frmLSD.BHTextBox.Text)
             ' Reload the parent's lines for the same document so the new line shows there.
             frmLSD.LSNRTableAdapter.FillByBH(frmLSD.DrabeDexDataSet4.LSNR, frmLSD.BHTextBox.Text)
             frmLSD.LSNRTableAdapter.Connection.Close()
