@@ -84,6 +84,7 @@ Public Class frmPDD
     Private Sub QK()
 
         Me.BHTextBox.Text = ""
+        Me.PDDIDTextBox.Text = ""
         Me.CKComboBox.Text = ""
         Me.LXComboBox.Text = ""
         Me.StatusTextBox.Text = ""
@@ -98,10 +99,10 @@ Public Class frmPDD
         Me.Button3.Visible = False
         Me.Button4.Visible = False
         Me.DateOnDateTimePicker.Value = Today
-        ' The date and time parts are not zero-padded, so month 1 day 12 and month 11 day 2 both
-        ' give "112". Setting this text also fires BHTextBox_TextChanged, which reloads the item
+        ' The date and time parts are zero-padded, so different times give different digits.
+        ' Setting this text also fires BHTextBox_TextChanged, which reloads the item
         ' lines for the new number.
-        Me.BHTextBox.Text = "PDD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Me.BHTextBox.Text = "PDD" & Date.Now.ToString("yyyyMMddHHmmss", System.Globalization.CultureInfo.InvariantCulture)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -227,9 +228,10 @@ Public Class frmPDD
         Dim ds As Object
         ds = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "提示")
         If ds = vbYes Then
-            ' The ledger header is written before the item loop. Nothing here is wrapped in Try,
-            ' so if a later insert throws, the rows already written stay in place and the status
+            ' The ledger header is written before the item loop. If a later insert throws, the
+            ' rows already written for this sheet number are removed and the status
             ' below is not set.
+            Try
             Me.KCZTableAdapter.InsertQuery(Me.BHTextBox.Text, Me.DateOnDateTimePicker.Value, Me.LXComboBox.Text, Me.CKComboBox.Text, "", Me.JBRComboBox.Text, Me.BMComboBox.Text, Me.DescriTextBox.Text) '库存账更新
 
             '库存审核
@@ -261,6 +263,13 @@ Public Class frmPDD
                 Me.KCZNRTableAdapter.InsertQuery(Me.BHTextBox.Text, DDBH, DHSPBM, DHSPSL, dang, ckValue, gg, Desc)
 
             Next
+            Catch exp As Exception
+                Me.DQKCTableAdapter.DeleteQuery(Me.BHTextBox.Text)
+                Me.KCZTableAdapter.DeleteQuery(Me.BHTextBox.Text)
+                Me.KCZNRTableAdapter.DeleteQuery(Me.BHTextBox.Text)
+                MsgBox(exp.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "提示")
+                Exit Sub
+            End Try
 
             ' The status is changed only after every line has been posted, so a sheet reads 审核
             ' only when the loop finished.
@@ -436,8 +445,10 @@ Public Class frmPDD
             Me.PDDTableAdapter.Connection.Close()
         Catch exp As DBConcurrencyException
             MsgBox(exp.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
         Catch exp As Exception
             MsgBox(exp.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "提示 ")
         Me.Button3.Visible = False
@@ -486,8 +497,10 @@ Public Class frmPDD
             Me.PDDTableAdapter.Connection.Close()
         Catch exp As DBConcurrencyException
             MsgBox(exp.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
         Catch exp As Exception
             MsgBox(exp.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "提示 ")
         Me.Button1.Visible = False
