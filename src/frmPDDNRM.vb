@@ -57,8 +57,10 @@ Public Class frmPDDNRM
 
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
