@@ -25,8 +25,8 @@ Public Class frmPSAdd
     Private Sub frmPSAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         EMShow()
 
-        ' Parts are not zero-padded, and slips opened within the same minute get the same number.
-        Me.MCTextBox.Text = "PSBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        ' Zero-padded date and time down to the millisecond, taken from a single reading of the clock.
+        Me.MCTextBox.Text = "PSBH" & Now.ToString("yyyyMMddHHmmssfff")
         ' Columns 0 and 2 (contract number, customer name) of the row selected in frmPSYH, so a row
         ' must be selected there first.
         Me.BMTextBox.Text = frmPSYH.DataGridView1.CurrentRow.Cells(0).Value
