@@ -35,8 +35,10 @@ Public Class frmPSShow
                 PSTableAdapter.UpdateQuery(MCTextBox.Text, BMTextBox.Text, TextBox1.Text, Me.DateTimePicker1.Value, GuiGTextBox.Text, JBRComboBox.Text, SLTextBox.Text, frmPSYH.DataGridView2.CurrentRow.Cells(0).Value)
             Catch er As System.Data.DBConcurrencyException
                 MsgBox(er.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             Catch es As Exception
                 MsgBox(es.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             End Try
 
             Dim msg4 As String
