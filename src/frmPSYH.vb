@@ -52,18 +52,20 @@ Public Class frmPSYH
                     ' so the removed row disappears.
                     Me.PSTableAdapter.FillBy(Me.DrabeDexDataSet1.PS, DataGridView1.CurrentRow.Cells(0).Value)
                     Me.PSTableAdapter.Connection.Close()
+                    Dim Msg As String
+                    Msg = "信息删除成功！"
+                    MsgBox(Msg, MsgBoxStyle.Exclamation, "提示 ")
                 Catch ex As System.Data.DBConcurrencyException
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                 Catch ex As System.Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                 End Try
-                Dim Msg As String
-                Msg = "信息删除成功！"
-                MsgBox(Msg, MsgBoxStyle.Exclamation, "提示 ")
                 ' ClearBeforeFill is True, so the Hire table is emptied before the contracts are
                 ' reloaded.
                 Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
                 Me.HireTableAdapter.Connection.Close()
+                ' Reloads the lower grids for the row that is current after the refill.
+                DataGridView1_Click(DataGridView1, EventArgs.Empty)
             Else
                 ' 如果不删除则直接关闭对话框
             End If
@@ -118,16 +120,18 @@ Public Class frmPSYH
                     Me.XCYHTableAdapter.DeleteQuery(DataGridView3.CurrentRow.Cells(0).Value)
                     Me.XCYHTableAdapter.FillByHTBH(Me.DrabeDexDataSet1.XCYH, DataGridView1.CurrentRow.Cells(0).Value)
                     Me.XCYHTableAdapter.Connection.Close()
+                    Dim Msg As String
+                    Msg = "信息删除成功！"
+                    MsgBox(Msg, MsgBoxStyle.Exclamation, "提示 ")
                 Catch ex As System.Data.DBConcurrencyException
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                 Catch ex As System.Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                 End Try
-                Dim Msg As String
-                Msg = "信息删除成功！"
-                MsgBox(Msg, MsgBoxStyle.Exclamation, "提示 ")
                 Me.HireTableAdapter.Fill(Me.DrabeDexDataSet2.Hire)
                 Me.HireTableAdapter.Connection.Close()
+                ' Reloads the lower grids for the row that is current after the refill.
+                DataGridView1_Click(DataGridView1, EventArgs.Empty)
             Else
                 ' 如果不删除则直接关闭对话框
             End If
