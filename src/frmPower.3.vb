@@ -8,7 +8,9 @@ Partial Public Class frmPower
     ''' </summary>
     Private Sub ShowPower1()
         Dim c As CheckBox, i As Integer, strb As String, Sname As String
-        For Each c In TabControl1.Controls
+        Dim boxes As New System.Collections.Generic.List(Of CheckBox)
+        AddCheckBoxes(TabControl1, boxes)
+        For Each c In boxes
             For i = 1 To 12
                 strb = ("," & i & ",")
                 If InStr(1, Label4.Text, strb, CompareMethod.Text) > 0 Then
@@ -16,10 +18,16 @@ Partial Public Class frmPower
                     strb = strb.Remove(strb.Length - 1)
                     Sname = "XQ" & strb
                     If c.Name = Sname Then c.Checked = True
-                Else
+                ElseIf c.Name = "XQ" & i Then
                     c.Checked = False
                 End If
             Next
+        Next
+    End Sub
+    Private Sub AddCheckBoxes(ByVal parent As Control, ByVal list As System.Collections.Generic.List(Of CheckBox))
+        For Each ctl As Control In parent.Controls
+            If TypeOf ctl Is CheckBox Then list.Add(DirectCast(ctl, CheckBox))
+            AddCheckBoxes(ctl, list)
         Next
     End Sub
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
