@@ -77,11 +77,12 @@ Public Class frmRKD
         Next
     End Sub
     ''' <summary>
-    ''' Clears the header fields. GYSComboBox, DateOnDateTimePicker and RKDIDTextBox keep their
+    ''' Clears the header fields and RKDIDTextBox. GYSComboBox and DateOnDateTimePicker keep their
     ''' values.
     ''' </summary>
     Private Sub QK()
         Me.BHTextBox.Text = ""
+        Me.RKDIDTextBox.Text = ""
         Me.CKComboBox.Text = ""
         Me.LXComboBox.Text = ""
 
@@ -105,9 +106,9 @@ Public Class frmRKD
         Me.Button4.Visible = False
         Me.Button5.Visible = True
         Me.DateOnDateTimePicker.Value = Today()
-        ' Builds the number from unpadded date and time parts. For example, hour 9, minute 5 and
-        ' second 7 add "957" to the end.
-        Me.BHTextBox.Text = "RKD" & DateTime.Now.Year & DateTime.Now.Month & DateTime.Now.Day & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second
+        ' Builds the number from zero-padded date and time parts. For example, hour 9, minute 5 and
+        ' second 7 add "090507" to the end.
+        Me.BHTextBox.Text = "RKD" & DateTime.Now.ToString("yyyyMMddHHmmss")
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -314,13 +315,13 @@ Public Class frmRKD
                     ' Cell indexes follow the grid's column order: 0 RKDNRID, 1 BH, 2 BM, 3 MC, 4
                     ' SL, 5 Price, 6 GuiG, 7 JLDW, 8 Descri. Reordering the designer columns
                     ' changes what is read here.
-                    SPBM = Me.RKDNRDataGridView.Rows(i).Cells(2).Value
-                    SPMC = Me.RKDNRDataGridView.Rows(i).Cells(3).Value
-                    SL = Me.RKDNRDataGridView.Rows(i).Cells(4).Value
-                    DJ = Me.RKDNRDataGridView.Rows(i).Cells(5).Value
-                    GuiG = Me.RKDNRDataGridView.Rows(i).Cells(6).Value
-                    JLDW = Me.RKDNRDataGridView.Rows(i).Cells(7).Value
-                    Descri = Me.RKDNRDataGridView.Rows(i).Cells(8).Value
+                    SPBM = Convert.ToString(Me.RKDNRDataGridView.Rows(i).Cells(2).Value)
+                    SPMC = Convert.ToString(Me.RKDNRDataGridView.Rows(i).Cells(3).Value)
+                    SL = Convert.ToString(Me.RKDNRDataGridView.Rows(i).Cells(4).Value)
+                    DJ = Convert.ToString(Me.RKDNRDataGridView.Rows(i).Cells(5).Value)
+                    GuiG = Convert.ToString(Me.RKDNRDataGridView.Rows(i).Cells(6).Value)
+                    JLDW = Convert.ToString(Me.RKDNRDataGridView.Rows(i).Cells(7).Value)
+                    Descri = Convert.ToString(Me.RKDNRDataGridView.Rows(i).Cells(8).Value)
 
                     ' DJ and SL hold strings, and the multiplication converts both to numbers. For
                     ' example, a price of "2.5" and a quantity of "4" store 10 as the amount. Each
@@ -579,10 +580,10 @@ Public Class frmRKD
         End If
 
         Try
-            ' The delivery note is marked 入库 through frmDHD's adapter before the receipt row is
+            ' The delivery note is marked 入库 through frmDHD's adapter after the receipt row is
             ' inserted.
-            frmDHD.DHDTableAdapter.FH("入库", Me.DHDTextBox.Text)
             Me.RKDTableAdapter.InsertQuery(Me.BHTextBox.Text, Me.DateOnDateTimePicker.Value, Me.LXComboBox.Text, Me.CKComboBox.Text, Me.GYSComboBox.Text, Me.JBRComboBox.Text, Me.BMComboBox.Text, Me.DescriTextBox.Text, Me.DHDTextBox.Text)
+            frmDHD.DHDTableAdapter.FH("入库", Me.DHDTextBox.Text)
 
             ' After saving, the list holds only the new receipt, not the full table.
             Me.RKDTableAdapter.FillByBH(Me.DrabeDexDataSet3.RKD, Me.BHTextBox.Text)
@@ -590,8 +591,10 @@ Public Class frmRKD
 
         Catch dbcex As DBConcurrencyException
             MsgBox(dbcex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
 
@@ -648,8 +651,10 @@ Public Class frmRKD
 
         Catch dbcex As DBConcurrencyException
             MsgBox(dbcex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         Me.Button3.Visible = False
