@@ -74,8 +74,10 @@ Public Class frmRKDNRA
 
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
