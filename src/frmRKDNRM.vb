@@ -59,8 +59,10 @@ Public Class frmRKDNRM
             frmRKD.RKDNRTableAdapter.Connection.Close()
         Catch dbcur_ex As DBConcurrencyException
             MsgBox(dbcur_ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         Me.Close()
