@@ -220,8 +220,9 @@ Public Class frmSKJLHZB
 
     ''' <summary>
     ''' TextChanged is raised on every change of Text, including each typed character, so each
-    ''' keystroke runs a query with the partial text as filter. Only SKJL1 is refilled here. Chart1
-    ''' keeps the points from the last LXTB call.
+    ''' keystroke runs a query with the partial text as filter. Only SKJL1 is refilled here, and
+    ''' Chart1 is rebound to it once the form has been created (the designer sets this
+    ''' Text before the chart has its series).
     ''' </summary>
     Private Sub ToolStripComboBox7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox7.TextChanged
 
@@ -232,6 +233,7 @@ Public Class frmSKJLHZB
             Me.SKJL1TableAdapter.FillBySKFSFL(Me.DrabeDexDataSet10.SKJL1, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value, Me.ToolStripComboBox7.Text)
             Me.SKJL1TableAdapter.Connection.Close()
         End If
+        If Me.Created Then Call LXTB() ''分结果类型表/条形图
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -448,7 +450,7 @@ Public Class frmSKJLHZB
 
     ''' <summary>
     ''' This refills only the three summary tables, using the current filters and range. The charts
-    ''' keep the points from the last LXTB/JBRTB/BMTB call, and the receipt lists are not refilled.
+    ''' are rebound to them afterwards, and the receipt lists are not refilled.
     ''' </summary>
     Private Sub ToolStripButton5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If Me.ToolStripComboBox7.Text = "显示全部" Then
@@ -474,5 +476,9 @@ Public Class frmSKJLHZB
             Me.SKJL2TableAdapter.FillByCusFL(Me.DrabeDexDataSet10.SKJL2, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value, Me.ToolStripLabel11.Text)
             Me.SKJL2TableAdapter.Connection.Close()
         End If
+
+        Call LXTB()     ''分结果类型表/条形图
+        Call JBRTB()    '收款汇总表/按经办人/条形图
+        Call BMTB()     '按客户名称分条形图
     End Sub
 End Class
