@@ -1,4 +1,5 @@
 Public Class frmSRD
+    Private bConfirmOpen As Boolean = False
     ''' <summary>
     ''' Disable the menu if no permission
     ''' </summary>
@@ -149,9 +150,9 @@ Public Class frmSRD
         Me.Button2.Visible = True
         Me.Button3.Visible = False
         Me.Button4.Visible = False
-        ' Date parts are joined without zero padding. For example, month 1, day 5 at 10:03:07 adds
-        ' "151037" after the year.
-        BHTextBox.Text = "SRD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        ' Date parts are zero padded. For example, month 1, day 5 at 10:03:07 adds
+        ' "0105100307" after the year.
+        BHTextBox.Text = "SRD" & Date.Now.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
 
         DateOnDateTimePicker.Value = Today
 
@@ -289,7 +290,9 @@ Public Class frmSRD
 
         Dim mg
         ' vbDefaultButton2 makes No the default, so pressing Enter does not delete.
+        bConfirmOpen = True
         mg = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + vbDefaultButton2, "提示")
+        bConfirmOpen = False
         If mg = MsgBoxResult.Yes Then
             Me.SRDTableAdapter.DeleteQuery(SRDIDTextBox.Text)
             Me.SRDTableAdapter.Fill(Me.DrabeDexDataSet5.SRD)
@@ -311,7 +314,9 @@ Public Class frmSRD
 
 
         Dim mg
+        bConfirmOpen = True
         mg = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + vbDefaultButton2, "提示")
+        bConfirmOpen = False
         ' Approval sets the status, credits the account, adds a ledger row and adds a payment row.
         ' These four writes run one after another with no shared transaction.
         If mg = MsgBoxResult.Yes Then
@@ -352,7 +357,9 @@ Public Class frmSRD
 
 
         Dim mg
+        bConfirmOpen = True
         mg = MsgBox("您是否确定要撤销审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + vbDefaultButton2, "提示")
+        bConfirmOpen = False
         If mg = MsgBoxResult.Yes Then
 
             'SRD状态更改为未审核
@@ -521,14 +528,14 @@ Public Class frmSRD
     End Sub
 
     ''' <summary>
-    ''' Empty text is also not numeric, so clearing the field resets it to 0. Setting it to 0 raises
-    ''' this event again and then fills TextBox6. On approval, TextBox6 is saved with the payment
+    ''' Text that is not numeric, such as empty or partly typed text, clears TextBox6. Otherwise
+    ''' TextBox6 is filled. On approval, TextBox6 is saved with the payment
     ''' record.
     ''' </summary>
     Private Sub PriceComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PriceComboBox.TextChanged
         If Not IsNumeric(PriceComboBox.Text) Then
 
-            Me.PriceComboBox.Text = 0
+            Me.TextBox6.Text = ""
 
         Else
             Me.TextBox6.Text = Currency.Converter.ConvertToCapsString(PriceComboBox.Text)
@@ -536,10 +543,14 @@ Public Class frmSRD
     End Sub
 
     ''' <summary>
-    ''' Runs each time the form becomes active. It reloads all tables, the pick lists and the
+    ''' Runs each time the form becomes active. Unless a voucher is being entered or edited, or a
+    ''' confirmation is open, it reloads all tables, the pick lists and the
     ''' permission state, so changes made in other forms show up here.
     ''' </summary>
     Private Sub frmSRD_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
+        If bConfirmOpen OrElse Me.Button1.Visible OrElse Me.Button3.Visible Then
+            Exit Sub
+        End If
         Me.SKJLTableAdapter.Fill(Me.DrabeDexDataSet6.SKJL)
         Me.SKJLTableAdapter.Connection.Close()
 
