@@ -69,8 +69,8 @@ Public Class frmXJGLDDA
                 BH = CGSQNRDataGridView.Rows(x).Cells(0).Value
                 WP = CGSQNRDataGridView.Rows(x).Cells(1).Value
                 JLDW = CGSQNRDataGridView.Rows(x).Cells(4).Value
-                GG = CGSQNRDataGridView.Rows(x).Cells(2).Value
-                DESCRI = CGSQNRDataGridView.Rows(x).Cells(3).Value
+                GG = Convert.ToString(CGSQNRDataGridView.Rows(x).Cells(2).Value)
+                DESCRI = Convert.ToString(CGSQNRDataGridView.Rows(x).Cells(3).Value)
                 Me.LSXJNRTableAdapter.InsertQuery(BH, WP, GG, DESCRI, JLDW)
             Next
             frmCGXJA.Combo2.Enabled = False
@@ -81,6 +81,10 @@ Public Class frmXJGLDDA
             ' Errors from here on are skipped, so a failed link insert still lets the list
             ' refresh. This links the inquiry number on frmCGXJA to the current request.
             Me.XJDYDDTableAdapter.Insert(frmCGXJA.Text3.Text, CGSQDataGridView.CurrentRow.Cells(0).Value.ToString)
+            If Err.Number <> 0 Then
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示 ")
+                Err.Clear()
+            End If
             Me.LSXJNRTableAdapter.FillByGroup(DrabeDexDataSet3.LSXJNR)
             Me.LSXJNRTableAdapter.Connection.Close()
         Else
@@ -113,8 +117,8 @@ Public Class frmXJGLDDA
                 BH = LSXJNRDataGridView.Rows(x).Cells(0).Value
                 WP = LSXJNRDataGridView.Rows(x).Cells(1).Value
                 JLDW = LSXJNRDataGridView.Rows(x).Cells(4).Value
-                GG = LSXJNRDataGridView.Rows(x).Cells(2).Value
-                DESCRI = LSXJNRDataGridView.Rows(x).Cells(3).Value
+                GG = Convert.ToString(LSXJNRDataGridView.Rows(x).Cells(2).Value)
+                DESCRI = Convert.ToString(LSXJNRDataGridView.Rows(x).Cells(3).Value)
 
                 dbCall.AddCGXJNR(frmCGXJA.Text3.Text, WP, BH, GG, 0, JLDW, DESCRI, frmCGXJA.Combo2.Text, "")
 
