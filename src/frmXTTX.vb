@@ -13,8 +13,9 @@ Public Class frmXTTX
         Me.HWXXTableAdapter.Connection.Close()
         Me.DataTable2TableAdapter.Fill(Me.DrabeDexDataSet7.DataTable2)
         Me.DataTable2TableAdapter.Connection.Close()
-        ' From here on, a failing statement is skipped and the next one runs. Non-numeric text
-        ' makes CType throw before the fill is called, so that table keeps its previous rows.
+        ' From here on, a failing statement is skipped and the next one runs, and the last error is
+        ' shown once every list has been tried. Non-numeric text makes CType throw before the fill
+        ' is called, so that table keeps its previous rows.
         On Error Resume Next
         ' The day count is converted again for each call. With the default text "7", every query
         ' gets 7.
@@ -30,6 +31,7 @@ Public Class frmXTTX
         Me.BXTBTableAdapter.Connection.Close()
         Me.DataTable1TableAdapter.Fill(Me.DrabeDexDataSet7.DataTable1, CType(Me.TextBox1.Text, Integer))
         Me.DataTable1TableAdapter.Connection.Close()
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示 ")
 
 
     End Sub
