@@ -62,9 +62,9 @@ Public Class frmYFD
         Button3.Visible = False
         Button4.Visible = False
         Button5.Visible = True
-        ' Parts are joined with no zero padding, so month 3 adds "3" and second 9 adds "9"; the
-        ' length of the number changes with the time.
-        BHTextBox.Text = "YFD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        ' Parts are zero padded, so month 3 adds "03" and second 9 adds "09"; the length of the
+        ' number stays the same.
+        BHTextBox.Text = "YFD" & Date.Now.ToString("yyyyMMddHHmmss", Globalization.CultureInfo.InvariantCulture)
         DateOnDateTimePicker.Value = Today
 
     End Sub
@@ -95,6 +95,7 @@ Public Class frmYFD
         Try
             ' Values come from the controls, not from the bound row. CGDH is whatever CGDHTextBox
             ' holds, which the user cannot type into because the box is disabled.
+            Dim DDH As String = CGDHTextBox.Text
             Me.YFDTableAdapter.InsertQuery(BHTextBox.Text, LXComboBox.Text, DateOnDateTimePicker.Value, GYSComboBox.Text, LXRComboBox.Text, PhoneTextBox.Text, FKFSComboBox.Text, FKQXDateTimePicker.Value, SFKPComboBox.Text, FPLXComboBox.Text, JKFSComboBox.Text, JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, CDec(Price1TextBox.Text), CGDHTextBox.Text)
 
             ' Refill so the new voucher, with the YFDID the database gave it, shows in the grid
@@ -104,13 +105,15 @@ Public Class frmYFD
 
             ' Passes "待付" with the linked order number; deleting a voucher makes the same call
             ' with "审核".
-            Call CGDDTableAdapter.FillByBHSH("待付", CGDHTextBox.Text)
+            Call CGDDTableAdapter.FillByBHSH("待付", DDH)
 
             Me.CGDDTableAdapter.Connection.Close()
         Catch E1 As DBConcurrencyException
             MsgBox(E1.Message, 48, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, 48, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功添加", 48, "提示 ")
@@ -241,8 +244,10 @@ Public Class frmYFD
             Me.YFDTableAdapter.Connection.Close()
         Catch E5 As DBConcurrencyException
             MsgBox(E5.Message, 48, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, 48, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功修改", 48, "提示 ")
@@ -269,13 +274,14 @@ Public Class frmYFD
         ' answers No.
         W = MsgBox("您是否确定要删除该项记录", 276, "提示")
         If W = vbYes Then
+            Dim DDH As String = CGDHTextBox.Text
             Call YFDTableAdapter.DeleteQuery(CInt(YFDIDTextBox.Text))
             Call YFDTableAdapter.Fill(Me.DrabeDexDataSet3.YFD)
             Me.YFDTableAdapter.Connection.Close()
 
-            ' Counterpart of the "待付" call on insert, using the order number still shown after the
-            ' refill.
-            Call CGDDTableAdapter.FillByBHSH("审核", CGDHTextBox.Text)
+            ' Counterpart of the "待付" call on insert, using the order number read before the
+            ' delete.
+            Call CGDDTableAdapter.FillByBHSH("审核", DDH)
 
             Me.CGDDTableAdapter.Connection.Close()
 
