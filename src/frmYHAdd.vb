@@ -40,8 +40,10 @@ Public Class frmYHAdd
                 Me.XCYHTableAdapter.InsertQuery(MCTextBox.Text, BMTextBox.Text, TextBox1.Text, DateTimePicker1.Value, ComboBox1.Text, GuiGTextBox.Text, JBRComboBox.Text, SLTextBox.Text)
             Catch ex0 As DBConcurrencyException
                 MsgBox(ex0.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             End Try
             Dim msgc As String = "信息添加成功！"
             MsgBox(msgc, MsgBoxStyle.Exclamation, "提示 ")
