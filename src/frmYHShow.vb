@@ -54,8 +54,10 @@ Public Class frmYHShow
                 Me.XCYHTableAdapter.UpdateQuery(MCTextBox.Text, BMTextBox.Text, TextBox1.Text, DateTimePicker1.Value, ComboBox1.Text, GuiGTextBox.Text, JBRComboBox.Text, SLTextBox.Text, frmPSYH.DataGridView3.CurrentRow.Cells(0).Value)
             Catch ex As System.Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             End Try
             IFO = "信息添加成功！"
             MsgBox(IFO, MsgBoxStyle.Exclamation, "提示 ")
