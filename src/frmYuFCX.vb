@@ -13,9 +13,9 @@ Public Class frmYuFCX
             Label3.Text = 0
         Else
             Dim i As Integer = 0
-            Dim j As Single = 0
+            Dim j As Decimal = 0
             While i < YUFDDataGridView.RowCount
-                ' Column 3 of the prepayment grid is 金额. The sum is kept as Single.
+                ' Column 3 of the prepayment grid is 金额. The sum is kept as Decimal.
                 j = j + YUFDDataGridView.Rows(i).Cells(3).Value
                 i = i + 1
             End While
@@ -26,7 +26,7 @@ Public Class frmYuFCX
             Label4.Text = 0
         Else
             Dim i As Integer = 0
-            Dim j As Single = 0
+            Dim j As Decimal = 0
             While i < FKDDataGridView.RowCount
                 ' Column 4 of this grid is the 金额 (SFJE) column.
                 j = j + FKDDataGridView.Rows(i).Cells(4).Value
@@ -99,7 +99,7 @@ Public Class frmYuFCX
 
         ' Label3 holds the prepaid total and Label4 the paid total, both set in Load. If together
         ' they reach the bill amount in column 4 (金额), nothing is copied to the prepayment form.
-        If CSng(Label3.Text) + CSng(Label4.Text) >= CSng(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) Then
+        If CDec(Label3.Text) + CDec(Label4.Text) >= CDec(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) Then
             MessageBox.Show("该供应商货款已经付清！ ")
             Exit Sub
         End If
@@ -108,7 +108,7 @@ Public Class frmYuFCX
         ' 5 the supplier. Reordering the grid columns changes what is copied.
         frmYuFD.GLDDTextBox.Text = YFDDataGridView.CurrentRow.Cells(1).Value.ToString
         ' Remaining amount is the bill minus prepaid minus paid, e.g. 1000 − 300 − 200 = 500.
-        frmYuFD.PriceTextBox.Text = CSng(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) - CSng(Label3.Text) - CSng(Label4.Text)
+        frmYuFD.PriceTextBox.Text = CDec(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) - CDec(Label3.Text) - CDec(Label4.Text)
         frmYuFD.ZFFSComboBox.Text = YFDDataGridView.CurrentRow.Cells(8).Value.ToString
         frmYuFD.GYSComboBox.Text = YFDDataGridView.CurrentRow.Cells(5).Value.ToString
     End Sub
