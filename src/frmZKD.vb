@@ -111,6 +111,7 @@ Public Class frmZKD
     
     Private Sub QK()
         BHTextBox.Text = ""
+        ZKDIDTextBox.Text = ""
 
         CCKComboBox.Text = ""
         LXComboBox.Text = ""
@@ -129,11 +130,10 @@ Public Class frmZKD
         ' Clearing BH here also fires TextChanged, so the item grid empties before the new number
         ' is set.
         QK()
-        ' The date parts are joined without zero padding. For example, 2011-01-05 03:04:09 gives
-        ' ZKD201115349, and different moments can produce the same digits (January 15 and November
-        ' 5 both give 1115). Setting this text fires BHTextBox_TextChanged, which reloads the item
+        ' The date parts are joined with zero padding. For example, 2011-01-05 03:04:09 gives
+        ' ZKD20110105030409. Setting this text fires BHTextBox_TextChanged, which reloads the item
         ' lines for the new number.
-        BHTextBox.Text = "ZKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        BHTextBox.Text = "ZKD" & Date.Now.ToString("yyyyMMddHHmmss")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -262,6 +262,9 @@ Public Class frmZKD
         If ctrl1 = MsgBoxResult.Yes Then
             '删除一条记录
             Me.ZKDTableAdapter.DeleteQuery(ZKDIDTextBox.Text)
+            For Each r As DataGridViewRow In ZKDNRDataGridView.Rows
+                If Not r.IsNewRow Then Me.ZKDNRTableAdapter.DeleteQuery(r.Cells(0).Value.ToString)
+            Next
             ' Besides the slip row, which is removed by its ID, the stock postings for this BH are
             ' also removed. This relies on approved slips having been blocked above.
             Me.DQKCTableAdapter.DeleteQuery(BHTextBox.Text)
@@ -315,11 +318,11 @@ Public Class frmZKD
                 MC2 = ZKDNRDataGridView.Rows.Item(i).Cells(3).Value
                 SL = ZKDNRDataGridView.Rows.Item(i).Cells(4).Value
                 Price = ZKDNRDataGridView.Rows.Item(i).Cells(5).Value
-                gg = ZKDNRDataGridView.Rows.Item(i).Cells(6).Value
+                gg = Convert.ToString(ZKDNRDataGridView.Rows.Item(i).Cells(6).Value)
                 Dim JLDW As String
-                JLDW = ZKDNRDataGridView.Rows.Item(i).Cells(7).Value
+                JLDW = Convert.ToString(ZKDNRDataGridView.Rows.Item(i).Cells(7).Value)
                 Dim Descri As String
-                Descri = ZKDNRDataGridView.Rows.Item(i).Cells(8).Value
+                Descri = Convert.ToString(ZKDNRDataGridView.Rows.Item(i).Cells(8).Value)
                 Debug.Print(Price)
                 ' Each item line posts two stock rows under this slip number: the quantity is
                 ' taken out of the source warehouse and the same quantity is added to the target
@@ -507,8 +510,10 @@ Public Class frmZKD
             Me.ZKDTableAdapter.Connection.Close()
         Catch err As DBConcurrencyException
             MsgBox(err.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -566,8 +571,10 @@ Public Class frmZKD
             Me.ZKDTableAdapter.Connection.Close()
         Catch err As DBConcurrencyException
             MsgBox(err.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
