@@ -108,6 +108,8 @@ Public Class frmZKDNRM
                 ' Reloads the open document's lines so frmZKD shows the saved values.
                 frmZKD.ZKDNRTableAdapter.FillBy(frmZKD.DrabeDexDataSet5.ZKDNR, frmZKD.BHTextBox.Text)
                 frmZKD.ZKDNRTableAdapter.Connection.Close()
+                MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
+                Me.Close()
 
             Catch ex As Data.DBConcurrencyException
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
@@ -115,8 +117,6 @@ Public Class frmZKDNRM
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
 
             End Try
-            MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
-            Me.Close()
 
         End If
     End Sub
