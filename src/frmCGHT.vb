@@ -93,9 +93,7 @@ Public Class frmCGHT
         Button2.Visible = True
         Button3.Visible = False
         Button4.Visible = False
-        ' Date parts are joined without zero padding, so the number's length varies. For example,
-        ' month 3, day 5 at 9:07:02 appends "35972" after the year.
-        BHTextBox.Text = CStr("CGHT") & CStr(System.DateTime.Now.Year) & CStr(System.DateTime.Now.Month) & CStr(System.DateTime.Now.Day) & CStr(System.DateTime.Now.Hour) & CStr(System.DateTime.Now.Minute) & CStr(System.DateTime.Now.Second)
+        BHTextBox.Text = "CGHT" & System.DateTime.Now.ToString("yyyyMMddHHmmss")
         DateOnDateTimePicker.Value = Today()
         SXSJDateTimePicker.Value = Today()
         ZZSJDateTimePicker.Value = Today()

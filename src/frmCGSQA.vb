@@ -7,10 +7,8 @@ Public Class frmCGSQA
 
     Private Sub frmCGSQA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = Today()
-        ' Built from unpadded date and time parts, so numbers can collide: month 1, day 12 and
-        ' month 11, day 2 both give "112". Two forms opened in the same second also get the same
-        ' number.
-        Text3.Text = "CGSQD" & DateTime.Now.Year & DateTime.Now.Month & DateTime.Now.Day & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second
+        ' Two forms opened in the same second get the same number.
+        Text3.Text = "CGSQD" & DateTime.Now.ToString("yyyyMMddHHmmss")
         CGShow()
         BMShow()
         CKShow()

@@ -106,7 +106,7 @@ Public Class frmCGTH
         Button3.Visible = False
         Button4.Visible = False
         Button5.Visible = True
-        BHTextBox.Text = "CGTH" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        BHTextBox.Text = "CGTH" & Date.Now.ToString("yyyyMMddHHmmss")
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click

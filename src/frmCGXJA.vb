@@ -6,7 +6,7 @@ Public Class frmCGXJA
     Private Sub frmCGXJA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = Today()
         DateTimePicker2.Value = Today()
-        Text3.Text = "CGXJD" & DateTime.Now.Year & DateTime.Now.Month & DateTime.Now.Day & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second
+        Text3.Text = "CGXJD" & DateTime.Now.ToString("yyyyMMddHHmmss")
         GYSShow()
         BMShow()
         EmShow()

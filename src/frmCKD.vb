@@ -150,11 +150,9 @@ Public Class frmCKD
         Button3.Visible = False
         Button4.Visible = False
         DateOnDateTimePicker.Value = Today
-        ' The date and time parts are concatenated without zero padding, so the number's length
-        ' varies. For example, 5 Jan 2011 09:03:07 gives CKD201115937. Setting this text also
-        ' fires BHTextBox_TextChanged, which reloads the line grid for the new, still empty
-        ' number.
-        BHTextBox.Text = "CKD" & System.DateTime.Now.Year & System.DateTime.Now.Month & System.DateTime.Now.Day & System.DateTime.Now.Hour & System.DateTime.Now.Minute & System.DateTime.Now.Second
+        ' Setting this text fires BHTextBox_TextChanged, which reloads the line grid for the new,
+        ' still empty number.
+        BHTextBox.Text = "CKD" & System.DateTime.Now.ToString("yyyyMMddHHmmss")
 
     End Sub
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click

@@ -66,10 +66,9 @@ Public Class frmCZhi
         Me.CZJLTableAdapter.Fill(Me.DrabeDexDataSet6.CZJL)
         CZJLTableAdapter.Connection.Close()
 
-        ' The receipt number is "SKD" followed by year, month, day, hour, minute and second,
-        ' with no zero padding. For example, 9:05:07 appends "957", so the length varies. The
-        ' ledger line and the receipt line below share this number.
-        TextBox3.Text = "SKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        ' The receipt number is "SKD" followed by the date and time, zero-padded. The ledger line
+        ' and the receipt line below share this number.
+        TextBox3.Text = "SKD" & Date.Now.ToString("yyyyMMddHHmmss")
 
         Call Em()
         Call ZH()
@@ -188,7 +187,7 @@ Public Class frmCZhi
         Me.CZJLTableAdapter.Fill(Me.DrabeDexDataSet6.CZJL)
         CZJLTableAdapter.Connection.Close()
 
-        TextBox3.Text = "SKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        TextBox3.Text = "SKD" & Date.Now.ToString("yyyyMMddHHmmss")
 
         Call Em()
         Call ZH()

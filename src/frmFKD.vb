@@ -261,9 +261,7 @@ Partial Public Class frmFKD
         Button3.Visible = False
         Button4.Visible = False
 
-        ' The number is "FKD" plus year, month, day, hour, minute and second with no zero padding,
-        ' so its length varies. For example, 2011-11-12 09:05:07 gives "FKD20111112957".
-        Me.BHTextBox.Text = "FKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Me.BHTextBox.Text = "FKD" & Date.Now.ToString("yyyyMMddHHmmss")
         DateOnDateTimePicker.Value = Today
     End Sub
     ''' <summary>

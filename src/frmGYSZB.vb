@@ -50,9 +50,7 @@ Public Class frmGYSZB
 
         ' Today has no time of day, so the picker starts at midnight of the current date.
         DateOnDateTimePicker.Value = Today
-        ' Each date part is appended as a plain integer with no zero padding, so month 3 adds "3"
-        ' and minute 7 adds "7", and the length of the number varies.
-        BHTextBox.Text = "GYSXD" & System.DateTime.Now.Year & System.DateTime.Now.Month & System.DateTime.Now.Day & System.DateTime.Now.Hour & System.DateTime.Now.Minute & System.DateTime.Now.Second
+        BHTextBox.Text = "GYSXD" & System.DateTime.Now.ToString("yyyyMMddHHmmss")
     End Sub
     ''' <summary>
     ''' These controls are bound, so clearing them also changes what is shown for the current row.

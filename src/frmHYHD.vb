@@ -82,9 +82,7 @@ Public Class frmHYHD
         ' QK clears bound controls, so these blanks land on whichever row is current until Fill
         ' reloads it.
         Call QK()
-        ' The date parts are not zero-padded, so the length varies: 2023-01-12 03:04:05 gives
-        ' "HDD2023112345".
-        Me.BHTextBox.Text = "HDD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Me.BHTextBox.Text = "HDD" & Date.Now.ToString("yyyyMMddHHmmss")
         Me.Button1.Visible = True
         Me.Button2.Visible = True
         Me.Button3.Visible = False

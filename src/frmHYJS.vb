@@ -1,7 +1,7 @@
 Public Class frmHYJS
 
     Private Sub frmHYJS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TextBox1.Text = "SKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        TextBox1.Text = "SKD" & Date.Now.ToString("yyyyMMddHHmmss")
         Dim DBSearch As New eCommDBCall
         Dim Employee As Employee
         For Each Employee In DBSearch.ShowEmployee

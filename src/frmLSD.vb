@@ -62,10 +62,7 @@ Public Class frmLSD
         Button3.Visible = False
         Button4.Visible = False
         DateOnDateTimePicker.Value = Today
-        ' The parts are not zero-padded, so different times can give the same number. Month 1 with
-        ' day 12 and month 11 with day 2 both produce "112".
-        BHTextBox.Text = "LSD" & System.DateTime.Now.Year() & System.DateTime.Now.Month() _
-        & System.DateTime.Now.Day() & System.DateTime.Now.Hour & System.DateTime.Now.Minute & System.DateTime.Now.Second
+        BHTextBox.Text = "LSD" & System.DateTime.Now.ToString("yyyyMMddHHmmss")
         Call Em()
         CK()
         TextBox1.Text = 0

@@ -281,9 +281,7 @@ Public Class frmTKD
 
         QK()
         Me.DateOnDateTimePicker.Value = Today
-        ' Each date and time part is appended without padding. For example, month 3 and day 5 add
-        ' "35", so the length of the number varies.
-        Me.BHTextBox.Text = "TKD" & DateTime.Now.Year & DateTime.Now.Month & DateTime.Now.Day & DateTime.Now.Hour & DateTime.Now.Minute & DateTime.Now.Second
+        Me.BHTextBox.Text = "TKD" & DateTime.Now.ToString("yyyyMMddHHmmss")
         ' The price box is disabled in the designer and is enabled here only for a new slip.
         Me.PriceTextBox.Enabled = True
     End Sub

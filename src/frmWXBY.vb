@@ -15,7 +15,7 @@ Public Class frmWXBY
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click ' 新建
-        Me.BHTextBox.Text = "WXBY" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Me.BHTextBox.Text = "WXBY" & Date.Now.ToString("yyyyMMddHHmmss")
         Me.CusBHTextBox.Text = ""
         Me.MCTextBox.Text = ""
         Me.DescriTextBox.Text = ""

@@ -127,9 +127,7 @@ Public Class frmYuFD
         Button3.Visible = False
         Button4.Visible = False
         Button5.Visible = True
-        ' The date parts are not zero-padded. For example, 2011-03-05 09:07:02 gives
-        ' "YUFD201135972", so the length of the number varies.
-        BHTextBox.Text = "YUFD" & CStr(Date.Now.Year) & CStr(Date.Now.Month) & CStr(Date.Now.Day) & CStr(Date.Now.Hour) & CStr(Date.Now.Minute) & CStr(Date.Now.Second)
+        BHTextBox.Text = "YUFD" & Date.Now.ToString("yyyyMMddHHmmss")
         DateOn1DateTimePicker.Value = Today
     End Sub
 

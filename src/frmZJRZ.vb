@@ -110,9 +110,7 @@ Public Class frmZJRZ
         Me.Button2.Visible = True
         Me.Button3.Visible = False
         Me.Button4.Visible = False
-        ' The date and time parts are not zero-padded. Month 1, day 12 and month 11, day 2 both
-        ' give "112", so two entries can get the same number.
-        Me.BHTextBox.Text = "RZD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Me.BHTextBox.Text = "RZD" & Date.Now.ToString("yyyyMMddHHmmss")
         Me.DateOnDateTimePicker.Value = Today()
     End Sub
 

@@ -68,7 +68,7 @@ Public Class frmZJZZ
         Me.ZRZHComboBox.Text = ""
         Me.JETextBox.Text = "0.00"
         Me.DescriTextBox.Text = ""
-        Me.BHTextBox.Text = "ZZD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Me.BHTextBox.Text = "ZZD" & Date.Now.ToString("yyyyMMddHHmmss")
         Me.DateOnDateTimePicker.Value = Today()
     End Sub
 
