@@ -281,6 +281,7 @@ Partial Public Class eCommDBCall
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DB_Comm.Parameters.Add("zhxxID", OleDbType.Char, 15, sZHXXID)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return New Collection
             Dim sRetcolection As New Collection
             Dim zg As ZHXX
             While DBReader.Read
@@ -317,6 +318,7 @@ Partial Public Class eCommDBCall
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DB_Comm.Parameters.Add("mc", OleDbType.Char, 35, sMC)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return New Collection
             Dim sRetcolection As New Collection
             Dim zb As ZHXX
             While DBReader.Read
@@ -435,6 +437,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As GYSLaiY
             While DBReader.Read
                 M = New GYSLaiY
@@ -461,6 +464,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As GYSDJ
             While DBReader.Read
                 M = New GYSDJ
@@ -487,6 +491,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As GYSLX
             While DBReader.Read
                 M = New GYSLX
@@ -692,6 +697,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As JLDW
             While DBReader.Read
                 M = New JLDW
@@ -718,6 +724,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As CPLX
             While DBReader.Read
                 M = New CPLX

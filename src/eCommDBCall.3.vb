@@ -131,6 +131,7 @@ Partial Public Class eCommDBCall
             DBComm = New OleDbCommand(DBComm.CommandText, DBConn.DBConnect)
             DBComm.Parameters.Add("mc", OleDbType.Char, 35, sMC)
             DBReader = DBComm.ExecuteReader()
+            If DBReader Is Nothing Then Return New Collection
             Dim CPLXs As New Collection
             Dim aCPLX As CPLX
             Do While DBReader.Read()
@@ -142,6 +143,7 @@ Partial Public Class eCommDBCall
                 End With
                 CPLXs.Add(aCPLX)
             Loop
+            DBReader.Close()
             aCPLX = Nothing
             ShowCPLXByMC = CPLXs
             CPLXs = Nothing
@@ -161,6 +163,7 @@ Partial Public Class eCommDBCall
             DBComm = New OleDbCommand(DBComm.CommandText, DBConn.DBConnect)
             DBComm.Parameters.Add("CPLXID", OleDbType.Char, 35, sCPLXID)
             DBReader = DBComm.ExecuteReader()
+            If DBReader Is Nothing Then Return New Collection
             Dim CPmcs As New Collection
             Dim aCPMC As CPMC
             Do While DBReader.Read()
@@ -173,6 +176,7 @@ Partial Public Class eCommDBCall
                 End With
                 CPmcs.Add(aCPMC)
             Loop
+            DBReader.Close()
             aCPMC = Nothing
             ShowCPMCByLX = CPmcs
             CPmcs = Nothing
@@ -289,6 +293,7 @@ Partial Public Class eCommDBCall
             DBComm = New OleDbCommand(DBComm.CommandText, DBConn.DBConnect)
             DBComm.Parameters.Add("HWXXID", OleDbType.Char, 15, sHWXXID)
             DBReader = DBComm.ExecuteReader()
+            If DBReader Is Nothing Then Return New Collection
             Dim hwxxs As New Collection
             Dim aHWXX As HWXX
             Do While DBReader.Read()
@@ -314,6 +319,7 @@ Partial Public Class eCommDBCall
                 End With
                 hwxxs.Add(aHWXX)
             Loop
+            DBReader.Close()
             aHWXX = Nothing
             ShowHWXXByID = hwxxs
             hwxxs = Nothing

@@ -282,6 +282,7 @@ Partial Public Class eCommDBCall
             If DB_Cn_Suss = True Then
                 CMD_gys = New OleDbCommand(.CommandText, DBConn.DBConnect)
                 Reader_gys = CMD_gys.ExecuteReader
+                If Reader_gys Is Nothing Then Return New Collection
                 Do While Reader_gys.Read
                     With New GYSXZ
                         .GYS = CorrectStringSyntax(Reader_gys.Item("GYS").ToString, 6)
@@ -371,6 +372,7 @@ Partial Public Class eCommDBCall
                 CMD_gys.Parameters.Add("sstr", OleDbType.Char, 215, sStr)
 
                 Reader_gys = CMD_gys.ExecuteReader
+                If Reader_gys Is Nothing Then Return New Collection
 
                 Dim colGYS As Collection = New Collection
 
@@ -408,6 +410,7 @@ Partial Public Class eCommDBCall
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 Return colGYS
             Else
 

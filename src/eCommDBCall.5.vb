@@ -105,6 +105,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
                 With CGSQ_Item
@@ -142,6 +143,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("cgsqID", OleDbType.Char, 15).Value = sCGSQID
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQ_Col = New Collection
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
@@ -180,6 +182,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("str", OleDbType.Char, 215, sStr)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQ_Col = New Collection
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
@@ -196,6 +199,7 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQ_Item = Nothing
             ShowCGSQByWN = CGSQ_Col
             CGSQ_Col = Nothing
@@ -352,6 +356,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("cgsqnrID", OleDbType.Char, 15).Value = sCGSQNRID
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQNR_Col = New Collection
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
@@ -389,6 +394,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("bh", OleDbType.Char, 15, sBH)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQNR_Col = New Collection
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
@@ -425,6 +431,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("str", OleDbType.Char, 215, sStr)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQNR_Col = New Collection
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
@@ -439,6 +446,7 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQNR_Item = Nothing
             ShowCGSQNRByWN = CGSQNR_Col
             CGSQNR_Col = Nothing

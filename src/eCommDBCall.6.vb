@@ -207,6 +207,7 @@ Partial Public Class eCommDBCall
 
             CGXJcmd = New OleDb.OleDbCommand(CGXJcmd.CommandText, DBConn.DBConnect)
             CGXJDatareader = CGXJcmd.ExecuteReader()
+            If CGXJDatareader Is Nothing Then Return New Collection
             Dim CGXJInstance As CGXJD
             While CGXJDatareader.Read()
                 CGXJInstance = New CGXJD
@@ -225,6 +226,7 @@ Partial Public Class eCommDBCall
                 End With
                 CGXJCollection.Add(CGXJInstance, , , )
             End While
+            CGXJDatareader.Close()
             CGXJInstance = Nothing
             ShowCGXJ = CGXJCollection
 
@@ -255,6 +257,7 @@ Partial Public Class eCommDBCall
             CGXJcmd = New OleDb.OleDbCommand(CGXJcmd.CommandText, DBConn.DBConnect)
             CGXJcmd.Parameters.Add("CGXJDID", OleDb.OleDbType.Char, 15, sCGXJDID)
             CGXJDatareader = CGXJcmd.ExecuteReader()
+            If CGXJDatareader Is Nothing Then Return New Collection
             Dim CGXJCollection As New Collection
             Dim CGXJInstance As CGXJD
             While CGXJDatareader.Read()
@@ -274,6 +277,7 @@ Partial Public Class eCommDBCall
                 End With
                 CGXJCollection.Add(CGXJInstance, , , )
             End While
+            CGXJDatareader.Close()
             CGXJInstance = Nothing
             ShowCGXJByID = CGXJCollection
 
@@ -305,6 +309,7 @@ Partial Public Class eCommDBCall
             CGXJcmd = New OleDb.OleDbCommand(CGXJcmd.CommandText, DBConn.DBConnect)
             CGXJcmd.Parameters.Add("str", OleDb.OleDbType.Char, 215, sStr)
             CGXJDatareader = CGXJcmd.ExecuteReader()
+            If CGXJDatareader Is Nothing Then Return New Collection
             Dim CGXJCollection As New Collection
             Dim CGXJInstance As CGXJD
             While CGXJDatareader.Read()
@@ -324,6 +329,7 @@ Partial Public Class eCommDBCall
                 End With
                 CGXJCollection.Add(CGXJInstance, , , )
             End While
+            CGXJDatareader.Close()
             CGXJInstance = Nothing
             ShowCGXJByWN = CGXJCollection
 
@@ -352,6 +358,7 @@ Partial Public Class eCommDBCall
 
             CGXJNRcmd = New OleDb.OleDbCommand(CGXJNRcmd.CommandText, DBConn.DBConnect)
             CGXJNRDatareader = CGXJNRcmd.ExecuteReader()
+            If CGXJNRDatareader Is Nothing Then Return New Collection
             Dim CGXJNRInstance As CGXJNR
             While CGXJNRDatareader.Read()
                 CGXJNRInstance = New CGXJNR
@@ -369,6 +376,7 @@ Partial Public Class eCommDBCall
                 End With
                 CGXJNRCollection.Add(CGXJNRInstance, , , )
             End While
+            CGXJNRDatareader.Close()
             CGXJNRInstance = Nothing
             ShowCGXNR = CGXJNRCollection
 
@@ -399,6 +407,7 @@ Partial Public Class eCommDBCall
             CGXJNRcmd = New OleDb.OleDbCommand(CGXJNRcmd.CommandText, DBConn.DBConnect)
             CGXJNRcmd.Parameters.Add("CGXJnrID", OleDb.OleDbType.Char, 15, sCGXJNRID)
             CGXJNRDatareader = CGXJNRcmd.ExecuteReader()
+            If CGXJNRDatareader Is Nothing Then Return New Collection
             Dim CGXJNRCollection As New Collection
             Dim CGXJNRInstance As CGXJNR
             While CGXJNRDatareader.Read()
@@ -417,6 +426,7 @@ Partial Public Class eCommDBCall
                 End With
                 CGXJNRCollection.Add(CGXJNRInstance, , , )
             End While
+            CGXJNRDatareader.Close()
             CGXJNRInstance = Nothing
             ShowCGXJNRByID = CGXJNRCollection
 
@@ -447,6 +457,7 @@ Partial Public Class eCommDBCall
             CGXJNRcmd = New OleDb.OleDbCommand(CGXJNRcmd.CommandText, DBConn.DBConnect)
             CGXJNRcmd.Parameters.Add("str", OleDb.OleDbType.Char, 215, sStr)
             CGXJNRDatareader = CGXJNRcmd.ExecuteReader()
+            If CGXJNRDatareader Is Nothing Then Return New Collection
             Dim CGXJNRCollection As New Collection
             Dim CGXJNRInstance As CGXJNR
             While CGXJNRDatareader.Read()
@@ -465,6 +476,7 @@ Partial Public Class eCommDBCall
                 End With
                 CGXJNRCollection.Add(CGXJNRInstance, , , )
             End While
+            CGXJNRDatareader.Close()
             CGXJNRInstance = Nothing
             ShowCGXJNRByWN = CGXJNRCollection
 
@@ -495,6 +507,7 @@ Partial Public Class eCommDBCall
             CGXJNRcmd = New OleDb.OleDbCommand(CGXJNRcmd.CommandText, DBConn.DBConnect)
             CGXJNRcmd.Parameters.Add("gldd", OleDb.OleDbType.Char, 15, sGLDD)
             CGXJNRDatareader = CGXJNRcmd.ExecuteReader()
+            If CGXJNRDatareader Is Nothing Then Return New Collection
             Dim CGXJNRCollection As New Collection
             Dim CGXJNRInstance As CGXJNR
             While CGXJNRDatareader.Read()
@@ -513,6 +526,7 @@ Partial Public Class eCommDBCall
                 End With
                 CGXJNRCollection.Add(CGXJNRInstance, , , )
             End While
+            CGXJNRDatareader.Close()
             CGXJNRInstance = Nothing
             ShowCGXJNRByBH = CGXJNRCollection
 

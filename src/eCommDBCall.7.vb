@@ -105,6 +105,7 @@ GetPowerSError:
             comGeneric.Parameters.AddWithValue("Pwd", If(sPwd, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colPwds As New Collection
             Dim sPwds As Employee
@@ -115,6 +116,7 @@ GetPowerSError:
                 sPwds.Password = CorrectStringSyntax(objReaderNW.Item("Password").ToString(), 428)
                 colPwds.Add(sPwds)
             Loop
+            objReaderNW.Close()
 
             sPwds = Nothing
             TestPwd = colPwds
@@ -135,6 +137,7 @@ GetPowerSError:
             comGeneric.Parameters.AddWithValue("UserN", If(sUserN, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colPass As Collection = New Collection
             Dim Pas As Employee
@@ -143,6 +146,7 @@ GetPowerSError:
                 Pas.Password = CorrectStringSyntax(objReaderNW.Item("Password").ToString(), 428)
                 colPass.Add(Pas)
             Loop
+            objReaderNW.Close()
             Pas = Nothing
             ShowPass = colPass
             colPass = Nothing
@@ -162,6 +166,7 @@ GetPowerSError:
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 VT = New VehicleType
@@ -169,6 +174,7 @@ GetPowerSError:
                 VT.VehicleTypeName = CorrectStringSyntax(objReaderNW.Item("VehicleTypeName").ToString, 431)
                 colVT.Add(VT)
             Loop
+            objReaderNW.Close()
             VT = Nothing
             ShowVeType = colVT
             colVT = Nothing
@@ -216,6 +222,7 @@ GetPowerSError:
             comGeneric.Parameters.AddWithValue("mc", If(sMC, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colCLLX As New Collection
             Dim CLLX As VehicleType
@@ -226,6 +233,7 @@ GetPowerSError:
                 CLLX.VehicleTypeName = CorrectStringSyntax(objReaderNW.Item("VehicleTypeName").ToString(), 431)
                 colCLLX.Add(CLLX)
             Loop
+            objReaderNW.Close()
 
             CLLX = Nothing
             ShowCLLXByMC = colCLLX
@@ -246,6 +254,7 @@ GetPowerSError:
             comGeneric.Parameters.Add("VehicleTypeID", OleDbType.Char, 35, (sVehicleTypeID))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colMC As New Collection
             Dim sMC As Vehicle
@@ -257,6 +266,7 @@ GetPowerSError:
                 sMC.VehicleName = CorrectStringSyntax(objReaderNW.Item("VehicleName").ToString(), 432)
                 colMC.Add(sMC)
             Loop
+            objReaderNW.Close()
 
             sMC = Nothing
             ShowCLMCByLX = colMC
@@ -411,6 +421,7 @@ GetPowerSError:
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 LX = New LX
@@ -418,6 +429,7 @@ GetPowerSError:
                 LX.LX = CorrectStringSyntax(objReaderNW.Item("lx").ToString, 222)
                 colLX.Add(LX)
             Loop
+            objReaderNW.Close()
             LX = Nothing
             ShowFWLX = colLX
             colLX = Nothing
@@ -438,6 +450,7 @@ GetPowerSError:
             comGeneric.Parameters.AddWithValue("mc", If(sMC, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colLX As New Collection
             Dim sLX As LX
@@ -448,6 +461,7 @@ GetPowerSError:
                 sLX.LX = CorrectStringSyntax(objReaderNW.Item("lx").ToString(), 222)
                 colLX.Add(sLX)
             Loop
+            objReaderNW.Close()
 
             sLX = Nothing
             ShowFWLXByMC = colLX
@@ -468,6 +482,7 @@ GetPowerSError:
             comGeneric.Parameters.Add("LXID", OleDbType.Char, 35, (sLXID))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colMC As New Collection
             Dim sMC As MC
@@ -479,6 +494,7 @@ GetPowerSError:
                 sMC.MC = CorrectStringSyntax(objReaderNW.Item("mc").ToString(), 251)
                 colMC.Add(sMC)
             Loop
+            objReaderNW.Close()
 
             sMC = Nothing
             ShowFWMCByLX = colMC
@@ -608,6 +624,7 @@ GetPowerSError:
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 HYrate = New HY
@@ -619,7 +636,6 @@ GetPowerSError:
                 colHYrate.Add(HYrate)
             Loop
             DBConn.DBConnClose()
-            DBConn = Nothing
             HYrate = Nothing
             ShowHY = colHYrate
             colHYrate = Nothing
@@ -639,6 +655,7 @@ GetPowerSError:
             comGeneric.Parameters.AddWithValue("MC", If(sMC, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colHYrate As New Collection
             Dim HYrate As HY
@@ -649,6 +666,7 @@ GetPowerSError:
                 HYrate.ZQ = CorrectStringSyntax(objReaderNW.Item("ZQ").ToString(), 245)
                 colHYrate.Add(HYrate)
             Loop
+            objReaderNW.Close()
             HYrate = Nothing
             ShowHYByMC = colHYrate
             colHYrate = Nothing
@@ -668,6 +686,7 @@ GetPowerSError:
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 BXGS = New BXGS
@@ -675,6 +694,7 @@ GetPowerSError:
                 BXGS.MC = CorrectStringSyntax(objReaderNW.Item("mc").ToString, 251)
                 colBXGS.Add(BXGS)
             Loop
+            objReaderNW.Close()
 
             BXGS = Nothing
             ShowBXGS = colBXGS
@@ -694,6 +714,7 @@ GetPowerSError:
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 BXDL = New BXDLGS
@@ -701,6 +722,7 @@ GetPowerSError:
                 BXDL.MC = CorrectStringSyntax(objReaderNW.Item("mc").ToString, 251)
                 colBXDL.Add(BXDL)
             Loop
+            objReaderNW.Close()
 
             BXDL = Nothing
             ShowBXDLGS = colBXDL
@@ -721,6 +743,7 @@ GetPowerSError:
 
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colCus As New Collection
             Dim sCus As Cus
@@ -732,6 +755,7 @@ GetPowerSError:
                 sCus.SSFB = CorrectStringSyntax(objReaderNW.Item("SSFB").ToString(), 237)
                 colCus.Add(sCus)
             Loop
+            objReaderNW.Close()
 
             sCus = Nothing
             ShowCus = colCus

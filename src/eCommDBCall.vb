@@ -226,6 +226,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -258,6 +263,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -290,6 +300,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -357,6 +372,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -388,6 +408,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -459,6 +484,11 @@ Partial Public Class eCommDBCall
             cmdBM = New System.Data.OleDb.OleDbCommand(cmdBM.CommandText, DBConn.DBConnect)
             cmdBM.Parameters.Add("bmID", OleDbType.Char, 15, sBMID)
             rsBM = cmdBM.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
             oClients = New Collection
@@ -547,6 +577,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -595,6 +630,11 @@ Partial Public Class eCommDBCall
             cmdEmployee = New System.Data.OleDb.OleDbCommand(cmdEmployee.CommandText, DBConn.DBConnect)
             cmdEmployee.Parameters.Add("EmployeeID", OleDbType.Char, 15, sEmployeeID)
             rsEmployee = cmdEmployee.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
             oClients = New Collection
@@ -640,6 +680,11 @@ Partial Public Class eCommDBCall
             cmdEmployee = New System.Data.OleDb.OleDbCommand(cmdEmployee.CommandText, DBConn.DBConnect)
             cmdEmployee.Parameters.Add("sstr", OleDbType.Char, 515, sStr)
             rsEmployee = cmdEmployee.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             oClients = New Collection
             Do While rsEmployee.Read()
                 oClient = New Employee
@@ -663,6 +708,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rsEmployee.Close()
 
             oClient = Nothing
             ShowEmployeeByWN = oClients
