@@ -485,8 +485,10 @@ Public Class frmCGHT
 
                     Catch ex As System.Data.DBConcurrencyException
                         MsgBox(ex.Message, vbExclamation, "提示")
+                        Exit Sub
                     Catch ex As Exception
                         MsgBox(ex.Message, vbExclamation, "提示")
+                        Exit Sub
                     End Try
                     MsgBox("记录已经成功添加", vbExclamation + vbApplicationModal, "提示 ")
                     Button1.Visible = False
@@ -528,8 +530,10 @@ Public Class frmCGHT
 
                     Catch ex As System.Data.DBConcurrencyException
                         MsgBox(ex.Message, vbExclamation, "提示")
+                        Exit Sub
                     Catch ex As Exception
                         MsgBox(ex.Message, vbExclamation, "提示")
+                        Exit Sub
                     End Try
                     MsgBox("记录已经成功修改", vbExclamation + vbApplicationModal, "提示 ")
                     Button3.Visible = False

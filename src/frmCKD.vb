@@ -59,6 +59,7 @@ Public Class frmCKD
     ''' </summary>
     Private Sub QK()
         BHTextBox.Text = ""
+        CKDIDTextBox.Text = ""
         CKComboBox.Text = ""
         LXComboBox.Text = ""
         MCTextBox.Text = ""
@@ -222,6 +223,9 @@ Public Class frmCKD
             ' Deleting a slip also deletes the ledger rows filed under its BH. It is reached only
             ' when the status is not 审核, so approved postings are removed only through undo.
             CKDTableAdapter.DeleteQuery(CKDIDTextBox.Text)
+            For Each r As DataGridViewRow In CKDNRDataGridView.Rows
+                If Not r.IsNewRow Then CKDNRTableAdapter.DeleteQuery(r.Cells(0).Value.ToString)
+            Next
             DQKCTableAdapter.DeleteQuery(BHTextBox.Text)
             KCZTableAdapter.DeleteQuery(BHTextBox.Text)
             KCZNRTableAdapter.DeleteQuery(BHTextBox.Text)
@@ -303,9 +307,9 @@ Public Class frmCKD
                 ' multiplication at 1471.
                 sSL = -CSng(CKDNRDataGridView.Item(4, i).Value)
                 sPrice = CKDNRDataGridView.Item(5, i).Value
-                sGuiG = CKDNRDataGridView.Item(6, i).Value
-                sJLDW = CKDNRDataGridView.Item(7, i).Value
-                sDesc = CKDNRDataGridView.Item(8, i).Value
+                sGuiG = Convert.ToString(CKDNRDataGridView.Item(6, i).Value)
+                sJLDW = Convert.ToString(CKDNRDataGridView.Item(7, i).Value)
+                sDesc = Convert.ToString(CKDNRDataGridView.Item(8, i).Value)
                 ' The posting date is today, not the slip's DateOn. The warehouse is taken from
                 ' the combo text.
                 DQKCTableAdapter.InsertQuery(BHTextBox.Text, sBM, sPrice, sSL, sPrice * sSL, Today, CKComboBox.Text)
@@ -429,8 +433,10 @@ Public Class frmCKD
             Me.CKDTableAdapter.Connection.Close()
         Catch eccc As System.Data.DBConcurrencyException
             MsgBox(eccc.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch exc3 As Exception
             MsgBox(exc3.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -485,8 +491,10 @@ Public Class frmCKD
             Me.CKDTableAdapter.Connection.Close()
         Catch eccc As System.Data.DBConcurrencyException
             MsgBox(eccc.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch exc3 As Exception
             MsgBox(exc3.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")

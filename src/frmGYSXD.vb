@@ -64,8 +64,8 @@ Public Class frmGYSXD
                     sqdbh = Me.GYSXZDataGridView.Rows(i).Cells(1).Value
                     price = Me.GYSXZDataGridView.Rows(i).Cells(3).Value
                     shul = Me.GYSXZDataGridView.Rows(i).Cells(2).Value
-                    mc = Me.GYSXZDataGridView.Rows(i).Cells(4).Value
-                    guig = Me.GYSXZDataGridView.Rows(i).Cells(5).Value
+                    mc = Convert.ToString(Me.GYSXZDataGridView.Rows(i).Cells(4).Value)
+                    guig = Convert.ToString(Me.GYSXZDataGridView.Rows(i).Cells(5).Value)
 
                     ' The product is the same whichever cell is read first. Rows 3.5×4 and 10×2
                     ' give 34. A cell that CDbl cannot convert throws, and rows already inserted

@@ -54,9 +54,9 @@ Public Class frmGYSXZ
                 frmGYSZB.BMTextBox.Text = DataGridView1.CurrentRow.Cells(2).Value
                 frmGYSZB.MCTextBox.Text = DataGridView1.CurrentRow.Cells(3).Value
                 frmGYSZB.PriceTextBox.Text = DataGridView1.CurrentRow.Cells(7).Value
-                frmGYSZB.GuiGTextBox.Text = DataGridView1.CurrentRow.Cells(4).Value
+                frmGYSZB.GuiGTextBox.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(4).Value)
                 frmGYSZB.ShuLTextBox.Text = DataGridView1.CurrentRow.Cells(5).Value
-                frmGYSZB.JLDWTextBox.Text = DataGridView1.CurrentRow.Cells(6).Value
+                frmGYSZB.JLDWTextBox.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(6).Value)
             Else
                 Exit Sub
             End If

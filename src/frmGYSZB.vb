@@ -459,8 +459,10 @@ Public Class frmGYSZB
             Me.GYSXZTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation + vbOKOnly, "提示 ")
         Button1.Visible = False
@@ -523,8 +525,10 @@ Public Class frmGYSZB
             MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation + vbOKOnly, "提示 ")
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         End Try
         Button3.Visible = False
         Button4.Visible = False

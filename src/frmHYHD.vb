@@ -112,9 +112,11 @@ Public Class frmHYHD
             Me.HYHDTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
@@ -138,9 +140,11 @@ Public Class frmHYHD
             Me.HYHDTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         End Try
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
