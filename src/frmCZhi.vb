@@ -113,6 +113,11 @@ Public Class frmCZhi
             TextBox2.Focus()
             Exit Sub
         End If
+        If New eCommDBCall().ShowZHXXByMC(ZHComboBox.Text).Count = 0 Then
+            MsgBox("账户不存在！", MsgBoxStyle.Exclamation, "提示 ")
+            ZHComboBox.Focus()
+            Exit Sub
+        End If
         If ComboBox1.Text = "" Then
             MsgBox("经办人不能为空", MsgBoxStyle.Exclamation, "提示 ")
             ComboBox1.Focus()
@@ -124,7 +129,7 @@ Public Class frmCZhi
         ' The new account balance is the top-up plus TextBox2, which still holds the balance
         ' read when the account was chosen, not the value after ZJRZ. For example, 500 + 200
         ' gives 700.
-        ZHMXTableAdapter.InsertQuery(TextBox3.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, CType(TextBox1.Text, Decimal?), CDec(CSng(TextBox1.Text) + CSng(TextBox2.Text)), "会员充值", ComboBox1.Text, "充值", DescriTextBox.Text, CType(Val(ZHMXIDTextBox.Text), Decimal))
+        ZHMXTableAdapter.InsertQuery(TextBox3.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, CType(TextBox1.Text, Decimal?), CDec(TextBox1.Text) + CDec(TextBox2.Text), "会员充值", ComboBox1.Text, "充值", DescriTextBox.Text, CType(Val(ZHMXIDTextBox.Text), Decimal))
         SKJLTableAdapter.InsertQuery(ComboBox1.Text, DateOnDateTimePicker.Value, CType(TextBox1.Text, Decimal), 0, "会员充值", CustomerNumberTextBox.Text, CustomerNameTextBox.Text, TextBox3.Text, 0, TextBox6.Text)
         MsgBox("充值成功", MsgBoxStyle.Exclamation, "提示 ")
         ' This refreshes the CZJL list on the default frmCZ instance so the new record shows

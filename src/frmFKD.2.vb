@@ -486,7 +486,7 @@ Partial Public Class frmFKD
         DataTable1TableAdapter.Fill(DrabeDexDataSet4.DataTable1, GYSComboBox.Text, YFDDataGridView.CurrentRow.Cells(1).Value.ToString)
         DataTable1TableAdapter.Connection.Close()
 
-        ' Blank totals become 0 so the CSng sum below can read them.
+        ' Blank totals become 0 so the CDec sum below can read them.
         If Expr1TextBox.Text = "" Then
             Expr1TextBox.Text = 0
         End If
@@ -497,7 +497,7 @@ Partial Public Class frmFKD
 
         ' Expr1TextBox plus Expr1TextBox1 is compared with the bill amount in cell 4. For example,
         ' 600 + 400 against 1000 is treated as paid and stops here.
-        If CSng(Expr1TextBox.Text) + CSng(Expr1TextBox1.Text) >= CSng(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) Then
+        If CDec(Expr1TextBox.Text) + CDec(Expr1TextBox1.Text) >= CDec(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) Then
             MsgBox("该单已经付清，请确认。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
@@ -512,7 +512,7 @@ Partial Public Class frmFKD
             Dim yfdbh As String = YFDDataGridView.CurrentRow.Cells(0).Value.ToString
             fkdbh = BHTextBox.Text
             gysmc = YFDDataGridView.CurrentRow.Cells(5).Value.ToString
-            je = CStr(CSng(YFDDataGridView.CurrentRow.Cells(4).Value.ToString))
+            je = CStr(CDec(YFDDataGridView.CurrentRow.Cells(4).Value.ToString))
             GLDDTextBox.Text = YFDDataGridView.CurrentRow.Cells(1).Value.ToString
             GYSComboBox.Text = Trim(YFDDataGridView.CurrentRow.Cells(5).Value.ToString)
 
@@ -526,7 +526,7 @@ Partial Public Class frmFKD
                 FKDNRTableAdapter.FillByBH(DrabeDexDataSet4.FKDNR, BHTextBox.Text)
                 FKDNRTableAdapter.Connection.Close()
                 ' JSJE grows by each linked amount. For example, 500 plus a bill of 300 gives 800.
-                JSJETextBox.Text = CStr(CSng(JSJETextBox.Text) + CDbl(je))
+                JSJETextBox.Text = CStr(CDec(JSJETextBox.Text) + CDec(je))
                 MsgBox("该应付单已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
 
             Catch updateEx As DBConcurrencyException
@@ -586,14 +586,14 @@ Partial Public Class frmFKD
             Exit Sub
         End If
         Dim i As Int32 = 0
-        Dim yue As Single = 0
+        Dim yue As Decimal = 0
         While i < YUFDDataGridView.RowCount
             yue = yue + YUFDDataGridView.Rows(i).Cells(1).Value
             i = i + 1
         End While
         Label4.Text = yue
 
-        If IsNumeric(JSJETextBox.Text) Then SFJETextBox.Text = CSng(JSJETextBox.Text) - CSng(Label4.Text)
+        If IsNumeric(JSJETextBox.Text) Then SFJETextBox.Text = CDec(JSJETextBox.Text) - CDec(Label4.Text)
 
     End Sub
 End Class

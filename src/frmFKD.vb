@@ -388,12 +388,12 @@ Partial Public Class frmFKD
         End If
         Dim yfdh As String
         Dim bh As String
-        Dim jsje As String
+        Dim jsje As Decimal
         yfdh = Me.FKDNRDataGridView.CurrentRow.Cells(1).Value.ToString()
         bh = Me.BHTextBox.Text
         ' The amount is read from the current row before the grid is refilled, since the refill
         ' changes which row is current.
-        jsje = CSng(Me.FKDNRDataGridView.CurrentRow.Cells(2).Value.ToString())
+        jsje = CDec(Me.FKDNRDataGridView.CurrentRow.Cells(2).Value.ToString())
         Try
             ' The bill's status returns to "审核" before its line is deleted, so FillBySH below
             ' lists it again as available.
@@ -408,7 +408,7 @@ Partial Public Class frmFKD
             Me.FKDNRTableAdapter.Connection.Close()
             ' The removed line's amount comes off the settlement total. For example, 500 minus a
             ' 120 line leaves 380. This relies on JSJETextBox holding a number.
-            JSJETextBox.Text = CSng(JSJETextBox.Text) - jsje
+            JSJETextBox.Text = CDec(JSJETextBox.Text) - jsje
 
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
@@ -449,6 +449,10 @@ Partial Public Class frmFKD
         Dim msg As Object
         msg = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示")
         If msg = MsgBoxResult.Yes Then
+            If Me.ZHXXBindingSource.Count = 0 Then
+                MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
+                Exit Sub
+            End If
             ' The voucher ID is passed for both of the last two parameters, as in UpdateQuery.
             Me.FKDTableAdapter.SH("审核", Me.FKDIDTextBox.Text, Me.FKDIDTextBox.Text)
 

@@ -321,6 +321,10 @@ Public Class frmSRD
         ' These four writes run one after another with no shared transaction.
         If mg = MsgBoxResult.Yes Then
 
+            If Me.ZHXXBindingSource.Count = 0 Then
+                MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+                Exit Sub
+            End If
             'SRD状态更改为审核
             Me.SRDTableAdapter.SH("审核", SRDIDTextBox.Text)
             ' SRD.ClearBeforeFill is True, so after this FillBy the grid and navigator show only

@@ -162,6 +162,10 @@ Public Class frmTKD
         msgboxresult = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示")
         If msgboxresult = MsgBoxResult.Yes Then
 
+            If Me.ZHXXBindingSource.Count = 0 Then
+                MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+                Exit Sub
+            End If
             ' The order matters here. The status is set first, then the balance moves by the
             ' price. The account row is then reloaded so YETextBox, which is bound to ZHXX.YE,
             ' holds the new balance before it is written into the ledger row below.
@@ -339,8 +343,10 @@ Public Class frmTKD
 
             Catch exp1 As DBConcurrencyException
                 MsgBox(exp1.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             Catch exp2 As Exception
                 MsgBox(exp2.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             End Try
             MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
             Me.Button3.Visible = False
@@ -399,8 +405,10 @@ Public Class frmTKD
                 Me.TKDTableAdapter.Fill(Me.DrabeDexDataSet4.TKD)
             Catch exp1 As DBConcurrencyException
                 MsgBox(exp1.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             Catch exp2 As Exception
                 MsgBox(exp2.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
             End Try
             MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
             Me.Button1.Visible = False

@@ -155,8 +155,10 @@ Public Class frmYuFD
                             YUFDTableAdapter.Connection.Close()
                         Catch ex As Data.DBConcurrencyException
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         End Try
                         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
                         Button1.Visible = False
@@ -218,8 +220,10 @@ Public Class frmYuFD
 
                         Catch ex As Data.DBConcurrencyException
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         End Try
                         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
                         Button3.Visible = False
@@ -267,6 +271,10 @@ Public Class frmYuFD
         Dim Answer
         Answer = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
         If Answer = vbYes Then
+            If Me.ZHXXBindingSource.Count = 0 Then
+                MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+                Exit Sub
+            End If
             ' Both trailing parameters of SH receive the same voucher ID.
             YUFDTableAdapter.SH("审核", CInt(YUFDIDTextBox.Text), CInt(YUFDIDTextBox.Text))
             ' Approval posts the price to the account as a negative amount through ZJRZ, and

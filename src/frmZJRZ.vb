@@ -170,8 +170,10 @@ Public Class frmZJRZ
             Me.ZJRZTableAdapter.Connection.Close()
         Catch concurrencyEx As System.Data.DBConcurrencyException
             MsgBox(concurrencyEx.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
 
         End Try
 
@@ -230,8 +232,10 @@ Public Class frmZJRZ
             Me.ZJRZTableAdapter.Connection.Close()
         Catch concurrencyEx As System.Data.DBConcurrencyException
             MsgBox(concurrencyEx.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
 
         End Try
 
@@ -285,11 +289,15 @@ Public Class frmZJRZ
 
         lngIndex = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
         If lngIndex = vbYes Then
+            If New eCommDBCall().ShowZHXXByMC(ZHComboBox.Text).Count = 0 Then
+                MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+                Exit Sub
+            End If
             Me.ZJRZTableAdapter.SH("审核", ZJRZIDTextBox.Text, ZJRZIDTextBox.Text)
             ' The ledger's balance column is YETextBox plus the debit less the credit: 500 + 200 -
             ' 50 = 650. YETextBox still holds the balance read when the account was chosen, because
             ' the account update runs after this line.
-            Me.ZHMXTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, DaiTextBox.Text, JieTextBox.Text, CSng(YETextBox.Text) + CSng(JieTextBox.Text) - CSng(DaiTextBox.Text), "直接入账", JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, Me.ZJRZIDTextBox.Text)
+            Me.ZHMXTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, DaiTextBox.Text, JieTextBox.Text, CDec(YETextBox.Text) + CDec(JieTextBox.Text) - CDec(DaiTextBox.Text), "直接入账", JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, Me.ZJRZIDTextBox.Text)
 
             ' The two calls add the debit and subtract the credit, so the net change is Jie - Dai.
             ' With 200 and 50 the balance rises by 150. The unary minus turns the text into a
