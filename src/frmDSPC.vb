@@ -40,7 +40,7 @@ Public Class frmDSPC
             MsgBox("丢失数量不能大于租赁数量！", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        TextBox3.Text = CSng(TextBox2.Text) * CSng(PriceTextBox.Text)
+        TextBox3.Text = CDec(TextBox2.Text) * CDec(PriceTextBox.Text)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click ' 保存

@@ -117,13 +117,13 @@ Public Class frmLSD
     ''' </summary>
     Private Sub CKDNRDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CKDNRDataGridView.CellFormatting
         Dim X As Integer = 0
-        Dim ysum As Single = 0.0
+        Dim ysum As Decimal = 0
         ' This must start at 0 so the sum does not build on a previous total.
         TextBox1.Text = 0
 
         While X < CKDNRDataGridView.RowCount
             ysum = CKDNRDataGridView.Rows(X).Cells(7).Value
-            TextBox1.Text = CSng(TextBox1.Text) + ysum
+            TextBox1.Text = CDec(TextBox1.Text) + ysum
             X += 1
         End While
 
