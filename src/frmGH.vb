@@ -125,7 +125,7 @@ Public Class frmGH
             Else
                 Try
                     ' The charge is quantity times unit price. For example, 3 × 12.5 gives 37.5.
-                    Me.TextBox3.Text = CType(Me.TextBox2.Text, Single) * CType(Me.PriceTextBox.Text, Single)
+                    Me.TextBox3.Text = CType(Me.TextBox2.Text, Decimal) * CType(Me.PriceTextBox.Text, Decimal)
                 Catch ex As DBConcurrencyException
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
 
@@ -162,7 +162,7 @@ Public Class frmGH
                             MsgBox("更换数量不能大于租赁数量！", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
                             Exit Sub
                         End If
-                        Me.TextBox3.Text = CType(Me.TextBox2.Text, Single) * CType(Me.PriceTextBox.Text, Single)
+                        Me.TextBox3.Text = CType(Me.TextBox2.Text, Decimal) * CType(Me.PriceTextBox.Text, Decimal)
                         Me.GHNRTableAdapter.InsertQuery(Me.Label7.Text, Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.SLTextBox.Text, Me.TextBox2.Text, Me.PriceTextBox.Text, Me.TextBox3.Text, Me.DateTimePicker1.Value, Me.TextBox7.Text)
                         ' The settlement update and receivable are written only when the charge is
                         ' zero or more. A negative charge still leaves the replacement row that
@@ -172,9 +172,7 @@ Public Class frmGH
                             ' month of the replacement date, not today's date.
                             Me.JSDTableAdapter.UpdateDPF(Me.TextBox3.Text, Me.Label7.Text, Year(Me.DateTimePicker1.Value), Month(Me.DateTimePicker1.Value))
                             Dim ysbh As String
-                            ' The parts are not zero-padded, so two saves within the same minute
-                            ' produce the same receivable number.
-                            ysbh = "YSBH" + CType(Year(Now), String) + CType(Month(Now), String) + CType(DatePart(DateInterval.Day, Today()), String) + CType(Hour(Now), String) + CType(Minute(Now), String)
+                            ysbh = "YSBH" + Now.ToString("yyyyMMddHHmmssfff")
                             ' TextBox6 supplies the customer number taken from the contract grid,
                             ' and the status is set to "待付".
                             Me.YSTableAdapter.InsertQuery(ysbh, Me.Label7.Text, Me.TextBox6.Text, Me.PriceTextBox.Text, Me.TextBox3.Text, frmMain.ToolStripStatusLabel5.Text, Me.DateTimePicker1.Value, "更换差价", 0, "", Today(), "待付", "", 1, Me.TextBox2.Text, 0)

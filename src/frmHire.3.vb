@@ -35,14 +35,14 @@ Partial Public Class frmHire
         End If
         Try
             Dim rowIndex As Integer = 0               '计数器行数清零
-            Dim total As Single = 0
+            Dim total As Decimal = 0
             Do While rowIndex < RKDNRDataGridView.RowCount
                 ' Column 8 of every line is summed into TextBox8, which Button3 then saves as the
                 ' contract's rent. This runs on every cell formatting event, so the total follows
-                ' any change to the lines. A value that cannot convert to Single is left out of
+                ' any change to the lines. A value that cannot convert to Decimal is left out of
                 ' the total.
                 If IsNumeric(RKDNRDataGridView.Rows(rowIndex).Cells(8).Value) Then
-                    total = total + CSng(RKDNRDataGridView.Rows(rowIndex).Cells(8).Value)
+                    total = total + CDec(RKDNRDataGridView.Rows(rowIndex).Cells(8).Value)
                 End If
                 rowIndex = rowIndex + 1
             Loop

@@ -166,9 +166,7 @@ Partial Public Class frmHire
 
         QK()
 
-        ' Parts are joined without zero padding, so the length varies: month 11 and day 2 give
-        ' "112", and minute 7 gives "7". The number changes at most once a minute.
-        Me.BHTextBox.Text = "HT" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        Me.BHTextBox.Text = "HT" & Now.ToString("yyyyMMddHHmmssfff")
 
     End Sub
 

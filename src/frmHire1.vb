@@ -111,16 +111,13 @@ Public Class frmHire1
         Button1.Visible = True
         Button2.Visible = True
         QK()
-        ' The number is built from year, month, day, hour and minute with no zero padding. Month 1
-        ' day 12 and month 11 day 2 therefore both give "112", and two contracts created in the
-        ' same minute get the same number.
-        BHTextBox.Text = "HT" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        BHTextBox.Text = "HT" & Now.ToString("yyyyMMddHHmmssfff")
 
 
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim myID As String = "YFBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        Dim myID As String = "YFBH" & Now.ToString("yyyyMMddHHmmssfff")
         ' The note is captured here, before the schedule text overwrites DescriTextBox further
         ' down, so every inserted row keeps the note the user typed.
         Dim myDescri As String = DescriTextBox.Text
@@ -173,16 +170,16 @@ Public Class frmHire1
                 '若有押金，生成押金单。
                 If CDbl(TextBox7.Text) > 0 Then
                     '生成押金单
-                    Dim myYZD As String = "YJBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
-                    ' A deposit bill is made only when the deposit is above zero. CSng is safe
+                    Dim myYZD As String = "YJBH" & Now.ToString("yyyyMMddHHmmssfff")
+                    ' A deposit bill is made only when the deposit is above zero. CDec is safe
                     ' here because TextBox7 passed IsNumeric above.
-                    YFDTableAdapter.InsertQuery(myYZD, "押金", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox7.Text), BHTextBox.Text)
+                    YFDTableAdapter.InsertQuery(myYZD, "押金", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox7.Text), BHTextBox.Text)
                 End If
                 ' Monthly: one bill dated today for a month's rent, then TextBox11 - 1 further
                 ' bills numbered myID-1, myID-2, and so on. For a 12-month term that is 1 + 11 =
                 ' 12 bills, the last dated 11 months after the start.
                 If ComboBox1.Text = "月付" Then
-                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text), BHTextBox.Text)
+                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text), BHTextBox.Text)
                     '以月为单位
                     Dim myStr As String = ""
                     Dim m1 As Date, m2 As Integer
@@ -193,8 +190,8 @@ Public Class frmHire1
                     Dim i1 As Integer
                     For i1 = 1 To m2
                         Dim YFBH As String = myID & "-" & CStr(i1)
-                        myStr = myStr.ToString & m1.AddMonths(i1) & "需要付款：" & CStr(CSng(TextBox8.Text)) & "元"
-                        Me.YFDTableAdapter.InsertQuery(YFBH, "租入付款", m1.AddMonths(i1), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text), BHTextBox.Text)
+                        myStr = myStr.ToString & m1.AddMonths(i1) & "需要付款：" & CStr(CDec(TextBox8.Text)) & "元"
+                        Me.YFDTableAdapter.InsertQuery(YFBH, "租入付款", m1.AddMonths(i1), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1), "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text), BHTextBox.Text)
 
                     Next
                     ' The schedule text replaces the note on screen only after the inserts, which
@@ -203,7 +200,7 @@ Public Class frmHire1
                 End If
                 '按季度
                 If ComboBox1.Text = "季付" Then
-                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 3, BHTextBox.Text)
+                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text) * 3, BHTextBox.Text)
                     '以季度为单位
                     Dim myStr As String = ""
                     Dim m1 As Date, m2 As Integer
@@ -214,14 +211,14 @@ Public Class frmHire1
                     m2 = TextBox11.Text / 3 - 1
                     Dim i1 As Integer
                     For i1 = 1 To m2
-                        myStr = myStr.ToString & m1.AddMonths(i1 * 3) & "需要付款：" & CStr(CSng(TextBox8.Text) * 3) & "元"
-                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddMonths(i1 * 3), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 3), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 3, BHTextBox.Text)
+                        myStr = myStr.ToString & m1.AddMonths(i1 * 3) & "需要付款：" & CStr(CDec(TextBox8.Text) * 3) & "元"
+                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddMonths(i1 * 3), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 3), "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text) * 3, BHTextBox.Text)
                     Next
                     DescriTextBox.Text = myStr
                 End If
                 '按半年
                 If ComboBox1.Text = "半年付" Then
-                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 6, BHTextBox.Text)
+                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text) * 6, BHTextBox.Text)
                     Dim myStr As String = ""
                     Dim m1 As Date, m2 As Integer
                     m1 = DateOnDateTimePicker.Value
@@ -230,14 +227,14 @@ Public Class frmHire1
                     m2 = TextBox11.Text / 6 - 1
                     Dim i1 As Integer
                     For i1 = 1 To m2
-                        myStr = myStr.ToString & m1.AddMonths(i1 * 6) & "需要付款：" & CStr(CSng(TextBox8.Text) * 6) & "元"
-                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddMonths(i1 * 6), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 6), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 6, BHTextBox.Text)
+                        myStr = myStr.ToString & m1.AddMonths(i1 * 6) & "需要付款：" & CStr(CDec(TextBox8.Text) * 6) & "元"
+                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddMonths(i1 * 6), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddMonths(i1 * 6), "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text) * 6, BHTextBox.Text)
                     Next
                     DescriTextBox.Text = myStr
                 End If
                 '按年
                 If ComboBox1.Text = "年付" Then
-                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 12, BHTextBox.Text)
+                    YFDTableAdapter.InsertQuery(myID, "租入付款", Today, ComboBox3.Text, "", "", ComboBox1.Text, Today, "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text) * 12, BHTextBox.Text)
                     '以年为单位
                     Dim myStr As String = ""
                     Dim m1 As Date, m2 As Integer
@@ -247,8 +244,8 @@ Public Class frmHire1
                     m2 = TextBox11.Text / 12 - 1
                     Dim i1 As Integer
                     For i1 = 1 To m2
-                        myStr = myStr.ToString & m1.AddYears(i1) & "需要付款：" & CStr(CSng(TextBox8.Text) * 12) & "元"
-                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddYears(i1), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddYears(i1), "", "", "", JBRComboBox.Text, "", myDescri, CSng(TextBox8.Text) * 12, BHTextBox.Text)
+                        myStr = myStr.ToString & m1.AddYears(i1) & "需要付款：" & CStr(CDec(TextBox8.Text) * 12) & "元"
+                        Me.YFDTableAdapter.InsertQuery(myID & "-" & CStr(i1), "租入付款", m1.AddYears(i1), ComboBox3.Text, "", "", ComboBox1.Text, m1.AddYears(i1), "", "", "", JBRComboBox.Text, "", myDescri, CDec(TextBox8.Text) * 12, BHTextBox.Text)
                     Next
                     DescriTextBox.Text = myStr
                 End If
@@ -275,21 +272,21 @@ Public Class frmHire1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' The total is monthly rent times term. For example, 1500 × 12 months = 18000. This
-        ' handler does no numeric checks, so non-numeric rent, deposit or term text makes CSng
+        ' handler does no numeric checks, so non-numeric rent, deposit or term text makes CDec
         ' throw.
-        TextBox12.Text = CSng(TextBox8.Text) * CSng(TextBox11.Text)
+        TextBox12.Text = CDec(TextBox8.Text) * CDec(TextBox11.Text)
         '押金
         If ComboBox1.Text = "月付" Then
             ' The first payment is one period's rent plus the deposit. Monthly with rent 1500 and
             ' deposit 3000 gives 4500. Quarterly uses 3 × rent, half-yearly 6 ×, yearly 12 ×.
-            TextBox9.Text = CSng(TextBox8.Text) + CSng(TextBox7.Text)
+            TextBox9.Text = CDec(TextBox8.Text) + CDec(TextBox7.Text)
             Dim myStr As String = ""
             Dim m1 As Date, m2 As Integer
             m1 = DateOnDateTimePicker.Value
             m2 = TextBox11.Text - 1
             Dim i1 As Integer
             For i1 = 1 To m2
-                myStr = myStr.ToString & m1.AddMonths(i1) & "需要付款：" & CStr(CSng(TextBox8.Text)) & "元"
+                myStr = myStr.ToString & m1.AddMonths(i1) & "需要付款：" & CStr(CDec(TextBox8.Text)) & "元"
             Next
 
             ' This previews the same schedule dates that saving generates, but writes nothing to
@@ -300,40 +297,40 @@ Public Class frmHire1
 
         '按季度
         If ComboBox1.Text = "季付" Then
-            TextBox9.Text = CSng(TextBox8.Text) * 3 + CSng(TextBox7.Text)
+            TextBox9.Text = CDec(TextBox8.Text) * 3 + CDec(TextBox7.Text)
             Dim myStr As String = ""
             Dim m1 As Date, m2 As Integer
             m1 = DateOnDateTimePicker.Value
             m2 = TextBox11.Text / 3 - 1
             Dim i1 As Integer
             For i1 = 1 To m2
-                myStr = myStr.ToString & m1.AddMonths(i1 * 3) & "需要付款：" & CStr(CSng(TextBox8.Text) * 3) & "元"
+                myStr = myStr.ToString & m1.AddMonths(i1 * 3) & "需要付款：" & CStr(CDec(TextBox8.Text) * 3) & "元"
             Next
             DescriTextBox.Text = myStr
         End If
         '按半年
         If ComboBox1.Text = "半年付" Then
-            TextBox9.Text = CSng(TextBox8.Text) * 6 + CSng(TextBox7.Text)
+            TextBox9.Text = CDec(TextBox8.Text) * 6 + CDec(TextBox7.Text)
             Dim myStr As String = ""
             Dim m1 As Date, m2 As Integer
             m1 = DateOnDateTimePicker.Value
             m2 = TextBox11.Text / 6 - 1
             Dim i1 As Integer
             For i1 = 1 To m2
-                myStr = myStr.ToString & m1.AddMonths(i1 * 6) & "需要付款：" & CStr(CSng(TextBox8.Text) * 6) & "元"
+                myStr = myStr.ToString & m1.AddMonths(i1 * 6) & "需要付款：" & CStr(CDec(TextBox8.Text) * 6) & "元"
             Next
             DescriTextBox.Text = myStr
         End If
         '按年
         If ComboBox1.Text = "年付" Then
-            TextBox9.Text = CSng(TextBox8.Text) * 12 + CSng(TextBox7.Text)
+            TextBox9.Text = CDec(TextBox8.Text) * 12 + CDec(TextBox7.Text)
             Dim myStr As String = ""
             Dim m1 As Date, m2 As Integer
             m1 = DateOnDateTimePicker.Value
             m2 = TextBox11.Text / 12 - 1
             Dim i1 As Integer
             For i1 = 1 To m2
-                myStr = myStr.ToString & m1.AddYears(i1) & "需要付款：" & CStr(CSng(TextBox8.Text) * 12) & "元"
+                myStr = myStr.ToString & m1.AddYears(i1) & "需要付款：" & CStr(CDec(TextBox8.Text) * 12) & "元"
             Next
             DescriTextBox.Text = myStr
         End If
@@ -389,13 +386,13 @@ Public Class frmHire1
         End If
         Try
             Dim i As Integer = 0
-            Dim sum As Single = 0
+            Dim sum As Decimal = 0
             While i < RKDNRDataGridView.RowCount
                 ' Cells(8) is ZJ in the designer's column order, so the monthly rent becomes the
                 ' sum of item totals. Reordering the columns changes what is summed. This runs on
                 ' every cell format, so the sum is redone each time the grid paints.
                 If IsNumeric(RKDNRDataGridView.Rows(i).Cells(8).Value) Then
-                    sum = sum + CType(RKDNRDataGridView.Rows(i).Cells(8).Value, Single)
+                    sum = sum + CType(RKDNRDataGridView.Rows(i).Cells(8).Value, Decimal)
                 End If
                 i = i + 1
             End While

@@ -131,15 +131,15 @@ Public Class frmHireEnd
         ' leaves 7.
         b = CDbl(SLTextBox.Text) - CDbl(TextBox5.Text)
         ' CInt rounds half to even, so a fractional remainder such as 2.5 is stored as 2. The row
-        ' is keyed by the HireNRID from TextBox2, and the line amount is remainder times unit
-        ' price, e.g. 7 × 20 = 140.
-        Me.HireNRTableAdapter.UpdateQuerySL(CInt(b), b * CDbl(TextBox6.Text), CDec(Me.TextBox2.Text))
+        ' is keyed by the HireNRID from TextBox2, and the line amount is the stored remainder times
+        ' unit price, e.g. 7 × 20 = 140.
+        Me.HireNRTableAdapter.UpdateQuerySL(CInt(b), CInt(b) * CDec(TextBox6.Text), CDec(Me.TextBox2.Text))
         Me.HireghNRTableAdapter.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, CInt(Me.TextBox5.Text), Me.Label1.Text, Me.DateOnDateTimePicker.Value)
         frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
         frmHire.HireNRTableAdapter.Connection.Close()
         ' The refresh above uses the contract in frmHire's BHTextBox; this rent update uses
         ' Label1.
-        frmHire.HireTableAdapter.UpdateQueryZuJin(CDbl(Me.TextBox5.Text) * CDbl(TextBox6.Text), Me.Label1.Text)
+        frmHire.HireTableAdapter.UpdateQueryZuJin(CInt(Me.TextBox5.Text) * CDec(TextBox6.Text), Me.Label1.Text)
 
         Dim msgcaption1 As String = "归还完成！"
         MsgBox(msgcaption1, MsgBoxStyle.Exclamation, "提示 ")

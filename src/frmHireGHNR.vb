@@ -34,12 +34,12 @@ Public Class frmHireGHNR
 
             ' Passes the remaining quantity and its amount, keyed by the grid's first cell: 7 ×
             ' price 5 = 35.
-            Me.HireNRTableAdapter.UpdateQuerySL(strs, strs * TextBox6.Text, TextBox2.Text)
+            Me.HireNRTableAdapter.UpdateQuerySL(strs, CInt(strs) * CDec(TextBox6.Text), TextBox2.Text)
             Me.HireghNRTableAdapter.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.TextBox5.Text, Me.DescriTextBox.Text, Me.DateOnDateTimePicker.Value)
             frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
             frmHire.HireNRTableAdapter.Connection.Close()
             ' Only the returned part is passed: 3 × 5 = 15.
-            frmHire.HireTableAdapter.UpdateQueryZuJin(TextBox5.Text * TextBox6.Text, frmHire.BHTextBox.Text)
+            frmHire.HireTableAdapter.UpdateQueryZuJin(CInt(TextBox5.Text) * CDec(TextBox6.Text), frmHire.BHTextBox.Text)
             MsgBox("归还完成！", MsgBoxStyle.Exclamation, "提示 ")
 
         Catch ev As System.Data.DBConcurrencyException

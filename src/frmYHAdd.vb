@@ -12,9 +12,7 @@ Public Class frmYHAdd
 
     Private Sub frmYHAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EMShow()
-        ' Job number is "YHBH" plus year, month, day, hour and minute with no zero padding, so its
-        ' length varies; month 3, day 5, hour 9, minute 7 add "3597".
-        MCTextBox.Text = "YHBH" & Year(Now) & Month(Now) & DatePart(DateInterval.Day, Today) & Hour(Now) & Minute(Now)
+        MCTextBox.Text = "YHBH" & Now.ToString("yyyyMMddHHmmssfff")
         ' Needs a current row in frmPSYH's grid; cell 0 is the contract number, cell 2 the
         ' customer name.
         BMTextBox.Text = frmPSYH.DataGridView1.CurrentRow.Cells(0).Value
