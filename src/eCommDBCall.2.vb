@@ -32,6 +32,7 @@ Partial Public Class eCommDBCall
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DB_Comm.Parameters.Add("EmployeeName", OleDbType.Char, 15, sEmployeeName)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return New Collection
             Dim sRetcolection As New Collection
             Dim se As Employee
             ' Rows are added in the order the reader yields them, and the returned Collection is
@@ -46,6 +47,7 @@ Partial Public Class eCommDBCall
                 se.Password = CorrectStringSyntax(DBReader.Item("Password").ToString(), 428)
                 sRetcolection.Add(se)
             End While
+            DBReader.Close()
             se = Nothing
             ShowEmployeeByNM = sRetcolection
             ' Clearing the local does not affect the result, which already holds the same
@@ -242,6 +244,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim zg As ZHXX
             While DBReader.Read
                 zg = New ZHXX
@@ -253,6 +256,7 @@ Partial Public Class eCommDBCall
                 zg.YE = CorrectStringSyntax(DBReader.Item("YE").ToString(), 253)
                 sRetcolection.Add(zg)
             End While
+            DBReader.Close()
             zg = Nothing
             ShowZHXX = sRetcolection
             sRetcolection = Nothing
@@ -277,6 +281,7 @@ Partial Public Class eCommDBCall
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DB_Comm.Parameters.Add("zhxxID", OleDbType.Char, 15, sZHXXID)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return New Collection
             Dim sRetcolection As New Collection
             Dim zg As ZHXX
             While DBReader.Read
@@ -291,6 +296,7 @@ Partial Public Class eCommDBCall
 
                 sRetcolection.Add(zg)
             End While
+            DBReader.Close()
             zg = Nothing
             ShowZHXXByID = sRetcolection
 
@@ -312,6 +318,7 @@ Partial Public Class eCommDBCall
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DB_Comm.Parameters.Add("mc", OleDbType.Char, 35, sMC)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return New Collection
             Dim sRetcolection As New Collection
             Dim zb As ZHXX
             While DBReader.Read
@@ -324,6 +331,7 @@ Partial Public Class eCommDBCall
                 zb.YE = CorrectStringSyntax(DBReader.Item("YE").ToString(), 253)
                 sRetcolection.Add(zb)
             End While
+            DBReader.Close()
             zb = Nothing
             ShowZHXXByMC = sRetcolection
 
@@ -429,6 +437,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As GYSLaiY
             While DBReader.Read
                 M = New GYSLaiY
@@ -436,6 +445,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowGYSLY = sRetcolection
             sRetcolection = Nothing
@@ -454,6 +464,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As GYSDJ
             While DBReader.Read
                 M = New GYSDJ
@@ -461,6 +472,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowGYSDJ = sRetcolection
             sRetcolection = Nothing
@@ -479,6 +491,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As GYSLX
             While DBReader.Read
                 M = New GYSLX
@@ -486,6 +499,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowGYSLX = sRetcolection
             sRetcolection = Nothing
@@ -683,6 +697,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As JLDW
             While DBReader.Read
                 M = New JLDW
@@ -690,6 +705,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowJLDW = sRetcolection
             sRetcolection = Nothing
@@ -708,6 +724,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss Then
             DB_Comm = New OleDb.OleDbCommand(DB_Comm.CommandText, DBConn.DBConnect)
             DBReader = DB_Comm.ExecuteReader
+            If DBReader Is Nothing Then Return sRetcolection
             Dim M As CPLX
             While DBReader.Read
                 M = New CPLX
@@ -715,6 +732,7 @@ Partial Public Class eCommDBCall
                 M.MC = CorrectStringSyntax(DBReader.Item("mc").ToString(), 251)
                 sRetcolection.Add(M)
             End While
+            DBReader.Close()
             M = Nothing
             ShowCPLX = sRetcolection
             sRetcolection = Nothing

@@ -219,7 +219,7 @@ Partial Public Class eCommDBCall
     Public Function ShowGYS() As Microsoft.VisualBasic.Collection
         Dim CMD_gys As New OleDbCommand
         Dim Reader_gys As OleDbDataReader
-        On Error Resume Next
+        On Error GoTo 0
         Dim colGYS As Collection = New Collection
         With CMD_gys
             .CommandText = "Select * from GYS"
@@ -262,6 +262,7 @@ Partial Public Class eCommDBCall
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 CMD_gys = Nothing
                 Reader_gys = Nothing
                 Return colGYS
@@ -281,12 +282,14 @@ Partial Public Class eCommDBCall
             If DB_Cn_Suss = True Then
                 CMD_gys = New OleDbCommand(.CommandText, DBConn.DBConnect)
                 Reader_gys = CMD_gys.ExecuteReader
+                If Reader_gys Is Nothing Then Return New Collection
                 Do While Reader_gys.Read
                     With New GYSXZ
                         .GYS = CorrectStringSyntax(Reader_gys.Item("GYS").ToString, 6)
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 CMD_gys = Nothing
                 Reader_gys = Nothing
                 Return colGYS
@@ -299,7 +302,7 @@ Partial Public Class eCommDBCall
         Dim Conn_gys As New OleDbConnection
         Dim CMD_gys As New OleDbCommand
         Dim Reader_gys As OleDbDataReader
-        On Error Resume Next
+        On Error GoTo 0
         With CMD_gys
             .CommandType = CommandType.Text
             .CommandText = "Select * From gys WHERE [gysID] = " & sGYSID
@@ -347,6 +350,7 @@ Partial Public Class eCommDBCall
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 Return colGYS
             Else
 
@@ -368,6 +372,7 @@ Partial Public Class eCommDBCall
                 CMD_gys.Parameters.Add("sstr", OleDbType.Char, 215, sStr)
 
                 Reader_gys = CMD_gys.ExecuteReader
+                If Reader_gys Is Nothing Then Return New Collection
 
                 Dim colGYS As Collection = New Collection
 
@@ -405,6 +410,7 @@ Partial Public Class eCommDBCall
                         colGYS.Add(.Self)
                     End With
                 Loop
+                Reader_gys.Close()
                 Return colGYS
             Else
 

@@ -60,12 +60,12 @@ Partial Public Class eCommDBCall
         Dim myCmd As OleDbCommand
         Dim myDataReader As OleDbDataReader
         myCmd = New OleDbCommand
-        On Error Resume Next
         CGSQ_Col = New Collection
         myCmd.CommandText = "Select * from cgsq"
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myDataReader = myCmd.ExecuteReader
+            Try
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
                 With CGSQ_Item
@@ -81,6 +81,9 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            Finally
+                myDataReader.Close()
+            End Try
             CGSQ_Item = Nothing
             ShowCGSQ = CGSQ_Col
             CGSQ_Col = Nothing
@@ -102,6 +105,7 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
                 With CGSQ_Item
@@ -117,6 +121,7 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQ_Item = Nothing
             ShowCGSQSH = CGSQ_Col
             CGSQ_Col = Nothing
@@ -138,6 +143,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("cgsqID", OleDbType.Char, 15).Value = sCGSQID
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQ_Col = New Collection
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
@@ -154,6 +160,7 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQ_Item = Nothing
             ShowCGSQByID = CGSQ_Col
             CGSQ_Col = Nothing
@@ -175,6 +182,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("str", OleDbType.Char, 215, sStr)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQ_Col = New Collection
             While myDataReader.Read
                 CGSQ_Item = New CGSQ
@@ -191,6 +199,7 @@ Partial Public Class eCommDBCall
                     CGSQ_Col.Add(CGSQ_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQ_Item = Nothing
             ShowCGSQByWN = CGSQ_Col
             CGSQ_Col = Nothing
@@ -302,13 +311,13 @@ Partial Public Class eCommDBCall
         Dim myCmd As OleDbCommand
         Dim myDataReader As OleDbDataReader
         myCmd = New OleDbCommand
-        On Error Resume Next
         CGSQNR_Col = New Collection
         Debug.Print("数据库连接不成功")
         myCmd.CommandText = "Select * from cgsqnr"
         If DB_Cn_Suss = True Then
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myDataReader = myCmd.ExecuteReader
+            Try
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
                 With CGSQNR_Item
@@ -323,6 +332,9 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            Finally
+                myDataReader.Close()
+            End Try
             CGSQNR_Item = Nothing
             ShowCGSQNR = CGSQNR_Col
             CGSQNR_Col = Nothing
@@ -344,6 +356,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("cgsqnrID", OleDbType.Char, 15).Value = sCGSQNRID
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQNR_Col = New Collection
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
@@ -359,6 +372,7 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQNR_Item = Nothing
             ShowCGSQNRByID = CGSQNR_Col
             CGSQNR_Col = Nothing
@@ -380,6 +394,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("bh", OleDbType.Char, 15, sBH)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQNR_Col = New Collection
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
@@ -394,6 +409,7 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQNR_Item = Nothing
             ShowCGSQNRByBH = CGSQNR_Col
             CGSQNR_Col = Nothing
@@ -415,6 +431,7 @@ Partial Public Class eCommDBCall
             myCmd = New OleDbCommand(myCmd.CommandText, DBConn.DBConnect)
             myCmd.Parameters.Add("str", OleDbType.Char, 215, sStr)
             myDataReader = myCmd.ExecuteReader
+            If myDataReader Is Nothing Then Return New Collection
             CGSQNR_Col = New Collection
             While myDataReader.Read
                 CGSQNR_Item = New CGSQNR
@@ -429,6 +446,7 @@ Partial Public Class eCommDBCall
                     CGSQNR_Col.Add(CGSQNR_Item)
                 End With
             End While
+            myDataReader.Close()
             CGSQNR_Item = Nothing
             ShowCGSQNRByWN = CGSQNR_Col
             CGSQNR_Col = Nothing

@@ -61,7 +61,7 @@ Partial Public Class eCommDBCall
         Dim conn As New OleDbConnection
         Dim objReaderNW As OleDbDataReader
         Dim comGeneric As New OleDbCommand
-        On Error Resume Next
+        On Error GoTo GetPowerSError
         comGeneric.CommandType = CommandType.Text
         comGeneric.CommandText = "Select Powers From Employee WHERE [UserN] = ?"
         If Me.DB_Cn_Suss Then
@@ -79,12 +79,17 @@ Partial Public Class eCommDBCall
                 sPowerss.Powers = CorrectStringSyntax(objReaderNW.Item("Powers").ToString(), 0)
                 colPowerss.Add(sPowerss)
             Loop
+            objReaderNW.Close()
 
             sPowerss = Nothing
             GetPowerS = colPowerss
             colPowerss = Nothing
         Else
         End If
+        Exit Function
+GetPowerSError:
+        If objReaderNW IsNot Nothing Then objReaderNW.Close()
+        Throw Err.GetException()
     End Function
     Public Function TestPwd(ByVal sUserN As String, ByVal sPwd As String) As Collection
         Dim conn As New OleDbConnection
@@ -100,6 +105,7 @@ Partial Public Class eCommDBCall
             comGeneric.Parameters.AddWithValue("Pwd", If(sPwd, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colPwds As New Collection
             Dim sPwds As Employee
@@ -110,6 +116,7 @@ Partial Public Class eCommDBCall
                 sPwds.Password = CorrectStringSyntax(objReaderNW.Item("Password").ToString(), 428)
                 colPwds.Add(sPwds)
             Loop
+            objReaderNW.Close()
 
             sPwds = Nothing
             TestPwd = colPwds
@@ -130,6 +137,7 @@ Partial Public Class eCommDBCall
             comGeneric.Parameters.AddWithValue("UserN", If(sUserN, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colPass As Collection = New Collection
             Dim Pas As Employee
@@ -138,6 +146,7 @@ Partial Public Class eCommDBCall
                 Pas.Password = CorrectStringSyntax(objReaderNW.Item("Password").ToString(), 428)
                 colPass.Add(Pas)
             Loop
+            objReaderNW.Close()
             Pas = Nothing
             ShowPass = colPass
             colPass = Nothing
@@ -157,6 +166,7 @@ Partial Public Class eCommDBCall
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 VT = New VehicleType
@@ -164,6 +174,7 @@ Partial Public Class eCommDBCall
                 VT.VehicleTypeName = CorrectStringSyntax(objReaderNW.Item("VehicleTypeName").ToString, 431)
                 colVT.Add(VT)
             Loop
+            objReaderNW.Close()
             VT = Nothing
             ShowVeType = colVT
             colVT = Nothing
@@ -211,6 +222,7 @@ Partial Public Class eCommDBCall
             comGeneric.Parameters.AddWithValue("mc", If(sMC, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colCLLX As New Collection
             Dim CLLX As VehicleType
@@ -221,6 +233,7 @@ Partial Public Class eCommDBCall
                 CLLX.VehicleTypeName = CorrectStringSyntax(objReaderNW.Item("VehicleTypeName").ToString(), 431)
                 colCLLX.Add(CLLX)
             Loop
+            objReaderNW.Close()
 
             CLLX = Nothing
             ShowCLLXByMC = colCLLX
@@ -241,6 +254,7 @@ Partial Public Class eCommDBCall
             comGeneric.Parameters.Add("VehicleTypeID", OleDbType.Char, 35, (sVehicleTypeID))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colMC As New Collection
             Dim sMC As Vehicle
@@ -252,6 +266,7 @@ Partial Public Class eCommDBCall
                 sMC.VehicleName = CorrectStringSyntax(objReaderNW.Item("VehicleName").ToString(), 432)
                 colMC.Add(sMC)
             Loop
+            objReaderNW.Close()
 
             sMC = Nothing
             ShowCLMCByLX = colMC
@@ -406,6 +421,7 @@ Partial Public Class eCommDBCall
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 LX = New LX
@@ -413,6 +429,7 @@ Partial Public Class eCommDBCall
                 LX.LX = CorrectStringSyntax(objReaderNW.Item("lx").ToString, 222)
                 colLX.Add(LX)
             Loop
+            objReaderNW.Close()
             LX = Nothing
             ShowFWLX = colLX
             colLX = Nothing
@@ -433,6 +450,7 @@ Partial Public Class eCommDBCall
             comGeneric.Parameters.AddWithValue("mc", If(sMC, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colLX As New Collection
             Dim sLX As LX
@@ -443,6 +461,7 @@ Partial Public Class eCommDBCall
                 sLX.LX = CorrectStringSyntax(objReaderNW.Item("lx").ToString(), 222)
                 colLX.Add(sLX)
             Loop
+            objReaderNW.Close()
 
             sLX = Nothing
             ShowFWLXByMC = colLX
@@ -463,6 +482,7 @@ Partial Public Class eCommDBCall
             comGeneric.Parameters.Add("LXID", OleDbType.Char, 35, (sLXID))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colMC As New Collection
             Dim sMC As MC
@@ -474,6 +494,7 @@ Partial Public Class eCommDBCall
                 sMC.MC = CorrectStringSyntax(objReaderNW.Item("mc").ToString(), 251)
                 colMC.Add(sMC)
             Loop
+            objReaderNW.Close()
 
             sMC = Nothing
             ShowFWMCByLX = colMC
@@ -603,6 +624,7 @@ Partial Public Class eCommDBCall
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 HYrate = New HY
@@ -614,7 +636,6 @@ Partial Public Class eCommDBCall
                 colHYrate.Add(HYrate)
             Loop
             DBConn.DBConnClose()
-            DBConn = Nothing
             HYrate = Nothing
             ShowHY = colHYrate
             colHYrate = Nothing
@@ -634,6 +655,7 @@ Partial Public Class eCommDBCall
             comGeneric.Parameters.AddWithValue("MC", If(sMC, ""))
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colHYrate As New Collection
             Dim HYrate As HY
@@ -644,6 +666,7 @@ Partial Public Class eCommDBCall
                 HYrate.ZQ = CorrectStringSyntax(objReaderNW.Item("ZQ").ToString(), 245)
                 colHYrate.Add(HYrate)
             Loop
+            objReaderNW.Close()
             HYrate = Nothing
             ShowHYByMC = colHYrate
             colHYrate = Nothing
@@ -663,6 +686,7 @@ Partial Public Class eCommDBCall
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 BXGS = New BXGS
@@ -670,6 +694,7 @@ Partial Public Class eCommDBCall
                 BXGS.MC = CorrectStringSyntax(objReaderNW.Item("mc").ToString, 251)
                 colBXGS.Add(BXGS)
             Loop
+            objReaderNW.Close()
 
             BXGS = Nothing
             ShowBXGS = colBXGS
@@ -689,6 +714,7 @@ Partial Public Class eCommDBCall
             comGeneric = New OleDbCommand(comGeneric.CommandText, _
                 DBConn.DBConnect)
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Do While objReaderNW.Read()
                 BXDL = New BXDLGS
@@ -696,6 +722,7 @@ Partial Public Class eCommDBCall
                 BXDL.MC = CorrectStringSyntax(objReaderNW.Item("mc").ToString, 251)
                 colBXDL.Add(BXDL)
             Loop
+            objReaderNW.Close()
 
             BXDL = Nothing
             ShowBXDLGS = colBXDL
@@ -716,6 +743,7 @@ Partial Public Class eCommDBCall
 
 
             objReaderNW = comGeneric.ExecuteReader()
+            If objReaderNW Is Nothing Then Return New Collection
 
             Dim colCus As New Collection
             Dim sCus As Cus
@@ -727,6 +755,7 @@ Partial Public Class eCommDBCall
                 sCus.SSFB = CorrectStringSyntax(objReaderNW.Item("SSFB").ToString(), 237)
                 colCus.Add(sCus)
             Loop
+            objReaderNW.Close()
 
             sCus = Nothing
             ShowCus = colCus

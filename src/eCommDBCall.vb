@@ -226,6 +226,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -240,7 +245,6 @@ Partial Public Class eCommDBCall
 
             'Close out the table
             DBConn.DBConnClose()
-            DBConn = Nothing
             oClient = Nothing
 
             'return the collection
@@ -259,6 +263,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -273,7 +282,6 @@ Partial Public Class eCommDBCall
 
             'Close out the table
             DBConn.DBConnClose()
-            DBConn = Nothing
             oClient = Nothing
 
             'return the collection
@@ -292,6 +300,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -303,6 +316,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -322,6 +336,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -333,6 +352,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -352,6 +372,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -363,6 +388,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -382,6 +408,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -393,6 +424,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -452,6 +484,11 @@ Partial Public Class eCommDBCall
             cmdBM = New System.Data.OleDb.OleDbCommand(cmdBM.CommandText, DBConn.DBConnect)
             cmdBM.Parameters.Add("bmID", OleDbType.Char, 15, sBMID)
             rsBM = cmdBM.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
             oClients = New Collection
@@ -468,6 +505,7 @@ Partial Public Class eCommDBCall
                 oClients.Add(oClient)
             Loop
 
+            rsBM.Close()
             oClient = Nothing
             ShowBMByID = oClients
             oClients = Nothing
@@ -539,6 +577,11 @@ Partial Public Class eCommDBCall
         If DB_Cn_Suss = True Then
             cmd = New System.Data.OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
             rs = cmd.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
 
@@ -565,6 +608,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rs.Close()
 
             oClient = Nothing
 
@@ -586,6 +630,11 @@ Partial Public Class eCommDBCall
             cmdEmployee = New System.Data.OleDb.OleDbCommand(cmdEmployee.CommandText, DBConn.DBConnect)
             cmdEmployee.Parameters.Add("EmployeeID", OleDbType.Char, 15, sEmployeeID)
             rsEmployee = cmdEmployee.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             'Loop through all the records and build a
             'collection of class objects
             oClients = New Collection
@@ -614,6 +663,7 @@ Partial Public Class eCommDBCall
                 oClients.Add(oClient)
             Loop
 
+            rsEmployee.Close()
             oClient = Nothing
             ShowEmployeeByID = oClients
             oClients = Nothing
@@ -630,6 +680,11 @@ Partial Public Class eCommDBCall
             cmdEmployee = New System.Data.OleDb.OleDbCommand(cmdEmployee.CommandText, DBConn.DBConnect)
             cmdEmployee.Parameters.Add("sstr", OleDbType.Char, 515, sStr)
             rsEmployee = cmdEmployee.ExecuteReader()
+            If Err.Number <> 0 Then
+                Dim ex As Exception = Err.GetException()
+                On Error GoTo 0
+                Throw ex
+            End If
             oClients = New Collection
             Do While rsEmployee.Read()
                 oClient = New Employee
@@ -653,6 +708,7 @@ Partial Public Class eCommDBCall
                 'add the client object to the collection
                 oClients.Add(oClient)
             Loop
+            rsEmployee.Close()
 
             oClient = Nothing
             ShowEmployeeByWN = oClients

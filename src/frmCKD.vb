@@ -59,6 +59,7 @@ Public Class frmCKD
     ''' </summary>
     Private Sub QK()
         BHTextBox.Text = ""
+        CKDIDTextBox.Text = ""
         CKComboBox.Text = ""
         LXComboBox.Text = ""
         MCTextBox.Text = ""
@@ -150,11 +151,9 @@ Public Class frmCKD
         Button3.Visible = False
         Button4.Visible = False
         DateOnDateTimePicker.Value = Today
-        ' The date and time parts are concatenated without zero padding, so the number's length
-        ' varies. For example, 5 Jan 2011 09:03:07 gives CKD201115937. Setting this text also
-        ' fires BHTextBox_TextChanged, which reloads the line grid for the new, still empty
-        ' number.
-        BHTextBox.Text = "CKD" & System.DateTime.Now.Year & System.DateTime.Now.Month & System.DateTime.Now.Day & System.DateTime.Now.Hour & System.DateTime.Now.Minute & System.DateTime.Now.Second
+        ' Setting this text fires BHTextBox_TextChanged, which reloads the line grid for the new,
+        ' still empty number.
+        BHTextBox.Text = "CKD" & System.DateTime.Now.ToString("yyyyMMddHHmmss")
 
     End Sub
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
@@ -224,6 +223,9 @@ Public Class frmCKD
             ' Deleting a slip also deletes the ledger rows filed under its BH. It is reached only
             ' when the status is not 审核, so approved postings are removed only through undo.
             CKDTableAdapter.DeleteQuery(CKDIDTextBox.Text)
+            For Each r As DataGridViewRow In CKDNRDataGridView.Rows
+                If Not r.IsNewRow Then CKDNRTableAdapter.DeleteQuery(r.Cells(0).Value.ToString)
+            Next
             DQKCTableAdapter.DeleteQuery(BHTextBox.Text)
             KCZTableAdapter.DeleteQuery(BHTextBox.Text)
             KCZNRTableAdapter.DeleteQuery(BHTextBox.Text)
@@ -305,9 +307,9 @@ Public Class frmCKD
                 ' multiplication at 1471.
                 sSL = -CSng(CKDNRDataGridView.Item(4, i).Value)
                 sPrice = CKDNRDataGridView.Item(5, i).Value
-                sGuiG = CKDNRDataGridView.Item(6, i).Value
-                sJLDW = CKDNRDataGridView.Item(7, i).Value
-                sDesc = CKDNRDataGridView.Item(8, i).Value
+                sGuiG = Convert.ToString(CKDNRDataGridView.Item(6, i).Value)
+                sJLDW = Convert.ToString(CKDNRDataGridView.Item(7, i).Value)
+                sDesc = Convert.ToString(CKDNRDataGridView.Item(8, i).Value)
                 ' The posting date is today, not the slip's DateOn. The warehouse is taken from
                 ' the combo text.
                 DQKCTableAdapter.InsertQuery(BHTextBox.Text, sBM, sPrice, sSL, sPrice * sSL, Today, CKComboBox.Text)
@@ -431,8 +433,10 @@ Public Class frmCKD
             Me.CKDTableAdapter.Connection.Close()
         Catch eccc As System.Data.DBConcurrencyException
             MsgBox(eccc.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch exc3 As Exception
             MsgBox(exc3.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -487,8 +491,10 @@ Public Class frmCKD
             Me.CKDTableAdapter.Connection.Close()
         Catch eccc As System.Data.DBConcurrencyException
             MsgBox(eccc.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch exc3 As Exception
             MsgBox(exc3.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")

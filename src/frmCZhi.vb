@@ -66,10 +66,9 @@ Public Class frmCZhi
         Me.CZJLTableAdapter.Fill(Me.DrabeDexDataSet6.CZJL)
         CZJLTableAdapter.Connection.Close()
 
-        ' The receipt number is "SKD" followed by year, month, day, hour, minute and second,
-        ' with no zero padding. For example, 9:05:07 appends "957", so the length varies. The
-        ' ledger line and the receipt line below share this number.
-        TextBox3.Text = "SKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        ' The receipt number is "SKD" followed by the date and time, zero-padded. The ledger line
+        ' and the receipt line below share this number.
+        TextBox3.Text = "SKD" & Date.Now.ToString("yyyyMMddHHmmss")
 
         Call Em()
         Call ZH()
@@ -114,6 +113,11 @@ Public Class frmCZhi
             TextBox2.Focus()
             Exit Sub
         End If
+        If New eCommDBCall().ShowZHXXByMC(ZHComboBox.Text).Count = 0 Then
+            MsgBox("账户不存在！", MsgBoxStyle.Exclamation, "提示 ")
+            ZHComboBox.Focus()
+            Exit Sub
+        End If
         If ComboBox1.Text = "" Then
             MsgBox("经办人不能为空", MsgBoxStyle.Exclamation, "提示 ")
             ComboBox1.Focus()
@@ -125,7 +129,7 @@ Public Class frmCZhi
         ' The new account balance is the top-up plus TextBox2, which still holds the balance
         ' read when the account was chosen, not the value after ZJRZ. For example, 500 + 200
         ' gives 700.
-        ZHMXTableAdapter.InsertQuery(TextBox3.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, CType(TextBox1.Text, Decimal?), CDec(CSng(TextBox1.Text) + CSng(TextBox2.Text)), "会员充值", ComboBox1.Text, "充值", DescriTextBox.Text, CType(Val(ZHMXIDTextBox.Text), Decimal))
+        ZHMXTableAdapter.InsertQuery(TextBox3.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, CType(TextBox1.Text, Decimal?), CDec(TextBox1.Text) + CDec(TextBox2.Text), "会员充值", ComboBox1.Text, "充值", DescriTextBox.Text, CType(Val(ZHMXIDTextBox.Text), Decimal))
         SKJLTableAdapter.InsertQuery(ComboBox1.Text, DateOnDateTimePicker.Value, CType(TextBox1.Text, Decimal), 0, "会员充值", CustomerNumberTextBox.Text, CustomerNameTextBox.Text, TextBox3.Text, 0, TextBox6.Text)
         MsgBox("充值成功", MsgBoxStyle.Exclamation, "提示 ")
         ' This refreshes the CZJL list on the default frmCZ instance so the new record shows
@@ -188,7 +192,7 @@ Public Class frmCZhi
         Me.CZJLTableAdapter.Fill(Me.DrabeDexDataSet6.CZJL)
         CZJLTableAdapter.Connection.Close()
 
-        TextBox3.Text = "SKD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        TextBox3.Text = "SKD" & Date.Now.ToString("yyyyMMddHHmmss")
 
         Call Em()
         Call ZH()

@@ -114,6 +114,8 @@ Public Class frmGH
             Dim message As String ' 声明变量。
             message = "更换内容不能为空！" ' 设置消息。
             MsgBox(message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
+        ElseIf Not IsNumeric(Me.TextBox2.Text) OrElse Not IsNumeric(Me.SLTextBox.Text) Then
+            MsgBox("更换数量必须为数字！", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
         Else
             ' The check compares numbers, not text. Comparing strings would put "10" below "9".
             If CType(Me.TextBox2.Text, Single) > CType(Me.SLTextBox.Text, Single) Then
@@ -123,7 +125,7 @@ Public Class frmGH
             Else
                 Try
                     ' The charge is quantity times unit price. For example, 3 × 12.5 gives 37.5.
-                    Me.TextBox3.Text = CType(Me.TextBox2.Text, Single) * CType(Me.PriceTextBox.Text, Single)
+                    Me.TextBox3.Text = CType(Me.TextBox2.Text, Decimal) * CType(Me.PriceTextBox.Text, Decimal)
                 Catch ex As DBConcurrencyException
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
 
@@ -154,9 +156,13 @@ Public Class frmGH
                     Try
 
 
-                        ' This saves whatever TextBox3 holds at this moment. The charge is not
-                        ' recomputed here, so it is only current if Button3 was pressed after the
-                        ' quantity or price last changed.
+                        ' The quantity limit is checked and the charge is recomputed here from the
+                        ' current quantity and price before saving.
+                        If CType(Me.TextBox2.Text, Single) > CType(Me.SLTextBox.Text, Single) Then
+                            MsgBox("更换数量不能大于租赁数量！", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
+                            Exit Sub
+                        End If
+                        Me.TextBox3.Text = CType(Me.TextBox2.Text, Decimal) * CType(Me.PriceTextBox.Text, Decimal)
                         Me.GHNRTableAdapter.InsertQuery(Me.Label7.Text, Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.SLTextBox.Text, Me.TextBox2.Text, Me.PriceTextBox.Text, Me.TextBox3.Text, Me.DateTimePicker1.Value, Me.TextBox7.Text)
                         ' The settlement update and receivable are written only when the charge is
                         ' zero or more. A negative charge still leaves the replacement row that
@@ -166,18 +172,18 @@ Public Class frmGH
                             ' month of the replacement date, not today's date.
                             Me.JSDTableAdapter.UpdateDPF(Me.TextBox3.Text, Me.Label7.Text, Year(Me.DateTimePicker1.Value), Month(Me.DateTimePicker1.Value))
                             Dim ysbh As String
-                            ' The parts are not zero-padded, so two saves within the same minute
-                            ' produce the same receivable number.
-                            ysbh = "YSBH" + CType(Year(Now), String) + CType(Month(Now), String) + CType(DatePart(DateInterval.Day, Today()), String) + CType(Hour(Now), String) + CType(Minute(Now), String)
+                            ysbh = "YSBH" + Now.ToString("yyyyMMddHHmmssfff")
                             ' TextBox6 supplies the customer number taken from the contract grid,
                             ' and the status is set to "待付".
                             Me.YSTableAdapter.InsertQuery(ysbh, Me.Label7.Text, Me.TextBox6.Text, Me.PriceTextBox.Text, Me.TextBox3.Text, frmMain.ToolStripStatusLabel5.Text, Me.DateTimePicker1.Value, "更换差价", 0, "", Today(), "待付", "", 1, Me.TextBox2.Text, 0)
                         End If
                     Catch ex As DBConcurrencyException
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     End Try
 
@@ -213,9 +219,11 @@ Public Class frmGH
                         Me.GHNRTableAdapter.DeleteQuery(DataGridView3.CurrentRow.Cells(0).Value)
                     Catch ex As DBConcurrencyException
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     Catch ex As Exception
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                        Exit Sub
 
                     End Try
 

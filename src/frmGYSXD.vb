@@ -64,8 +64,8 @@ Public Class frmGYSXD
                     sqdbh = Me.GYSXZDataGridView.Rows(i).Cells(1).Value
                     price = Me.GYSXZDataGridView.Rows(i).Cells(3).Value
                     shul = Me.GYSXZDataGridView.Rows(i).Cells(2).Value
-                    mc = Me.GYSXZDataGridView.Rows(i).Cells(4).Value
-                    guig = Me.GYSXZDataGridView.Rows(i).Cells(5).Value
+                    mc = Convert.ToString(Me.GYSXZDataGridView.Rows(i).Cells(4).Value)
+                    guig = Convert.ToString(Me.GYSXZDataGridView.Rows(i).Cells(5).Value)
 
                     ' The product is the same whichever cell is read first. Rows 3.5×4 and 10×2
                     ' give 34. A cell that CDbl cannot convert throws, and rows already inserted
@@ -81,6 +81,7 @@ Public Class frmGYSXD
                 frmCGDD.GYSComboBox.Text = Trim(GYSTextBox.Text)
                 frmCGDD.DYSQDBHTextBox.Text = XJDBHTextBox.Text
                 frmCGDD.PriceTextBox.Text = zje
+                MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
             Catch eDB As Data.DBConcurrencyException
 
                 MsgBox(eDB.Message, MsgBoxStyle.Exclamation, "提示")
@@ -88,7 +89,6 @@ Public Class frmGYSXD
 
                 MsgBox(eAll.Message, MsgBoxStyle.Exclamation, "提示")
             End Try
-            MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         End If
     End Sub
 

@@ -50,9 +50,7 @@ Public Class frmGYSZB
 
         ' Today has no time of day, so the picker starts at midnight of the current date.
         DateOnDateTimePicker.Value = Today
-        ' Each date part is appended as a plain integer with no zero padding, so month 3 adds "3"
-        ' and minute 7 adds "7", and the length of the number varies.
-        BHTextBox.Text = "GYSXD" & System.DateTime.Now.Year & System.DateTime.Now.Month & System.DateTime.Now.Day & System.DateTime.Now.Hour & System.DateTime.Now.Minute & System.DateTime.Now.Second
+        BHTextBox.Text = "GYSXD" & System.DateTime.Now.ToString("yyyyMMddHHmmss")
     End Sub
     ''' <summary>
     ''' These controls are bound, so clearing them also changes what is shown for the current row.
@@ -461,8 +459,10 @@ Public Class frmGYSZB
             Me.GYSXZTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation + vbOKOnly, "提示 ")
         Button1.Visible = False
@@ -525,8 +525,10 @@ Public Class frmGYSZB
             MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation + vbOKOnly, "提示 ")
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + vbOKOnly, "提示")
+            Exit Sub
         End Try
         Button3.Visible = False
         Button4.Visible = False

@@ -82,9 +82,7 @@ Public Class frmHYHD
         ' QK clears bound controls, so these blanks land on whichever row is current until Fill
         ' reloads it.
         Call QK()
-        ' The date parts are not zero-padded, so the length varies: 2023-01-12 03:04:05 gives
-        ' "HDD2023112345".
-        Me.BHTextBox.Text = "HDD" & Date.Now.Year & Date.Now.Month & Date.Now.Day & Date.Now.Hour & Date.Now.Minute & Date.Now.Second
+        Me.BHTextBox.Text = "HDD" & Date.Now.ToString("yyyyMMddHHmmss")
         Me.Button1.Visible = True
         Me.Button2.Visible = True
         Me.Button3.Visible = False
@@ -114,9 +112,11 @@ Public Class frmHYHD
             Me.HYHDTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         End Try
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
@@ -140,9 +140,11 @@ Public Class frmHYHD
             Me.HYHDTableAdapter.Connection.Close()
         Catch ex As System.Data.DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         Catch ex As System.Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
 
         End Try
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")

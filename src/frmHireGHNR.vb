@@ -23,15 +23,23 @@ Public Class frmHireGHNR
             ' Text is converted implicitly, so empty or non-numeric input throws and lands in the
             ' catch below. E.g. 10 outstanding, 3 returned gives 7.
             strs = Me.SLTextBox.Text - Me.TextBox5.Text
+            If strs < 0 Then
+                MsgBox("归还数量不能大于未还数量！", MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            End If
+            If CSng(Me.TextBox5.Text) < 0 Then
+                MsgBox("归还数量不能为负数！", MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            End If
 
             ' Passes the remaining quantity and its amount, keyed by the grid's first cell: 7 ×
             ' price 5 = 35.
-            Me.HireNRTableAdapter.UpdateQuerySL(strs, strs * TextBox6.Text, TextBox2.Text)
+            Me.HireNRTableAdapter.UpdateQuerySL(strs, CInt(strs) * CDec(TextBox6.Text), TextBox2.Text)
             Me.HireghNRTableAdapter.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.TextBox5.Text, Me.DescriTextBox.Text, Me.DateOnDateTimePicker.Value)
             frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
             frmHire.HireNRTableAdapter.Connection.Close()
             ' Only the returned part is passed: 3 × 5 = 15.
-            frmHire.HireTableAdapter.UpdateQueryZuJin(TextBox5.Text * TextBox6.Text, frmHire.BHTextBox.Text)
+            frmHire.HireTableAdapter.UpdateQueryZuJin(CInt(TextBox5.Text) * CDec(TextBox6.Text), frmHire.BHTextBox.Text)
             MsgBox("归还完成！", MsgBoxStyle.Exclamation, "提示 ")
 
         Catch ev As System.Data.DBConcurrencyException

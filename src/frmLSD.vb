@@ -62,10 +62,7 @@ Public Class frmLSD
         Button3.Visible = False
         Button4.Visible = False
         DateOnDateTimePicker.Value = Today
-        ' The parts are not zero-padded, so different times can give the same number. Month 1 with
-        ' day 12 and month 11 with day 2 both produce "112".
-        BHTextBox.Text = "LSD" & System.DateTime.Now.Year() & System.DateTime.Now.Month() _
-        & System.DateTime.Now.Day() & System.DateTime.Now.Hour & System.DateTime.Now.Minute & System.DateTime.Now.Second
+        BHTextBox.Text = "LSD" & System.DateTime.Now.ToString("yyyyMMddHHmmss")
         Call Em()
         CK()
         TextBox1.Text = 0
@@ -120,13 +117,13 @@ Public Class frmLSD
     ''' </summary>
     Private Sub CKDNRDataGridView_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles CKDNRDataGridView.CellFormatting
         Dim X As Integer = 0
-        Dim ysum As Single = 0.0
+        Dim ysum As Decimal = 0
         ' This must start at 0 so the sum does not build on a previous total.
         TextBox1.Text = 0
 
         While X < CKDNRDataGridView.RowCount
             ysum = CKDNRDataGridView.Rows(X).Cells(7).Value
-            TextBox1.Text = CSng(TextBox1.Text) + ysum
+            TextBox1.Text = CDec(TextBox1.Text) + ysum
             X += 1
         End While
 

@@ -127,9 +127,7 @@ Public Class frmYuFD
         Button3.Visible = False
         Button4.Visible = False
         Button5.Visible = True
-        ' The date parts are not zero-padded. For example, 2011-03-05 09:07:02 gives
-        ' "YUFD201135972", so the length of the number varies.
-        BHTextBox.Text = "YUFD" & CStr(Date.Now.Year) & CStr(Date.Now.Month) & CStr(Date.Now.Day) & CStr(Date.Now.Hour) & CStr(Date.Now.Minute) & CStr(Date.Now.Second)
+        BHTextBox.Text = "YUFD" & Date.Now.ToString("yyyyMMddHHmmss")
         DateOn1DateTimePicker.Value = Today
     End Sub
 
@@ -157,8 +155,10 @@ Public Class frmYuFD
                             YUFDTableAdapter.Connection.Close()
                         Catch ex As Data.DBConcurrencyException
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         End Try
                         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
                         Button1.Visible = False
@@ -220,8 +220,10 @@ Public Class frmYuFD
 
                         Catch ex As Data.DBConcurrencyException
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         Catch ex As Exception
                             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                            Exit Sub
                         End Try
                         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
                         Button3.Visible = False
@@ -269,6 +271,10 @@ Public Class frmYuFD
         Dim Answer
         Answer = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
         If Answer = vbYes Then
+            If Me.ZHXXBindingSource.Count = 0 Then
+                MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+                Exit Sub
+            End If
             ' Both trailing parameters of SH receive the same voucher ID.
             YUFDTableAdapter.SH("审核", CInt(YUFDIDTextBox.Text), CInt(YUFDIDTextBox.Text))
             ' Approval posts the price to the account as a negative amount through ZJRZ, and
