@@ -1,7 +1,7 @@
 Imports drabeDex
 
 ''' <summary>
-''' Members, rental contracts and card top-ups (issue 14): the capital-amount converter of the
+''' Members, rental contracts and card top-ups: the capital-amount converter of the
 ''' receipts, and the data paths of frmCus, frmHireNR/frmHireGHNR/frmHireEnd and frmCZhi that the
 ''' other tests do not take.
 ''' </summary>

@@ -3,7 +3,7 @@ Imports drabeDex.drabeDexDataSet3TableAdapters
 Imports drabeDex.drabeDexDataSet4TableAdapters
 
 ''' <summary>
-''' Purchasing (issue 15): the enquiry, the supplier choice, the order and its arrival, the return
+''' Purchasing: the enquiry, the supplier choice, the order and its arrival, the return
 ''' and the purchase summary, through the calls and adapters their forms use, against the SQL
 ''' Server stand-in. Each test keys its rows by a fresh number.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports drabeDex
 
 ''' <summary>
-''' Issue 14, second half: the data paths of member settlement (frmHYJS), maintenance orders
+''' The data paths of member settlement (frmHYJS), maintenance orders
 ''' (frmWXBY), complaints (frmTS), loss compensation (frmDSPC), and contacts (frmHYLianX),
 ''' through the program's TableAdapters.
 ''' </summary>

@@ -4,7 +4,7 @@ Imports DS4 = drabeDex.drabeDexDataSet4TableAdapters
 Imports DS5 = drabeDex.drabeDexDataSet5TableAdapters
 
 ''' <summary>
-''' Warehouse and finance (issue 16): accounts found by the name the forms pass, the transfer
+''' Warehouse and finance: accounts found by the name the forms pass, the transfer
 ''' between two accounts (frmZJZZ) and the receipt, payment and expense summaries, against the SQL
 ''' Server stand-in. Every test writes under a fresh tag and a day of its own.
 ''' </summary>
