@@ -128,53 +128,53 @@ Public Class frmBXLP
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Me.CustomerNameTextBox.Text = "" Then
-            MsgBox("会员名称不能为空", 48, "提示 ")
+            MsgBox("会员名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If Me.Price1TextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.Price1TextBox.Focus()
             Exit Sub
         End If
         If IsNumeric(Me.Price1TextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Me.Price1TextBox.Focus()
             Exit Sub
         End If
         If Me.PriceTextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.PriceTextBox.Focus()
             Exit Sub
         End If
         If IsNumeric(Me.PriceTextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Me.PriceTextBox.Focus()
             Exit Sub
         End If
         If Me.SumFeeTextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.SumFeeTextBox.Focus()
             Exit Sub
         End If
         If IsNumeric(Me.SumFeeTextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Me.SumFeeTextBox.Focus()
             Exit Sub
         End If
 
         If Me.TBGSComboBox.Text = "" Then
-            MsgBox("保险公司不能为空", 48, "提示 ")
+            MsgBox("保险公司不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.TBGSComboBox.Focus()
             Exit Sub
         End If
         Try
             Me.BXLPTableAdapter.InsertQuery(Me.CustomerNumberTextBox.Text, "", Me.SSFBTextBox.Text, Me.SerialNumberTextBox.Text, Me.CustomerNameTextBox.Text, Me.LXRTextBox.Text, Me.PhoneTextBox.Text, Me.BHTextBox.Text, Me.TBGSComboBox.Text, Me.BXBAHTextBox.Text, Me.EmployeeTextBox.Text, Me.Employee1TextBox.Text, Me.SYRTextBox.Text, Me.LKRTextBox.Text, Me.PriceTextBox.Text, Me.Price1TextBox.Text, Me.SumFeeTextBox.Text, Me.JASJDateTimePicker.Value, Me.JSSJDateTimePicker.Value, Me.PKSJDateTimePicker.Value, Me.LKSJDateTimePicker.Value, Me.LKSJ1DateTimePicker.Value, Me.DescriTextBox.Text)
             Me.BXLPTableAdapter.Fill(Me.DrabeDexDataSet1.BXLP)
-            MsgBox("记录已经成功添加", 48, "提示 ")
+            MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         Catch ex As System.Data.DBConcurrencyException
-            MsgBox(ex.Message, 48, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As System.Exception
-            MsgBox(ex.Message, 48, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
         ' The buttons are hidden whether or not the insert succeeded.
         Me.Button1.Visible = False
@@ -195,42 +195,42 @@ Public Class frmBXLP
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If Me.CustomerNameTextBox.Text = "" Then
-            MsgBox("会员名称不能为空", 48, "提示 ")
+            MsgBox("会员名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
 
         If Me.Price1TextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.Price1TextBox.Focus()
             Exit Sub
         End If
         If IsNumeric(Me.Price1TextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Me.Price1TextBox.Focus()
             Exit Sub
         End If
         If Me.PriceTextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.PriceTextBox.Focus()
             Exit Sub
         End If
         If IsNumeric(Me.PriceTextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Me.PriceTextBox.Focus()
             Exit Sub
         End If
         If Me.SumFeeTextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.SumFeeTextBox.Focus()
             Exit Sub
         End If
         If IsNumeric(Me.SumFeeTextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Me.SumFeeTextBox.Focus()
             Exit Sub
         End If
         If Me.TBGSComboBox.Text = "" Then
-            MsgBox("保险公司不能为空", 48, "提示 ")
+            MsgBox("保险公司不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Me.TBGSComboBox.Focus()
             Exit Sub
         End If
@@ -239,11 +239,11 @@ Public Class frmBXLP
             ' come from the bound controls as they are now.
             Me.BXLPTableAdapter.UpdateQuery(Me.CustomerNumberTextBox.Text, "", Me.SSFBTextBox.Text, Me.SerialNumberTextBox.Text, Me.CustomerNameTextBox.Text, Me.LXRTextBox.Text, Me.PhoneTextBox.Text, Me.BHTextBox.Text, Me.TBGSComboBox.Text, Me.BXBAHTextBox.Text, Me.EmployeeTextBox.Text, Me.Employee1TextBox.Text, Me.SYRTextBox.Text, Me.LKRTextBox.Text, Me.PriceTextBox.Text, Me.Price1TextBox.Text, Me.SumFeeTextBox.Text, Me.JASJDateTimePicker.Value, Me.JSSJDateTimePicker.Value, Me.PKSJDateTimePicker.Value, Me.LKSJDateTimePicker.Value, Me.LKSJ1DateTimePicker.Value, Me.DescriTextBox.Text, Me.BXLPIDTextBox.Text)
             Me.BXLPTableAdapter.Fill(Me.DrabeDexDataSet1.BXLP)
-            MsgBox("记录已经成功修改", 48, "提示 ")
+            MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         Catch ex As System.Data.DBConcurrencyException
-            MsgBox(ex.Message, 48, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         Catch ex As System.Exception
-            MsgBox(ex.Message, 48, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
         End Try
         Me.Button3.Visible = False
         Me.Button4.Visible = False
@@ -288,12 +288,10 @@ Public Class frmBXLP
         If Me.BXLPIDTextBox.Text = "" Then
             Dim msg As String
             msg = "内容为空！删除无法进行。"
-            MsgBox(msg, 48, "提示 ")
+            MsgBox(msg, MsgBoxStyle.Exclamation, "提示 ")
         Else
-            ' 4+16+256 is Yes/No buttons, a critical icon, and "No" as the default button. A
-            ' return of 6 means the user chose Yes.
-            myit = MsgBox("您是否确定要删除该项记录", 4 + 16 + 256, "提示")
-            If myit = 6 Then
+            myit = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
+            If myit = MsgBoxResult.Yes Then
                 Me.BXLPTableAdapter.DeleteQuery(Me.BXLPIDTextBox.Text)
                 Me.BXLPTableAdapter.Fill(Me.DrabeDexDataSet1.BXLP)
             Else

@@ -54,10 +54,10 @@ Public Class frmPSAdd
             Try
                 Me.PSTableAdapter.InsertQuery(Me.MCTextBox.Text, Me.BMTextBox.Text, Me.TextBox1.Text, Me.DateTimePicker1.Value, Me.GuiGTextBox.Text, Me.JBRComboBox.Text, Me.SLTextBox.Text)
             Catch ex As System.Data.DBConcurrencyException
-                MsgBox(ex.Message, 48, "提示")
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                 Exit Sub
             Catch ex As Exception
-                MsgBox(ex.Message, 48, "提示")
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                 Exit Sub
             End Try
             str = "信息添加成功！"

@@ -71,24 +71,24 @@ Public Class frmYFD
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If BHTextBox.Text = "" Then
-            MsgBox("应付单编号不能为空", 48, "提示 ")
+            MsgBox("应付单编号不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
 
         If GYSComboBox.Text = "" Then
-            MsgBox("供应商不能为空", 48, "提示 ")
+            MsgBox("供应商不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If JBRComboBox.Text = "" Then
-            MsgBox("经办人不能为空", 48, "提示 ")
+            MsgBox("经办人不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If Price1TextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If IsNumeric(Price1TextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
 
@@ -109,14 +109,14 @@ Public Class frmYFD
 
             Me.CGDDTableAdapter.Connection.Close()
         Catch E1 As DBConcurrencyException
-            MsgBox(E1.Message, 48, "提示")
+            MsgBox(E1.Message, MsgBoxStyle.Exclamation, "提示")
             Exit Sub
         Catch ex As Exception
-            MsgBox(ex.Message, 48, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             Exit Sub
         End Try
 
-        MsgBox("记录已经成功添加", 48, "提示 ")
+        MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         Button1.Visible = False
         Button2.Visible = False
         Button5.Visible = False
@@ -206,7 +206,7 @@ Public Class frmYFD
         TmpStatus = StatusTextBox.Text
         ' Trim lets a status padded with spaces still count as approved.
         If Trim(TmpStatus) = "审核" Then
-            MsgBox("该单已经审核，修改无法进行。", 48, "提示 ")
+            MsgBox("该单已经审核，修改无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         Button3.Visible = True
@@ -216,23 +216,23 @@ Public Class frmYFD
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If BHTextBox.Text = "" Then
-            MsgBox("应付单编号不能为空", 48, "提示 ")
+            MsgBox("应付单编号不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If GYSComboBox.Text = "" Then
-            MsgBox("供应商不能为空", 48, "提示 ")
+            MsgBox("供应商不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If JBRComboBox.Text = "" Then
-            MsgBox("经办人不能为空", 48, "提示 ")
+            MsgBox("经办人不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If Price1TextBox.Text = "" Then
-            MsgBox("金额不能为空", 48, "提示 ")
+            MsgBox("金额不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         If IsNumeric(Price1TextBox.Text) = False Then
-            MsgBox("类型错误", 48, "提示 ")
+            MsgBox("类型错误", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
 
@@ -243,14 +243,14 @@ Public Class frmYFD
             Me.YFDTableAdapter.Fill(Me.DrabeDexDataSet3.YFD)
             Me.YFDTableAdapter.Connection.Close()
         Catch E5 As DBConcurrencyException
-            MsgBox(E5.Message, 48, "提示")
+            MsgBox(E5.Message, MsgBoxStyle.Exclamation, "提示")
             Exit Sub
         Catch ex As Exception
-            MsgBox(ex.Message, 48, "提示")
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
             Exit Sub
         End Try
 
-        MsgBox("记录已经成功修改", 48, "提示 ")
+        MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         Button3.Visible = False
         Button4.Visible = False
         Button5.Visible = False
@@ -262,17 +262,16 @@ Public Class frmYFD
         ' An empty id means no voucher is selected; CInt below would throw on it.
         If YFDIDTextBox.Text = "" Then
             C = "内容为空！删除无法进行。"
-            MsgBox(C, 48, "提示 ")
+            MsgBox(C, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         TmpStatus = StatusTextBox.Text
         If Trim(TmpStatus) = "审核" Then
-            MsgBox("该单已经审核，删除无法进行。", 48, "提示 ")
+            MsgBox("该单已经审核，删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        ' 276 is 4 (Yes/No) + 16 (stop icon) + 256 (second button default), so pressing Enter
-        ' answers No.
-        W = MsgBox("您是否确定要删除该项记录", 276, "提示")
+        ' No is the default button, so pressing Enter answers No.
+        W = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
         If W = vbYes Then
             Dim DDH As String = CGDHTextBox.Text
             Call YFDTableAdapter.DeleteQuery(CInt(YFDIDTextBox.Text))
@@ -295,15 +294,15 @@ Public Class frmYFD
         Dim W As Object
         If YFDIDTextBox.Text = "" Then
             C = "内容为空！审核无法进行。"
-            MsgBox(C, 48, "提示 ")
+            MsgBox(C, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         TmpStatus = StatusTextBox.Text
         If Trim(TmpStatus) = "审核" Then
-            MsgBox("该单已经审核。", 48, "提示 ")
+            MsgBox("该单已经审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        W = MsgBox("您是否确定要审核该项记录", 276, "提示")
+        W = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
         If W = vbYes Then
             Call YFDTableAdapter.SH("审核", CInt(YFDIDTextBox.Text), CInt(YFDIDTextBox.Text))
             Call YFDTableAdapter.Fill(Me.DrabeDexDataSet3.YFD)
@@ -318,17 +317,17 @@ Public Class frmYFD
         Dim W As Object
         If YFDIDTextBox.Text = "" Then
             C = "内容为空！取消审核无法进行。"
-            MsgBox(C, 48, "提示 ")
+            MsgBox(C, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         TmpStatus = StatusTextBox.Text
         ' Only the exact text "未审核" blocks a revoke; any other status, empty included, goes on to
         ' the prompt.
         If Trim(TmpStatus) = "未审核" Then
-            MsgBox("该单未审核。", 48, "提示 ")
+            MsgBox("该单未审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        W = MsgBox("您是否确定要取消审核该项记录", 276, "提示")
+        W = MsgBox("您是否确定要取消审核该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
         If W = vbYes Then
             Call YFDTableAdapter.SH("未审核", CInt(YFDIDTextBox.Text), CInt(YFDIDTextBox.Text))
             Call YFDTableAdapter.Fill(Me.DrabeDexDataSet3.YFD)
