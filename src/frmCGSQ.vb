@@ -113,11 +113,11 @@ Public Class frmCGSQ
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
         If CGSQDataGridView.RowCount = 0 Then Exit Sub
         ' Compared with Trim, like the other status checks, so a padded "审核" also matches here.
-        If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "审核" Then
+        If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "审核" Then
             Dim ist As Object = MsgBox("该单已经审核，不能重复审核。", MsgBoxStyle.Information, "提示")
             Exit Sub
         Else
-            If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "已询价" Then
+            If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "已询价" Then
                 Dim isd As Object = MsgBox("该单已经询价。", MsgBoxStyle.Information, "提示")
                 Exit Sub
             Else
@@ -149,11 +149,11 @@ Public Class frmCGSQ
     ''' </summary>
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         If CGSQDataGridView.RowCount = 0 Then Exit Sub
-        If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "未审核" Then
+        If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "未审核" Then
             Dim ist As Object = MsgBox("该单未审核，不能撤销审核。", MsgBoxStyle.Information, "提示")
             Exit Sub
         Else
-            If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "已询价" Then
+            If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "已询价" Then
                 Dim isd As Object = MsgBox("该单已经询价。", MsgBoxStyle.Information, "提示")
                 Exit Sub
             Else
@@ -183,15 +183,15 @@ Public Class frmCGSQ
     ''' </summary>
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
         If CGSQDataGridView.RowCount = 0 Then Exit Sub
-        If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "审核" Then
+        If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "审核" Then
             Dim ist As Object = MsgBox("该单已经审核，如需删除请撤销审核。", MsgBoxStyle.Information, "提示")
             Exit Sub
         Else
-            If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "已询价" Then
+            If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "已询价" Then
                 Dim isd As Object = MsgBox("该单已经询价。", MsgBoxStyle.Information, "提示")
                 Exit Sub
             Else
-                If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "询价完成" Then
+                If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "询价完成" Then
                     Dim isd As Object = MsgBox("该单已经完成询价。", MsgBoxStyle.Information, "提示")
                     Exit Sub
                 Else
@@ -406,7 +406,7 @@ Public Class frmCGSQ
     ''' </summary>
     Private Sub ToolStripButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton10.Click
         If CGSQDataGridView.RowCount = 0 Then Exit Sub
-        If CStr(Trim(CGSQDataGridView.CurrentRow.Cells(6).Value)) = "未审核" Then
+        If Trim(CGSQDataGridView.CurrentRow.Cells(6).Value) = "未审核" Then
             Dim ist As Object = MsgBox("该单还未审核。", MsgBoxStyle.Information, "提示")
             Exit Sub
         Else

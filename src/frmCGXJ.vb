@@ -158,10 +158,10 @@ Public Class frmCGXJ
     Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton2.Click
         Dim x As Object
         If Me.lstCGXJ.FocusedItem IsNot Nothing Then
-            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "审核") Then
+            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "审核") Then
                 x = MsgBox("该单已经审核，如需修改请撤销审核。", MsgBoxStyle.Information, "提示")
             End If
-            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "已定") Then
+            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "已定") Then
                 x = MsgBox("该单已经审核。", MsgBoxStyle.Information, "提示")
             End If
             frmCGXJM.Show()
@@ -230,11 +230,11 @@ Public Class frmCGXJ
         Dim XX, xx2 As Object
 
         If Me.lstCGXJ.FocusedItem IsNot Nothing Then
-            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "审核") Then
+            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "审核") Then
                 xx2 = MsgBox("该单已经审核，如需删除请撤销审核。", MsgBoxStyle.Information, "提示")
                 Exit Sub
             End If
-            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "已定") Then
+            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "已定") Then
                 xx2 = MsgBox("该单已经审核。", MsgBoxStyle.Information, "提示")
                 Exit Sub
             End If
@@ -265,9 +265,9 @@ Public Class frmCGXJ
     Private Sub ToolStripButton6_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton6.Click
         Dim XX, Xx1 As Object
         If Me.lstCGXJ.FocusedItem IsNot Nothing Then
-            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "审核") Then
+            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "审核") Then
                 Xx1 = MsgBox("该单已经审核。", MsgBoxStyle.Information, "提示")
-            ElseIf (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "已定") Then
+            ElseIf (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "已定") Then
                 Xx1 = MsgBox("该单已经审核。", MsgBoxStyle.Information, "提示")
             Else
 
@@ -289,9 +289,9 @@ Public Class frmCGXJ
     Private Sub ToolStripButton7_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton7.Click
         Dim XX As Object, Xx1 As Boolean
         If Me.lstCGXJ.FocusedItem IsNot Nothing Then
-            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "未审核") Then
+            If (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "未审核") Then
                 Xx1 = MsgBox("该单未审核。", MsgBoxStyle.Information, "提示")
-            ElseIf (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text.ToString) = "已定") Then
+            ElseIf (Trim(Me.lstCGXJ.FocusedItem.SubItems.Item(6).Text) = "已定") Then
                 Xx1 = MsgBox("该单已经已定。", MsgBoxStyle.Information, "提示")
             Else
 

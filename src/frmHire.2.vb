@@ -82,19 +82,19 @@ Partial Public Class frmHire
                                                             ' "在租" and a fixed return-date string that CDate
                                                             ' parses using the current culture. Later inserts
                                                             ' are not rolled back with it.
-                                                            Me.HireTableAdapter.InsertQuery(CStr(BHTextBox.Text), CStr(TextBox1.Text), CStr(TextBox2.Text), CStr(TextBox4.Text), CStr(TextBox5.Text), _
-                                        CStr(TextBox6.Text), CStr(TextBox3.Text), CDate(DateOnDateTimePicker.Value), CDate(DateTimePicker1.Value), CDate("2069-1-1"), CStr(CKComboBox.Text), CStr(sDescri), "在租", CDec(TextBox7.Text), CStr(ComboBox1.Text), CDec(TextBox8.Text))
+                                                            Me.HireTableAdapter.InsertQuery(BHTextBox.Text, TextBox1.Text, TextBox2.Text, TextBox4.Text, TextBox5.Text, _
+                                        TextBox6.Text, TextBox3.Text, DateOnDateTimePicker.Value, DateTimePicker1.Value, CDate("2069-1-1"), CKComboBox.Text, sDescri, "在租", CDec(TextBox7.Text), ComboBox1.Text, CDec(TextBox8.Text))
                                                             Dim dtfrist1 As New Date(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
                                                             Dim dtend1 As Date = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
                                                             ' The deposit is booked once, for every payment
                                                             ' mode. The same amount goes into both amount
                                                             ' fields, due on the lease start date, with status
                                                             ' "待付".
-                                                            Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(TextBox7.Text), CDec(TextBox7.Text), CStr(JBRComboBox.Text), CDate(DateOnDateTimePicker.Value), "押金", 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                            Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(TextBox7.Text), CDec(TextBox7.Text), JBRComboBox.Text, DateOnDateTimePicker.Value, "押金", 0, "", Today, "待付", "", 1, 1, 0)
 
                                                             '月付
                                                             If ComboBox1.Text = "月付" Then
-                                                                Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(Today), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, Today, sDescri, 0, "", Today, "待付", "", 1, 1, 0)
                                                                 Dim strsql As String = ""
                                                                 Dim dt1 As Date = DateOnDateTimePicker.Value
                                                                 ' TextBox11 is converted implicitly here. An empty
@@ -109,10 +109,10 @@ Partial Public Class frmHire
 
                                                                     ' CStr on a Date uses the current culture format.
                                                                     ' Entries are joined with no separator.
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
+                                                                    strsql = strsql & CStr(dt1.AddMonths(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
 
-                                                                    Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddMonths(i)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
-                                                                    Me.JSDTableAdapter.InsertQuery(CStr(bh2), CStr(TextBox2.Text), CStr(BHTextBox.Text), Year(dt1.AddMonths(i)), Month(dt1.AddMonths(i)), CDate(dtfrist), CDate(dtend), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CStr(CKComboBox.Text), CDate(Today), "")
+                                                                    Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, dt1.AddMonths(i), sDescri, 0, "", Today, "待付", "", 1, 1, 0)
+                                                                    Me.JSDTableAdapter.InsertQuery(bh2, TextBox2.Text, BHTextBox.Text, Year(dt1.AddMonths(i)), Month(dt1.AddMonths(i)), dtfrist, dtend, CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
 
                                                                 Next
                                                                 DescriTextBox.Text = strsql
@@ -123,7 +123,7 @@ Partial Public Class frmHire
                                                                 ' A first rent row is dated today, before the loop.
                                                                 ' Its second amount is rent × 12, so a rent of 1000
                                                                 ' records 12000.
-                                                                Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(Today), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, Today, sDescri, 0, "", Today, "待付", "", 1, 1, 0)
 
                                                                 Dim strsql As String = ""
                                                                 Dim dt1 As Date = DateOnDateTimePicker.Value
@@ -139,20 +139,20 @@ Partial Public Class frmHire
                                                                     Dim dtend As Date = Data_GetMonth_Last_Day(dt1.AddMonths(i * 3))
 
 
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 3)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
+                                                                    strsql = strsql & CStr(dt1.AddMonths(i * 3)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
 
-                                                                    Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddMonths(i * 3)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                    Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, dt1.AddMonths(i * 3), sDescri, 0, "", Today, "待付", "", 1, 1, 0)
 
                                                                     ' Each period row gets its own number, sBH-1, sBH-2
                                                                     ' and so on. It spans the first to the last day of
                                                                     ' the month the payment falls in.
-                                                                    Me.JSDTableAdapter.InsertQuery(CStr(bh2), CStr(TextBox2.Text), CStr(BHTextBox.Text), Year(dt1.AddMonths(i * 3)), Month(dt1.AddMonths(i * 3)), CDate(dtfrist), CDate(dtend), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CStr(CKComboBox.Text), CDate(Today), "")
+                                                                    Me.JSDTableAdapter.InsertQuery(bh2, TextBox2.Text, BHTextBox.Text, Year(dt1.AddMonths(i * 3)), Month(dt1.AddMonths(i * 3)), dtfrist, dtend, CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
                                                                 Next
                                                                 DescriTextBox.Text = strsql
                                                             End If
                                                             '半年付
                                                             If ComboBox1.Text = "半年付" Then
-                                                                Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(Today), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, Today, sDescri, 0, "", Today, "待付", "", 1, 1, 0)
                                                                 dtfrist1 = New Date(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
                                                                 dtend1 = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
                                                                 Dim strsql As String = ""
@@ -165,21 +165,21 @@ Partial Public Class frmHire
                                                                     Dim dtfrist As New Date(dt1.AddMonths(i * 6).Year, dt1.AddMonths(i * 6).Month, 1)
                                                                     Dim dtend As Date = Data_GetMonth_Last_Day(dt1.AddMonths(i * 6))
 
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 6)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
+                                                                    strsql = strsql & CStr(dt1.AddMonths(i * 6)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
 
-                                                                    Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddMonths(i * 6)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                    Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, dt1.AddMonths(i * 6), sDescri, 0, "", Today, "待付", "", 1, 1, 0)
 
                                                                 Next
                                                                 DescriTextBox.Text = strsql
                                                             End If
                                                             '年付
                                                             If ComboBox1.Text = "年付" Then
-                                                                Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(Today), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, Today, sDescri, 0, "", Today, "待付", "", 1, 1, 0)
                                                                 dtfrist1 = New Date(DateOnDateTimePicker.Value.Year, DateOnDateTimePicker.Value.Month, 1)
                                                                 dtend1 = Data_GetMonth_Last_Day(DateOnDateTimePicker.Value)
                                                                 ' The yearly schedule reserves suffix "-0" for the
                                                                 ' starting month, so loop rows start at "-1".
-                                                                Me.JSDTableAdapter.InsertQuery(CStr(sBH) & "-0", CStr(TextBox2.Text), CStr(BHTextBox.Text), Year(DateOnDateTimePicker.Value), Month(DateOnDateTimePicker.Value), CDate(dtfrist1), CDate(dtend1), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CStr(CKComboBox.Text), CDate(Today), "")
+                                                                Me.JSDTableAdapter.InsertQuery(sBH & "-0", TextBox2.Text, BHTextBox.Text, Year(DateOnDateTimePicker.Value), Month(DateOnDateTimePicker.Value), dtfrist1, dtend1, CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
 
                                                                 Dim strsql As String = ""
                                                                 Dim dt1 As Date = DateOnDateTimePicker.Value
@@ -189,12 +189,12 @@ Partial Public Class frmHire
                                                                 For i As Integer = 1 To TextBox11.Text / 12 - 1
                                                                     Dim bh2 As String = sBH & "-" & CStr(i) '付款编号
 
-                                                                    strsql = strsql.ToString() & CStr(dt1.AddYears(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
+                                                                    strsql = strsql & CStr(dt1.AddYears(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
 
-                                                                    Me.YsTableAdapter1.InsertQuery(CStr(sBH), CStr(BHTextBox.Text), CStr(TextBox1.Text), CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), CStr(JBRComboBox.Text), CDate(dt1.AddYears(i)), CStr(sDescri), 0, "", CDate(Today), "待付", "", 1, 1, 0)
+                                                                    Me.YsTableAdapter1.InsertQuery(sBH, BHTextBox.Text, TextBox1.Text, CDec(CSng(TextBox8.Text)), CDec(CSng(TextBox8.Text) * 12), JBRComboBox.Text, dt1.AddYears(i), sDescri, 0, "", Today, "待付", "", 1, 1, 0)
                                                                     ' Year, month and period bounds come from the
                                                                     ' month of the yearly payment.
-                                                                    Me.JSDTableAdapter.InsertQuery(CStr(bh2), CStr(TextBox2.Text), CStr(BHTextBox.Text), Year(dt1.AddYears(i)), Month(dt1.AddYears(i)), CDate(New Date(dt1.AddYears(i).Year, dt1.AddYears(i).Month, 1)), CDate(Data_GetMonth_Last_Day(dt1.AddYears(i))), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CStr(CKComboBox.Text), CDate(Today), "")
+                                                                    Me.JSDTableAdapter.InsertQuery(bh2, TextBox2.Text, BHTextBox.Text, Year(dt1.AddYears(i)), Month(dt1.AddYears(i)), New Date(dt1.AddYears(i).Year, dt1.AddYears(i).Month, 1), Data_GetMonth_Last_Day(dt1.AddYears(i)), CDec(CSng(TextBox8.Text)), 0, 0, 0, 0, 0, CKComboBox.Text, Today, "")
 
 
                                                                 Next
@@ -270,7 +270,7 @@ Partial Public Class frmHire
             ' schedule. Preview amounts use 30 × rent per month.
             For i As Integer = 1 To TextBox11.Text - 1
 
-                strsql = strsql.ToString() & CStr(dt1.AddMonths(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
+                strsql = strsql & CStr(dt1.AddMonths(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 & "元"
 
             Next
             DescriTextBox.Text = strsql
@@ -283,7 +283,7 @@ Partial Public Class frmHire
             ' 12 months lists quarters at months 3, 6 and 9.
             For i As Integer = 1 To TextBox11.Text / 3 - 1
 
-                strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 3)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
+                strsql = strsql & CStr(dt1.AddMonths(i * 3)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 3 & "元"
 
             Next
             DescriTextBox.Text = strsql
@@ -295,7 +295,7 @@ Partial Public Class frmHire
             Dim dt1 As Date = DateOnDateTimePicker.Value
             For i As Integer = 1 To TextBox11.Text / 6 - 1
 
-                strsql = strsql.ToString() & CStr(dt1.AddMonths(i * 6)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
+                strsql = strsql & CStr(dt1.AddMonths(i * 6)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 6 & "元"
 
             Next
             DescriTextBox.Text = strsql
@@ -307,7 +307,7 @@ Partial Public Class frmHire
             Dim dt1 As Date = DateOnDateTimePicker.Value
             For i As Integer = 1 To TextBox11.Text / 12 - 1
 
-                strsql = strsql.ToString() & CStr(dt1.AddYears(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
+                strsql = strsql & CStr(dt1.AddYears(i)) & "需要付款：" & CSng(TextBox8.Text) * 30 * 12 & "元"
 
             Next
             DescriTextBox.Text = strsql

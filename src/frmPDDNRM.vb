@@ -82,28 +82,28 @@ Public Class frmPDDNRM
         If ToolStripComboBox1.Text = "物品类型" Then
             ' With an empty search text, the grid keeps its previous results.
             If ToolStripTextBox1.Text <> "" Then
-                Me.HWXX1TableAdapter.FillByLX(Me.DrabeDexDataSet2.HWXX1, CStr(Me.ToolStripTextBox1.Text))
+                Me.HWXX1TableAdapter.FillByLX(Me.DrabeDexDataSet2.HWXX1, Me.ToolStripTextBox1.Text)
                 Me.HWXX1TableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "物品名称" Then
             If ToolStripTextBox1.Text <> "" Then
-                Me.HWXX1TableAdapter.FillByMC(Me.DrabeDexDataSet2.HWXX1, CStr(Me.ToolStripTextBox1.Text))
+                Me.HWXX1TableAdapter.FillByMC(Me.DrabeDexDataSet2.HWXX1, Me.ToolStripTextBox1.Text)
                 Me.HWXX1TableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "品牌" Then
             If ToolStripTextBox1.Text <> "" Then
-                Me.HWXX1TableAdapter.FillByPP(Me.DrabeDexDataSet2.HWXX1, CStr(Me.ToolStripTextBox1.Text))
+                Me.HWXX1TableAdapter.FillByPP(Me.DrabeDexDataSet2.HWXX1, Me.ToolStripTextBox1.Text)
                 Me.HWXX1TableAdapter.Connection.Close()
             End If
         End If
 
         If ToolStripComboBox1.Text = "计量单位" Then
             If ToolStripTextBox1.Text <> "" Then
-                Me.HWXX1TableAdapter.FillByJLDW(Me.DrabeDexDataSet2.HWXX1, CStr(Me.ToolStripTextBox1.Text))
+                Me.HWXX1TableAdapter.FillByJLDW(Me.DrabeDexDataSet2.HWXX1, Me.ToolStripTextBox1.Text)
                 Me.HWXX1TableAdapter.Connection.Close()
             End If
         End If

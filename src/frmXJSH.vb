@@ -43,12 +43,12 @@ Public Class frmXJSH
             DateOffDateTimePicker.Value = CGXJD1.DateOff
         Next
         '设置审核与撤销按钮的有能性
-        If (Trim(frmCGXJ.lstCGXJ.FocusedItem.SubItems(6).Text.ToString()) = "审核") Then
+        If (Trim(frmCGXJ.lstCGXJ.FocusedItem.SubItems(6).Text) = "审核") Then
             ' Column 6 of the focused list item holds the status. Only these exact texts disable a
             ' button; any other text leaves both buttons enabled.
             Button3.Enabled = False
         End If
-        If (Trim(frmCGXJ.lstCGXJ.FocusedItem.SubItems(6).Text.ToString()) = "未审核") Then
+        If (Trim(frmCGXJ.lstCGXJ.FocusedItem.SubItems(6).Text) = "未审核") Then
             Button1.Enabled = False
         End If
 
