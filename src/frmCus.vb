@@ -69,9 +69,9 @@ Public Class frmCus
         Dim db As New eCommDBCall()
         Dim C As Collection
         C = db.ShowEmployee()
-        Dim _cus As Employee
-        For Each _cus In C
-            EmployeeComboBox.Items.Add(_cus.EmployeeName)
+        Dim _employee As Employee
+        For Each _employee In C
+            EmployeeComboBox.Items.Add(_employee.EmployeeName)
         Next
         db.Class_Terminate_Renamed()
     End Sub
@@ -81,9 +81,9 @@ Public Class frmCus
         Dim db As New eCommDBCall()
         Dim C As Collection
         C = db.ShowBM()
-        Dim _cus As BM
-        For Each _cus In C
-            SSFBComboBox.Items.Add(_cus.MC)
+        Dim _bm As BM
+        For Each _bm In C
+            SSFBComboBox.Items.Add(_bm.MC)
         Next
         db.Class_Terminate_Renamed()
     End Sub
@@ -94,9 +94,9 @@ Public Class frmCus
         Dim db As New eCommDBCall()
         Dim C As Collection
         C = db.ShowHY()
-        Dim _cus As HY
-        For Each _cus In C
-            CTypeComboBox.Items.Add(_cus.HName)
+        Dim _hy As HY
+        For Each _hy In C
+            CTypeComboBox.Items.Add(_hy.HName)
         Next
         db.Class_Terminate_Renamed()
     End Sub

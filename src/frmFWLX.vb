@@ -2,7 +2,7 @@ Public Class frmFWLX
     Private MCIDs As Collection
 
     Public Sub FWLXShow()
-        Dim SP01 As eCommDBCall
+        Dim dbCall As eCommDBCall
         Dim MyCts As Collection
         Dim tempFWLX As LX
         Me.ListBox1.Items.Clear()
@@ -10,8 +10,8 @@ Public Class frmFWLX
         Me.Label3.Text = ""
         Me.Label4.Text = ""
 
-        SP01 = New eCommDBCall
-        MyCts = SP01.ShowFWLX
+        dbCall = New eCommDBCall
+        MyCts = dbCall.ShowFWLX
 
         For Each tempFWLX In MyCts
             Me.ListBox1.Items.Add(tempFWLX.LX)
@@ -81,8 +81,8 @@ Public Class frmFWLX
             MsgBox("服务类型不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddLX(Me.TextBox1.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddLX(Me.TextBox1.Text)
         FWLXShow()
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -96,8 +96,8 @@ Public Class frmFWLX
             MsgBox("服务类型不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.ModifyFWLX(Me.Label3.Text, Me.TextBox1.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.ModifyFWLX(Me.Label3.Text, Me.TextBox1.Text)
         FWLXShow()
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -108,8 +108,8 @@ Public Class frmFWLX
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteLX(Me.ListBox1.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteLX(Me.ListBox1.Text)
             FWLXShow()
         End If
     End Sub
@@ -123,8 +123,8 @@ Public Class frmFWLX
             MsgBox("服务名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddFWMC(Me.Label3.Text, Me.TextBox2.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddFWMC(Me.Label3.Text, Me.TextBox2.Text)
         FWMCShowByLX(Me.Label3.Text)
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -138,8 +138,8 @@ Public Class frmFWLX
             MsgBox("服务名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.ModifyFWMC(Me.Label4.Text, Me.TextBox2.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.ModifyFWMC(Me.Label4.Text, Me.TextBox2.Text)
         FWMCShowByLX(Me.Label3.Text)
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -150,8 +150,8 @@ Public Class frmFWLX
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteFWMC(Me.ListBox2.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteFWMC(Me.ListBox2.Text)
             FWMCShowByLX(Me.Label3.Text)
         End If
     End Sub

@@ -83,13 +83,13 @@ Public Class frmFWNR
     End Sub
 
     Public Sub FWLXShow()
-        Dim SP01 As eCommDBCall
+        Dim dbCall As eCommDBCall
         Dim MyCts As Collection
         Dim tempFWLX As LX
         Me.LXComboBox.Items.Clear()
 
-        SP01 = New eCommDBCall
-        MyCts = SP01.ShowFWLX
+        dbCall = New eCommDBCall
+        MyCts = dbCall.ShowFWLX
 
         For Each tempFWLX In MyCts
             Me.LXComboBox.Items.Add(tempFWLX.LX)

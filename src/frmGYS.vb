@@ -4,37 +4,37 @@ Public Class frmGYS
     ''' The type, level and source lists come from their own tables.
     ''' </summary>
     Public Sub LBShow()
-        Dim SP01 As New eCommDBCall
+        Dim dbCall As New eCommDBCall
         Dim tempGYSLX As GYSLX
         Me.LXComboBox.Items.Clear()
-        For Each tempGYSLX In SP01.ShowGYSLX
+        For Each tempGYSLX In dbCall.ShowGYSLX
             Me.LXComboBox.Items.Add(tempGYSLX.MC)
         Next
         Dim tempGYSDJ As GYSDJ
         Me.DJComboBox.Items.Clear()
-        For Each tempGYSDJ In SP01.ShowGYSDJ
+        For Each tempGYSDJ In dbCall.ShowGYSDJ
             Me.DJComboBox.Items.Add(tempGYSDJ.MC)
         Next
         Dim tempGYSLY As GYSLaiY
         Me.LYComboBox.Items.Clear()
-        For Each tempGYSLY In SP01.ShowGYSLY
+        For Each tempGYSLY In dbCall.ShowGYSLY
             Me.LYComboBox.Items.Add(tempGYSLY.MC)
         Next
     End Sub
 
     Public Sub GYSShow()
-        Dim SP01 As New eCommDBCall
+        Dim dbCall As New eCommDBCall
         Dim tempGYS As GYS
         Me.DataGridView1.Rows.Clear()
-        For Each tempGYS In SP01.ShowGYS
+        For Each tempGYS In dbCall.ShowGYS
             Me.DataGridView1.Rows.Add(tempGYS.ID, tempGYS.MC, tempGYS.LX, tempGYS.DJ, tempGYS.LY, tempGYS.Phone, tempGYS.Address, tempGYS.Employee)
         Next
     End Sub
 
     Public Sub GYSShowByID(ByVal sGYSID As Integer)
-        Dim SP01 As New eCommDBCall
+        Dim dbCall As New eCommDBCall
         Dim tempGYS As GYS
-        For Each tempGYS In SP01.ShowGYSByID(sGYSID)
+        For Each tempGYS In dbCall.ShowGYSByID(sGYSID)
             Me.GYSIDTextBox.Text = tempGYS.ID
             Me.MCTextBox.Text = tempGYS.MC
             Me.LXComboBox.Text = tempGYS.LX
@@ -126,8 +126,8 @@ Public Class frmGYS
             MsgBox("供应商名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddGYS(Me.MCTextBox.Text, Me.LXComboBox.Text, Me.PhoneTextBox.Text, Me.FaxTextBox.Text, Me.WebSiteTextBox.Text, Me.EmailTextBox.Text, Me.AddressTextBox.Text, Me.PostIDTextBox.Text, Me.DJComboBox.Text, Me.LYComboBox.Text, Me.GSXZTextBox.Text, Me.HYTextBox.Text, Me.ZYYWTextBox.Text, Me.GSGMTextBox.Text, Me.KYSJTextBox.Text, Me.ZCZJTextBox.Text, Me.FRTextBox.Text, Me.XYDJTextBox.Text, Me.KHYHTextBox.Text, Me.YHZHTextBox.Text, Me.SHTextBox.Text, Me.XCLXSJTextBox.Text, Me.JLSJTextBox.Text, Me.XZBMTextBox.Text, Me.EmployeeTextBox.Text, Me.DescriTextBox.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddGYS(Me.MCTextBox.Text, Me.LXComboBox.Text, Me.PhoneTextBox.Text, Me.FaxTextBox.Text, Me.WebSiteTextBox.Text, Me.EmailTextBox.Text, Me.AddressTextBox.Text, Me.PostIDTextBox.Text, Me.DJComboBox.Text, Me.LYComboBox.Text, Me.GSXZTextBox.Text, Me.HYTextBox.Text, Me.ZYYWTextBox.Text, Me.GSGMTextBox.Text, Me.KYSJTextBox.Text, Me.ZCZJTextBox.Text, Me.FRTextBox.Text, Me.XYDJTextBox.Text, Me.KHYHTextBox.Text, Me.YHZHTextBox.Text, Me.SHTextBox.Text, Me.XCLXSJTextBox.Text, Me.JLSJTextBox.Text, Me.XZBMTextBox.Text, Me.EmployeeTextBox.Text, Me.DescriTextBox.Text)
         GYSShow()
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         Me.Button1.Visible = False
@@ -149,8 +149,8 @@ Public Class frmGYS
             MsgBox("供应商名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.ModifyGYS(Me.GYSIDTextBox.Text, Me.MCTextBox.Text, Me.LXComboBox.Text, Me.PhoneTextBox.Text, Me.FaxTextBox.Text, Me.WebSiteTextBox.Text, Me.EmailTextBox.Text, Me.AddressTextBox.Text, Me.PostIDTextBox.Text, Me.DJComboBox.Text, Me.LYComboBox.Text, Me.GSXZTextBox.Text, Me.HYTextBox.Text, Me.ZYYWTextBox.Text, Me.GSGMTextBox.Text, Me.KYSJTextBox.Text, Me.ZCZJTextBox.Text, Me.FRTextBox.Text, Me.XYDJTextBox.Text, Me.KHYHTextBox.Text, Me.YHZHTextBox.Text, Me.SHTextBox.Text, Me.XCLXSJTextBox.Text, Me.JLSJTextBox.Text, Me.XZBMTextBox.Text, Me.EmployeeTextBox.Text, Me.DescriTextBox.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.ModifyGYS(Me.GYSIDTextBox.Text, Me.MCTextBox.Text, Me.LXComboBox.Text, Me.PhoneTextBox.Text, Me.FaxTextBox.Text, Me.WebSiteTextBox.Text, Me.EmailTextBox.Text, Me.AddressTextBox.Text, Me.PostIDTextBox.Text, Me.DJComboBox.Text, Me.LYComboBox.Text, Me.GSXZTextBox.Text, Me.HYTextBox.Text, Me.ZYYWTextBox.Text, Me.GSGMTextBox.Text, Me.KYSJTextBox.Text, Me.ZCZJTextBox.Text, Me.FRTextBox.Text, Me.XYDJTextBox.Text, Me.KHYHTextBox.Text, Me.YHZHTextBox.Text, Me.SHTextBox.Text, Me.XCLXSJTextBox.Text, Me.JLSJTextBox.Text, Me.XZBMTextBox.Text, Me.EmployeeTextBox.Text, Me.DescriTextBox.Text)
         GYSShow()
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         Me.Button3.Visible = False
@@ -168,8 +168,8 @@ Public Class frmGYS
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteGYS(Me.GYSIDTextBox.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteGYS(Me.GYSIDTextBox.Text)
             QK()
             GYSShow()
         End If

@@ -1,13 +1,13 @@
 Public Class frmGYSDJ
 
     Public Sub GYSDJShow()
-        Dim SP01 As eCommDBCall
+        Dim dbCall As eCommDBCall
         Dim MyCts As Collection
         Dim tempGYSDJ As GYSDJ
         Me.ListBox1.Items.Clear()
 
-        SP01 = New eCommDBCall
-        MyCts = SP01.ShowGYSDJ
+        dbCall = New eCommDBCall
+        MyCts = dbCall.ShowGYSDJ
 
         For Each tempGYSDJ In MyCts
             Me.ListBox1.Items.Add(tempGYSDJ.MC)
@@ -24,8 +24,8 @@ Public Class frmGYSDJ
             MsgBox("供应商级别不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddGYSDJ(Me.TextBox1.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddGYSDJ(Me.TextBox1.Text)
         GYSDJShow()
         Me.TextBox1.Text = ""
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -37,8 +37,8 @@ Public Class frmGYSDJ
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteGYSDJ(Me.ListBox1.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteGYSDJ(Me.ListBox1.Text)
             GYSDJShow()
         End If
     End Sub

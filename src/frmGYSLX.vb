@@ -1,13 +1,13 @@
 Public Class frmGYSLX
 
     Public Sub GYSLXShow()
-        Dim SP01 As eCommDBCall
+        Dim dbCall As eCommDBCall
         Dim MyCts As Collection
         Dim tempGYSLX As GYSLX
         Me.ListBox1.Items.Clear()
 
-        SP01 = New eCommDBCall
-        MyCts = SP01.ShowGYSLX
+        dbCall = New eCommDBCall
+        MyCts = dbCall.ShowGYSLX
 
         For Each tempGYSLX In MyCts
             Me.ListBox1.Items.Add(tempGYSLX.MC)
@@ -24,8 +24,8 @@ Public Class frmGYSLX
             MsgBox("供应商类型不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddGYSLX(Me.TextBox1.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddGYSLX(Me.TextBox1.Text)
         GYSLXShow()
         Me.TextBox1.Text = ""
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -37,8 +37,8 @@ Public Class frmGYSLX
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteGYSLX(Me.ListBox1.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteGYSLX(Me.ListBox1.Text)
             GYSLXShow()
         End If
     End Sub

@@ -1,13 +1,13 @@
 Public Class frmGYSLY
 
     Public Sub GYSLYShow()
-        Dim SP01 As eCommDBCall
+        Dim dbCall As eCommDBCall
         Dim MyCts As Collection
         Dim tempGYSLY As GYSLaiY
         Me.ListBox1.Items.Clear()
 
-        SP01 = New eCommDBCall
-        MyCts = SP01.ShowGYSLY
+        dbCall = New eCommDBCall
+        MyCts = dbCall.ShowGYSLY
 
         For Each tempGYSLY In MyCts
             Me.ListBox1.Items.Add(tempGYSLY.MC)
@@ -24,8 +24,8 @@ Public Class frmGYSLY
             MsgBox("供应商来源不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddGYSLY(Me.TextBox1.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddGYSLY(Me.TextBox1.Text)
         GYSLYShow()
         Me.TextBox1.Text = ""
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
@@ -37,8 +37,8 @@ Public Class frmGYSLY
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteGYSLY(Me.ListBox1.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteGYSLY(Me.ListBox1.Text)
             GYSLYShow()
         End If
     End Sub

@@ -362,14 +362,14 @@ Partial Public Class frmHire
     ''' name is added.
     ''' </summary>
     Sub EMShow()
-        Dim objTstSend As eCommDBCall
+        Dim dbCall As eCommDBCall
         Dim rsData As Collection
         Dim Emp As Employee
 
         JBRComboBox.Items.Clear()
 
-        objTstSend = New eCommDBCall
-        rsData = objTstSend.ShowEmployee()
+        dbCall = New eCommDBCall
+        rsData = dbCall.ShowEmployee()
         For Each Emp In rsData
 
 
@@ -377,7 +377,7 @@ Partial Public Class frmHire
 
         Next
         ' This is skipped if ShowEmployee or the loop throws.
-        objTstSend.Class_Terminate_Renamed()
+        dbCall.Class_Terminate_Renamed()
     End Sub
 
 End Class

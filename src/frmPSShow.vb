@@ -55,14 +55,14 @@ Public Class frmPSShow
     End Sub
     Public Sub EMShow()
         Me.JBRComboBox.Items.Clear()
-        Dim eCommDBCall As New eCommDBCall
+        Dim dbCall As New eCommDBCall
         Dim colEmployee As Collection
         Dim cEmployee As Employee
-        colEmployee = eCommDBCall.ShowEmployee()
+        colEmployee = dbCall.ShowEmployee()
         For Each cEmployee In colEmployee
             JBRComboBox.Items.Add(cEmployee.EmployeeName)
         Next
-        eCommDBCall.Class_Terminate_Renamed()
+        dbCall.Class_Terminate_Renamed()
 
     End Sub
 

@@ -2,7 +2,7 @@ Public Class frmWPWH
     Private MCIDs As Collection
 
     Public Sub CPLXShow()
-        Dim SP01 As eCommDBCall
+        Dim dbCall As eCommDBCall
         Dim MyCts As Collection
         Dim tempCPLX As CPLX
         Me.ListBox1.Items.Clear()
@@ -10,8 +10,8 @@ Public Class frmWPWH
         Me.Label3.Text = ""
         Me.Label4.Text = ""
 
-        SP01 = New eCommDBCall
-        MyCts = SP01.ShowCPLX
+        dbCall = New eCommDBCall
+        MyCts = dbCall.ShowCPLX
 
         For Each tempCPLX In MyCts
             Me.ListBox1.Items.Add(tempCPLX.MC)
@@ -81,8 +81,8 @@ Public Class frmWPWH
             MsgBox("产品类型不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddCPLX(Me.TextBox1.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddCPLX(Me.TextBox1.Text)
         CPLXShow()
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -96,8 +96,8 @@ Public Class frmWPWH
             MsgBox("产品类型不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.ModifyCPLX(Me.Label3.Text, Me.TextBox1.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.ModifyCPLX(Me.Label3.Text, Me.TextBox1.Text)
         CPLXShow()
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -108,8 +108,8 @@ Public Class frmWPWH
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteCPLX(Me.ListBox1.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteCPLX(Me.ListBox1.Text)
             CPLXShow()
         End If
     End Sub
@@ -123,8 +123,8 @@ Public Class frmWPWH
             MsgBox("产品名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddCPMC(Me.Label3.Text, Me.TextBox2.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddCPMC(Me.Label3.Text, Me.TextBox2.Text)
         CPMCShowByLX(Me.Label3.Text)
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -138,8 +138,8 @@ Public Class frmWPWH
             MsgBox("产品名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.ModifyCPMC(Me.Label4.Text, Me.TextBox2.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.ModifyCPMC(Me.Label4.Text, Me.TextBox2.Text)
         CPMCShowByLX(Me.Label3.Text)
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
     End Sub
@@ -150,8 +150,8 @@ Public Class frmWPWH
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteCPMC(Me.ListBox2.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteCPMC(Me.ListBox2.Text)
             CPMCShowByLX(Me.Label3.Text)
         End If
     End Sub

@@ -1,18 +1,18 @@
 Public Class frmZHXX
 
     Public Sub ZHXXShow()
-        Dim SP01 As New eCommDBCall
+        Dim dbCall As New eCommDBCall
         Dim tempZHXX As ZHXX
         Me.DataGridView1.Rows.Clear()
-        For Each tempZHXX In SP01.ShowZHXX
+        For Each tempZHXX In dbCall.ShowZHXX
             Me.DataGridView1.Rows.Add(tempZHXX.ID, tempZHXX.BH, tempZHXX.MC, tempZHXX.ZH, tempZHXX.YE, tempZHXX.Descri)
         Next
     End Sub
 
     Public Sub ZHXXShowByID(ByVal sZHXXID As Int16)
-        Dim SP01 As New eCommDBCall
+        Dim dbCall As New eCommDBCall
         Dim tempZHXX As ZHXX
-        For Each tempZHXX In SP01.ShowZHXXByID(sZHXXID)
+        For Each tempZHXX In dbCall.ShowZHXXByID(sZHXXID)
             Me.ZHXXIDTextBox.Text = tempZHXX.ID
             Me.BHTextBox.Text = tempZHXX.BH
             Me.MCTextBox.Text = tempZHXX.MC
@@ -59,8 +59,8 @@ Public Class frmZHXX
             MsgBox("账户名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.AddZHXX(Me.BHTextBox.Text, Me.MCTextBox.Text, Me.ZHTextBox.Text, Me.DescriTextBox.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.AddZHXX(Me.BHTextBox.Text, Me.MCTextBox.Text, Me.ZHTextBox.Text, Me.DescriTextBox.Text)
         ZHXXShow()
         MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
         Me.Button1.Visible = False
@@ -82,8 +82,8 @@ Public Class frmZHXX
             MsgBox("账户名称不能为空", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        Dim SP01 As New eCommDBCall
-        SP01.ModifyZHXX(Me.ZHXXIDTextBox.Text, Me.BHTextBox.Text, Me.MCTextBox.Text, Me.ZHTextBox.Text, Me.DescriTextBox.Text)
+        Dim dbCall As New eCommDBCall
+        dbCall.ModifyZHXX(Me.ZHXXIDTextBox.Text, Me.BHTextBox.Text, Me.MCTextBox.Text, Me.ZHTextBox.Text, Me.DescriTextBox.Text)
         ZHXXShow()
         MsgBox("记录已经成功修改", MsgBoxStyle.Exclamation, "提示 ")
         Me.Button3.Visible = False
@@ -101,8 +101,8 @@ Public Class frmZHXX
             Exit Sub
         End If
         If MsgBox("您是否确定要删除该项记录", MsgBoxStyle.DefaultButton2 Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "提示") = MsgBoxResult.Yes Then
-            Dim SP01 As New eCommDBCall
-            SP01.DeleteZHXX(Me.ZHXXIDTextBox.Text)
+            Dim dbCall As New eCommDBCall
+            dbCall.DeleteZHXX(Me.ZHXXIDTextBox.Text)
             QK()
             ZHXXShow()
         End If
