@@ -502,7 +502,7 @@ Partial Public Class eCommDBCall
         On Error Resume Next
         myCom.CommandType = CommandType.Text
         myCom.CommandText = "Select CustomerName,Phone,SSFB From cus WHERE [CustomerNumber] = ?"
-        ' DB_Cn_Suss is set only in Class_Initialize_Renamed. When it is False the Else branch
+        ' DB_Cn_Suss is set only in OpenConnection. When it is False the Else branch
         ' does nothing and the function value stays Nothing.
         If DB_Cn_Suss Then
             ' The command is rebuilt on the shared connection, and only the SQL text is carried
@@ -589,7 +589,7 @@ Partial Public Class eCommDBCall
         CorrectStringSyntax = Trim(CStr(vString))
     End Function
 
-    Private Sub Class_Initialize_Renamed()
+    Private Sub OpenConnection()
         On Error GoTo Hundle
         ' The flag is cleared first so that an exception in DBConnClose or DBConnOpen lands in the
         ' handler with it still False. Every query then returns Nothing.
@@ -611,10 +611,10 @@ Hundle:
     End Sub
     Public Sub New()
         MyBase.New()
-        ' DBConn must exist before Class_Initialize_Renamed calls DBConnClose on it. Otherwise the
+        ' DBConn must exist before OpenConnection calls DBConnClose on it. Otherwise the
         ' call fails and only the error message box is shown.
         DBConn = New ConnectDB
-        Class_Initialize_Renamed()
+        OpenConnection()
     End Sub
 
     Public Sub close()
