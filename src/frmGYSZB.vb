@@ -279,7 +279,7 @@ Public Class frmGYSZB
                     Exit Sub
                 End If
                 ' An approver must be chosen first. SH stores the name along with the new status.
-                If SHRComboBox.Text.ToString = "" Then
+                If SHRComboBox.Text = "" Then
                     Dim strinfo As String
                     strinfo = "审核人不能为空！审核无法进行。"
                     MsgBox(strinfo, MsgBoxStyle.Exclamation + vbOKOnly, "提示 ")

@@ -162,10 +162,9 @@ Public Class frmLSD
             Exit Sub
         End If
         Dim c As Object
-        c = MsgBox("您是否确定要删除该项记录", 16 + 4 + 256, "提示")
-        ' 6 is the Yes answer. 16 + 4 + 256 asks Yes/No with a critical icon and No as the
-        ' default.
-        If c = 6 Then
+        c = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
+        ' No is the default answer.
+        If c = MsgBoxResult.Yes Then
             ' The header is deleted by its ID and the lines by the slip number. The list is then
             ' refilled so the deleted slip disappears.
             LSDDTableAdapter.DeleteQuery(Me.KCZIDTextBox.Text)
@@ -193,8 +192,8 @@ Public Class frmLSD
             Exit Sub
         End If
         Dim c As Object
-        c = MsgBox("您是否确定要审核该项记录", 16 + 4 + 256, "提示")
-        If c = 6 Then
+        c = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
+        If c = MsgBoxResult.Yes Then
             ''''''添加到库存记录
             KczTableAdapter1.InsertQuery(Me.BHTextBox.Text, Me.DateOnDateTimePicker.Value, "", _
                                            Me.CKComboBox.Text, Me.LXComboBox.Text, Me.JBRComboBox.Text, "", Me.DescriTextBox.Text)
