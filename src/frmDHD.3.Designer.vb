@@ -1,4 +1,0 @@
-Partial Class frmDHD
-    Inherits System.Windows.Forms.Form
-
-End Class

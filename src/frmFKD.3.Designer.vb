@@ -1,4 +1,0 @@
-Partial Class frmFKD
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmPower
-    Inherits System.Windows.Forms.Form
-
-End Class
