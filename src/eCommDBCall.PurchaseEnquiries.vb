@@ -12,15 +12,15 @@ Partial Public Class eCommDBCall
                             ByVal sDescri As String)
         Dim sSQL As String = "insert into cgxjd (bh,DateOn,bm,gldd,DateOff,GYS,Employee,shr,descri)"
         sSQL = sSQL + " values ("
-        sSQL = sSQL + "'" + sBH + "'"
-        sSQL = sSQL + ",'" + sDateOn + "'"
-        sSQL = sSQL + ",'" + sBM + "'"
-        sSQL = sSQL + ",'" + sGLDD + "'"
-        sSQL = sSQL + ",'" + sDateOff + "'"
-        sSQL = sSQL + ",'" + sGYS + "'"
-        sSQL = sSQL + ",'" + sEmployee + "'"
-        sSQL = sSQL + ",'" + sSHR + "'"
-        sSQL = sSQL + ",'" + sDescri + "'"
+        sSQL = sSQL + "?"
+        sSQL = sSQL + ",?"
+        sSQL = sSQL + ",?"
+        sSQL = sSQL + ",?"
+        sSQL = sSQL + ",?"
+        sSQL = sSQL + ",?"
+        sSQL = sSQL + ",?"
+        sSQL = sSQL + ",?"
+        sSQL = sSQL + ",?"
         sSQL = sSQL + ")"
 
         Debug.Print(sSQL)
@@ -31,15 +31,15 @@ Partial Public Class eCommDBCall
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("bh", OleDb.OleDbType.Char, 30, sBH)
-            cmd.Parameters.Add("DateOn", OleDb.OleDbType.Char, 50, sDateOn)
-            cmd.Parameters.Add("bm", OleDb.OleDbType.Char, 50, sBM)
-            cmd.Parameters.Add("GLDD", OleDb.OleDbType.Char, 50, sGLDD)
-            cmd.Parameters.Add("DateOff", OleDb.OleDbType.Char, 50, sDateOff)
-            cmd.Parameters.Add("GYS", OleDb.OleDbType.Char, 50, sGYS)
-            cmd.Parameters.Add("Employee", OleDb.OleDbType.Char, 50, sEmployee)
-            cmd.Parameters.Add("shr", OleDb.OleDbType.Char, 50, sSHR)
-            cmd.Parameters.Add("descri", OleDb.OleDbType.Char, 30, sDescri)
+            cmd.Parameters.AddWithValue("bh", If(sBH, ""))
+            cmd.Parameters.AddWithValue("DateOn", If(sDateOn, ""))
+            cmd.Parameters.AddWithValue("bm", If(sBM, ""))
+            cmd.Parameters.AddWithValue("GLDD", If(sGLDD, ""))
+            cmd.Parameters.AddWithValue("DateOff", If(sDateOff, ""))
+            cmd.Parameters.AddWithValue("GYS", If(sGYS, ""))
+            cmd.Parameters.AddWithValue("Employee", If(sEmployee, ""))
+            cmd.Parameters.AddWithValue("shr", If(sSHR, ""))
+            cmd.Parameters.AddWithValue("descri", If(sDescri, ""))
             cmd.ExecuteNonQuery()
 
             Dim myparameter As OleDb.OleDbParameter = Nothing
@@ -52,14 +52,14 @@ Partial Public Class eCommDBCall
     Public Sub DeleteCGXJ(ByVal sCGXJDID As String)
 
         Dim sSQL As String = "delete  from cgxjd"
-        sSQL = sSQL + " WHERE cgxjdID = " + sCGXJDID
+        sSQL = sSQL + " WHERE cgxjdID = ?"
 
         Dim cmd As New OleDb.OleDbCommand
         If DB_Cn_Suss Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("cgxjdID", OleDb.OleDbType.Char, 10, sCGXJDID)
+            cmd.Parameters.AddWithValue("cgxjdID", sCGXJDID)
             cmd.ExecuteNonQuery()
             Dim myparameter As OleDb.OleDbParameter = Nothing
             cmd = Nothing
@@ -71,14 +71,14 @@ Partial Public Class eCommDBCall
     Public Sub DeleteCGXJNRByGLDD(ByVal sGLDD As String)
 
         Dim sSQL As String = "delete  from cgxjnr"
-        sSQL = sSQL + " WHERE bh ='" + sGLDD + "'"
+        sSQL = sSQL + " WHERE bh = ?"
 
         Dim cmd As New OleDb.OleDbCommand
         If DB_Cn_Suss Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("gldd", OleDb.OleDbType.Char, 20, sGLDD)
+            cmd.Parameters.AddWithValue("gldd", If(sGLDD, ""))
             cmd.ExecuteNonQuery()
             Dim myparameter As OleDb.OleDbParameter = Nothing
             cmd = Nothing
@@ -90,14 +90,14 @@ Partial Public Class eCommDBCall
     Public Sub DeleteCGXJNR(ByVal sCGXJNRID As String)
 
         Dim sSQL As String = "delete  from cgxjnr"
-        sSQL = sSQL + " WHERE cgxjnrID = " + sCGXJNRID
+        sSQL = sSQL + " WHERE cgxjnrID = ?"
 
         Dim cmd As New OleDb.OleDbCommand
         If DB_Cn_Suss Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("cgxjnrID", OleDb.OleDbType.Char, 10, sCGXJNRID)
+            cmd.Parameters.AddWithValue("cgxjnrID", sCGXJNRID)
             cmd.ExecuteNonQuery()
             Dim myparameter As OleDb.OleDbParameter = Nothing
             cmd = Nothing
@@ -114,32 +114,32 @@ Partial Public Class eCommDBCall
 
         Dim sSQL As String = "update cgxjd"
         sSQL = sSQL + " set "
-        sSQL = sSQL + "bh = '" + sBH + "'"
-        sSQL = sSQL + ",dateon = '" + sDateOn + "'"
-        sSQL = sSQL + ",bm = '" + sBM + "'"
-        sSQL = sSQL + ",gldd = '" + sGLDD + "'"
-        sSQL = sSQL + ",dateoff = '" + sDateOff + "'"
-        sSQL = sSQL + ",gys = '" + sGYS + "'"
-        sSQL = sSQL + ",employee = '" + sEmployee + "'"
-        sSQL = sSQL + ",shr = '" + sSHR + "'"
-        sSQL = sSQL + ",descri = '" + sDescri + "'"
-        sSQL = sSQL + " WHERE cgxjdID = " + sCGXJDID
+        sSQL = sSQL + "bh = ?"
+        sSQL = sSQL + ",dateon = ?"
+        sSQL = sSQL + ",bm = ?"
+        sSQL = sSQL + ",gldd = ?"
+        sSQL = sSQL + ",dateoff = ?"
+        sSQL = sSQL + ",gys = ?"
+        sSQL = sSQL + ",employee = ?"
+        sSQL = sSQL + ",shr = ?"
+        sSQL = sSQL + ",descri = ?"
+        sSQL = sSQL + " WHERE cgxjdID = ?"
 
         Dim cmd As New OleDb.OleDbCommand
         If DB_Cn_Suss Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("cgxjdID", OleDb.OleDbType.Char, 10, sCGXJDID)
-            cmd.Parameters.Add("bh", OleDb.OleDbType.Char, 30, sBH)
-            cmd.Parameters.Add("DateOn", OleDb.OleDbType.Char, 50, sDateOn)
-            cmd.Parameters.Add("bm", OleDb.OleDbType.Char, 50, sBM)
-            cmd.Parameters.Add("GLDD", OleDb.OleDbType.Char, 50, sGLDD)
-            cmd.Parameters.Add("DateOff", OleDb.OleDbType.Char, 50, sDateOff)
-            cmd.Parameters.Add("GYS", OleDb.OleDbType.Char, 50, sGYS)
-            cmd.Parameters.Add("Employee", OleDb.OleDbType.Char, 50, sEmployee)
-            cmd.Parameters.Add("shr", OleDb.OleDbType.Char, 50, sSHR)
-            cmd.Parameters.Add("descri", OleDb.OleDbType.Char, 30, sDescri)
+            cmd.Parameters.AddWithValue("bh", If(sBH, ""))
+            cmd.Parameters.AddWithValue("DateOn", If(sDateOn, ""))
+            cmd.Parameters.AddWithValue("bm", If(sBM, ""))
+            cmd.Parameters.AddWithValue("GLDD", If(sGLDD, ""))
+            cmd.Parameters.AddWithValue("DateOff", If(sDateOff, ""))
+            cmd.Parameters.AddWithValue("GYS", If(sGYS, ""))
+            cmd.Parameters.AddWithValue("Employee", If(sEmployee, ""))
+            cmd.Parameters.AddWithValue("shr", If(sSHR, ""))
+            cmd.Parameters.AddWithValue("descri", If(sDescri, ""))
+            cmd.Parameters.AddWithValue("cgxjdID", sCGXJDID)
             cmd.ExecuteNonQuery()
             Dim myparameter As OleDb.OleDbParameter = Nothing
             cmd = Nothing
@@ -157,32 +157,32 @@ Partial Public Class eCommDBCall
 
         Dim sSQL As String = "update cgxjNR"
         sSQL = sSQL + " set "
-        sSQL = sSQL + "bh = '" + sBH + "'"
-        sSQL = sSQL + ",mc = '" + sMC + "'"
-        sSQL = sSQL + ",bm = '" + sBM + "'"
-        sSQL = sSQL + ",gldd = '" + sGLDD + "'"
-        sSQL = sSQL + ",guig = '" + sGuiG + "'"
-        sSQL = sSQL + ",price = '" + sPrice + "'"
-        sSQL = sSQL + ",shuil = '" + sShuiL + "'"
-        sSQL = sSQL + ",zonge = '" + sZongE + "'"
-        sSQL = sSQL + ",descri = '" + sDescri + "'"
-        sSQL = sSQL + " WHERE cgxjnrID = " + sCGXJNRID
+        sSQL = sSQL + "bh = ?"
+        sSQL = sSQL + ",mc = ?"
+        sSQL = sSQL + ",bm = ?"
+        sSQL = sSQL + ",gldd = ?"
+        sSQL = sSQL + ",guig = ?"
+        sSQL = sSQL + ",price = ?"
+        sSQL = sSQL + ",shuil = ?"
+        sSQL = sSQL + ",zonge = ?"
+        sSQL = sSQL + ",descri = ?"
+        sSQL = sSQL + " WHERE cgxjnrID = ?"
 
         Dim cmd As New OleDb.OleDbCommand
         If DB_Cn_Suss Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("cgxjnrID", OleDb.OleDbType.Char, 10, sCGXJNRID)
-            cmd.Parameters.Add("bh", OleDb.OleDbType.Char, 30, sBH)
-            cmd.Parameters.Add("mc", OleDb.OleDbType.Char, 50, sMC)
-            cmd.Parameters.Add("bm", OleDb.OleDbType.Char, 50, sBM)
-            cmd.Parameters.Add("GLDD", OleDb.OleDbType.Char, 50, sGLDD)
-            cmd.Parameters.Add("GuiG", OleDb.OleDbType.Char, 50, sGuiG)
-            cmd.Parameters.Add("Price", OleDb.OleDbType.Char, 50, sPrice)
-            cmd.Parameters.Add("ShuiL", OleDb.OleDbType.Char, 50, sShuiL)
-            cmd.Parameters.Add("ZongE", OleDb.OleDbType.Char, 50, sZongE)
-            cmd.Parameters.Add("descri", OleDb.OleDbType.Char, 30, sDescri)
+            cmd.Parameters.AddWithValue("bh", If(sBH, ""))
+            cmd.Parameters.AddWithValue("mc", If(sMC, ""))
+            cmd.Parameters.AddWithValue("bm", If(sBM, ""))
+            cmd.Parameters.AddWithValue("GLDD", If(sGLDD, ""))
+            cmd.Parameters.AddWithValue("GuiG", If(sGuiG, ""))
+            cmd.Parameters.AddWithValue("Price", If(sPrice, ""))
+            cmd.Parameters.AddWithValue("ShuiL", If(sShuiL, ""))
+            cmd.Parameters.AddWithValue("ZongE", If(sZongE, ""))
+            cmd.Parameters.AddWithValue("descri", If(sDescri, ""))
+            cmd.Parameters.AddWithValue("cgxjnrID", sCGXJNRID)
             cmd.ExecuteNonQuery()
             Dim myparameter As OleDb.OleDbParameter = Nothing
             cmd = Nothing
@@ -249,13 +249,13 @@ Partial Public Class eCommDBCall
 
         With CGXJcmd    'command对象
             .CommandType = CommandType.Text
-            .CommandText = "Select * From CGXJD WHERE [CGXJDID] = " & sCGXJDID
+            .CommandText = "Select * From CGXJD WHERE [CGXJDID] = ?"
         End With
 
         If DB_Cn_Suss = True Then
 
             CGXJcmd = New OleDb.OleDbCommand(CGXJcmd.CommandText, DBConn.DBConnect)
-            CGXJcmd.Parameters.Add("CGXJDID", OleDb.OleDbType.Char, 15, sCGXJDID)
+            CGXJcmd.Parameters.AddWithValue("CGXJDID", sCGXJDID)
             CGXJDatareader = CGXJcmd.ExecuteReader()
             If CGXJDatareader Is Nothing Then Return New Collection
             Dim CGXJCollection As New Collection
@@ -399,13 +399,13 @@ Partial Public Class eCommDBCall
 
         With CGXJNRcmd    'command对象
             .CommandType = CommandType.Text
-            .CommandText = "Select * From CGXJnr WHERE [CGXJnrID] = " & sCGXJNRID
+            .CommandText = "Select * From CGXJnr WHERE [CGXJnrID] = ?"
         End With
 
         If DB_Cn_Suss = True Then
 
             CGXJNRcmd = New OleDb.OleDbCommand(CGXJNRcmd.CommandText, DBConn.DBConnect)
-            CGXJNRcmd.Parameters.Add("CGXJnrID", OleDb.OleDbType.Char, 15, sCGXJNRID)
+            CGXJNRcmd.Parameters.AddWithValue("CGXJnrID", sCGXJNRID)
             CGXJNRDatareader = CGXJNRcmd.ExecuteReader()
             If CGXJNRDatareader Is Nothing Then Return New Collection
             Dim CGXJNRCollection As New Collection
@@ -499,13 +499,13 @@ Partial Public Class eCommDBCall
 
         With CGXJNRcmd    'command对象
             .CommandType = CommandType.Text
-            .CommandText = "Select * From CGXJnr WHERE [gldd] = '" & sGLDD & "'"
+            .CommandText = "Select * From CGXJnr WHERE [gldd] = ?"
         End With
 
         If DB_Cn_Suss = True Then
 
             CGXJNRcmd = New OleDb.OleDbCommand(CGXJNRcmd.CommandText, DBConn.DBConnect)
-            CGXJNRcmd.Parameters.Add("gldd", OleDb.OleDbType.Char, 15, sGLDD)
+            CGXJNRcmd.Parameters.AddWithValue("gldd", If(sGLDD, ""))
             CGXJNRDatareader = CGXJNRcmd.ExecuteReader()
             If CGXJNRDatareader Is Nothing Then Return New Collection
             Dim CGXJNRCollection As New Collection
@@ -543,18 +543,18 @@ Partial Public Class eCommDBCall
 
         Dim sSQL As String = "update cgxjd"
         sSQL = sSQL + " set "
-        sSQL = sSQL + "Status = '" + sStatus + "'"
-        sSQL = sSQL + ",Shr = '" + sSHR + "'"
-        sSQL = sSQL + " WHERE cgxjdID = " + sCGXJDID
+        sSQL = sSQL + "Status = ?"
+        sSQL = sSQL + ",Shr = ?"
+        sSQL = sSQL + " WHERE cgxjdID = ?"
 
         Dim cmd As New OleDb.OleDbCommand
         If DB_Cn_Suss Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("cgxjdID", OleDb.OleDbType.Char, 10, sCGXJDID)
-            cmd.Parameters.Add("Status", OleDb.OleDbType.Char, 50, sStatus)
-            cmd.Parameters.Add("Shr", OleDb.OleDbType.Char, 50, sSHR)
+            cmd.Parameters.AddWithValue("Status", If(sStatus, ""))
+            cmd.Parameters.AddWithValue("Shr", If(sSHR, ""))
+            cmd.Parameters.AddWithValue("cgxjdID", sCGXJDID)
             cmd.ExecuteNonQuery()
             Dim myparameter As OleDb.OleDbParameter = Nothing
             cmd = Nothing
@@ -566,16 +566,16 @@ Partial Public Class eCommDBCall
 
         Dim sSQL As String = "update cgsq"
         sSQL = sSQL + " set "
-        sSQL = sSQL + "Status = '" + sStatus + "'"
-        sSQL = sSQL + " WHERE bh = '" + sBH + "'"
+        sSQL = sSQL + "Status = ?"
+        sSQL = sSQL + " WHERE bh = ?"
 
         Dim cmd As New OleDb.OleDbCommand
         If DB_Cn_Suss Then
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
             cmd = New OleDb.OleDbCommand(cmd.CommandText, DBConn.DBConnect)
-            cmd.Parameters.Add("bh", OleDb.OleDbType.Char, 30, sBH)
-            cmd.Parameters.Add("Status", OleDb.OleDbType.Char, 50, sStatus)
+            cmd.Parameters.AddWithValue("Status", If(sStatus, ""))
+            cmd.Parameters.AddWithValue("bh", If(sBH, ""))
             cmd.ExecuteNonQuery()
             Dim myparameter As OleDb.OleDbParameter = Nothing
             cmd = Nothing
