@@ -40,6 +40,28 @@ Public Class PurchasingTests
         Assert.Equal("未审核", CStr(head.Status).Trim())
     End Sub
 
+    ''' <summary>frmCGXJA / frmCGXJM / frmXJSH: text with an apostrophe is saved, priced, changed and approved as typed.</summary>
+    <Fact>
+    Public Sub EnquiryTextWithAnApostropheIsSavedAsTyped()
+        Dim bh = NewBH("XJ")
+        Call New eCommDBCall().AddCGXJ(bh, CStr(New Date(2026, 12, 1)), "采购部", "", CStr(New Date(2026, 12, 9)), "O'Neil Ltd", "张三", "", "O'Neil")
+        Call New eCommDBCall().AddCGXJNR(bh, "Kid's paper", "W001", "A4", "0", "5", "箱", "O'Neil Ltd", "")
+        Dim ds As New drabeDexDataSet3()
+        Call New CGXJNRTableAdapter().FillBy(ds.CGXJNR, bh)
+        Dim line As CGXJNR = New eCommDBCall().ShowCGXJNRByID(ds.CGXJNR.Rows(0)("CGXJNRID"))(1)
+        Call New eCommDBCall().ModifyCGXJNR(CStr(line.ID), line.BH, line.MC, line.BM, line.GLDD, line.GuiG, "2.5", line.ShuiL, "12.5", line.Descri)
+        Assert.Equal(2.5D, CDec(CType(New eCommDBCall().ShowCGXJNRByID(line.ID)(1), CGXJNR).Price))
+
+        Dim head As CGXJD = New eCommDBCall().ShowCGXJByWN("select * from cgxjd where bh='" & bh & "'")(1)
+        Call New eCommDBCall().ModifyCGXJ(CStr(head.ID), bh, CStr(head.DateOn), "采购部", "", CStr(head.DateOff), "O'Neil Ltd", "张三", "", "Mary's")
+        Call New eCommDBCall().CGXJDSH(CStr(head.ID), "审核", "O'Brien")
+        Dim saved As CGXJD = New eCommDBCall().ShowCGXJByID(head.ID)(1)
+        Assert.Equal("O'Neil Ltd", CStr(saved.GYS))
+        Assert.Equal("Mary's", CStr(saved.Descri))
+        Assert.Equal("O'Brien", CStr(saved.SHR))
+        Assert.Equal("审核", CStr(saved.Status))
+    End Sub
+
     ''' <summary>frmGYSXZ lists the priced lines of approved enquiries only; frmGYSZB keeps the choice.</summary>
     <Fact>
     Public Sub ApprovedEnquiryLinesAreOfferedAndTheChosenSupplierIsApproved()
