@@ -136,7 +136,17 @@ Public Class frmCLBT
         A = MsgBox("您是否确定要提交该项记录", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.DefaultButton2, "提示")
         If A = MsgBoxResult.Yes Then
 
+            ' The three writes share the suspension list's connection and one transaction, so
+            ' they are kept together or not at all.
+            Dim tr As SqlClient.SqlTransaction = Nothing
             Try
+                Me.JSDTableAdapter.Connection = Me.CLBTNRTableAdapter.Connection
+                Me.YSTableAdapter.Connection = Me.CLBTNRTableAdapter.Connection
+                Me.CLBTNRTableAdapter.Connection.Open()
+                tr = Me.CLBTNRTableAdapter.Connection.BeginTransaction()
+                Me.CLBTNRTableAdapter.Transaction = tr
+                Me.JSDTableAdapter.Transaction = tr
+                Me.YSTableAdapter.Transaction = tr
                 ' The amount stored is whatever TextBox3 shows. If 费用计算 was not pressed after the
                 ' inputs changed, an older figure, or the initial 0, is saved.
                 Me.CLBTNRTableAdapter.InsertQuery(Label7.Text, BMTextBox.Text, TextBox1.Text, MCTextBox.Text, GuiGTextBox.Text, JLDWTextBox.Text, SLTextBox.Text, TextBox2.Text, PriceTextBox.Text, TextBox3.Text, DateTimePicker1.Value, DateTimePicker2.Value, TextBox4.Text)
@@ -144,16 +154,22 @@ Public Class frmCLBT
                 ' Delete reverses it by the same year and month, read from the saved DateOn.
                 Me.JSDTableAdapter.UpdateBaoTing(TextBox3.Text, Label7.Text, Year(DateTimePicker1.Value), Month(DateTimePicker1.Value))
 
-                ' The receivable is entered as the negative of the suspension amount. Each of the
-                ' three calls stands on its own, so a failure in a later call leaves the earlier
-                ' writes in place.
+                ' The receivable is entered as the negative of the suspension amount.
                 Me.YSTableAdapter.InsertQuery(YSBH, Label7.Text, TextBox7.Text, PriceTextBox.Text, -TextBox3.Text, frmMain.ToolStripStatusLabel5.Text, DateTimePicker1.Value, "租期报停", 0, "", Today, "待付", "", 1, TextBox2.Text, 0)
+                tr.Commit()
             Catch ex As Data.DBConcurrencyException
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
                 Exit Sub
             Catch ex As Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
                 Exit Sub
+            Finally
+                Me.CLBTNRTableAdapter.Transaction = Nothing
+                Me.JSDTableAdapter.Transaction = Nothing
+                Me.YSTableAdapter.Transaction = Nothing
+                Me.CLBTNRTableAdapter.Connection.Close()
             End Try
 
             msg = "信息添加成功！"
