@@ -18,6 +18,7 @@ Public Class frmHireGHNR
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim tr As SqlClient.SqlTransaction = Nothing
         Try
             Dim strs As Single
             ' Text is converted implicitly, so empty or non-numeric input throws and lands in the
@@ -32,21 +33,40 @@ Public Class frmHireGHNR
                 Exit Sub
             End If
 
+            ' The three writes share frmHire's contract connection and one transaction, so they
+            ' are kept together or not at all.
+            Me.HireNRTableAdapter.Connection = frmHire.HireTableAdapter.Connection
+            Me.HireghNRTableAdapter.Connection = frmHire.HireTableAdapter.Connection
+            frmHire.HireTableAdapter.Connection.Open()
+            tr = frmHire.HireTableAdapter.Connection.BeginTransaction()
+            Me.HireNRTableAdapter.Transaction = tr
+            Me.HireghNRTableAdapter.Transaction = tr
+            frmHire.HireTableAdapter.Transaction = tr
             ' Passes the remaining quantity and its amount, keyed by the grid's first cell: 7 ×
             ' price 5 = 35.
             Me.HireNRTableAdapter.UpdateQuerySL(strs, CInt(strs) * CDec(TextBox6.Text), TextBox2.Text)
             Me.HireghNRTableAdapter.InsertQuery(Me.BMTextBox.Text, Me.TextBox1.Text, Me.MCTextBox.Text, Me.GuiGTextBox.Text, Me.JLDWTextBox.Text, Me.TextBox5.Text, Me.DescriTextBox.Text, Me.DateOnDateTimePicker.Value)
-            frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
-            frmHire.HireNRTableAdapter.Connection.Close()
             ' Only the returned part is passed: 3 × 5 = 15.
             frmHire.HireTableAdapter.UpdateQueryZuJin(CInt(TextBox5.Text) * CDec(TextBox6.Text), frmHire.BHTextBox.Text)
+            tr.Commit()
+            ' The grid is refilled on its own connection, so only after the commit does it see the
+            ' new quantity.
+            frmHire.HireNRTableAdapter.FillBYBH(frmHire.DrabeDexDataSet2.HireNR, frmHire.BHTextBox.Text)
+            frmHire.HireNRTableAdapter.Connection.Close()
             MsgBox("归还完成！", MsgBoxStyle.Exclamation, "提示 ")
 
         Catch ev As System.Data.DBConcurrencyException
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
             MsgBox(ev.Message, MsgBoxStyle.Exclamation, "提示")
         Catch eve As Exception
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
 
             MsgBox(eve.Message, MsgBoxStyle.Exclamation, "提示")
+        Finally
+            Me.HireNRTableAdapter.Transaction = Nothing
+            Me.HireghNRTableAdapter.Transaction = Nothing
+            frmHire.HireTableAdapter.Transaction = Nothing
+            frmHire.HireTableAdapter.Connection.Close()
         End Try
         ' Runs whether or not the save succeeded, so the dialog allows one attempt.
         Me.Button1.Enabled = False
