@@ -176,10 +176,10 @@ Partial Public Class frmHire
         ' then holds.
         frmCusCX1.ShowDialog()
 
+        Dim Conn As New OleDbConnection(myConnection)
         Try
 
 
-            Dim Conn As New OleDbConnection(myConnection)
             Conn.Open()
             Dim maxi As Integer
             Dim cmd As OleDbCommand
@@ -216,6 +216,8 @@ Partial Public Class frmHire
 
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
 
+        Finally
+            Conn.Close()
         End Try
 
 
