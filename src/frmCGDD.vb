@@ -498,7 +498,7 @@ Public Class frmCGDD
             ' Descri), so reordering the grid columns changes what XDFH receives. An order with no
             ' lines skips the loop.
             For i = 0 To CGDDNRDataGridView.RowCount - 1
-                GYSBH = CGDDNRDataGridView.Rows(i).Cells(7).Value
+                GYSBH = CGDDNRDataGridView.Rows(i).Cells(8).Value
                 GYSXZTableAdapter.XDFH(GYSBH)
             Next
             ' Puts the linked quotation back to "审核", the same value revoke writes in place of the
