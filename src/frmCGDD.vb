@@ -455,8 +455,10 @@ Public Class frmCGDD
             CGDDTableAdapter.Connection.Close()
         Catch ex1 As System.Data.DBConcurrencyException
             MsgBox(ex1.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex2 As System.Exception
             MsgBox(ex2.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         Dim s4 As String
@@ -664,8 +666,10 @@ Public Class frmCGDD
             CGDDTableAdapter.Connection.Close()
         Catch ex1 As System.Data.DBConcurrencyException
             MsgBox(ex1.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex2 As System.Exception
             MsgBox(ex2.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
 
         Dim s4 As String
