@@ -137,6 +137,7 @@ Public Class frmCGDD
 
     Private Sub QK()
         HTBHTextBox.Text = ""
+        CGDDIDTextBox.Text = ""
         BHTextBox.Text = ""
         CKComboBox.Text = ""
         GYSComboBox.Text = ""
@@ -169,12 +170,11 @@ Public Class frmCGDD
         Button3.Visible = False
         Button4.Visible = False
         Button5.Visible = True
-        ' Date and time parts are joined without zero padding, so the length varies: month 1 and
-        ' day 5 add "15", month 11 and day 25 add "1125". Now() is read once per part.
-        BHTextBox.Text = "CGDD" & Year(Now()) & Month(Now()) & Now.Day & Hour(Now()) & Minute(Now()) & Second(Now())
+        ' The number is "CGDD" followed by the zero-padded date and time.
+        BHTextBox.Text = "CGDD" & Now.ToString("yyyyMMddHHmmss")
         ' YFDH is stored on the order at insert. Approval uses it to create the payable and revoke
         ' uses it to delete it, so it must not change between the two.
-        YFDHTextBox.Text = "YFD" & Year(Now()) & Month(Now()) & Now.Day & Hour(Now()) & Minute(Now()) & Second(Now())
+        YFDHTextBox.Text = "YFD" & Now.ToString("yyyyMMddHHmmss")
         DateOnDateTimePicker.Value = Today
 
     End Sub
