@@ -97,7 +97,8 @@ Public Class frmYuFCX
             Exit Sub
         End If
 
-        ' Label3 holds the prepaid total and Label4 the paid total, both set in Load. If together
+        ' Label3 holds the prepaid total and Label4 the paid total, both set in Load; Label3 is taken
+        ' again for each new current bill (YFDBindingSource_CurrentChanged). If together
         ' they reach the bill amount in column 4 (金额), nothing is copied to the prepayment form.
         If CDec(Label3.Text) + CDec(Label4.Text) >= CDec(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) Then
             MessageBox.Show("该供应商货款已经付清！ ")
@@ -111,6 +112,20 @@ Public Class frmYuFCX
         frmYuFD.PriceTextBox.Text = CDec(YFDDataGridView.CurrentRow.Cells(4).Value.ToString) - CDec(Label3.Text) - CDec(Label4.Text)
         frmYuFD.ZFFSComboBox.Text = YFDDataGridView.CurrentRow.Cells(8).Value.ToString
         frmYuFD.GYSComboBox.Text = YFDDataGridView.CurrentRow.Cells(5).Value.ToString
+    End Sub
+
+    Private Sub YFDBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles YFDBindingSource.CurrentChanged
+        ' A bill made current by a click or a search shows its own prepayments and their total.
+        If YFDBindingSource.Current Is Nothing Then
+            Exit Sub
+        End If
+        Me.YUFDTableAdapter.FillByDUIZHANG(Me.DrabeDexDataSet4.YUFD, YFDBindingSource.Current("CGDH").ToString)
+        YUFDTableAdapter.Connection.Close()
+        Dim j As Decimal = 0
+        For Each r As DataGridViewRow In YUFDDataGridView.Rows
+            j = j + r.Cells(3).Value
+        Next
+        Label3.Text = j
     End Sub
 
     Private Sub YFDDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles YFDDataGridView.CellContentClick
