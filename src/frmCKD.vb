@@ -607,21 +607,21 @@ Public Class frmCKD
             MsgBox("该单已经审核，如需修改请先撤销审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        ' This guard comes first so that CurrentCell is read only when the grid has rows.
+        ' This guard comes first so that CurrentRow is read only when the grid has rows.
         If CKDNRDataGridView.RowCount = 0 Then
             MsgBox("内容为空！删除无法进行。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        If CKDNRDataGridView.CurrentCell.Value.ToString = "" Then
+        If CKDNRDataGridView.CurrentRow.Cells(0).Value.ToString = "" Then
             Dim strer As String = "内容为空！删除无法进行。"
             MsgBox(strer, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
         Dim ret = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "提示")
         If ret = vbYes Then
-            ' The value of the current cell is used as the key. The ID column must therefore be
-            ' the selected cell for the intended line to be deleted.
-            CKDNRTableAdapter.DeleteQuery(CKDNRDataGridView.CurrentCell.Value.ToString)
+            ' The ID column (cell 0) of the current row is the key, whichever cell of the line is
+            ' selected.
+            CKDNRTableAdapter.DeleteQuery(CKDNRDataGridView.CurrentRow.Cells(0).Value.ToString)
             CKDNRTableAdapter.FillBy(DrabeDexDataSet4.CKDNR, BHTextBox.Text)
             CKDNRTableAdapter.Connection.Close()
         Else
