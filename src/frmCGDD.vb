@@ -1,7 +1,7 @@
 Public Class frmCGDD
     ''' <summary>
-    ''' Maps a permission number to toolbar buttons: 25 new, 26 edit, 28 both approve and revoke, 29
-    ''' report, 30 delete. Any other number, 27 included, disables nothing.
+    ''' Maps a permission number to toolbar buttons: 25 new, 26 edit (修改 and the lines' 新建), 28
+    ''' both approve and revoke, 29 report, 30 delete. Any other number, 27 included, disables nothing.
     ''' </summary>
     Private Sub DisableMenu(ByVal i As Integer)
         If i = 25 Then
@@ -9,6 +9,7 @@ Public Class frmCGDD
         End If
         If i = 26 Then
             ToolStripButton2.Enabled = False
+            ToolStripButton4.Enabled = False
         End If
         If i = 28 Then
             ToolStripButton6.Enabled = False
@@ -345,10 +346,20 @@ Public Class frmCGDD
     End Sub
 
     ''' <summary>
-    ''' Opening the selection form also switches to the edit save and cancel buttons.
+    ''' Opening the selection form also switches to the edit save and cancel buttons, so it is
+    ''' refused for the same statuses as 修改.
     ''' </summary>
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
 
+        If Trim(StatusTextBox.Text) = "审核" Then
+            MsgBox("该单已经审核，修改无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
+
+        If Trim(StatusTextBox.Text) = "到货" Then
+            MsgBox("该单已经到货，修改无法进行。", MsgBoxStyle.Exclamation, "提示 ")
+            Exit Sub
+        End If
         Button3.Visible = True
         Button4.Visible = True
         Button1.Visible = False
