@@ -326,18 +326,18 @@ Partial Public Class eCommDBCall
         End If
     End Function
 
-    Public Function ShowHWXXByBM(ByVal sBM As Short) As Collection
+    Public Function ShowHWXXByBM(ByVal sBM As String) As Collection
         Dim mDBConn As New OleDbConnection
         Dim DBComm As OleDbCommand = New OleDbCommand
         Dim DBReader As OleDbDataReader = Nothing
         On Error Resume Next
         With DBComm
             .CommandType = CommandType.Text
-            .CommandText = "Select * From HWXX WHERE [BH] = '" & sBM & "'"
+            .CommandText = "Select * From HWXX WHERE [BH] = ?"
         End With
         If DB_Cn_Suss Then
             DBComm = New OleDbCommand(DBComm.CommandText, DBConn.DBConnect)
-            DBComm.Parameters.Add("BM", OleDbType.Char, 25, sBM)
+            DBComm.Parameters.AddWithValue("BM", sBM)
             DBReader = DBComm.ExecuteReader()
             Dim hwxxs As New Collection
             Dim aHWXX As HWXX

@@ -101,4 +101,20 @@ Public Class ECommDBCallTests
         Assert.Equal(1, listed.Count)
         Assert.Equal(CStr(line("CGXJNRID")), CStr(CType(listed(1), CGXJNR).ID))
     End Sub
+
+    <Fact>
+    Public Sub GoodsAreFoundByANumberWithLettersOrLeadingZeros()
+        Dim letters As String = Unique("HW")
+        Dim zeros As String = "00" & New Random().Next(1000, 30000)
+        For Each bh As String In {letters, zeros}
+            Call New eCommDBCall().AddHWXX(bh, "打印机", "激光", "A4", "690", "HP", "台", 1200.5, "1500", "0", "0", "0", "0", "", "2", "20")
+        Next
+
+        For Each bh As String In {letters, zeros}
+            Dim found As Collection = New eCommDBCall().ShowHWXXByBM(bh)
+            Assert.Equal(1, found.Count)
+            Assert.Equal(bh, CStr(CType(found(1), HWXX).BH))
+            Call New eCommDBCall().DeleteHWXX(CStr(CType(found(1), HWXX).ID))
+        Next
+    End Sub
 End Class
