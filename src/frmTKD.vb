@@ -196,9 +196,9 @@ Public Class frmTKD
             MsgBox(msg, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        ' Only the exact status "未审核" blocks this. Any other text, including empty, lets the
-        ' reversal run.
-        If Trim(Me.StatusTextBox.Text) = "未审核" Then
+        ' Only an approved slip has moved the balance, so any other status, including empty,
+        ' blocks the reversal.
+        If Trim(Me.StatusTextBox.Text) <> "审核" Then
             MsgBox("该单未审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If

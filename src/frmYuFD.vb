@@ -307,8 +307,9 @@ Public Class frmYuFD
             Exit Sub
         End If
 
-        ' Only the exact trimmed text 未审核 blocks a revoke, so any other status goes ahead.
-        If Trim(StatusTextBox.Text) = "未审核" Then
+        ' Only an approved voucher has been posted, so any other status, including empty, blocks a
+        ' revoke.
+        If Trim(StatusTextBox.Text) <> "审核" Then
             MsgBox("该单未审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
