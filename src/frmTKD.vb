@@ -274,6 +274,7 @@ Public Class frmTKD
 
         Me.Button1.Visible = False
         Me.Button2.Visible = False
+        Me.PriceTextBox.Enabled = False
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
@@ -286,7 +287,8 @@ Public Class frmTKD
         QK()
         Me.DateOnDateTimePicker.Value = Today
         Me.BHTextBox.Text = "TKD" & DateTime.Now.ToString("yyyyMMddHHmmss")
-        ' The price box is disabled in the designer and is enabled here only for a new slip.
+        ' The price box is disabled in the designer and is enabled here only for a new slip, until
+        ' it is saved or given up.
         Me.PriceTextBox.Enabled = True
     End Sub
 
@@ -413,6 +415,7 @@ Public Class frmTKD
             MsgBox("记录已经成功添加", MsgBoxStyle.Exclamation, "提示 ")
             Me.Button1.Visible = False
             Me.Button2.Visible = False
+            Me.PriceTextBox.Enabled = False
 
         Else
             Exit Sub
@@ -432,6 +435,7 @@ Public Class frmTKD
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Button1.Visible = False
         Me.Button2.Visible = False
+        Me.PriceTextBox.Enabled = False
         ' A full reload discards what QK and the user wrote into the bound row.
         Me.TKDTableAdapter.Fill(Me.DrabeDexDataSet4.TKD)
 
