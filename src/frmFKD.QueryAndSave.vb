@@ -423,8 +423,10 @@ Partial Public Class frmFKD
 
         Catch updateEx As DBConcurrencyException
             MsgBox(updateEx.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
         End Try
         Button3.Visible = False
         Button4.Visible = False

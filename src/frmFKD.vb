@@ -329,8 +329,10 @@ Partial Public Class frmFKD
 
         Catch ex As DBConcurrencyException
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
         End Try
         Dim str2 As String
         str2 = "记录已经成功修改"
