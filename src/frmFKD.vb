@@ -464,9 +464,11 @@ Partial Public Class frmFKD
 
             Me.FKDNRTableAdapter.ZTGB("完成", Me.BHTextBox.Text)
 
-            ' Only the bill in the grid's current row has its status changed here. ZTGB above
-            ' updates every line of this voucher by number.
-            Me.YFDTableAdapter.ZTZH("完成", FKDNRDataGridView.CurrentRow.Cells(1).Value)
+            ' Every bill in the line grid is marked done, as ZTGB above marks every line of this
+            ' voucher by number.
+            For Each row As DataGridViewRow In FKDNRDataGridView.Rows
+                Me.YFDTableAdapter.ZTZH("完成", row.Cells(1).Value)
+            Next
             ' The account is debited by passing the paid amount (SFJE) negated, so a payment of
             ' 300 reduces the balance by 300. Reversal passes the same amount unnegated.
             Me.ZHXXTableAdapter.ZJRZ(-CDbl(SFJETextBox.Text), Me.ZHComboBox.Text)
@@ -514,7 +516,9 @@ Partial Public Class frmFKD
         If msg = MsgBoxResult.Yes Then
             Me.FKDTableAdapter.SH("未审核", Me.FKDIDTextBox.Text, Me.FKDIDTextBox.Text)
             Me.FKDNRTableAdapter.ZTGB("待付", Me.BHTextBox.Text)
-            Me.YFDTableAdapter.ZTZH("待付", FKDNRDataGridView.CurrentRow.Cells(1).Value)
+            For Each row As DataGridViewRow In FKDNRDataGridView.Rows
+                Me.YFDTableAdapter.ZTZH("待付", row.Cells(1).Value)
+            Next
             ' This undoes the approval debit by adding SFJE back. It uses the amount now shown, so
             ' it matches the ledger only if SFJE has not changed since approval.
             Me.ZHXXTableAdapter.ZJRZ(SFJETextBox.Text, Me.ZHComboBox.Text)
