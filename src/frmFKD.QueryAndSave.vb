@@ -113,8 +113,8 @@ Partial Public Class frmFKD
 
 
     ''' <summary>
-    ''' When Button2 is visible, the bill in the current FKDNR row is unlinked before the form
-    ''' closes. With no lines, the buttons are hidden and the form stays open.
+    ''' When Button2 is visible, every bill in the FKDNR grid is unlinked before the form closes.
+    ''' With no lines, the buttons are hidden and the form stays open.
     ''' </summary>
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         Dim bh As String
@@ -125,10 +125,12 @@ Partial Public Class frmFKD
                 Button5.Visible = False
                 Exit Sub
             End If
-            bh = FKDNRDataGridView.CurrentRow.Cells(1).Value.ToString
+            For Each row As DataGridViewRow In FKDNRDataGridView.Rows
+                bh = row.Cells(1).Value.ToString
 
-            YFDTableAdapter.ZTZH("审核", bh)    '删除原有应付单的状态
-            FKDNRTableAdapter.DeleteQuery(bh)
+                YFDTableAdapter.ZTZH("审核", bh)    '删除原有应付单的状态
+                FKDNRTableAdapter.DeleteQuery(bh)
+            Next
 
             YFDTableAdapter.FillBySH(DrabeDexDataSet3.YFD)
             YFDTableAdapter.Connection.Close()
@@ -220,8 +222,8 @@ Partial Public Class frmFKD
     End Sub
 
     ''' <summary>
-    ''' Unlinks the bill in the current FKDNR row. Its status goes back to "审核" and its FKDNR line
-    ''' is deleted. With no lines, the form only leaves the mode.
+    ''' Unlinks every bill in the FKDNR grid. Its status goes back to "审核" and its FKDNR line is
+    ''' deleted. With no lines, the form only leaves the mode.
     ''' </summary>
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If FKDNRDataGridView.RowCount = 0 Then
@@ -232,10 +234,12 @@ Partial Public Class frmFKD
             Exit Sub
         End If
 
-        Dim bh As String = FKDNRDataGridView.CurrentRow.Cells(1).Value.ToString
+        For Each row As DataGridViewRow In FKDNRDataGridView.Rows
+            Dim bh As String = row.Cells(1).Value.ToString
 
-        YFDTableAdapter.ZTZH("审核", bh)    '删除原有应付单的状态
-        FKDNRTableAdapter.DeleteQuery(bh)
+            YFDTableAdapter.ZTZH("审核", bh)    '删除原有应付单的状态
+            FKDNRTableAdapter.DeleteQuery(bh)
+        Next
 
 
         YFDTableAdapter.FillBySH(DrabeDexDataSet3.YFD)
