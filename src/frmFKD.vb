@@ -398,28 +398,44 @@ Partial Public Class frmFKD
         ' The amount is read from the current row before the grid is refilled, since the refill
         ' changes which row is current.
         jsje = CDec(Me.FKDNRDataGridView.CurrentRow.Cells(2).Value.ToString())
+        ' The status reset and the line delete share the bill list's connection and one
+        ' transaction, so they are kept together or not at all.
+        Dim tr As SqlTransaction = Nothing
         Try
-            ' The bill's status returns to "审核" before its line is deleted, so FillBySH below
+            Me.FKDNRTableAdapter.Connection = Me.YFDTableAdapter.Connection
+            Me.YFDTableAdapter.Connection.Open()
+            tr = Me.YFDTableAdapter.Connection.BeginTransaction()
+            Me.YFDTableAdapter.Transaction = tr
+            Me.FKDNRTableAdapter.Transaction = tr
+            ' The bill's status returns to "审核" and its line is deleted, so FillBySH below
             ' lists it again as available.
             Me.YFDTableAdapter.ZTZH("审核", yfdh)
 
             Me.FKDNRTableAdapter.DeleteQuery(yfdh)
+            tr.Commit()
+            ' The removed line's amount comes off the settlement total once the removal is
+            ' committed. For example, 500 minus a 120 line leaves 380. This relies on
+            ' JSJETextBox holding a number.
+            JSJETextBox.Text = CDec(JSJETextBox.Text) - jsje
 
             Me.YFDTableAdapter.FillBySH(Me.DrabeDexDataSet3.YFD)
             Me.YFDTableAdapter.Connection.Close()
 
             Me.FKDNRTableAdapter.FillByBH(Me.DrabeDexDataSet4.FKDNR, Me.BHTextBox.Text)
             Me.FKDNRTableAdapter.Connection.Close()
-            ' The removed line's amount comes off the settlement total. For example, 500 minus a
-            ' 120 line leaves 380. This relies on JSJETextBox holding a number.
-            JSJETextBox.Text = CDec(JSJETextBox.Text) - jsje
 
         Catch ex As DBConcurrencyException
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
             Exit Sub
         Catch ex As Exception
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
             Exit Sub
+        Finally
+            Me.YFDTableAdapter.Transaction = Nothing
+            Me.FKDNRTableAdapter.Transaction = Nothing
+            Me.YFDTableAdapter.Connection.Close()
         End Try
         Dim str2 As String
         str2 = "该应付单已经成功取消"
