@@ -21,7 +21,12 @@ Partial Public Class frmFKD
         res = MsgBox("您是否确定要删除该项记录", vbCritical + vbYesNo + vbDefaultButton2, "提示")
 
         If res = vbYes Then
-            ' Both grids are refilled so they drop the removed payment.
+            ' Each bill of the payment goes back to "审核" and its line is deleted, as 放弃 does,
+            ' so it can be paid again. Both grids are refilled so they drop the removed payment.
+            For Each row As DataGridViewRow In FKDNRDataGridView.Rows
+                YFDTableAdapter.ZTZH("审核", row.Cells(1).Value.ToString)
+                FKDNRTableAdapter.DeleteQuery(row.Cells(1).Value.ToString)
+            Next
             FKDTableAdapter.DeleteQuery(FKDIDTextBox.Text)
             FKDTableAdapter.Fill(Me.DrabeDexDataSet4.FKD)
             FKDTableAdapter.Connection.Close()
