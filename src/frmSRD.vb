@@ -318,31 +318,54 @@ Public Class frmSRD
         mg = MsgBox("您是否确定要审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + vbDefaultButton2, "提示")
         bConfirmOpen = False
         ' Approval sets the status, credits the account, adds a ledger row and adds a payment row.
-        ' These four writes run one after another with no shared transaction.
+        ' These four writes share the voucher's connection and one transaction, so they are kept
+        ' together or not at all.
         If mg = MsgBoxResult.Yes Then
 
             If Me.ZHXXBindingSource.Count = 0 Then
                 MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
                 Exit Sub
             End If
-            'SRD状态更改为审核
-            Me.SRDTableAdapter.SH("审核", SRDIDTextBox.Text)
+            Dim tr As SqlClient.SqlTransaction = Nothing
+            Try
+                Me.ZHXXTableAdapter.Connection = Me.SRDTableAdapter.Connection
+                Me.ZHMXTableAdapter.Connection = Me.SRDTableAdapter.Connection
+                Me.SKJLTableAdapter.Connection = Me.SRDTableAdapter.Connection
+                Me.SRDTableAdapter.Connection.Open()
+                tr = Me.SRDTableAdapter.Connection.BeginTransaction()
+                Me.SRDTableAdapter.Transaction = tr
+                Me.ZHXXTableAdapter.Transaction = tr
+                Me.ZHMXTableAdapter.Transaction = tr
+                Me.SKJLTableAdapter.Transaction = tr
+                'SRD状态更改为审核
+                Me.SRDTableAdapter.SH("审核", SRDIDTextBox.Text)
+                'ZHXX增加入账
+
+                Me.ZHXXTableAdapter.ZJRZ(PriceComboBox.Text, ZHComboBox.Text)
+                ' Re-read the account after the credit so that YETextBox, bound to ZHXX.YE, holds the
+                ' balance after this amount is added. The ledger row inserted next stores that
+                ' balance, so this refill must stay between the credit and the ledger insert.
+                Me.ZHXXTableAdapter.FillBy(Me.DrabeDexDataSet4.ZHXX, ZHComboBox.Text)
+                'ZHMX增加入账明细
+                Me.ZHMXTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, PriceComboBox.Text, YETextBox.Text, LXComboBox.Text, JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, SRDIDTextBox.Text)
+                '收支记录查询增加记录
+                Me.SKJLTableAdapter.InsertQuery(JBRComboBox.Text, DateOnDateTimePicker.Value, PriceComboBox.Text, 0, FKFSComboBox.Text, "000", GYSComboBox.Text, BHTextBox.Text, 0, TextBox6.Text)
+                tr.Commit()
+            Catch ex As System.Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            Finally
+                Me.SRDTableAdapter.Transaction = Nothing
+                Me.ZHXXTableAdapter.Transaction = Nothing
+                Me.ZHMXTableAdapter.Transaction = Nothing
+                Me.SKJLTableAdapter.Transaction = Nothing
+                Me.SRDTableAdapter.Connection.Close()
+            End Try
             ' SRD.ClearBeforeFill is True, so after this FillBy the grid and navigator show only
             ' this voucher until another Fill or search runs.
             Me.SRDTableAdapter.FillBy(Me.DrabeDexDataSet5.SRD, SRDIDTextBox.Text)
             Me.SRDTableAdapter.Connection.Close()
-            'ZHXX增加入账
-
-            Me.ZHXXTableAdapter.ZJRZ(PriceComboBox.Text, ZHComboBox.Text)
-            ' Re-read the account after the credit so that YETextBox, bound to ZHXX.YE, holds the
-            ' balance after this amount is added. The ledger row inserted next stores that
-            ' balance, so this refill must stay between the credit and the ledger insert.
-            Me.ZHXXTableAdapter.FillBy(Me.DrabeDexDataSet4.ZHXX, ZHComboBox.Text)
-            Me.ZHXXTableAdapter.Connection.Close()
-            'ZHMX增加入账明细
-            Me.ZHMXTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, PriceComboBox.Text, YETextBox.Text, LXComboBox.Text, JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, SRDIDTextBox.Text)
-            '收支记录查询增加记录
-            Me.SKJLTableAdapter.InsertQuery(JBRComboBox.Text, DateOnDateTimePicker.Value, PriceComboBox.Text, 0, FKFSComboBox.Text, "000", GYSComboBox.Text, BHTextBox.Text, 0, TextBox6.Text)
         Else
         End If
     End Sub
@@ -366,19 +389,43 @@ Public Class frmSRD
         bConfirmOpen = False
         If mg = MsgBoxResult.Yes Then
 
-            'SRD状态更改为未审核
-            Me.SRDTableAdapter.SH("未审核", SRDIDTextBox.Text)
-            ' Reverses approval in order: set the status, then subtract the price from the
-            ' account, then delete the ledger and payment rows that share this BH. The unary minus
-            ' turns the price text into a negative number.
+            ' The four writes share the voucher's connection and one transaction, as approval's do.
+            Dim tr As SqlClient.SqlTransaction = Nothing
+            Try
+                Me.ZHXXTableAdapter.Connection = Me.SRDTableAdapter.Connection
+                Me.ZHMXTableAdapter.Connection = Me.SRDTableAdapter.Connection
+                Me.SKJLTableAdapter.Connection = Me.SRDTableAdapter.Connection
+                Me.SRDTableAdapter.Connection.Open()
+                tr = Me.SRDTableAdapter.Connection.BeginTransaction()
+                Me.SRDTableAdapter.Transaction = tr
+                Me.ZHXXTableAdapter.Transaction = tr
+                Me.ZHMXTableAdapter.Transaction = tr
+                Me.SKJLTableAdapter.Transaction = tr
+                'SRD状态更改为未审核
+                Me.SRDTableAdapter.SH("未审核", SRDIDTextBox.Text)
+                ' Reverses approval in order: set the status, then subtract the price from the
+                ' account, then delete the ledger and payment rows that share this BH. The unary minus
+                ' turns the price text into a negative number.
+                'ZHXX回冲
+                Me.ZHXXTableAdapter.ZJRZ(-PriceComboBox.Text, ZHComboBox.Text)
+                'ZHMX删除入账明细
+                Me.ZHMXTableAdapter.DeleteQueryBH(BHTextBox.Text)
+                '收支记录查询删除
+                Me.SKJLTableAdapter.DeleteQuery(BHTextBox.Text)
+                tr.Commit()
+            Catch ex As System.Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            Finally
+                Me.SRDTableAdapter.Transaction = Nothing
+                Me.ZHXXTableAdapter.Transaction = Nothing
+                Me.ZHMXTableAdapter.Transaction = Nothing
+                Me.SKJLTableAdapter.Transaction = Nothing
+                Me.SRDTableAdapter.Connection.Close()
+            End Try
             Me.SRDTableAdapter.FillBy(Me.DrabeDexDataSet5.SRD, SRDIDTextBox.Text)
             Me.SRDTableAdapter.Connection.Close()
-            'ZHXX回冲
-            Me.ZHXXTableAdapter.ZJRZ(-PriceComboBox.Text, ZHComboBox.Text)
-            'ZHMX删除入账明细
-            Me.ZHMXTableAdapter.DeleteQueryBH(BHTextBox.Text)
-            '收支记录查询删除
-            Me.SKJLTableAdapter.DeleteQuery(BHTextBox.Text)
         Else
         End If
     End Sub
