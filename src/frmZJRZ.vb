@@ -110,6 +110,8 @@ Public Class frmZJRZ
         Me.Button2.Visible = True
         Me.Button3.Visible = False
         Me.Button4.Visible = False
+        Me.JieTextBox.Enabled = True
+        Me.DaiTextBox.Enabled = True
         Me.BHTextBox.Text = "RZD" & Date.Now.ToString("yyyyMMddHHmmss")
         Me.DateOnDateTimePicker.Value = Today()
     End Sub
