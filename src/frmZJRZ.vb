@@ -273,7 +273,7 @@ Public Class frmZJRZ
 
     ''' <summary>
     ''' Approval touches three tables: it marks the entry approved, writes one ledger row linked by
-    ''' the entry number and ID, then changes the account balance.
+    ''' the entry number and ID, then changes the account balance, in one transaction.
     ''' </summary>
     Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
         Dim lngIndex As Object
@@ -295,17 +295,37 @@ Public Class frmZJRZ
                 MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation, "提示 ")
                 Exit Sub
             End If
-            Me.ZJRZTableAdapter.SH("审核", ZJRZIDTextBox.Text, ZJRZIDTextBox.Text)
-            ' The ledger's balance column is YETextBox plus the debit less the credit: 500 + 200 -
-            ' 50 = 650. YETextBox still holds the balance read when the account was chosen, because
-            ' the account update runs after this line.
-            Me.ZHMXTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, DaiTextBox.Text, JieTextBox.Text, CDec(YETextBox.Text) + CDec(JieTextBox.Text) - CDec(DaiTextBox.Text), "直接入账", JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, Me.ZJRZIDTextBox.Text)
+            Dim tr As SqlClient.SqlTransaction = Nothing
+            Try
+                Me.ZHMXTableAdapter.Connection = Me.ZJRZTableAdapter.Connection
+                Me.ZHXXTableAdapter.Connection = Me.ZJRZTableAdapter.Connection
+                Me.ZJRZTableAdapter.Connection.Open()
+                tr = Me.ZJRZTableAdapter.Connection.BeginTransaction()
+                Me.ZJRZTableAdapter.Transaction = tr
+                Me.ZHMXTableAdapter.Transaction = tr
+                Me.ZHXXTableAdapter.Transaction = tr
+                Me.ZJRZTableAdapter.SH("审核", ZJRZIDTextBox.Text, ZJRZIDTextBox.Text)
+                ' The ledger's balance column is YETextBox plus the debit less the credit: 500 + 200 -
+                ' 50 = 650. YETextBox still holds the balance read when the account was chosen, because
+                ' the account update runs after this line.
+                Me.ZHMXTableAdapter.InsertQuery(BHTextBox.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, DaiTextBox.Text, JieTextBox.Text, CDec(YETextBox.Text) + CDec(JieTextBox.Text) - CDec(DaiTextBox.Text), "直接入账", JBRComboBox.Text, BMComboBox.Text, DescriTextBox.Text, Me.ZJRZIDTextBox.Text)
 
-            ' The two calls add the debit and subtract the credit, so the net change is Jie - Dai.
-            ' With 200 and 50 the balance rises by 150. The unary minus turns the text into a
-            ' number first.
-            Me.ZHXXTableAdapter.ZJRZ(JieTextBox.Text, ZHComboBox.Text)
-            Me.ZHXXTableAdapter.ZJRZ(-DaiTextBox.Text, ZHComboBox.Text)
+                ' The two calls add the debit and subtract the credit, so the net change is Jie - Dai.
+                ' With 200 and 50 the balance rises by 150. The unary minus turns the text into a
+                ' number first.
+                Me.ZHXXTableAdapter.ZJRZ(JieTextBox.Text, ZHComboBox.Text)
+                Me.ZHXXTableAdapter.ZJRZ(-DaiTextBox.Text, ZHComboBox.Text)
+                tr.Commit()
+            Catch ex As System.Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            Finally
+                Me.ZJRZTableAdapter.Transaction = Nothing
+                Me.ZHMXTableAdapter.Transaction = Nothing
+                Me.ZHXXTableAdapter.Transaction = Nothing
+                Me.ZJRZTableAdapter.Connection.Close()
+            End Try
             Me.ZJRZTableAdapter.Fill(Me.DrabeDexDataSet4.ZJRZ)
             Me.ZJRZTableAdapter.Connection.Close()
             ' Reloads the account names after the balance changes.
@@ -319,7 +339,7 @@ Public Class frmZJRZ
 
     ''' <summary>
     ''' Revoking undoes approval in the reverse direction. It adds back the credit, takes off the
-    ''' debit, and deletes the ledger rows by entry number.
+    ''' debit, and deletes the ledger rows by entry number, in one transaction.
     ''' </summary>
     Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
         Dim lngIndex As Object
@@ -338,13 +358,33 @@ Public Class frmZJRZ
 
         lngIndex = MsgBox("您是否确定要取消审核该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
         If lngIndex = vbYes Then
-            Me.ZJRZTableAdapter.SH("未审核", ZJRZIDTextBox.Text, ZJRZIDTextBox.Text)
-            Me.ZHXXTableAdapter.ZJRZ(-JieTextBox.Text, ZHComboBox.Text)
-            Me.ZHXXTableAdapter.ZJRZ(DaiTextBox.Text, ZHComboBox.Text)
+            Dim tr As SqlClient.SqlTransaction = Nothing
+            Try
+                Me.ZHMXTableAdapter.Connection = Me.ZJRZTableAdapter.Connection
+                Me.ZHXXTableAdapter.Connection = Me.ZJRZTableAdapter.Connection
+                Me.ZJRZTableAdapter.Connection.Open()
+                tr = Me.ZJRZTableAdapter.Connection.BeginTransaction()
+                Me.ZJRZTableAdapter.Transaction = tr
+                Me.ZHMXTableAdapter.Transaction = tr
+                Me.ZHXXTableAdapter.Transaction = tr
+                Me.ZJRZTableAdapter.SH("未审核", ZJRZIDTextBox.Text, ZJRZIDTextBox.Text)
+                Me.ZHXXTableAdapter.ZJRZ(-JieTextBox.Text, ZHComboBox.Text)
+                Me.ZHXXTableAdapter.ZJRZ(DaiTextBox.Text, ZHComboBox.Text)
 
-            ' Every ledger row carrying this entry number is deleted, so entry numbers need to be
-            ' unique.
-            Me.ZHMXTableAdapter.DeleteQueryBH(BHTextBox.Text)
+                ' Every ledger row carrying this entry number is deleted, so entry numbers need to be
+                ' unique.
+                Me.ZHMXTableAdapter.DeleteQueryBH(BHTextBox.Text)
+                tr.Commit()
+            Catch ex As System.Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+                Exit Sub
+            Finally
+                Me.ZJRZTableAdapter.Transaction = Nothing
+                Me.ZHMXTableAdapter.Transaction = Nothing
+                Me.ZHXXTableAdapter.Transaction = Nothing
+                Me.ZJRZTableAdapter.Connection.Close()
+            End Try
             Me.ZJRZTableAdapter.Fill(Me.DrabeDexDataSet4.ZJRZ)
             Me.ZJRZTableAdapter.Connection.Close()
         Else
