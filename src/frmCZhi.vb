@@ -179,8 +179,8 @@ Public Class frmCZhi
     End Sub
 
     ''' <summary>
-    ''' This repeats the Load steps whenever the form regains focus. That gives a new receipt
-    ''' number and resets the date to today, which discards a date picked earlier.
+    ''' This repeats the Load steps whenever the form regains focus, which gives a new receipt
+    ''' number. Only Load sets the date to today, so a date picked earlier stays.
     ''' </summary>
     Private Sub frmCZhi_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.SKJLTableAdapter.Fill(Me.DrabeDexDataSet6.SKJL)
@@ -196,6 +196,5 @@ Public Class frmCZhi
 
         Call Em()
         Call ZH()
-        DateOnDateTimePicker.Value = Today()
     End Sub
 End Class
