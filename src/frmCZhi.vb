@@ -123,14 +123,42 @@ Public Class frmCZhi
             ComboBox1.Focus()
             Exit Sub
         End If
-        CZJLTableAdapter.InsertQuery(CType(TextBox1.Text, Decimal?), DateOnDateTimePicker.Value, ComboBox1.Text, DescriTextBox.Text, CustomerNumberTextBox.Text, CustomerNameTextBox.Text)
-        JFTableAdapter.CZ(CType(TextBox1.Text, Decimal?), CustomerNumberTextBox.Text)
-        ZHXXTableAdapter.ZJRZ(CType(TextBox1.Text, Decimal?), ZHComboBox.Text)
-        ' The new account balance is the top-up plus TextBox2, which still holds the balance
-        ' read when the account was chosen, not the value after ZJRZ. For example, 500 + 200
-        ' gives 700.
-        ZHMXTableAdapter.InsertQuery(TextBox3.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, CType(TextBox1.Text, Decimal?), CDec(TextBox1.Text) + CDec(TextBox2.Text), "会员充值", ComboBox1.Text, "充值", DescriTextBox.Text, CType(Val(ZHMXIDTextBox.Text), Decimal))
-        SKJLTableAdapter.InsertQuery(ComboBox1.Text, DateOnDateTimePicker.Value, CType(TextBox1.Text, Decimal), 0, "会员充值", CustomerNumberTextBox.Text, CustomerNameTextBox.Text, TextBox3.Text, 0, TextBox6.Text)
+        ' The five writes share the top-up list's connection and one transaction, so they are
+        ' kept together or not at all.
+        Dim tr As SqlClient.SqlTransaction = Nothing
+        Try
+            JFTableAdapter.Connection = CZJLTableAdapter.Connection
+            ZHXXTableAdapter.Connection = CZJLTableAdapter.Connection
+            ZHMXTableAdapter.Connection = CZJLTableAdapter.Connection
+            SKJLTableAdapter.Connection = CZJLTableAdapter.Connection
+            CZJLTableAdapter.Connection.Open()
+            tr = CZJLTableAdapter.Connection.BeginTransaction()
+            CZJLTableAdapter.Transaction = tr
+            JFTableAdapter.Transaction = tr
+            ZHXXTableAdapter.Transaction = tr
+            ZHMXTableAdapter.Transaction = tr
+            SKJLTableAdapter.Transaction = tr
+            CZJLTableAdapter.InsertQuery(CType(TextBox1.Text, Decimal?), DateOnDateTimePicker.Value, ComboBox1.Text, DescriTextBox.Text, CustomerNumberTextBox.Text, CustomerNameTextBox.Text)
+            JFTableAdapter.CZ(CType(TextBox1.Text, Decimal?), CustomerNumberTextBox.Text)
+            ZHXXTableAdapter.ZJRZ(CType(TextBox1.Text, Decimal?), ZHComboBox.Text)
+            ' The new account balance is the top-up plus TextBox2, which still holds the balance
+            ' read when the account was chosen, not the value after ZJRZ. For example, 500 + 200
+            ' gives 700.
+            ZHMXTableAdapter.InsertQuery(TextBox3.Text, DateOnDateTimePicker.Value, ZHComboBox.Text, 0, CType(TextBox1.Text, Decimal?), CDec(TextBox1.Text) + CDec(TextBox2.Text), "会员充值", ComboBox1.Text, "充值", DescriTextBox.Text, CType(Val(ZHMXIDTextBox.Text), Decimal))
+            SKJLTableAdapter.InsertQuery(ComboBox1.Text, DateOnDateTimePicker.Value, CType(TextBox1.Text, Decimal), 0, "会员充值", CustomerNumberTextBox.Text, CustomerNameTextBox.Text, TextBox3.Text, 0, TextBox6.Text)
+            tr.Commit()
+        Catch ex As System.Exception
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
+            Exit Sub
+        Finally
+            CZJLTableAdapter.Transaction = Nothing
+            JFTableAdapter.Transaction = Nothing
+            ZHXXTableAdapter.Transaction = Nothing
+            ZHMXTableAdapter.Transaction = Nothing
+            SKJLTableAdapter.Transaction = Nothing
+            CZJLTableAdapter.Connection.Close()
+        End Try
         MsgBox("充值成功", MsgBoxStyle.Exclamation, "提示 ")
         ' This refreshes the CZJL list on the default frmCZ instance so the new record shows
         ' there.
