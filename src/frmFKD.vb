@@ -475,27 +475,58 @@ Partial Public Class frmFKD
                 MsgBox("账户不存在！审核无法进行。", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
                 Exit Sub
             End If
-            ' The voucher ID is passed for both of the last two parameters, as in UpdateQuery.
-            Me.FKDTableAdapter.SH("审核", Me.FKDIDTextBox.Text, Me.FKDIDTextBox.Text)
+            ' The writes below share the bill list's connection and one transaction, so they are kept
+            ' together or not at all. The voucher list gets its own connection back for the refill
+            ' below, whose bound boxes refill the lines and the account on the shared one.
+            Dim tr As SqlTransaction = Nothing
+            Dim fkdConnection As SqlConnection = Me.FKDTableAdapter.Connection
+            Try
+                Me.FKDTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.FKDNRTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.ZHXXTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.ZHMXTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.YFDTableAdapter.Connection.Open()
+                tr = Me.YFDTableAdapter.Connection.BeginTransaction()
+                Me.FKDTableAdapter.Transaction = tr
+                Me.FKDNRTableAdapter.Transaction = tr
+                Me.YFDTableAdapter.Transaction = tr
+                Me.ZHXXTableAdapter.Transaction = tr
+                Me.ZHMXTableAdapter.Transaction = tr
+                ' The voucher ID is passed for both of the last two parameters, as in UpdateQuery.
+                Me.FKDTableAdapter.SH("审核", Me.FKDIDTextBox.Text, Me.FKDIDTextBox.Text)
 
-            Me.FKDNRTableAdapter.ZTGB("完成", Me.BHTextBox.Text)
+                Me.FKDNRTableAdapter.ZTGB("完成", Me.BHTextBox.Text)
 
-            ' Every bill in the line grid is marked done, as ZTGB above marks every line of this
-            ' voucher by number.
-            For Each row As DataGridViewRow In FKDNRDataGridView.Rows
-                Me.YFDTableAdapter.ZTZH("完成", row.Cells(1).Value)
-            Next
-            ' The account is debited by passing the paid amount (SFJE) negated, so a payment of
-            ' 300 reduces the balance by 300. Reversal passes the same amount unnegated.
-            Me.ZHXXTableAdapter.ZJRZ(-CDbl(SFJETextBox.Text), Me.ZHComboBox.Text)
-            ' The account row is refilled after the debit and before the ledger insert below,
-            ' which reads YETextBox as the balance. Keep this order so the entry records the
-            ' balance after the payment.
-            Me.ZHXXTableAdapter.FillBy(Me.DrabeDexDataSet4.ZHXX, Me.ZHComboBox.Text)
-            ' The paid amount goes in the first amount column and 0 in the second. Reversal
-            ' removes these entries by voucher number, so the number must stay unchanged after
-            ' approval.
-            Me.ZHMXTableAdapter.InsertQuery(Me.BHTextBox.Text, Me.DateOnDateTimePicker.Value, Me.ZHComboBox.Text, Me.SFJETextBox.Text, 0, Me.YETextBox.Text, Me.MCTextBox.Text, Me.JBRComboBox.Text, Me.BMComboBox.Text, Me.DescriTextBox.Text, Me.FKDIDTextBox.Text)
+                ' Every bill in the line grid is marked done, as ZTGB above marks every line of this
+                ' voucher by number.
+                For Each row As DataGridViewRow In FKDNRDataGridView.Rows
+                    Me.YFDTableAdapter.ZTZH("完成", row.Cells(1).Value)
+                Next
+                ' The account is debited by passing the paid amount (SFJE) negated, so a payment of
+                ' 300 reduces the balance by 300. Reversal passes the same amount unnegated.
+                Me.ZHXXTableAdapter.ZJRZ(-CDbl(SFJETextBox.Text), Me.ZHComboBox.Text)
+                ' The account row is refilled after the debit and before the ledger insert below,
+                ' which reads YETextBox as the balance. Keep this order so the entry records the
+                ' balance after the payment.
+                Me.ZHXXTableAdapter.FillBy(Me.DrabeDexDataSet4.ZHXX, Me.ZHComboBox.Text)
+                ' The paid amount goes in the first amount column and 0 in the second. Reversal
+                ' removes these entries by voucher number, so the number must stay unchanged after
+                ' approval.
+                Me.ZHMXTableAdapter.InsertQuery(Me.BHTextBox.Text, Me.DateOnDateTimePicker.Value, Me.ZHComboBox.Text, Me.SFJETextBox.Text, 0, Me.YETextBox.Text, Me.MCTextBox.Text, Me.JBRComboBox.Text, Me.BMComboBox.Text, Me.DescriTextBox.Text, Me.FKDIDTextBox.Text)
+                tr.Commit()
+            Catch ex As Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                Exit Sub
+            Finally
+                Me.FKDTableAdapter.Transaction = Nothing
+                Me.FKDNRTableAdapter.Transaction = Nothing
+                Me.YFDTableAdapter.Transaction = Nothing
+                Me.ZHXXTableAdapter.Transaction = Nothing
+                Me.ZHMXTableAdapter.Transaction = Nothing
+                Me.YFDTableAdapter.Connection.Close()
+                Me.FKDTableAdapter.Connection = fkdConnection
+            End Try
             Me.FKDTableAdapter.Fill(Me.DrabeDexDataSet4.FKD)
             Me.FKDTableAdapter.Connection.Close()
             Me.FKDNRTableAdapter.FillByBH(Me.DrabeDexDataSet4.FKDNR, Me.BHTextBox.Text)
@@ -510,8 +541,8 @@ Partial Public Class frmFKD
     End Sub
 
     ''' <summary>
-    ''' Reversal stops only when the status is exactly "未审核". Any other text, including empty, goes
-    ''' ahead.
+    ''' Reversal goes ahead only when the status is "审核": only an approved voucher has moved the
+    ''' account, so any other text, including the empty status 新建 leaves, stops it.
     ''' </summary>
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         If FKDIDTextBox.Text = "" Then
@@ -520,7 +551,7 @@ Partial Public Class frmFKD
             Exit Sub
         End If
         Dim zt As String = Trim(Me.StatusTextBox.Text)
-        If zt = "未审核" Then
+        If zt <> "审核" Then
             Dim str As String
             str = "该单未审核。"
             MsgBox(str, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示 ")
@@ -530,16 +561,46 @@ Partial Public Class frmFKD
         Dim msg As Object
         msg = MsgBox("您是否确定要撤销审核该项记录", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "提示")
         If msg = MsgBoxResult.Yes Then
-            Me.FKDTableAdapter.SH("未审核", Me.FKDIDTextBox.Text, Me.FKDIDTextBox.Text)
-            Me.FKDNRTableAdapter.ZTGB("待付", Me.BHTextBox.Text)
-            For Each row As DataGridViewRow In FKDNRDataGridView.Rows
-                Me.YFDTableAdapter.ZTZH("待付", row.Cells(1).Value)
-            Next
-            ' This undoes the approval debit by adding SFJE back. It uses the amount now shown, so
-            ' it matches the ledger only if SFJE has not changed since approval.
-            Me.ZHXXTableAdapter.ZJRZ(SFJETextBox.Text, Me.ZHComboBox.Text)
-            ' This deletes the ledger entries that approval wrote, matched on the voucher number.
-            Me.ZHMXTableAdapter.DeleteQueryBH(Me.BHTextBox.Text)
+            ' As in approval, the writes below share the bill list's connection and one transaction,
+            ' and the voucher list gets its own connection back afterwards.
+            Dim tr As SqlTransaction = Nothing
+            Dim fkdConnection As SqlConnection = Me.FKDTableAdapter.Connection
+            Try
+                Me.FKDTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.FKDNRTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.ZHXXTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.ZHMXTableAdapter.Connection = Me.YFDTableAdapter.Connection
+                Me.YFDTableAdapter.Connection.Open()
+                tr = Me.YFDTableAdapter.Connection.BeginTransaction()
+                Me.FKDTableAdapter.Transaction = tr
+                Me.FKDNRTableAdapter.Transaction = tr
+                Me.YFDTableAdapter.Transaction = tr
+                Me.ZHXXTableAdapter.Transaction = tr
+                Me.ZHMXTableAdapter.Transaction = tr
+                Me.FKDTableAdapter.SH("未审核", Me.FKDIDTextBox.Text, Me.FKDIDTextBox.Text)
+                Me.FKDNRTableAdapter.ZTGB("待付", Me.BHTextBox.Text)
+                For Each row As DataGridViewRow In FKDNRDataGridView.Rows
+                    Me.YFDTableAdapter.ZTZH("待付", row.Cells(1).Value)
+                Next
+                ' This undoes the approval debit by adding SFJE back. It uses the amount now shown, so
+                ' it matches the ledger only if SFJE has not changed since approval.
+                Me.ZHXXTableAdapter.ZJRZ(SFJETextBox.Text, Me.ZHComboBox.Text)
+                ' This deletes the ledger entries that approval wrote, matched on the voucher number.
+                Me.ZHMXTableAdapter.DeleteQueryBH(Me.BHTextBox.Text)
+                tr.Commit()
+            Catch ex As Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
+                Exit Sub
+            Finally
+                Me.FKDTableAdapter.Transaction = Nothing
+                Me.FKDNRTableAdapter.Transaction = Nothing
+                Me.YFDTableAdapter.Transaction = Nothing
+                Me.ZHXXTableAdapter.Transaction = Nothing
+                Me.ZHMXTableAdapter.Transaction = Nothing
+                Me.YFDTableAdapter.Connection.Close()
+                Me.FKDTableAdapter.Connection = fkdConnection
+            End Try
             Me.FKDTableAdapter.Fill(Me.DrabeDexDataSet4.FKD)
             Me.FKDTableAdapter.Connection.Close()
             Me.FKDNRTableAdapter.FillByBH(Me.DrabeDexDataSet4.FKDNR, Me.BHTextBox.Text)
