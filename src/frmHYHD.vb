@@ -298,7 +298,7 @@ Public Class frmHYHD
                 ' The picture is fetched separately by ID while the reader stays open on the same
                 ' connection.
                 Dim cmd2 As New OleDbCommand("select zp from PCFJ where PCFJID=" & picid & "", cn)
-                Dim by() As Byte = CType(cmd2.ExecuteScalar(), Byte())
+                Dim by() As Byte = TryCast(cmd2.ExecuteScalar(), Byte())
                 Dim img As Image = LoadImage(by)
                 Me.ListView2.Items.Add(rs.GetValue(1).ToString)
                 If Not img Is Nothing Then
@@ -358,7 +358,7 @@ Public Class frmHYHD
                     picid = CInt(rs.GetValue(0))
                 End If
                 Dim cmd2 As New OleDbCommand("select zp from PCFJ where PCFJID=" & picid & "", cn)
-                Dim by() As Byte = CType(cmd2.ExecuteScalar(), Byte())
+                Dim by() As Byte = TryCast(cmd2.ExecuteScalar(), Byte())
                 Dim img As Image = LoadImage(by)
                 Me.ListView2.Items.Add(rs.GetValue(1).ToString)
                 If Not img Is Nothing Then
