@@ -303,7 +303,7 @@ Public Class frmHYHD
                 Me.ListView2.Items.Add(rs.GetValue(1).ToString)
                 If Not img Is Nothing Then
                     Me.ImageList1.Images.Add(img)
-                    Me.ListView2.Items(irow).ImageIndex = irow
+                    Me.ListView2.Items(Me.ListView2.Items.Count - 1).ImageIndex = irow
                     irow += 1
                 End If
             End While
@@ -363,7 +363,7 @@ Public Class frmHYHD
                 Me.ListView2.Items.Add(rs.GetValue(1).ToString)
                 If Not img Is Nothing Then
                     Me.ImageList1.Images.Add(img)
-                    Me.ListView2.Items(irow).ImageIndex = irow
+                    Me.ListView2.Items(Me.ListView2.Items.Count - 1).ImageIndex = irow
                     irow += 1
                 End If
             End While
