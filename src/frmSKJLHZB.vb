@@ -286,8 +286,8 @@ Public Class frmSKJLHZB
         Me.SKJLTableAdapter.Connection.Close()
 
         ' From here on, an error in a fill or chart bind does not stop this handler; execution
-        ' moves on to the next statement. The DateTimePicker2 handler has no such statement, so an
-        ' error there ends that handler.
+        ' moves on to the next statement, and the last error is shown once all have run. The
+        ' DateTimePicker2 handler has no such statement, so an error there ends that handler.
         On Error Resume Next
         If Me.ToolStripComboBox7.Text = "显示全部" Then
             Me.SKJL1TableAdapter.FillBySKFS(Me.DrabeDexDataSet10.SKJL1, Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
@@ -315,6 +315,7 @@ Public Class frmSKJLHZB
         Call LXTB()          ''分结果类型表/条形图
         Call JBRTB()         '收款汇总表/按经办人/条形图
         Call BMTB()  '按客户名称分条形图
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
     End Sub
 
     ''' <summary>
