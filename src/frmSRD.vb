@@ -376,8 +376,9 @@ Public Class frmSRD
             MsgBox(strError, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        ' Only the exact text "未审核" is refused, so any other status goes on to reversal.
-        If Trim(StatusTextBox.Text) = "未审核" Then
+        ' Only an approved voucher has been posted, so any other status, including the empty one
+        ' that 新建 leaves, is refused.
+        If Trim(StatusTextBox.Text) <> "审核" Then
             MsgBox("该单未审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If

@@ -349,8 +349,9 @@ Public Class frmZJRZ
             MsgBox(msg, MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
-        ' Only "未审核" is refused here. Any other status text lets the reversal go ahead.
-        If Trim(Me.StatusTextBox.Text) = "未审核" Then
+        ' Only an approved entry has been posted, so any other status, including the empty one
+        ' that 新建 leaves, is refused.
+        If Trim(Me.StatusTextBox.Text) <> "审核" Then
             MsgBox("该单未审核。", MsgBoxStyle.Exclamation, "提示 ")
             Exit Sub
         End If
