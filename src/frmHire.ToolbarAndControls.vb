@@ -266,7 +266,21 @@ Partial Public Class frmHire
                 Dim response As Object
                 response = MsgBox("您是否确定要删除该项记录", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "提示")
                 If response = MsgBoxResult.Yes Then   ' User chose Yes.
+                    ' The four deletes share the contract lines' connection and one transaction,
+                    ' so the contract goes whole or not at all. The contract list gets its own
+                    ' connection back afterwards, since filling it refills the lines.
+                    Dim tr As SqlClient.SqlTransaction = Nothing
+                    Dim hireConnection As SqlClient.SqlConnection = HireTableAdapter.Connection
                     Try
+                        HireTableAdapter.Connection = HireNRTableAdapter.Connection
+                        YsTableAdapter1.Connection = HireNRTableAdapter.Connection
+                        JSDTableAdapter.Connection = HireNRTableAdapter.Connection
+                        HireNRTableAdapter.Connection.Open()
+                        tr = HireNRTableAdapter.Connection.BeginTransaction()
+                        HireTableAdapter.Transaction = tr
+                        HireNRTableAdapter.Transaction = tr
+                        YsTableAdapter1.Transaction = tr
+                        JSDTableAdapter.Transaction = tr
                         ' The header row is removed by its id. The contract lines and the YS and
                         ' JSD rows are removed by the contract number in BHTextBox, so that box
                         ' must match the record shown.
@@ -274,12 +288,22 @@ Partial Public Class frmHire
                         HireNRTableAdapter.DeleteQueryBH(BHTextBox.Text)
                         YsTableAdapter1.DeleteQueryBH(BHTextBox.Text)
                         JSDTableAdapter.DeleteQueryHTBH(BHTextBox.Text)
+                        tr.Commit()
                     Catch oEx As DBConcurrencyException
+                        If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                         MsgBox(oEx.Message, MsgBoxStyle.Exclamation, "提示")
                         Exit Sub
                     Catch ex As Exception
+                        If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation, "提示")
                         Exit Sub
+                    Finally
+                        HireTableAdapter.Transaction = Nothing
+                        HireNRTableAdapter.Transaction = Nothing
+                        YsTableAdapter1.Transaction = Nothing
+                        JSDTableAdapter.Transaction = Nothing
+                        HireNRTableAdapter.Connection.Close()
+                        HireTableAdapter.Connection = hireConnection
                     End Try
                     Dim strMessage As String = "信息删除成功！"
                     ' Show the MsgBox.
