@@ -247,17 +247,46 @@ Public Class frmCLBT
 
         If A = MsgBoxResult.Yes Then
 
+            ' The three writes share the suspension list's connection and one transaction, as the
+            ' save's do.
+            Dim tr As SqlClient.SqlTransaction = Nothing
             Try
+                Me.JSDTableAdapter.Connection = Me.CLBTNRTableAdapter.Connection
+                Me.YSTableAdapter.Connection = Me.CLBTNRTableAdapter.Connection
+                Me.CLBTNRTableAdapter.Connection.Open()
+                tr = Me.CLBTNRTableAdapter.Connection.BeginTransaction()
+                Me.CLBTNRTableAdapter.Transaction = tr
+                Me.JSDTableAdapter.Transaction = tr
+                Me.YSTableAdapter.Transaction = tr
                 Me.CLBTNRTableAdapter.DeleteQuery(DataGridView3.CurrentRow.Cells(0).Value)
                 ' Cells(10) is ZJ and Cells(6) is DateOn in DataGridView3's column order. Passing
                 ' the negated amount undoes what the save added for that month.
                 Me.JSDTableAdapter.UpdateBaoTing(-CDec(DataGridView3.CurrentRow.Cells(10).Value), Label7.Text, Year(DataGridView3.CurrentRow.Cells(6).Value), Month(DataGridView3.CurrentRow.Cells(6).Value))
+                ' The receivable the save wrote carries no key of the line, so one is found by
+                ' what both hold: contract number, "租期报停", the negated amount (Cells(10)), the
+                ' unit price (Cells(9)) and the day of the start date (Cells(6)).
+                Dim cmd As New SqlClient.SqlCommand("SELECT TOP 1 YSID FROM YS WHERE BH = @BH AND Descri = @Descri AND SumFee = @SumFee AND YF = @YF AND DATEDIFF(day, DateOn, @DateOn) = 0", Me.CLBTNRTableAdapter.Connection, tr)
+                cmd.Parameters.AddWithValue("@BH", Label7.Text)
+                cmd.Parameters.AddWithValue("@Descri", "租期报停")
+                cmd.Parameters.AddWithValue("@SumFee", -CDec(DataGridView3.CurrentRow.Cells(10).Value))
+                cmd.Parameters.AddWithValue("@YF", CDec(DataGridView3.CurrentRow.Cells(9).Value))
+                cmd.Parameters.AddWithValue("@DateOn", CDate(DataGridView3.CurrentRow.Cells(6).Value))
+                Dim ysid As Object = cmd.ExecuteScalar()
+                If ysid IsNot Nothing Then Me.YSTableAdapter.DeleteQuery(ysid)
+                tr.Commit()
             Catch ex As Data.DBConcurrencyException
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
                 Exit Sub
             Catch ex As Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
                 Exit Sub
+            Finally
+                Me.CLBTNRTableAdapter.Transaction = Nothing
+                Me.JSDTableAdapter.Transaction = Nothing
+                Me.YSTableAdapter.Transaction = Nothing
+                Me.CLBTNRTableAdapter.Connection.Close()
             End Try
 
             msg = "信息删除成功！"
