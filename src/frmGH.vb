@@ -211,20 +211,50 @@ Public Class frmGH
             Select Case myYesNo
                 Case MsgBoxResult.Yes
                     Dim message As String ' 声明变量。
+                    ' The three writes share the replacement list's connection and one
+                    ' transaction, so they are kept together or not at all.
+                    Dim tr As SqlClient.SqlTransaction = Nothing
                     Try
+                        Me.JSDTableAdapter.Connection = Me.GHNRTableAdapter.Connection
+                        Me.YSTableAdapter.Connection = Me.GHNRTableAdapter.Connection
+                        Me.GHNRTableAdapter.Connection.Open()
+                        tr = Me.GHNRTableAdapter.Connection.BeginTransaction()
+                        Me.GHNRTableAdapter.Transaction = tr
+                        Me.JSDTableAdapter.Transaction = tr
+                        Me.YSTableAdapter.Transaction = tr
 
-
-                        ' Cells(0) is the GHNRID column. Only the replacement row is deleted,
-                        ' while the settlement change and receivable written at save remain.
+                        ' Cells(0) is the GHNRID column, Cells(4) DateOn, Cells(7) DJ and Cells(8) ZJ.
+                        ' The settlement change and receivable that the save wrote for a charge of
+                        ' zero or more are taken back with the row: the charge comes off the
+                        ' month's DPF, and one receivable is found by what both hold.
                         Me.GHNRTableAdapter.DeleteQuery(DataGridView3.CurrentRow.Cells(0).Value)
+                        If CDec(DataGridView3.CurrentRow.Cells(8).Value) >= 0 Then
+                            Me.JSDTableAdapter.UpdateDPF(-CDec(DataGridView3.CurrentRow.Cells(8).Value), Me.Label7.Text, Year(DataGridView3.CurrentRow.Cells(4).Value), Month(DataGridView3.CurrentRow.Cells(4).Value))
+                            Dim cmd As New SqlClient.SqlCommand("SELECT TOP 1 YSID FROM YS WHERE BH = @BH AND Descri = @Descri AND SumFee = @SumFee AND YF = @YF AND DATEDIFF(day, DateOn, @DateOn) = 0", Me.GHNRTableAdapter.Connection, tr)
+                            cmd.Parameters.AddWithValue("@BH", Me.Label7.Text)
+                            cmd.Parameters.AddWithValue("@Descri", "更换差价")
+                            cmd.Parameters.AddWithValue("@SumFee", CDec(DataGridView3.CurrentRow.Cells(8).Value))
+                            cmd.Parameters.AddWithValue("@YF", CDec(DataGridView3.CurrentRow.Cells(7).Value))
+                            cmd.Parameters.AddWithValue("@DateOn", CDate(DataGridView3.CurrentRow.Cells(4).Value))
+                            Dim ysid As Object = cmd.ExecuteScalar()
+                            If ysid IsNot Nothing Then Me.YSTableAdapter.DeleteQuery(ysid)
+                        End If
+                        tr.Commit()
                     Catch ex As DBConcurrencyException
+                        If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
                         Exit Sub
 
                     Catch ex As Exception
+                        If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                         MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "提示")
                         Exit Sub
 
+                    Finally
+                        Me.GHNRTableAdapter.Transaction = Nothing
+                        Me.JSDTableAdapter.Transaction = Nothing
+                        Me.YSTableAdapter.Transaction = Nothing
+                        Me.GHNRTableAdapter.Connection.Close()
                     End Try
 
                     message = "信息删除成功！" ' 设置消息。
